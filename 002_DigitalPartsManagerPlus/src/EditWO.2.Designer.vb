@@ -1,0 +1,4 @@
+Partial Class EditWO
+    Inherits System.Windows.Forms.Form
+
+End Class

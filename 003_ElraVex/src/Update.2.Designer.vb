@@ -1,0 +1,4 @@
+Partial Class Update
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Wholesale
+    Inherits System.Windows.Forms.Form
+
+End Class

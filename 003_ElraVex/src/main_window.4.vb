@@ -1,0 +1,326 @@
+Imports System
+Imports System.IO
+Imports System.Data.OleDb 'Importing Access 
+Imports System.Security.Cryptography
+Imports Microsoft.Win32 'Importing Register Services
+
+Partial Public Class main_window
+    Inherits System.Windows.Forms.Form
+
+    Public Shared maxCar As Integer
+    Dim cnn1 As oleDbConnection
+    Dim cnn2 As oleDbConnection
+    Dim path As String 'Inventory Directory 
+    Dim imageDirectory As String
+    Friend WithEvents MenuUpload As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuPref As System.Windows.Forms.MenuItem
+    Friend WithEvents DataGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents ButtonSearch As System.Windows.Forms.Button
+    Friend WithEvents ButtonUpdate As System.Windows.Forms.Button
+    Dim appointmentform As Appointment
+    Public Shared upgrade As Boolean
+
+    Private Sub ButtonParts_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles ButtonParts.Click
+        Dim prodVal As Object
+        Dim product As String
+        Dim key, subkey As RegistryKey
+        key = Registry.LocalMachine.OpenSubKey("Software", True)
+        subkey = key.CreateSubKey("DVP")
+        prodVal = subkey.GetValue("ProductCode")
+        product = DecryptText(prodVal, "YOUR_KEY")
+        If product = "DV Plus Std" Then
+            MsgBox("Service/Parts Management module is not available in the Standard Edition of ElraVex." + ControlChars.CrLf + "Upgrade to Premium Edition to activate Service/Parts Management Module" + vbCrLf + "Call 800-555-0199 To Upgrade", 64, "Service/Parts Manager")
+        ElseIf product = "DV Plus Premium" Then
+            Cursor = Cursors.WaitCursor
+            Try
+                'If user clicks on Service/Parts icon,check if the dvp+ program is running
+                Dim procPartsCheck() As Process = Process.GetProcessesByName("DigitalPartsManagerPlus")
+                'if the program is not running, start it
+                If procPartsCheck.Length = 0 Then
+                    Process.Start(Application.StartupPath + "\DigitalPartsManagerPlus.exe")
+                Else
+                    Dim procParts As Process = procPartsCheck(0)
+                    Dim hwndParts As Long = procParts.MainWindowHandle.ToInt32()
+                    ' minimized window.
+                    Dim returnvalueParts As Long = OpenIcon(hwndParts)
+                    ' the minimized window into the last active state.
+                    returnvalueParts = SetForegroundWindow(hwndParts)
+                End If
+
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+            Cursor = Cursors.Default
+        Else
+            MsgBox("Error... Unable to load parts manager module", 64, "Error")
+        End If
+        
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        Dim myform As New Login
+        myform.ShowDialog()
+        myform.Dispose()
+
+        'access type 0 is administrator
+        ' access type 1 is user
+        ' access type 2 is view only
+        If accesstype = 0 Then
+            MenuItem2.Enabled = upgrade 'Number of vehicles
+            If maxCar = 10000 Then
+                MenuItem2.Enabled = False
+            End If
+        ElseIf accesstype = 1 Then
+            MenuAdduser.Enabled = False
+            Menudeleteuser.Enabled = False
+            MenuAutoDelete.Enabled = False
+        ElseIf accesstype = 2 Then
+            'Everything is disabled
+            MenuPref.Enabled = False
+            MenuAdd.Enabled = False
+            MenuAutoDelete.Enabled = False
+            MenuUpload.Enabled = False
+            MenuDelUpdate.Enabled = False
+            MenuGarageRegister.Enabled = False
+            MenuReportManager.Enabled = False
+            MenuItem2.Enabled = False
+            MenuItem4.Enabled = False
+            MenuAdduser.Enabled = False
+            Menudeleteuser.Enabled = False
+            Menuaddcreditor.Enabled = False
+            MenuItemAdd.Enabled = False
+            MenuItemPrint.Enabled = False
+            MenuItemReport.Enabled = False
+            MenuItemAccount.Enabled = False
+            MenuItemgarage.Enabled = False
+            MenuItemUpdate.Enabled = False
+            MenuItemPremium.Enabled = False
+            'Toolbar view-only security
+            MenuOpenCustomer.Enabled = False
+            ButtonUpdate.Enabled = False
+            ButtonAddVehicles.Enabled = False
+            buttonGarage.Enabled = False
+            MenuWholesale.Enabled = False
+            MenuAccounting.Enabled = False
+            MenuQBOS.Enabled = False
+            MenuItemwarrantyOptions.Enabled = False
+            MenuItemNewWarranty.Enabled = False
+            MenuOpenParts.Enabled = False
+            ButtonParts.Enabled = False
+            buttonReport.Enabled = False
+            buttonAccounting.Enabled = False
+            ButtonCustomer.Enabled = False
+            ButtonQBoS.Enabled = False
+            ButtonQuote.Enabled = False
+            ButtonSale.Enabled = False
+            Buttonwholesale.Enabled = False
+        End If
+
+        ButtonSearch.PerformClick()
+    End Sub
+
+    Private Sub ButtonAppointments_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles ButtonAppointments.Click
+        Try
+            If IsNothing(appointmentform) Then
+                appointmentform = New Appointment
+                appointmentform.Show()
+            ElseIf appointmentform.IsDisposed = True Then
+                appointmentform = New Appointment
+                appointmentform.Show()
+            Else 'Bring Form to Top
+                appointmentform.WindowState = FormWindowState.Normal
+                appointmentform.BringToFront()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Dim adp As New oleDbDataAdapter
+        Dim ds As New DataSet
+        Dim dr As DataRow
+
+        Me.Cursor = Cursors.WaitCursor
+        Dim mymessage As String = StatusBar1.Panels(0).Text
+        StatusBar1.Panels(0).Text = "Checking reminders..."
+        Try 'Determine reminders to display
+            ds.Clear()
+            adp.SelectCommand = New oleDbCommand("SELECT * FROM Reminders WHERE rDate = ? and rFlag = ?", cnn2)
+
+            adp.SelectCommand.Parameters.Add("@rDate", OleDbType.Date)
+            adp.SelectCommand.Parameters.Add("@rFlag", OleDbType.Boolean)
+
+            adp.SelectCommand.Parameters("@rDate").Value = DateTime.Today
+            adp.SelectCommand.Parameters("@rFlag").Value = False
+            adp.Fill(ds, "Reminders")
+
+            If ds.Tables("Reminders").Rows.Count < 1 Then
+                Me.Cursor = Cursors.Default
+                StatusBar1.Panels(0).Text = mymessage
+                Exit Sub
+            End If
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message)
+        End Try
+
+        For Each dr In ds.Tables("Reminders").Rows
+            Try 'Display reminder
+                Dim testDate As Date = DateTime.Parse(dr("rTime"))
+
+                If DateTime.Compare(Now, testDate) >= 0 Then
+                    Dim myform As New ReminderDisplay
+                    myform.rmID = CType(dr("ID"), Integer)
+                    myform.LabelDate.Text = "Date: " & Format(testDate, "MMM dd, yyyy")
+                    myform.LabelTime.Text = "Time: " & testDate.ToShortTimeString
+
+                    myform.Message.Text = dr("rMessage")
+                    Me.WindowState = FormWindowState.Normal
+                    myform.Show()
+                    myform.BringToFront()
+                End If
+
+            Catch ex As Exception
+                MsgBox(ex.ToString)
+                Me.Cursor = Cursors.Default
+            End Try
+        Next
+        Me.Cursor = Cursors.Default
+        StatusBar1.Panels(0).Text = mymessage
+
+    End Sub
+
+    Private Sub MenuAppTodo_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles MenuAppTodo.Click
+        ButtonAppointments.PerformClick()
+    End Sub
+
+    Private Sub Menureminder_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles Menureminder.Click
+        Dim myform As New Reminder
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuItemNewWarranty_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles MenuItemNewWarranty.Click
+
+        Dim myform As New Warranty
+        myform.ShowDialog()
+    End Sub
+
+    Private Sub MenuItemwarrantyOptions_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles MenuItemwarrantyOptions.Click
+        Dim myform As New WarrantyOptions
+        myform.ShowDialog()
+
+    End Sub
+
+    Private Sub Buttonwholesale_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles Buttonwholesale.Click
+        'Copies Record to Wholesale section
+        Dim adp As New oleDbDataAdapter
+        Dim ds As New DataSet
+
+        Dim command100 As New oleDbCommand
+        Dim command200 As New oleDbCommand
+
+        Dim myform As Wholesale
+
+        adp.SelectCommand = New oleDbCommand("SELECT * FROM Cars WHERE ID LIKE ?", cnn1)
+
+        adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer)
+        adp.SelectCommand.Parameters("@ID").Value = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+        ds.Clear()
+        adp.Fill(ds, "Cars")
+
+        Try
+            With command200
+                .Connection = cnn1
+                .CommandText = "DELETE FROM Wholesale"
+            End With
+            cnn1.Open()
+            command200.ExecuteNonQuery()
+
+        Catch ex As Exception
+        Finally
+            cnn1.Close()
+        End Try
+
+        With command100
+            .Connection = cnn1
+            .CommandText = "INSERT INTO Wholesale(ID, aYear, Make, Model, TrimLevel, Colour, VIN, Stock, Odometer, KM, GasDieselHybrid, Price)VALUES(@ID, @aYear, @Make, @Model, @TrimLevel, @Colour, @VIN, @Stock, @Odometer, @KM, @GasDieselHybrid, @Price)"
+            .Parameters.Add("@ID", OleDbType.Integer)
+            .Parameters.Add("@aYear", OleDbType.Integer)
+            .Parameters.Add("@Make", OleDbType.LongVarWChar)
+            .Parameters.Add("@Model", OleDbType.LongVarWChar)
+            .Parameters.Add("@TrimLevel", OleDbType.LongVarWChar)
+            .Parameters.Add("@Colour", OleDbType.LongVarWChar)
+            .Parameters.Add("@VIN", OleDbType.LongVarWChar)
+            .Parameters.Add("@Stock", OleDbType.LongVarWChar)
+            .Parameters.Add("@Odometer", OleDbType.Integer)
+            .Parameters.Add("@KM", OleDbType.Boolean)
+            .Parameters.Add("@GasDieselHybrid", OleDbType.LongVarWChar)
+            .Parameters.Add("@Price", OleDbType.Currency)
+
+            .Parameters("@ID").Value = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+            .Parameters("@aYear").Value = ds.Tables("Cars").Rows(0).Item("aYear")
+            .Parameters("@Make").Value = ds.Tables("Cars").Rows(0).Item("Make")
+            .Parameters("@Model").Value = ds.Tables("Cars").Rows(0).Item("Model")
+            .Parameters("@TrimLevel").Value = ds.Tables("Cars").Rows(0).Item("TrimLevel")
+            .Parameters("@Colour").Value = ds.Tables("Cars").Rows(0).Item("Colour")
+            .Parameters("@VIN").Value = ds.Tables("Cars").Rows(0).Item("VinNumber")
+            .Parameters("@Stock").Value = ds.Tables("Cars").Rows(0).Item("StockNumber")
+            .Parameters("@Odometer").Value = ds.Tables("Cars").Rows(0).Item("Mileage")
+            .Parameters("@KM").Value = ds.Tables("Cars").Rows(0).Item("Km")
+            .Parameters("@GasDieselHybrid").Value = ds.Tables("Cars").Rows(0).Item("GasDieselHybrid")
+            .Parameters("@Price").Value = ds.Tables("Cars").Rows(0).Item("Price")
+        End With
+
+        Try
+            cnn1.Open()
+            command100.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            cnn1.Close()
+        End Try
+        myform = New Wholesale
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.imageDirectory = imageDirectory
+        myform.ShowDialog()
+        myform.Dispose()
+
+        ButtonSearch.PerformClick()
+
+    End Sub
+
+
+    Private Sub MenuItemAppraisal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemAppraisal.Click
+        Dim myform As New TradeinAppraisal
+        myform.ShowDialog()
+    End Sub
+
+    Private Function DecryptText(ByVal strText As String, ByVal strKey As String) As String
+        Dim byKey() As Byte
+        Dim IV() As Byte = {&H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0}
+        Dim inputByteArray() As Byte
+        Try
+            byKey = System.Text.Encoding.UTF8.GetBytes(strKey)
+            Dim des As New DESCryptoServiceProvider()
+            inputByteArray = Convert.FromBase64String(strText)
+            Dim ms As New MemoryStream()
+            Dim cs As New CryptoStream(ms, des.CreateDecryptor(byKey, IV), CryptoStreamMode.Write)
+            cs.Write(inputByteArray, 0, inputByteArray.Length)
+            cs.FlushFinalBlock()
+            DecryptText = System.Text.Encoding.UTF8.GetString(ms.ToArray)
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+    End Function
+
+    Private Sub MenuItemPremium_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles MenuItemPremium.Click
+        Dim myform As New UpgradeToPremium
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+End Class
