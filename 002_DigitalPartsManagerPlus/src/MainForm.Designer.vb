@@ -1,4 +1,4 @@
-Partial Class MainForm
+Partial Class ServiceAndParts
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -41,7 +41,7 @@ Partial Class MainForm
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(MainForm))
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(ServiceAndParts))
         Me.MainMenu1 = New System.Windows.Forms.MainMenu
         Me.MenuFile = New System.Windows.Forms.MenuItem
         Me.MenuInventory = New System.Windows.Forms.MenuItem

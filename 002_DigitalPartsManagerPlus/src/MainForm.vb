@@ -1,6 +1,6 @@
 Imports System.IO
 
-Public Class MainForm
+Public Class ServiceAndParts
 
     Public Sub New()
         MyBase.New()

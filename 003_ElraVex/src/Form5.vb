@@ -82,7 +82,7 @@ Public Class Form5
     End Sub
 
     Private Sub cmdRegNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRegNow.Click
-        Dim frm2 As New Form6
+        Dim frm2 As New Upgrade
         frm2.ShowDialog()
     End Sub
 

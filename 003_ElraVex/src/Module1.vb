@@ -38,7 +38,7 @@ Module Module1
         If temp = 7 Then
             'uh oh, the user left off without completing the re-register
             'register the program
-            Dim form7 As New Form7
+            Dim form7 As New Upgrade
             Application.Run(form7)
 
             'because the form is 'Unauthorized, the app will end with form7

@@ -19,6 +19,8 @@ Partial Public Class main_window
     Friend WithEvents ButtonUpdate As System.Windows.Forms.Button
     Dim appointmentform As Appointment
     Public Shared upgrade As Boolean
+    Private Declare Function OpenIcon Lib "user32.dll" (ByVal hwnd As Integer) As Integer
+    Private Declare Function SetForegroundWindow Lib "user32.dll" (ByVal hwnd As Integer) As Integer
 
     Private Sub ButtonParts_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles ButtonParts.Click
         Dim prodVal As Object

@@ -3,6 +3,41 @@ Partial Public Class main_window
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents MainMenu As System.Windows.Forms.MainMenu
+    Friend WithEvents MenuFile As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuOptions As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuHelp As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFTP As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuExit As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuDatabase As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxYear As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxStock As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxModel As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMake As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxColour As System.Windows.Forms.TextBox
     ''' <summary>
     ''' WithEvents lets handlers in other parts of this partial class bind with Handles clauses, so
     ''' renaming or removing any field below breaks those clauses at compile time. Friend makes each
