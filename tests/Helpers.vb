@@ -90,6 +90,15 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Lets the UI thread process its events (timers, modal forms) for a while.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do While Now < until
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
     ''' <summary>
     ''' Text of the pages printed since a moment: the PDFs that the PDF printer (cups-pdf) writes to
     ''' ~/PDF, waited for up to 30 seconds.

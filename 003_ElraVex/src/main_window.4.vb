@@ -22,6 +22,56 @@ Partial Public Class main_window
     Private Declare Function OpenIcon Lib "user32.dll" (ByVal hwnd As Integer) As Integer
     Private Declare Function SetForegroundWindow Lib "user32.dll" (ByVal hwnd As Integer) As Integer
 
+    Private Sub main_window_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim Panel1 As StatusBarPanel = New StatusBarPanel
+        Dim Panel2 As StatusBarPanel = New StatusBarPanel
+        Panel1.AutoSize = StatusBarPanelAutoSize.Spring
+        Panel1.BorderStyle = StatusBarPanelBorderStyle.Sunken
+        Panel2.AutoSize = StatusBarPanelAutoSize.Contents
+        Panel2.BorderStyle = StatusBarPanelBorderStyle.Sunken
+        Panel2.Text = Date.Today.ToLongDateString
+        StatusBar1.Panels.Add(Panel1)
+        StatusBar1.Panels.Add(Panel2)
+        Try
+            Dim reader As New StreamReader(Application.StartupPath & "\path.txt")
+            path = reader.ReadLine
+            reader.Close()
+        Catch
+            MsgBox("Error: Cannot read path", MsgBoxStyle.Exclamation + vbOKOnly, "Error")
+        End Try
+        cnn1 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path & "\vehicles.mdb")
+        cnn2 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\appointment.mdb")
+        ' The vehicle photos (<VIN>_<n>.jpg) are kept in the data folder.
+        imageDirectory = path
+        Timer1.Enabled = True
+        Timer2.Enabled = True
+    End Sub
+
+    Private Sub ButtonSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSearch.Click
+        Dim adp As New OleDbDataAdapter
+        Dim ds As New DataSet
+        Dim newUsed As String = "%"
+        If RadioButtonNew.Checked Then newUsed = "New"
+        If RadioButtonUsed.Checked Then newUsed = "Used"
+        ' Column 0 is Cars.ID: every handler of the selected car reads it.
+        adp.SelectCommand = New OleDbCommand("SELECT ID, StockNumber, VinNumber, aYear, Make, Model, TrimLevel, Colour, NewUsed, Mileage, Price, InvDate FROM Cars WHERE StockNumber LIKE ? AND VinNumber LIKE ? AND Colour LIKE ? AND aYear LIKE ? AND Make LIKE ? AND Model LIKE ? AND NewUsed LIKE ? AND Sold LIKE ? ORDER BY StockNumber", cnn1)
+        adp.SelectCommand.Parameters.Add("@StockNumber", OleDbType.VarWChar).Value = TextBoxStock.Text & "%"
+        adp.SelectCommand.Parameters.Add("@VinNumber", OleDbType.VarWChar).Value = TextBoxVin.Text & "%"
+        adp.SelectCommand.Parameters.Add("@Colour", OleDbType.VarWChar).Value = TextBoxColour.Text & "%"
+        adp.SelectCommand.Parameters.Add("@aYear", OleDbType.VarWChar).Value = TextBoxYear.Text & "%"
+        adp.SelectCommand.Parameters.Add("@Make", OleDbType.VarWChar).Value = TextBoxMake.Text & "%"
+        adp.SelectCommand.Parameters.Add("@Model", OleDbType.VarWChar).Value = TextBoxModel.Text & "%"
+        adp.SelectCommand.Parameters.Add("@NewUsed", OleDbType.VarWChar).Value = newUsed
+        adp.SelectCommand.Parameters.Add("@Sold", OleDbType.Boolean).Value = CheckBoxSold.Checked
+        Try
+            adp.Fill(ds, "Cars")
+            DataGrid.DataSource = ds.Tables("Cars")
+            StatusBar1.Panels(0).Text = ds.Tables("Cars").Rows.Count & " vehicle(s) found"
+        Catch ex As Exception
+            MsgBox("Error searching the inventory " & ex.Message, MsgBoxStyle.Exclamation, "Error")
+        End Try
+    End Sub
+
     Private Sub ButtonParts_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles ButtonParts.Click
         Dim prodVal As Object
         Dim product As String
