@@ -293,10 +293,12 @@ Public Class ExpenseEdit
                         .Parameters("@Total").Value = Total + TotalTax
                         .Parameters("@TotalCost").Value = TotalCost + TotalTax
                         .Parameters("@TotalProfit").Value = TotalProfit
-                    ElseIf .Parameters("@LabourPrevRecorded").Value = False Then
-                        Total += laboursell
-                        TotalCost += labourcost
-                        TotalProfit += labourprofit
+                    Else
+                        If .Parameters("@LabourPrevRecorded").Value = False Then
+                            Total += laboursell
+                            TotalCost += labourcost
+                            TotalProfit += labourprofit
+                        End If
                         If GSTTaxable.Checked = True Then
                             GST = Total * (Me.gstrate / 100)
                         Else
@@ -314,13 +316,6 @@ Public Class ExpenseEdit
                         .Parameters("@Total").Value = Total + TotalTax
                         .Parameters("@TotalCost").Value = TotalCost + TotalTax
                         .Parameters("@TotalProfit").Value = TotalProfit
-                    Else
-                        .Parameters("@TaxGST").Value = 0
-                        .Parameters("@TaxPST").Value = 0
-                        .Parameters("@TaxTotal").Value = 0
-                        .Parameters("@Total").Value = 0
-                        .Parameters("@TotalCost").Value = 0
-                        .Parameters("@TotalProfit").Value = 0
                     End If
                     .Parameters("@Description").Value = expDesc.Text
                     .Parameters("@ExpDate").Value = aDate

@@ -1,6 +1,45 @@
 Imports System.Data.OleDb
+Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Reads the markups and the default expenses from options.txt and the dealer name from
+    ''' dealerInfo.txt, and selects today's date as the date added to inventory.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim reader As New StreamReader(path & "\options.txt")
+            For i = 1 To 4
+                reader.ReadLine()
+            Next
+            partsMarkup = Val(reader.ReadLine)
+            labourMarkup = Val(reader.ReadLine)
+            For i = 7 To 13
+                reader.ReadLine()
+            Next
+            PerVehiclePolicyCost = Val(reader.ReadLine)
+            CleanupCost = Val(reader.ReadLine)
+            LotPackCost = Val(reader.ReadLine)
+            reader.Close()
+        Catch
+            MsgBox("Error cannot read from options file", MsgBoxStyle.Exclamation, "Error")
+        End Try
+        Try
+            Dim sr As New StreamReader(path & "\dealerInfo.txt")
+            dealerName = sr.ReadLine()
+            sr.Close()
+        Catch
+            MsgBox("Error cannot read from dealerInfo.txt", MsgBoxStyle.Exclamation, "Error")
+        End Try
+        Month.SelectedIndex = Date.Today.Month - 1
+        Day.SelectedIndex = Date.Today.Day - 1
+        Yr.SelectedItem = Date.Today.Year.ToString
+    End Sub
+
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
+        Me.Close()
+    End Sub
 
 
     ''' <summary>
@@ -648,11 +687,13 @@ Partial Public Class Form1
                 ' After a successful insert the table has at least one row, so MAX(ID) is not null
                 ' here.
                 currCarID = CInt(curPos.ExecuteScalar())
+                MsgBox("Successfully Saved Vehicle To Database", MsgBoxStyle.Information, "Success")
             Catch
                 MsgBox("Error Saving To Cars Database", MsgBoxStyle.Exclamation, "Error")
+                ' Nothing else is saved for a vehicle that is not in Cars.
+                Exit Sub
             Finally
                 cnn1.Close()
-                MsgBox("Successfully Saved Vehicle To Database", MsgBoxStyle.Information, "Success")
             End Try
             ' The labels here and the costs in Sheet2Cells are parallel arrays. Index i must refer
             ' to the same expense in both.
@@ -665,10 +706,10 @@ Partial Public Class Form1
             Sheet2Cells(1) = LotPackCost
             Sheet2Cells(2) = CleanupCost
 
-            Dim command1 As OleDbCommand = New OleDbCommand
             ' The connection stays open for all three inserts and is closed after the loop.
             cnn1.Open()
             For i = 0 To Sheet2Rows.Length - 1
+                Dim command1 As OleDbCommand = New OleDbCommand
 
                 ' Each expense row has its own Try, so a failure on one row is reported and the
                 ' loop goes on to the next.

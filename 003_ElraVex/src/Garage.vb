@@ -234,18 +234,7 @@ Partial Public Class Garage
 
         PrintDocument1.DefaultPageSettings.Landscape = True
 
-        'determine the number of pages to divide the report into. numRecPage must match entries in PrintDocument1_printPage
-        numPages = Int((das1.Tables("Garage").Rows.Count) / numRecPage)
-
-        'add an extra page for the remainder records after the pages with "numRecPage" records
-        If das1.Tables("Garage").Rows.Count Mod numRecPage > 0 Then
-            ' For example, 70 rows give Int(70 / 32) = 2 full pages plus 1 for the 6 left over.
-            ' Doubling that gives 3 * 2 = 6 printed pages.
-            numPages = numPages + 1
-        End If
-
-        'double the total pages for the number of page types
-        numPages = numPages * 2
+        countPages()
 
         ' With no rows there is nothing to edit, delete or print, so those commands start
         ' disabled.
@@ -261,6 +250,21 @@ Partial Public Class Garage
         ' on.
         If accesstype = 1 Then MenuItem6.Enabled = False
 
+    End Sub
+
+    Private Sub countPages()
+        'determine the number of pages to divide the report into. numRecPage must match entries in PrintDocument1_printPage
+        numPages = Int((das1.Tables("Garage").Rows.Count) / numRecPage)
+
+        'add an extra page for the remainder records after the pages with "numRecPage" records
+        If das1.Tables("Garage").Rows.Count Mod numRecPage > 0 Then
+            ' For example, 70 rows give Int(70 / 32) = 2 full pages plus 1 for the 6 left over.
+            ' Doubling that gives 3 * 2 = 6 printed pages.
+            numPages = numPages + 1
+        End If
+
+        'double the total pages for the number of page types
+        numPages = numPages * 2
     End Sub
 
     Private Sub buttonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonClose.Click
@@ -694,6 +698,7 @@ Partial Public Class Garage
             ' through DeleteCommand.
             das1.Tables("Garage").Rows(count).Delete()
             dap1.Update(das1, "Garage")
+            countPages()
 
             ' Once the last vehicle is gone, this returns to the same empty-table state as on
             ' load.

@@ -308,7 +308,6 @@ Partial Class ScheduleCal
         Me.ButtonNew.Size = New System.Drawing.Size(104, 24)
         Me.ButtonNew.TabIndex = 3
         Me.ButtonNew.Text = "&New"
-        Me.ButtonNew.Visible = False
         '
         'ButtonEdit
         '
@@ -317,7 +316,6 @@ Partial Class ScheduleCal
         Me.ButtonEdit.Size = New System.Drawing.Size(104, 24)
         Me.ButtonEdit.TabIndex = 3
         Me.ButtonEdit.Text = "&Edit"
-        Me.ButtonEdit.Visible = False
         '
         'ButtonDelete
         '

@@ -156,6 +156,7 @@ Partial Public Class ScheduleCal
 
     Private Sub DataGrid1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid1.DoubleClick
         If ButtonEdit.Enabled Then
+            ButtonEdit.PerformClick()
         End If
     End Sub
 
@@ -287,6 +288,7 @@ Partial Public Class ScheduleCal
         If das1.Tables("Schedule").Rows.Count > 0 Then
             Label6.Visible = False
             ButtonDelete.Enabled = True
+            ButtonEdit.Enabled = True
             DataGrid1.DataSource = das1.Tables("Schedule")
             ' Selecting the first row gives Delete a row to act on.
             DataGrid1.CurrentRowIndex = 0
@@ -294,6 +296,7 @@ Partial Public Class ScheduleCal
             Label6.Visible = True
             Label6.Text = " There are no items to show"
             ButtonDelete.Enabled = False
+            ButtonEdit.Enabled = False
         End If
     End Sub
 

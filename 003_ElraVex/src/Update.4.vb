@@ -444,11 +444,11 @@ Partial Public Class Update : Inherits System.Windows.Forms.Form
             If CBool(row.Item("Delivered")) = True Then
                 DelFlag = True
                 Delivered.Checked = True
-                DelDate = CDate(row.Item("SoldDate"))
+                DelDate = CDate(row.Item("DelDate"))
 
-                MonthDel.SelectedIndex = SoldDate.Month - 1
-                DayDel.Text = SoldDate.Day
-                YearDel.Text = SoldDate.Year
+                MonthDel.SelectedIndex = DelDate.Month - 1
+                DayDel.Text = DelDate.Day
+                YearDel.Text = DelDate.Year
             Else
                 DelFlag = False
                 Delivered.Checked = False

@@ -840,7 +840,7 @@ Partial Public Class Update
                     ' just saved. The purchaser name starts as Sold To and the odometer at sale
                     ' starts as the current mileage.
                     TempSold.cnn1 = cnn1
-                    TempSold.currCarID = carIDpassed
+                    TempSold.currCarID = CInt(CarID.Text)
                     TempSold.Stock.Text = Stock.Text
                     TempSold.Odometer.Text = Mileage.Text
                     TempSold.Make.Text = Make.Text

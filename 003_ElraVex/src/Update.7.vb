@@ -21,9 +21,9 @@ Partial Public Class Update
         Dim frm As New Image_view
         frm.aVin = VIN.Text
         ' This permanently changes the imageDirectory field, so later uses also see the trailing
-        ' backslash.
-        If Not imageDirectory.EndsWith("\") Then
-            imageDirectory += "\"
+        ' slash.
+        If Not imageDirectory.EndsWith("/") Then
+            imageDirectory += "/"
         End If
         frm.imagePath = imageDirectory
         frm.ShowDialog()

@@ -135,11 +135,11 @@ Partial Public Class Wholesale
 
         'Load images from local directory
         'First we'll set the logo location in the upper left
-        If System.IO.File.Exists(Application.StartupPath & "\UCDA_logo.gif") Then
+        If System.IO.File.Exists(Application.StartupPath & "/UCDA_logo.gif") Then
             ' The logo is scaled to an eighth in both directions to keep its aspect ratio.
             ' Assigning the Double quotient to an Integer rounds it, so a width of 100 becomes 12.
             ' The image is disposed right after drawing, which releases the file.
-            img = Bitmap.FromFile(Application.StartupPath & "\UCDA_logo.gif")
+            img = Bitmap.FromFile(Application.StartupPath & "/UCDA_logo.gif")
             'Divide height and width of logo by same factor to preserve aspect ratio
             LogoHeight = img.Height / 8
             Rx2 = img.Width / 8
@@ -591,7 +591,7 @@ Partial Public Class Wholesale
             Bx = Mx
             ' Unlike the logo, the checkbox bitmap is loaded with no existence check. A missing
             ' unchecked.bmp throws and stops the page.
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("UCDA Lien Search & Kwik Check", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
 
@@ -599,14 +599,14 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("TM", FontType1, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
 
             Bx = Mx + 350
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("Auto Check", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
             Bx = Bx + 90
             e.Graphics.DrawString("TM", FontType1, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
 
             Bx = Mx + 600
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("CARFAX", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
             Bx = Bx + 75
@@ -614,17 +614,17 @@ Partial Public Class Wholesale
 
             By = By + 1.5 * FontType6.Height
             Bx = Mx
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("Out-of-Province Lien Search", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
 
             Bx = Mx + 350
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("Ontario History Search", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
 
             Bx = Mx + 600
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("CAN CHECK", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
             Bx = Bx + 100
@@ -652,21 +652,21 @@ Partial Public Class Wholesale
             rectF1 = rectF3
             e.Graphics.DrawString("MTO REGISTRATION BRAND: ", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Mx + 180
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("IRREPARABLE", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
             Bx = Mx + 290
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("REBUILT", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
 
             Bx = Mx + 180
             By = By + 1.2 * FontType4.Height
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("SALVAGE", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
             Bx = Bx + 110
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("NONE", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
 
@@ -687,7 +687,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("IS ODOMETER FAULTY, BROKEN, REPLACED OR ROLLED BACK", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 350
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
 
@@ -700,10 +700,10 @@ Partial Public Class Wholesale
 
 
             Bx = Bx + 350
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("1A", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx + 45, By)
             e.Graphics.DrawString("1B", FontType4, System.Drawing.Brushes.Black, Bx + 60, By, strF1)
 
@@ -716,7 +716,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("IF 1A IS CHECKED SHOW PREVIOUS ODOMETER READING", FontType1, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 260
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("Km", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
 
@@ -727,7 +727,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("AND DATE OF PREVIOUS READING ________________", FontType1, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 260
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             e.Graphics.DrawString("Miles", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
             By = By + 1.1 * FontType4.Height
@@ -748,7 +748,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("DAILY RENTAL", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 130
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -759,7 +759,7 @@ Partial Public Class Wholesale
             rectF1 = rectF3
             e.Graphics.DrawString("POLICE CRUISER", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 160
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -774,7 +774,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("FIRE DAMAGED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 130
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -785,7 +785,7 @@ Partial Public Class Wholesale
             rectF1 = rectF3
             e.Graphics.DrawString("EMERG. SERVICES VEHICLE", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 160
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -800,7 +800,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("WATER DAMAGED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 130
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -811,7 +811,7 @@ Partial Public Class Wholesale
             rectF1 = rectF3
             e.Graphics.DrawString("TAXI OR LIMO", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 160
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -826,7 +826,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("DOES VEHICLE REQUIRE REPAIRS TO SUSPENSION/SUBFRAME", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 370
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -841,7 +841,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("STRUCTURAL PARTS DAMAGED, ALTERED OR REPAIRED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 370
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -856,7 +856,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("ANY PREVIOUS DAMAGE REPAIRED EXCEEDING $3,000", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 370
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -876,7 +876,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("HAVE THE ORIGINAL PRODUCTION SPECIFICATIONS BEEN CHANGED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 370
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
@@ -908,7 +908,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("OUT-OF-PROVINCE VEHICLE", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 200
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
             rectF1 = rectF3
@@ -922,7 +922,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("U.S. VEHICLE", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 200
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
             rectF1 = rectF3
@@ -951,14 +951,14 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("ANTI-LOCK BRAKES INOPERABLE", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 170
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
             rectF1 = rectF3
             e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 40
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 10, By, 80, FontType4.Height)
             rectF1 = rectF3
@@ -972,14 +972,14 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("AIR BAGS MISSING/INOPERABLE", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 170
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
             rectF1 = rectF3
             e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 40
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 10, By, 80, FontType4.Height)
             rectF1 = rectF3
@@ -994,7 +994,7 @@ Partial Public Class Wholesale
             Bx = Bx + 210
 
 
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
             rectF1 = rectF3
@@ -1014,7 +1014,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("A TOTAL LOSS BY AN INSURER", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 230
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
             rectF1 = rectF3
@@ -1027,7 +1027,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("THEFT RECOVERY", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 230
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
             rectF1 = rectF3
@@ -1040,7 +1040,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("MANUFACTURER'S WARRANTY CANCELLED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 230
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
             rectF1 = rectF3
@@ -1054,7 +1054,7 @@ Partial Public Class Wholesale
             e.Graphics.DrawString("ANY BODY PANELS PAINTED OR REPLACED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 230
-            img = Bitmap.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
             rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
             rectF1 = rectF3
@@ -1200,8 +1200,8 @@ Partial Public Class Wholesale
         'Add Copyright symbol on lower left page
         e.Graphics.DrawString(Page2, FontType1, System.Drawing.Brushes.Black, Mx, Bottom_Y, strF1)
 
-        If System.IO.File.Exists(Application.StartupPath & "\UCDA_Logo.gif") Then
-            img = Bitmap.FromFile(Application.StartupPath & "\UCDA_Logo.gif")
+        If System.IO.File.Exists(Application.StartupPath & "/UCDA_Logo.gif") Then
+            img = Bitmap.FromFile(Application.StartupPath & "/UCDA_Logo.gif")
             LogoHeight = 12
             Rx2 = 44
             ' The footer logo has a fixed 44 x 12 size at Mx + 30. The footer text at Mx + 75

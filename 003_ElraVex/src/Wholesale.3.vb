@@ -1,7 +1,93 @@
 Imports System.Data.OleDb
+Imports System.IO
 
 Partial Public Class Wholesale
     Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Shows the car of the wholesale bill, the seller block from dealerInfo.txt, and the GST/HST
+    ''' number, MVDA registration and GST rate from options.txt.
+    ''' </summary>
+    Private Sub Wholesale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim sr As New StreamReader(path & "\dealerInfo.txt")
+            SName.Text = sr.ReadLine
+            SAddress.Text = sr.ReadLine
+            SCityTown.Text = sr.ReadLine
+            SProvince.Text = sr.ReadLine
+            SPostalCode.Text = sr.ReadLine
+            STel.Text = sr.ReadLine
+            SFax.Text = sr.ReadLine
+            sr.Close()
+        Catch
+            MsgBox("Error cannot read from dealerinfo.txt", MsgBoxStyle.Exclamation, "Error")
+        End Try
+        Try
+            Dim options As New StreamReader(path & "\options.txt")
+            options.ReadLine()
+            GSTNo = options.ReadLine
+            SRegNo.Text = options.ReadLine
+            For i = 4 To 7
+                options.ReadLine()
+            Next
+            Dim s As String = options.ReadLine
+            GSTRate = Val(s.Remove(0, s.IndexOf("=") + 1))
+            options.Close()
+        Catch
+            MsgBox("Error cannot read  options", MsgBoxStyle.Exclamation, "Runtime Error")
+        End Try
+        SGSTRegNo.Text = GSTNo
+        FillDataSet()
+    End Sub
+
+    ' The car in table Wholesale: into das1 for printing and into the list, with its price and
+    ' fuel, then the GST and total are worked out again.
+    Private Sub FillDataSet()
+        das1.Clear()
+        ListView1.Items.Clear()
+        vehicleprice = 0
+        TextBoxGas.Text = ""
+        Try
+            dap1.SelectCommand = New OleDbCommand("SELECT * FROM Wholesale", cnn1)
+            dap1.Fill(das1, "Wholesale")
+            For Each row As DataRow In das1.Tables("Wholesale").Rows
+                Dim item As New ListViewItem(row("ID").ToString)
+                For Each c As String In New String() {"Stock", "aYear", "Make", "Model", "TrimLevel", "Colour", "Odometer", "VIN"}
+                    item.SubItems.Add(row(c).ToString)
+                Next
+                item.SubItems.Add(Format(row("Price"), "$###,##0.00"))
+                ListView1.Items.Add(item)
+                vehicleprice = row("Price")
+                TextBoxGas.Text = row("GasDieselHybrid").ToString
+            Next
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+        CheckBoxGST_CheckedChanged(CheckBoxGST, EventArgs.Empty)
+    End Sub
+
+    Private Sub Print()
+        Try
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
+                PrintDocument1.Print()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub PrintPreview()
+        Try
+            PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+            PrintPreviewDialog1.ShowDialog()
+        Catch ex As Exception
+            Console.WriteLine(ex.Message.ToString())
+        End Try
+    End Sub
+
+    Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click
+        Print()
+    End Sub
 
     Private Sub buttonClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles buttonClose.Click
         Try
