@@ -199,7 +199,7 @@ Public Class Form10
 
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
         If car Is Nothing Then Return
-        Dim cmd As New OleDbCommand("INSERT INTO Expenses (CarID, Description, ExpDate, Stock, Yearx, Make, Model) VALUES (?, ?, ?, ?, ?, ?, ?)", cnn1)
+        Dim cmd As New OleDbCommand("INSERT INTO Expenses (CarID, Description, ExpDate, Stock, Yearx, Make, Model, PartsCost, LabourCost, OtherCost) VALUES (?, ?, ?, ?, ?, ?, ?, 0, 0, 0)", cnn1)
         cmd.Parameters.Add("@CarID", OleDbType.Integer).Value = carIDpassed
         cmd.Parameters.Add("@Description", OleDbType.VarWChar).Value = newDescription
         cmd.Parameters.Add("@ExpDate", OleDbType.Date).Value = Date.Today

@@ -368,6 +368,7 @@ Partial Public Class Garage
 
         sf2 = New StringFormat
         sf2.Alignment = StringAlignment.Near
+        sf2.FormatFlags = StringFormatFlags.NoClip
 
         Dim tabs2() As Single = _
                 {5.0, 150.0, 250.0, 75.0, 60.0, 50.0, 120.0, 150.0, 115.0}

@@ -125,12 +125,15 @@ Partial Public Class Wholesale
 
 
         strF1 = New StringFormat
+        strF1.FormatFlags = StringFormatFlags.NoClip
         strF1.Alignment = StringAlignment.Near
 
         strF2 = New StringFormat
+        strF2.FormatFlags = StringFormatFlags.NoClip
         strF2.Alignment = StringAlignment.Far
 
         strF3 = New StringFormat
+        strF3.FormatFlags = StringFormatFlags.NoClip
         strF3.Alignment = StringAlignment.Center
 
         'Load images from local directory
