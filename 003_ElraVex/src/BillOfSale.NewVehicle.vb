@@ -12,7 +12,7 @@ Partial Public Class BillOfSaleNV
     ''' default unit of hundredths of an inch. Every record value comes from the first row of the
     ''' BillOfSale table. Any exception stops the drawing and is shown in a message box.
     ''' </summary>
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim img As Image
         Dim intnear2 As Integer
         Dim signIndex As Integer
@@ -204,7 +204,7 @@ Partial Public Class BillOfSaleNV
                 linepoint = basetop
                 ' print UCDA logo
                 If File.Exists(Application.StartupPath & "\UCDA_Logo.gif") = True Then
-                    img = Image.FromFile(Application.StartupPath & "\UCDA_Logo.gif")
+                    img = Image.FromFile(Application.StartupPath & "/UCDA_Logo.gif")
                     ' The logo is drawn into a fixed 94 by 21 rectangle flush with the right edge,
                     ' whatever the image's own size.
                     logoHeight = 21
@@ -578,13 +578,13 @@ Partial Public Class BillOfSaleNV
                 linepoint += CInt(0.3 * fontLarge.Height)
                 basepoint = basesplit2 + 2
 
-                img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 ' New Vehicle and Used (Demo) each follow their own field, so both boxes or
                 ' neither may be ticked.
                 If CBool(DV.Item(0)("NewVehicle")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 ' The check box images are loaded from the program folder without an existence
                 ' check. A missing checked.bmp or unchecked.bmp throws, and the page ends in the
@@ -593,9 +593,9 @@ Partial Public Class BillOfSaleNV
                 e.Graphics.DrawString("New Vehicle", fontLarge, Brushes.Black, basepoint + img.Width + 6, linepoint)
 
                 If CBool(DV.Item(0)("Demo")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 basepoint += 100
                 e.Graphics.DrawImage(img, basepoint + 2, linepoint)
@@ -969,16 +969,16 @@ Partial Public Class BillOfSaleNV
                 headerRect = RectF1
                 ' One control decides both boxes, so exactly one of Yes and No is ticked.
                 If tLienYes.Checked Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint, linepoint)
                 e.Graphics.DrawString("Yes", fontLarge, Brushes.Black, basepoint + img.Width + 2, linepoint)
                 If Not tLienYes.Checked Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint + 50, linepoint)
                 e.Graphics.DrawString("No", fontLarge, Brushes.Black, basepoint + img.Width + 52, linepoint)
@@ -991,9 +991,9 @@ Partial Public Class BillOfSaleNV
                 ' This box and the registrant box below read the same field with opposite sense,
                 ' so exactly one of the two is ticked.
                 If CBool(DV.Item(0)("GSTNonReg")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint, linepoint)
                 basepoint += img.Width + 2
@@ -1010,9 +1010,9 @@ Partial Public Class BillOfSaleNV
                 linepoint += CInt(0.1 * fontLarge.Height) + 1
                 basepoint = baseleft + 4
                 If Not DV.Item(0)("GSTNonReg") Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint, linepoint)
                 basepoint += img.Width + 2
@@ -1113,16 +1113,16 @@ Partial Public Class BillOfSaleNV
                 ' Yes and No each follow their own control, so both boxes or neither may be
                 ' ticked.
                 If CAMVAPYes.Checked Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint + 4, linepoint)
                 e.Graphics.DrawString("Yes", fontLarge, Brushes.Black, basepoint + img.Width + 5, linepoint)
                 If CAMVAPNo.Checked Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint + 70, linepoint)
                 e.Graphics.DrawString("No", fontLarge, Brushes.Black, basepoint + img.Width + 72, linepoint)
@@ -1594,17 +1594,17 @@ Partial Public Class BillOfSaleNV
 
                 ' One control decides both boxes, so exactly one of Yes and No is ticked.
                 If FinIncentiveYes.Checked Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint, linepoint + 3)
                 e.Graphics.DrawString("Yes", fontSmallBold, Brushes.Black, basepoint + img.Width + 2, linepoint + 3)
                 basepoint += (img.Width + 30)
                 If Not FinIncentiveYes.Checked Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint, linepoint + 4)
                 e.Graphics.DrawString("No", fontSmallBold, Brushes.Black, basepoint + img.Width + 2, linepoint + 4)
@@ -1654,17 +1654,17 @@ Partial Public Class BillOfSaleNV
 
                 ' One control decides both boxes, so exactly one of Yes and No is ticked.
                 If WarrYes.Checked Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint, linepoint + 3)
                 e.Graphics.DrawString("Yes", fontSmallBold, Brushes.Black, basepoint + img.Width + 2, linepoint + 3)
                 basepoint += (img.Width + 30)
                 If Not WarrYes.Checked Then
-                    img = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint, linepoint + 4)
                 e.Graphics.DrawString("No", fontSmallBold, Brushes.Black, basepoint + img.Width + 2, linepoint + 4)
@@ -2119,18 +2119,18 @@ Partial Public Class BillOfSaleNV
                 ' may be ticked. They use a second image pair, checked2.bmp and unchecked2.bmp,
                 ' which must also exist.
                 If CBool(DV.Item(0)("Cash")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint + 70, linepoint + 1)
                 e.Graphics.DrawString("Cash", fontHuge, Brushes.Black, basepoint + 80, linepoint, strFormat)
                 linepoint += CInt(1.0 * fontHugeBold.Height)
 
                 If CBool(DV.Item(0)("Cheque")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 ' Second line of boxes: Cheque at +18 under the label, Credit Card at +70 under
                 ' Cash.
@@ -2138,9 +2138,9 @@ Partial Public Class BillOfSaleNV
                 e.Graphics.DrawString("Cheque", fontHuge, Brushes.Black, basepoint + 28, linepoint, strFormat)
 
                 If CBool(DV.Item(0)("CreditCard")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint + 70, linepoint + 1)
                 e.Graphics.DrawString("Credit Card", fontHuge, Brushes.Black, basepoint + 80, linepoint, strFormat)
@@ -2186,25 +2186,25 @@ Partial Public Class BillOfSaleNV
                 ' Life, Accident and Loss of Income use the same layout as the deposit methods,
                 ' and each follows its own field.
                 If CBool(DV.Item(0)("Life")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint + 70, linepoint + 1)
                 e.Graphics.DrawString("Life", fontHuge, Brushes.Black, basepoint + 80, linepoint, strFormat)
                 linepoint += CInt(1.0 * fontHugeBold.Height)
 
                 If CBool(DV.Item(0)("Accident")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint + 18, linepoint + 1)
                 e.Graphics.DrawString("Accident", fontHuge, Brushes.Black, basepoint + 28, linepoint, strFormat)
                 If CBool(DV.Item(0)("LossInc")) = True Then
-                    img = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    img = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    img = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(img, basepoint + 70, linepoint + 1)
                 e.Graphics.DrawString("Loss of Inc.", fontHuge, Brushes.Black, basepoint + 80, linepoint, strFormat)
@@ -2359,7 +2359,7 @@ Partial Public Class BillOfSaleNV
                 ' The footer goes at footerpoint, under the middle column's signature lines.
                 e.Graphics.DrawString(s, fontSmallBold, Brushes.Black, baseleft, footerpoint + 4, strFormat)
                 If File.Exists(Application.StartupPath & "\UCDA_Logo.gif") = True Then
-                    img = Image.FromFile(Application.StartupPath & "\UCDA_Logo.gif")
+                    img = Image.FromFile(Application.StartupPath & "/UCDA_Logo.gif")
                     logoHeight = 12
                     strLen = 44
                     RectF1 = New RectangleF(baseleft + 10, footerpoint + 2, strLen, logoHeight)
@@ -2410,7 +2410,7 @@ Partial Public Class BillOfSaleNV
                 linepoint = basetop
                 ' UCDA logo
                 If File.Exists(Application.StartupPath & "\UCDA_Logo.gif") = True Then
-                    img = Image.FromFile(Application.StartupPath & "\UCDA_Logo.gif")
+                    img = Image.FromFile(Application.StartupPath & "/UCDA_Logo.gif")
                     logoHeight = 21
 
                     strLen = 94
@@ -2712,7 +2712,7 @@ Partial Public Class BillOfSaleNV
                 page = 1
                 e.HasMorePages = False
             End If
-            img = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+            img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
         Catch ex As Exception
             ' ex.ToString shows the exception type, message and stack trace. On page one
             ' HasMorePages is only set at the very end, so an exception there ends the job after

@@ -4,7 +4,7 @@ Partial Public Class BillOfSaleNV
     Inherits System.Windows.Forms.Form
 
     ' Add new option to List and change totals.
-    Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
 
         Dim Added As Integer
 
@@ -32,7 +32,7 @@ Partial Public Class BillOfSaleNV
     End Sub
 
     ' Remove selected option and change totals
-    Private Sub ButtonRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemove.Click
 
         Dim ItemSelected As Integer
 
@@ -108,7 +108,7 @@ Partial Public Class BillOfSaleNV
     End Sub
 
     ' Change totals to match new basic selling price
-    Private Sub BasicVehicle_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BasicVehicle_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BasicVehicle.TextChanged
         ' This updates TotalBasic as well, because the basic price is part of it. The pre-delivery
         ' and discount handlers leave TotalBasic alone.
         TotalSalePrice.Text = Format(Val(BasicVehicle.Text) + OptionsTotal + Val(PreDelExp.Text) - Val(Discount.Text), "0.00")
@@ -117,7 +117,7 @@ Partial Public Class BillOfSaleNV
     End Sub
 
     ' Make sure selling price is numeric
-    Private Sub BasicVehicle_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub BasicVehicle_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BasicVehicle.KeyPress
 
         ' Only digits, Backspace and "." are accepted. Val stops at a second period, so "12.5.3"
         ' reads as 12.5.
@@ -130,7 +130,7 @@ Partial Public Class BillOfSaleNV
     End Sub
 
     ' Make sure option MSRP is numeric
-    Private Sub OptionMSRP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OptionMSRP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionMSRP.KeyPress
 
         If e.KeyChar < "0" OrElse e.KeyChar > "9" Then
             If Not (e.KeyChar = CType(ChrW(Keys.Back), Char)) AndAlso _
@@ -141,13 +141,13 @@ Partial Public Class BillOfSaleNV
     End Sub
 
     ' Change total based on new Pre-Delivery expenses
-    Private Sub PreDelExp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PreDelExp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreDelExp.TextChanged
         TotalSalePrice.Text = Format(Val(BasicVehicle.Text) + OptionsTotal + Val(PreDelExp.Text) - Val(Discount.Text), "0.00")
         SellingPrice.Text = TotalSalePrice.Text
     End Sub
 
     ' Make sure Pre-Delivery expenses are numeric
-    Private Sub PreDelExp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub PreDelExp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PreDelExp.KeyPress
 
         If e.KeyChar < "0" OrElse e.KeyChar > "9" Then
             If Not (e.KeyChar = CType(ChrW(Keys.Back), Char)) AndAlso _
@@ -158,13 +158,13 @@ Partial Public Class BillOfSaleNV
     End Sub
 
     ' Change total based on new discount
-    Private Sub Discount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Discount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Discount.TextChanged
         TotalSalePrice.Text = Format(Val(BasicVehicle.Text) + OptionsTotal + Val(PreDelExp.Text) - Val(Discount.Text), "0.00")
         SellingPrice.Text = TotalSalePrice.Text
     End Sub
 
     ' Make sure discount is numeric
-    Private Sub Discount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Discount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Discount.KeyPress
 
         If e.KeyChar < "0" OrElse e.KeyChar > "9" Then
             If Not (e.KeyChar = CType(ChrW(Keys.Back), Char)) AndAlso _

@@ -23,7 +23,7 @@ Partial Public Class BillOfSaleNV
         End Try
     End Sub
 
-    Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click
 
         Dim i As Integer
 
@@ -44,7 +44,7 @@ Partial Public Class BillOfSaleNV
 
         Print()
     End Sub
-    Private Sub MenuPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPreview.Click
 
         Dim i As Integer
 
@@ -65,30 +65,34 @@ Partial Public Class BillOfSaleNV
         PrintPreview()
 
     End Sub
-    Private Sub MenuPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPrint.Click
 
         ' Goes through the print button so the menu gets the same tab visit and recalculation.
         buttonPrint.PerformClick()
 
     End Sub
-    Private Sub ButtonCalc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonCalc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc2.Click, MenuCalculate.Click
 
 
         ButtonCalc.PerformClick()
     End Sub
 
-    Private Sub ButtonPrintTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonPrintTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintTY.Click
 
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             PrintDocument2.Print()
         End If
     End Sub
 
-    Private Sub ButtonInsurance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        MsgBox("This option is not available at this time", MsgBoxStyle.Information, "ElraVex Insurance")
+    Private Sub ButtonInsurance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInsurance.Click
+        ' The credit-insurance certificate of this car (the form's Insurance box is the premium).
+        Dim frm As New Global.ElraVex.Insurance
+        frm.carid = currCarID
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
-    Private Sub ButtonLoanCalc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonLoanCalc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoanCalc2.Click
 
         Dim loanCalc As New LoanCalculator()
         ' Both loan calculator buttons open a new, non-modal calculator with comparison turned
@@ -106,12 +110,12 @@ Partial Public Class BillOfSaleNV
         loanCalc.Show()
     End Sub
 
-    Private Sub MenuPrintTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuPrintTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPrintTY.Click
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             PrintDocument2.Print()
         End If
     End Sub
-    Private Sub MenuPreviewTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuPreviewTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPreviewTY.Click
         Try
             Dim PreviewDlg As New PrintPreviewDialog()
             PreviewDlg.Document = PrintDocument2
@@ -123,7 +127,7 @@ Partial Public Class BillOfSaleNV
             Console.WriteLine(ex.Message.ToString())
         End Try
     End Sub
-    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         Try
 
             ' *** adjust margins ***
@@ -354,7 +358,7 @@ Partial Public Class BillOfSaleNV
         
     End Sub
 
-    Private Sub MenuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSave.Click
         buttonSave.PerformClick()
     End Sub
 

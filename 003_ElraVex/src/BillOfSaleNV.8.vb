@@ -95,7 +95,7 @@ Partial Public Class BillOfSaleNV
 
 #End Region
 
-    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click
 
         Dim RatePST, RateGST As Decimal
         ' The rates are kept as percentages, so 7 becomes 0.07. A checked exemption makes that tax

@@ -10,7 +10,7 @@ Partial Public Class BillOfSaleNV
     ''' Validates the form, then writes the bill, the sale's profit figures and the car's sold
     ''' status with three UPDATE statements. Nothing is written unless every input check passes.
     ''' </summary>
-    Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click
         Dim cmd As New OleDb.OleDbCommand
         Dim bSave As Boolean = True
         Dim errmsg As String = "The Following Input Errors Occurred" & Environment.NewLine

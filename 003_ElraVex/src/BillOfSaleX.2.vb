@@ -14,11 +14,11 @@ Partial Public Class BillOfSaleX
     Dim das1 As New System.Data.DataSet
     Dim das2 As New System.Data.DataSet
     Public BOS As Boolean = False
-    Dim newbill As Boolean = False
+    Friend newbill As Boolean = False
     ''' <summary>
     ''' This starts True, so a newly opened form counts as saved until code sets the flag to False.
     ''' </summary>
-    Dim isSaved As Boolean = True
+    Friend isSaved As Boolean = True
     Dim page As Integer = 1
     Dim GSTReg As Boolean = False
     Dim DisplayGSTNo As Boolean = False

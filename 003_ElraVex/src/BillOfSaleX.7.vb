@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class BillOfSaleX
     Inherits System.Windows.Forms.Form
 
-    Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click
+    Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click, MenuSave.Click
         Dim validatedOK As Boolean = True
         Dim inputErrors As String = "The Following Input Errors Occurred" & Environment.NewLine
         Dim cmd As OleDbCommand

@@ -130,7 +130,7 @@ Partial Public Class BillOfSaleX
                 'PRINT MAIN BODY ONLY ONCE on 1st page
                 'LOGO----------------------------------
                 If System.IO.File.Exists(Application.StartupPath & "\companylogo.gif") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\companylogo.gif")
+                    pic1 = Image.FromFile(Application.StartupPath & "/companylogo.gif")
                     Y1 = 100
                     Dim X1 As Integer = 150
                     rect1 = New RectangleF(LogoX, RectUpY, X1, Y1)
@@ -535,23 +535,23 @@ Partial Public Class BillOfSaleX
                 e.Graphics.DrawString(output, FontSmaller, Brushes.Black, rect1, sf1)
                 RectLeftX = RectCenterRight + 2
                 RectUpY = RectUpY + CInt(1.5 * FontSmaller.Height)
-                pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 ' CType to Boolean throws on DBNull, so these flags must be set in the record.
                 If CType(myview(0).Item("DistUnknown1"), Boolean) = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 2, RectUpY)
                 ' The caption starts right after the bitmap, so its position follows the bitmap's
                 ' pixel width.
                 e.Graphics.DrawString("Distance Unknown " & "(if unknown check one of the following)", FontSmallestBold, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY)
                 RectUpY = RectUpY + CInt(1.1 * FontSmaller.Height)
-                pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 If CType(myview(0).Item("DistUnknown2"), Boolean) = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 2, RectUpY)
                 output = "Vehicle had travelled "
@@ -576,9 +576,9 @@ Partial Public Class BillOfSaleX
 
                 RectUpY = RectUpY + CInt(1.1 * FontSmaller.Height)
                 If CType(myview(0).Item("DistUnknown3"), Boolean) = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 2, RectUpY)
                 output = "Actual distance travelled may be  substantially higher than odometer reading"
@@ -648,9 +648,9 @@ Partial Public Class BillOfSaleX
                 RectLeftX = RectLeftX + 145
                 RectUpY = RectUpY + 3
                 If Yes1.Checked = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY)
                 e.Graphics.DrawString("Yes", FontSmallerBold, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY)
@@ -669,9 +669,9 @@ Partial Public Class BillOfSaleX
 
                 RectLeftX = RectCenterRight + 2
                 If Yes1.Checked = False Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 RectLeftX = RectLeftX + 145
                 RectUpY = RectUpY + 5
@@ -691,7 +691,7 @@ Partial Public Class BillOfSaleX
                 e.Graphics.DrawString(output, FontSmallerBold, Brushes.Black, rect1, sf1)
                 ' The daily rental box is always printed unchecked, and the MTO brand is always a
                 ' blank line; no field drives them.
-                pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 e.Graphics.DrawImage(pic1, RectLeftX + size.Width, RectUpY)
                 RectUpY = RectUpY + CInt(1.5 * FontSmaller.Height)
                 output = "MTO Brand: _______"
@@ -963,16 +963,16 @@ Partial Public Class BillOfSaleX
 
                 ' Both boxes come from one checkbox, so exactly one of Yes and No is ever checked.
                 If tLienYes.Checked = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY)
                 e.Graphics.DrawString("Yes", FontSmaller, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY)
                 If tLienYes.Checked = False Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 50, RectUpY)
                 e.Graphics.DrawString("No", FontSmaller, Brushes.Black, RectLeftX + pic1.Width + 52, RectUpY)
@@ -985,9 +985,9 @@ Partial Public Class BillOfSaleX
                 ' opposite senses. Exactly one of the two is checked. A late-bound If on DBNull
                 ' throws.
                 If myview(0).Item("GSTNonReg") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY)
                 RectLeftX = RectLeftX + (pic1.Width + 2)
@@ -1003,9 +1003,9 @@ Partial Public Class BillOfSaleX
                 RectUpY = RectUpY + CInt(0.1 * FontSmaller.Height) + 1
                 RectLeftX = leftMargin + 4
                 If Not myview(0).Item("GSTNonReg") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY)
                 RectLeftX = RectLeftX + (pic1.Width + 2)
@@ -1090,16 +1090,16 @@ Partial Public Class BillOfSaleX
                 RectUpY = RectUpY + CInt(1.1 * FontSmaller.Height) + 2
                 ' Yes and No both follow the form's CAMVAPYes checkbox, so exactly one is checked.
                 If CAMVAPYes.Checked = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 4, RectUpY)
                 e.Graphics.DrawString("Yes", FontSmaller, Brushes.Black, RectLeftX + pic1.Width + 5, RectUpY)
                 If CAMVAPYes.Checked = False Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 70, RectUpY)
                 e.Graphics.DrawString("No", FontSmaller, Brushes.Black, RectLeftX + pic1.Width + 72, RectUpY)
@@ -1319,18 +1319,18 @@ Partial Public Class BillOfSaleX
                 e.Graphics.DrawString(output, FontSmallestBold, Brushes.Black, rect1, sf1)
 
                 If GuarYes.Checked = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY + 3)
                 e.Graphics.DrawString("Yes", FontSmallerBold, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY + 3)
                 RectLeftX = RectLeftX + (pic1.Width + 30)
 
                 If GuarYes.Checked = False Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY + 4)
                 e.Graphics.DrawString("No", FontSmallerBold, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY + 4)
@@ -1397,18 +1397,18 @@ Partial Public Class BillOfSaleX
                 e.Graphics.DrawString(output, FontSmallestBold, Brushes.Black, rect1, sf1)
 
                 If WarrYes.Checked = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY + 3)
                 e.Graphics.DrawString("Yes", FontSmallerBold, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY + 3)
                 RectLeftX = RectLeftX + (pic1.Width + 30)
 
                 If WarrYes.Checked = False Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY + 4)
                 e.Graphics.DrawString("No", FontSmallerBold, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY + 4)
@@ -1566,18 +1566,18 @@ Partial Public Class BillOfSaleX
                 e.Graphics.DrawString(output, FontSmallest, Brushes.Black, rect1, sf1)
 
                 If FinIncentiveYes.Checked = True Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY + 3)
                 e.Graphics.DrawString("Yes", FontSmallerBold, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY + 3)
                 RectLeftX = RectLeftX + (pic1.Width + 30)
 
                 If FinIncentiveYes.Checked = False Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX, RectUpY + 4)
                 e.Graphics.DrawString("No", FontSmallerBold, Brushes.Black, RectLeftX + pic1.Width + 2, RectUpY + 4)
@@ -1955,26 +1955,26 @@ Partial Public Class BillOfSaleX
                 ' Cash, Cheque and Credit Card are separate record flags. Any number of them can
                 ' be checked. A DBNull in any of them throws.
                 If myview(0).Item("Cash") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 70, RectUpY + 1)
                 e.Graphics.DrawString("Cash", FontSmallest, Brushes.Black, RectLeftX + 80, RectUpY, sf1)
 
                 RectUpY = RectUpY + 1 * FontSmallestBold.Height
                 If myview(0).Item("Cheque") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 18, RectUpY + 1)
                 e.Graphics.DrawString("Cheque", FontSmallest, Brushes.Black, RectLeftX + 28, RectUpY, sf1)
 
                 If myview(0).Item("CreditCard") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 70, RectUpY + 1)
                 e.Graphics.DrawString("Credit Card", FontSmallest, Brushes.Black, RectLeftX + 80, RectUpY, sf1)
@@ -2010,26 +2010,26 @@ Partial Public Class BillOfSaleX
 
                 ' Life, Accident and Loss of Inc. are independent flags, like the payment methods.
                 If myview(0).Item("Life") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 70, RectUpY + 1)
                 e.Graphics.DrawString("Life", FontSmallest, Brushes.Black, RectLeftX + 80, RectUpY, sf1)
 
                 RectUpY = RectUpY + 1 * FontSmallestBold.Height
                 If myview(0).Item("Accident") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 18, RectUpY + 1)
                 e.Graphics.DrawString("Accident", FontSmallest, Brushes.Black, RectLeftX + 28, RectUpY, sf1)
 
                 If myview(0).Item("LossInc") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                 Else
-                    pic1 = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                    pic1 = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(pic1, RectLeftX + 70, RectUpY + 1)
                 e.Graphics.DrawString("Loss of Inc.", FontSmallest, Brushes.Black, RectLeftX + 80, RectUpY, sf1)
@@ -2197,7 +2197,7 @@ Partial Public Class BillOfSaleX
                 RectUpY = topMargin
                 'logo
                 If System.IO.File.Exists(Application.StartupPath & "\companylogo.gif") Then
-                    pic1 = Image.FromFile(Application.StartupPath & "\companylogo.gif")
+                    pic1 = Image.FromFile(Application.StartupPath & "/companylogo.gif")
                     Y1 = 100
                     Dim X1 As Integer = 150
                     rect1 = New RectangleF(LogoX, RectUpY, X1, Y1)
@@ -2455,7 +2455,7 @@ Partial Public Class BillOfSaleX
                 e.HasMorePages = False
 
             End If
-            pic1 = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+            pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
 
         Catch ex As Exception
             ' An exception anywhere above stops drawing and shows only its message. Whatever was

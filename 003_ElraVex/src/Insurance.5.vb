@@ -316,8 +316,8 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
                     .Parameters.Add("@netamount", OleDbType.Double)
                     .Parameters.Add("@loanterm", OleDbType.Integer)
                     .Parameters.Add("@insuranceterm", OleDbType.Integer)
-                    .Parameters.Add("@monthlypayment", OleDbType.Integer)
-                    .Parameters.Add("@residualvalue", OleDbType.Integer)
+                    .Parameters.Add("@monthlypayment", OleDbType.Double)
+                    .Parameters.Add("@residualvalue", OleDbType.Double)
                     .Parameters.Add("@interestrate", OleDbType.Single)
                     .Parameters.Add("@amortperiod", OleDbType.Integer)
 

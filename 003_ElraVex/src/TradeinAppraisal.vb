@@ -189,7 +189,7 @@ Public Class TradeinAppraisal
 
             If System.IO.File.Exists(Application.StartupPath + "\UCDA_logo.gif") Then
 
-                MyImage = Image.FromFile(Application.StartupPath + "\UCDA_logo.gif")
+                MyImage = Image.FromFile(Application.StartupPath + "/UCDA_logo.gif")
 
                 image_H = 22
                 image_W = 80
@@ -277,7 +277,7 @@ Public Class TradeinAppraisal
             y = y + 1.2 * FontSize11_Bold.Height
             ' Unlike the logo, unchecked.bmp is not checked for existence. If it is missing,
             ' FromFile throws, and the catch shows the error box with the page cut off here.
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
             e.Graphics.DrawString("UCDA Lien Search & Kwik Check", FontSize7, Brushes.Black, x + 20, y, sf)
             ' The "TM" marks sit at fixed offsets tuned to the width of the preceding caption in
@@ -285,7 +285,7 @@ Public Class TradeinAppraisal
             x = x + 185
             e.Graphics.DrawString("TM", FontSize5, Brushes.Black, x, y - 2, sf)
             x = x + 55
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
             e.Graphics.DrawString("CAN CHECK", FontSize7, Brushes.Black, x + 20, y, sf)
             x = x + 85
@@ -293,23 +293,23 @@ Public Class TradeinAppraisal
 
             y = y + 1.2 * FontSize7.Height
             x = Column2 + 110
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
             e.Graphics.DrawString("Auto Check", FontSize7, Brushes.Black, x + 20, y, sf)
             x = x + 75
             e.Graphics.DrawString("TM", FontSize5, Brushes.Black, x, y - 2, sf)
             x = x + 165
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
             e.Graphics.DrawString("Ontario History Search", FontSize7, Brushes.Black, x + 20, y, sf)
 
             y = y + 1.2 * FontSize7.Height
             x = Column2 + 110
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
             e.Graphics.DrawString("Out-of-Province Lien Search", FontSize7, Brushes.Black, x + 20, y, sf)
             x = x + 240
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             e.Graphics.DrawString("CARFAX", FontSize7, Brushes.Black, x + 20, y, sf)
             x = x + 65
@@ -468,7 +468,7 @@ Public Class TradeinAppraisal
 
             x = LeftMargin
             y = y + 1.5 * FontSize7.Height
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             e.Graphics.DrawString("GAS", FontSize6, Brushes.Black, x + 15, y, sf)
             x = x + 60
@@ -601,7 +601,7 @@ Public Class TradeinAppraisal
             e.Graphics.DrawString("OUT-OF-PROVINCE VEHICLE", FontSize6, Brushes.Black, MyRectangleF, sf)
 
             x = x + 150
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -616,7 +616,7 @@ Public Class TradeinAppraisal
             e.Graphics.DrawString("U.S. VEHICLE", FontSize6, Brushes.Black, MyRectangleF, sf)
 
             x = x + 150
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -666,9 +666,9 @@ Public Class TradeinAppraisal
             ' present. "0" and an empty field both count as no value. Text like "00" or " " counts
             ' as entered.
             If KM.Checked = True And TextBoxOdometer.Text <> "0" And TextBoxOdometer.Text <> "" Then
-                MyImage = Image.FromFile(Application.StartupPath + "\checked.bmp")
+                MyImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
             Else
-                MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+                MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             End If
 
 
@@ -678,9 +678,9 @@ Public Class TradeinAppraisal
             x = x + 50
 
             If Miles.Checked = True And TextBoxOdometer.Text <> "0" And TextBoxOdometer.Text <> "" Then
-                MyImage = Image.FromFile(Application.StartupPath + "\checked.bmp")
+                MyImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
             Else
-                MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+                MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             End If
 
             e.Graphics.DrawImage(MyImage, x, y)
@@ -723,7 +723,7 @@ Public Class TradeinAppraisal
             ' The first checkbox starts right after the measured question text, so its position
             ' depends on the caption width in FontSize6.
             x = CInt(x + sizF.Width)
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -759,7 +759,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -774,7 +774,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 140
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -789,7 +789,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 170
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -811,7 +811,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -827,7 +827,7 @@ Public Class TradeinAppraisal
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
 
             x = x + 140
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -843,7 +843,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 170
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -865,7 +865,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -880,7 +880,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 140
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -895,7 +895,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 170
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -917,7 +917,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = CInt(x + sizF.Width)
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -955,7 +955,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "AIR BAGS"
@@ -963,7 +963,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 60
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "AIR CONDITIONING"
@@ -971,7 +971,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 80
             MyText = "CD/CASSETTE/ENTERTAINMENT CENTRE"
@@ -979,7 +979,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 200
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
 
             y = y + 1.4 * FontSize6.Height
@@ -989,7 +989,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "ABS"
@@ -997,7 +997,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 60
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "WHEELS (ALLOY)"
@@ -1005,7 +1005,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 80
             MyText = "AUTO TRANSMISSION"
@@ -1013,7 +1013,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 25
             MyText = "MANUAL TRANSMISSION"
@@ -1021,7 +1021,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 125
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
 
             y = y + 1.4 * FontSize6.Height
@@ -1031,7 +1031,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "SUNROOF"
@@ -1039,7 +1039,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 60
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "KEYLESS ENTRY)"
@@ -1047,7 +1047,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 80
             MyText = "LEATHER INTERIOR"
@@ -1055,7 +1055,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 120
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
 
             y = y + 1.4 * FontSize6.Height
@@ -1080,7 +1080,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 130
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1094,7 +1094,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 150
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1110,7 +1110,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 130
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1124,7 +1124,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 150
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1140,7 +1140,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 130
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1154,7 +1154,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 150
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1170,7 +1170,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 130
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1191,7 +1191,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 130
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1206,7 +1206,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = x + 150
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1222,7 +1222,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2 + 140
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1244,7 +1244,7 @@ Public Class TradeinAppraisal
             MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
             e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2 + 140
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
             e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1333,17 +1333,17 @@ Public Class TradeinAppraisal
 
             y = y + 2 * FontSize5.Height
             x = LeftMargin
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
             e.Graphics.DrawString("ENGINE STARTS & RUNS", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
             e.Graphics.DrawString("ENGINE STARTS & RUNS", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("PAINT", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1352,17 +1352,17 @@ Public Class TradeinAppraisal
             'Row 14
             y = y + 1.5 * FontSize6.Height
             x = LeftMargin
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
             e.Graphics.DrawString("TRANSMISSION FORWARD & REVERSE", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
             e.Graphics.DrawString("TRANSMISSION FORWARD & REVERSE", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("BRAKES", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1371,17 +1371,17 @@ Public Class TradeinAppraisal
             'Row 15
             y = y + 1.5 * FontSize6.Height
             x = LeftMargin
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
             e.Graphics.DrawString("ENGINE LIGHT ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
             e.Graphics.DrawString("ENGINE LIGHT ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("TIRES", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1391,17 +1391,17 @@ Public Class TradeinAppraisal
 
             y = y + 1.5 * FontSize6.Height
             x = LeftMargin
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
             e.Graphics.DrawString("ANTI-LOCK BRAKES ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
             e.Graphics.DrawString("ANTI-LOCK BRAKES ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("ENGINE", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1411,17 +1411,17 @@ Public Class TradeinAppraisal
 
             y = y + 1.5 * FontSize6.Height
             x = LeftMargin
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
             e.Graphics.DrawString("AIRBAGS ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
             e.Graphics.DrawString("AIR BAGS ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("TRANSMISSION", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1431,17 +1431,17 @@ Public Class TradeinAppraisal
 
             y = y + 1.5 * FontSize6.Height
             x = LeftMargin
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
             e.Graphics.DrawString("AIR CONDITIONING OPERATING", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
             e.Graphics.DrawString("AIR CONDITIONING OPERATING", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("BODY WORK / DENTS", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1451,17 +1451,17 @@ Public Class TradeinAppraisal
 
             y = y + 1.5 * FontSize6.Height
             x = LeftMargin
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
             e.Graphics.DrawString("WINDSHIELD - NO CRACKS", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
             e.Graphics.DrawString("WINDSHIELD - NO CRACKS", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("GLASS", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1471,17 +1471,17 @@ Public Class TradeinAppraisal
 
             y = y + 1.5 * FontSize6.Height
             x = LeftMargin
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
             e.Graphics.DrawString("CD, CASSETTE, ENTERTAINMENT CENTRE", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
             e.Graphics.DrawString("CD, CASSETTE, ENTERTAINMENT CENTRE", FontSize6, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("OTHER", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1516,7 +1516,7 @@ Public Class TradeinAppraisal
             ' The trade-in value line sits 1.2 lines lower than the distance boxes. This keeps it
             ' level with their lower half on the right-hand side.
             y = y + 1.2 * FontSize6.Height
-            MyImage = Image.FromFile(Application.StartupPath + "\unchecked.bmp")
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
             e.Graphics.DrawString("VALUE OF TRADE-IN: $", FontSize6, Brushes.Black, MyRectangleF, sf)
@@ -1560,7 +1560,7 @@ Public Class TradeinAppraisal
 
             If System.IO.File.Exists(Application.StartupPath + "\UCDA_Logo.gif") Then
 
-                MyImage = Image.FromFile(Application.StartupPath + "\UCDA_Logo.gif")
+                MyImage = Image.FromFile(Application.StartupPath + "/UCDA_Logo.gif")
 
                 image_H = 12
                 image_W = 44

@@ -346,6 +346,138 @@ Partial Public Class main_window
     End Sub
 
 
+    Private Sub ButtonSale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSale.Click
+        ' The bill of the selected car: its saved bill again, else its latest quote taken over as
+        ' a new bill, else a new row made from the car (deleted again if the bill is not saved).
+        Dim adp As New OleDbDataAdapter
+        Dim ds As New DataSet
+        Dim carID As Integer = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+        adp.SelectCommand = New OleDbCommand("SELECT ID, BillOfSale FROM BillOfSale WHERE CarID = ? ORDER BY ID", cnn1)
+        adp.SelectCommand.Parameters.Add("@CarID", OleDbType.Integer).Value = carID
+        adp.Fill(ds, "BillOfSale")
+        adp.SelectCommand = New OleDbCommand("SELECT * FROM Cars WHERE ID = ?", cnn1)
+        adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer).Value = carID
+        adp.Fill(ds, "Cars")
+        Dim car As DataRow = ds.Tables("Cars").Rows(0)
+        Dim billID As Integer
+        Dim newbill As Boolean = True
+        Dim isSaved As Boolean = True
+        For Each row As DataRow In ds.Tables("BillOfSale").Rows
+            If newbill Or CBool(row("BillOfSale")) Then
+                billID = row("ID")
+                newbill = Not CBool(row("BillOfSale"))
+            End If
+        Next
+        If billID = 0 Then
+            billID = NewBillOfSale(car)
+            isSaved = False
+        End If
+
+        If car("NewUsed") & "" = "New" Then
+            Dim frm As New BillOfSaleNV
+            frm.currCarID = carID
+            frm.currBillID = billID
+            frm.newbill = newbill
+            frm.isSaved = isSaved
+            frm.ShowDialog()
+            frm.Dispose()
+        Else
+            Dim frm As New BillOfSaleX
+            frm.currCarID = carID
+            frm.currBillID = billID
+            frm.newbill = newbill
+            frm.isSaved = isSaved
+            frm.ShowDialog()
+            frm.Dispose()
+        End If
+        ButtonSearch.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Inserts a BillOfSale row (a quote until a bill form saves it) for the car, from its Cars
+    ''' row as the vehicle form's "Make a Quote" does from its boxes, and returns its ID.
+    ''' </summary>
+    Private Function NewBillOfSale(ByVal car As DataRow) As Integer
+        Dim adminFee As String = ""
+        Try
+            Dim reader As New StreamReader(path & "\options.txt")
+            reader.ReadLine()
+            reader.ReadLine()
+            reader.ReadLine()
+            adminFee = reader.ReadLine()
+            reader.Close()
+        Catch ex As Exception
+        End Try
+        Dim price As Decimal = car("Price")
+        If car("Special") <> 0 Then price = car("Special")
+        ' The finance figures, or the lease figures when only leasing is offered, else none.
+        Dim terms As String = ""
+        If car("Finance") Then
+            terms = "Finance"
+        ElseIf car("Lease") Then
+            terms = "Lease"
+        End If
+        Dim cmd As New OleDbCommand("INSERT INTO BillOfSale (CarID, Datex, FirstName, Yearx, Make, Model, TrimLevel, Colour, Stock, VIN, Odometer, KM, tKM, Cost, SellingPrice, Expenses, BorrowRate, AmountPayments, NoPayments, AdminFee, SalespersonName, BillOfSale, NewVehicleBOS, NewVehicle, Demo, BasicVehiclePrice, TotalBasicOptions) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", cnn1)
+        With cmd.Parameters
+            .Add("@CarID", OleDbType.Integer).Value = car("ID")
+            .Add("@Datex", OleDbType.Date).Value = Date.Today
+            .Add("@FirstName", OleDbType.LongVarWChar).Value = car("SoldTo") & ""
+            .Add("@Yearx", OleDbType.LongVarWChar).Value = car("aYear") & ""
+            .Add("@Make", OleDbType.LongVarWChar).Value = car("Make") & ""
+            .Add("@Model", OleDbType.LongVarWChar).Value = car("Model") & ""
+            .Add("@TrimLevel", OleDbType.LongVarWChar).Value = car("TrimLevel") & ""
+            .Add("@Colour", OleDbType.LongVarWChar).Value = car("Colour") & ""
+            .Add("@Stock", OleDbType.LongVarWChar).Value = car("StockNumber") & ""
+            .Add("@VIN", OleDbType.LongVarWChar).Value = car("VinNumber") & ""
+            .Add("@Odometer", OleDbType.LongVarWChar).Value = car("Mileage") & ""
+            .Add("@KM", OleDbType.Boolean).Value = car("Km")
+            .Add("@tKM", OleDbType.Boolean).Value = True
+            .Add("@Cost", OleDbType.Currency).Value = car("Cost")
+            .Add("@SellingPrice", OleDbType.Currency).Value = price
+            .Add("@Expenses", OleDbType.Currency).Value = car("Expenses")
+            .Add("@BorrowRate", OleDbType.Currency).Value = 0
+            .Add("@AmountPayments", OleDbType.Currency).Value = 0
+            .Add("@NoPayments", OleDbType.Currency).Value = 0
+            If terms <> "" Then
+                .Item("@BorrowRate").Value = Val(car(terms & "Rate") & "")
+                .Item("@AmountPayments").Value = Val(car(terms & "Payment") & "")
+                .Item("@NoPayments").Value = Val(car(terms & "NumPayments") & "")
+            End If
+            .Add("@AdminFee", OleDbType.Currency).Value = Val(adminFee)
+            .Add("@SalespersonName", OleDbType.LongVarWChar).Value = car("SoldBy") & ""
+            .Add("@BillOfSale", OleDbType.Boolean).Value = False
+            .Add("@NewVehicleBOS", OleDbType.Boolean).Value = car("NewUsed") & "" = "New"
+            .Add("@NewVehicle", OleDbType.Boolean).Value = car("NewUsed") & "" = "New"
+            .Add("@Demo", OleDbType.Boolean).Value = car("Demo")
+            .Add("@BasicVehiclePrice", OleDbType.Currency).Value = price
+            .Add("@TotalBasicOptions", OleDbType.Currency).Value = price
+        End With
+        Try
+            cnn1.Open()
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "SELECT MAX(ID) FROM BillOfSale"
+            NewBillOfSale = CInt(cmd.ExecuteScalar())
+        Catch ex As Exception
+            MsgBox("Error Saving To Database " & ex.Message, MsgBoxStyle.Exclamation, "Error")
+        Finally
+            cnn1.Close()
+        End Try
+    End Function
+
+    Private Sub ButtonQBoS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQBoS.Click, MenuQBOS.Click
+        Dim myform As New QBoS
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.ShowDialog()
+        myform.Dispose()
+        ButtonSearch.PerformClick()
+    End Sub
+
+    Private Sub MenuCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCalculator.Click
+        Dim myform As New LoanCalculator
+        myform.Show()
+    End Sub
+
     Private Sub MenuItemAppraisal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemAppraisal.Click
         Dim myform As New TradeinAppraisal
         myform.ShowDialog()

@@ -1,0 +1,271 @@
+Imports System.Data.OleDb
+
+Partial Public Class BillOfSaleX
+    Inherits System.Windows.Forms.Form
+
+    ' The members below are those of BillOfSaleNV (BillOfSaleNV.7.vb, .8.vb, .10.vb, .11.vb) for
+    ' the used-vehicle bill: no Freight, Rebate or options, and Extra2 is formatted too.
+
+    Private Sub populateDatasets()
+        ' fill datasets with information for current car
+        das1.Clear()
+        Try
+            dap1.SelectCommand = New OleDb.OleDbCommand("SELECT * FROM BillOfSale WHERE ID = ? AND CarID = ? AND BillOfSale = ?", cnn1)
+            dap1.SelectCommand.Parameters.Add("@ID", OleDbType.Integer)
+            dap1.SelectCommand.Parameters.Add("@CarID", OleDbType.Integer)
+            dap1.SelectCommand.Parameters.Add("@BillOfSale", OleDbType.Boolean)
+            dap1.SelectCommand.Parameters("@ID").Value = currBillID
+            dap1.SelectCommand.Parameters("@CarID").Value = currCarID
+            ' A new bill takes over the quote row (BillOfSale = False); a saved bill is a True row.
+            If newbill Then
+                dap1.SelectCommand.Parameters("@BillOfSale").Value = False
+            Else
+                dap1.SelectCommand.Parameters("@BillOfSale").Value = True
+            End If
+            dap1.Fill(das1, "BillOfSale")
+        Catch exc As Exception
+            MsgBox("error" & Err.Description)
+        End Try
+    End Sub
+
+    Private Sub FormatData()
+        SellingPrice.Text = Format(Val(SellingPrice.Text), "#####0.00;(#####0.00)")
+        WarrCost.Text = Format(Val(WarrCost.Text), "#####0.00;(#####0.00)")
+        Warr.Text = Format(Val(Warr.Text), "#####0.00;(#####0.00)")
+        ExtraCost1.Text = Format(Val(ExtraCost1.Text), "#####0.00;(#####0.00)")
+        Extra1.Text = Format(Val(Extra1.Text), "#####0.00;(#####0.00)")
+        AdminFee.Text = Format(Val(AdminFee.Text), "#####0.00;(#####0.00)")
+        Extra2.Text = Format(Val(Extra2.Text), "#####0.00;(#####0.00)")
+        ExtraCost2.Text = Format(Val(ExtraCost2.Text), "#####0.00;(#####0.00)")
+        Subtotal.Text = Format(Val(Subtotal.Text), "#####0.00;(#####0.00)")
+        TradeIn.Text = Format(Val(TradeIn.Text), "#####0.00;(#####0.00)")
+        NetDiff.Text = Format(Val(NetDiff.Text), "#####0.00;(#####0.00)")
+        PSTNetDiff.Text = Format(Val(PSTNetDiff.Text), "#####0.00;(#####0.00)")
+        GSTSubtotal.Text = Format(Val(GSTSubtotal.Text), "#####0.00;(#####0.00)")
+        GSTNetDiff.Text = Format(Val(GSTNetDiff.Text), "#####0.00;(#####0.00)")
+        LicenceFee.Text = Format(Val(LicenceFee.Text), "#####0.00;(#####0.00)")
+        LicCost.Text = Format(Val(LicCost.Text), "#####0.00;(#####0.00)")
+        Gas.Text = Format(Val(Gas.Text), "#####0.00;(#####0.00)")
+        GasCost.Text = Format(Val(GasCost.Text), "#####0.00;(#####0.00)")
+        PayoutLien.Text = Format(Val(PayoutLien.Text), "#####0.00;(#####0.00)")
+        GSTPayable.Text = Format(Val(GSTPayable.Text), "#####0.00;(#####0.00)")
+        GSTPayable2.Text = Format(Val(GSTPayable2.Text), "#####0.00;(#####0.00)")
+        BalanceDue.Text = Format(Val(BalanceDue.Text), "#####0.00;(#####0.00)")
+        Deposit.Text = Format(Val(Deposit.Text), "#####0.00;(#####0.00)")
+        PayableDel.Text = Format(Val(PayableDel.Text), "#####0.00;(#####0.00)")
+        Insurance.Text = Format(Val(Insurance.Text), "#####0.00;(#####0.00)")
+        InsCost.Text = Format(Val(InsCost.Text), "#####0.00;(#####0.00)")
+        PSTInsur.Text = Format(Val(PSTInsur.Text), "#####0.00;(#####0.00)")
+        LienRegFee.Text = Format(Val(LienRegFee.Text), "#####0.00;(#####0.00)")
+        BalanceFinanced.Text = Format(Val(BalanceFinanced.Text), "#####0.00;(#####0.00)")
+        NetAmount.Text = Format(Val(NetAmount.Text), "#####0.00;(#####0.00)")
+        BorrowCost.Text = Format(Val(BorrowCost.Text), "#####0.00;(#####0.00)")
+        Total.Text = Format(Val(Total.Text), "#####0.00")
+
+        ' Moving the focus through the boxes pushes their text into the bound row, which printing
+        ' reads.
+        SellingPrice.Focus()
+        Warr.Focus()
+        WarrCost.Focus()
+        Extra1.Focus()
+        ExtraCost1.Focus()
+        AdminFee.Focus()
+        Extra2.Focus()
+        ExtraCost2.Focus()
+        Subtotal.Focus()
+        TradeIn.Focus()
+        NetDiff.Focus()
+        PSTNetDiff.Focus()
+        GSTSubtotal.Focus()
+        GSTNetDiff.Focus()
+        LicenceFee.Focus()
+        Gas.Focus()
+        PayoutLien.Focus()
+        GSTPayable.Focus()
+        GSTPayable2.Focus()
+        BalanceDue.Focus()
+        Deposit.Focus()
+        PayableDel.Focus()
+        Insurance.Focus()
+        PSTInsur.Focus()
+        LienRegFee.Focus()
+        BalanceFinanced.Focus()
+        NetAmount.Focus()
+        BorrowCost.Focus()
+        Total.Focus()
+        AmountPayments.Focus()
+        NoPayments.Focus()
+        PaymentsStart.Focus()
+        buttonSave.Focus()
+    End Sub
+
+    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click
+
+        Dim RatePST, RateGST As Decimal
+        If CheckBoxNoPST.Checked = True Then RatePST = 0 Else RatePST = pstRate / 100
+        If CheckBoxNoGST.Checked = True Then RateGST = 0 Else RateGST = gstRate / 100
+
+        Try
+            Dim CalcValue As Double
+
+            CalcValue = Val(SellingPrice.Text) + Val(Warr.Text) + _
+                        Val(Extra1.Text) + Val(AdminFee.Text) + _
+                        Val(Extra2.Text) - Val(TradeIn.Text)
+            NetDiff.Text = CalcValue
+
+            CalcValue = Val(NetDiff.Text) * RatePST
+            PSTNetDiff.Text = CalcValue
+
+            If GSTNonReg.Checked = True Then
+
+                GSTReg = False
+                CalcValue = Val(NetDiff.Text) * RateGST
+                GSTNetDiff.Text = CalcValue
+
+                CalcValue = Val(NetDiff.Text) + Val(PSTNetDiff.Text) + _
+                            Val(GSTNetDiff.Text) + _
+                            Val(LicenceFee.Text) + Val(Gas.Text) + Val(PayoutLien.Text)
+                BalanceDue.Text = CalcValue
+
+                Subtotal.Text = "0"
+                GSTSubtotal.Text = "0"
+                GSTPayable.Text = "0"
+                GSTPayable2.Text = "0"
+
+            Else
+
+                GSTReg = True
+                CalcValue = Val(SellingPrice.Text) + Val(Warr.Text) + _
+                                     Val(Extra1.Text) + Val(AdminFee.Text) + _
+                                     Val(Extra2.Text) - Val(TradeIn.Text)
+                Subtotal.Text = CalcValue
+
+                CalcValue = CalcValue * RateGST
+                GSTSubtotal.Text = CalcValue
+
+                ' GST on the trade-in is added back, so GST covers the amount before the trade-in.
+                CalcValue = Val(TradeIn.Text) * RateGST
+                GSTPayable.Text = CalcValue
+                GSTPayable2.Text = CalcValue
+
+                CalcValue = Val(NetDiff.Text) + Val(PSTNetDiff.Text) + _
+                            Val(GSTSubtotal.Text) + Val(GSTPayable.Text) + _
+                            Val(LicenceFee.Text) + Val(Gas.Text) + Val(PayoutLien.Text)
+                BalanceDue.Text = CalcValue
+
+                GSTNetDiff.Text = "0"
+
+            End If
+
+            CalcValue = Val(Insurance.Text) * RatePST
+            PSTInsur.Text = CalcValue
+
+            CalcValue = Val(BalanceDue.Text) - Val(Deposit.Text) - Val(PayableDel.Text) + Val(Insurance.Text) + Val(PSTInsur.Text) + _
+                        Val(LienRegFee.Text)
+            BalanceFinanced.Text = CalcValue
+            NetAmount.Text = CalcValue
+
+            ' The borrowing cost is taken as entered in its box.
+            Total.Text = Val(NetAmount.Text) + Val(BorrowCost.Text)
+
+            FormatData()
+
+        Catch ex As System.Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
+        End Try
+
+    End Sub
+
+    Private Sub ButtonCalc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc2.Click, MenuCalculate.Click
+        ButtonCalc.PerformClick()
+    End Sub
+
+    Private Sub PrintPreview()
+        Try
+            Dim PreviewDlg As New PrintPreviewDialog()
+            PreviewDlg.Document = PrintDocument1
+            PreviewDlg.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
+            PreviewDlg.WindowState = System.Windows.Forms.FormWindowState.Maximized
+            PreviewDlg.ShowDialog()
+        Catch ex As Exception
+            Console.WriteLine(ex.Message.ToString())
+        End Try
+    End Sub
+
+    Private Sub Print()
+        Try
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
+                PrintDocument1.Print()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+    End Sub
+
+    ' Visits every tab so their controls are created, then recalculates before printing.
+    Private Sub PrepareBill()
+        Dim currTab As Integer = TabControl1.SelectedIndex
+        TabControl1.Refresh()
+        For i As Integer = 0 To TabControl1.TabCount - 1
+            TabControl1.SelectedIndex = i
+        Next
+        TabControl1.SelectedIndex = currTab
+        ButtonCalc.PerformClick()
+    End Sub
+
+    Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click, MenuPrintBill.Click
+        PrepareBill()
+        Print()
+    End Sub
+
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+        PrepareBill()
+        PrintPreview()
+    End Sub
+
+    Private Sub ButtonInsurance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInsurance.Click
+        ' The credit-insurance certificate of this car (the form's Insurance box is the premium).
+        Dim frm As New Global.ElraVex.Insurance
+        frm.carid = currCarID
+        frm.ShowDialog()
+        frm.Dispose()
+    End Sub
+
+    ' Add client information to the customer database
+    Private Sub UpdateCustomer()
+        Dim CustCnn1 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path & "\Customer.mdb;Jet OLEDB:Database Password=<DATABASE_PASSWORD>")
+        Dim CustCmd1 As New OleDbDataAdapter
+        Dim CustDynaset As New DataSet
+        Try
+            CustCmd1.SelectCommand = New OleDbCommand("SELECT * FROM Customer WHERE FirstName = ? AND LastName = ?", CustCnn1)
+            CustCmd1.SelectCommand.Parameters.Add("@FirstName", OleDbType.LongVarWChar).Value = FirstName.Text
+            CustCmd1.SelectCommand.Parameters.Add("@LastName", OleDbType.LongVarWChar).Value = LastName.Text
+            CustCmd1.Fill(CustDynaset, "Customer")
+            ' A customer with the same first and last name is already there.
+            If CustDynaset.Tables("Customer").Rows.Count > 0 Then Exit Sub
+
+            Dim Update As New CustomerUpdate
+            Update.FirstName.Text = FirstName.Text
+            Update.LastName.Text = LastName.Text
+            Update.Address.Text = Address.Text
+            Update.City.Text = CityTown.Text
+            Update.Province.Text = Province.Text
+            Update.AreaCode.Text = PostalCode.Text
+            Update.HomePhone.Text = HomeTel.Text
+            Update.WorkPhone.Text = BusTel.Text
+            Update.EMail.Text = Email.Text
+            Update.Year.Text = Year.Text
+            Update.Make.Text = Make.Text
+            Update.Model.Text = Model.Text
+            Update.Colour.Text = Colour.Text
+            Update.Odometer.Text = Odometer.Text
+            Update.Vin.Text = VIN.Text
+            Update.path = path
+            Update.ShowDialog()
+            Update.Dispose()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+End Class
