@@ -1,0 +1,328 @@
+Imports ElraVex
+Imports System.IO
+Imports System.Collections.Generic
+Imports System.Linq
+
+Public Class BillTests
+
+    ' The main window behind its log-in, showing the car of this stock number.
+    Private Shared Function MainWindowWith(ByVal stock As String, ByVal newUsed As String) As main_window
+        Ui.OnDialog(Sub(f)
+                        Dim l As Login = f
+                        l.TextName.Text = "admin"
+                        l.TextPassword.Text = "admin"
+                        l.ButtonOK.PerformClick()
+                    End Sub)
+        Dim w As New main_window
+        w.Show()
+        Ui.Pump(1500)
+        w.TextBoxStock.Text = stock
+        w.RadioButtonNew.Checked = newUsed = "New"
+        w.RadioButtonUsed.Checked = newUsed = "Used"
+        w.ButtonSearch.PerformClick()
+        Return w
+    End Function
+
+    Private Shared Function NewCar(ByVal stock As String, ByVal newUsed As String) As Integer
+        Dim id As Integer = Ui.Rows("vehicles.mdb", "INSERT INTO Cars (StockNumber, VinNumber, aYear, Make, Model, Colour, NewUsed, Price, Cost, Expenses, Mileage, Km) VALUES (?, '2HGFA16598H5' || ?, 2018, 'Honda', 'Civic', 'Blue', ?, 15000, 11000, 1200, 45000, 1); SELECT last_insert_rowid()", stock, stock, newUsed).Rows(0)(0)
+        Ui.Rows("vehicles.mdb", "INSERT INTO Sales (ID) VALUES (?)", id)
+        Return id
+    End Function
+
+    ' Runs body with these GST and PST rates in the data folder's options.txt (lines 8 and 9).
+    Private Shared Sub WithRates(ByVal gst As String, ByVal pst As String, ByVal body As Action)
+        Dim file As String = Path.Combine(Ui.DataDir, "options.txt")
+        Dim shipped() As String = IO.File.ReadAllLines(file)
+        Dim lines() As String = CType(shipped.Clone(), String())
+        lines(7) = "GST=" & gst
+        lines(8) = "PST=" & pst
+        IO.File.WriteAllLines(file, lines)
+        Try
+            body()
+        Finally
+            IO.File.WriteAllLines(file, shipped)
+        End Try
+    End Sub
+
+    Private Shared Sub PressOK(ByVal dialog As Form)
+        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+    End Sub
+
+    ' Job 2, used car: Make a Sale opens the used bill of sale; it is filled, saved (bill, sale
+    ' figures, car sold, garage register, new customer) and printed on two pages.
+    <Fact>
+    Public Sub MakeASaleOfAUsedCar()
+        Ui.Run(Sub()
+                   WithRates("5", "8", Sub()
+                                           Dim id As Integer = NewCar("S-BILL1", "Used")
+                                           Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, PName) VALUES (?, 'Previous Owner')", id)
+                                           Dim w As main_window = MainWindowWith("S-BILL1", "Used")
+                                           Dim t0 As Date
+                                           Dim seen As New List(Of String)
+                                           Ui.OnDialog(Sub(f)
+                                                           Dim x As BillOfSaleX = f
+                                                           seen.Add(x.SellingPrice.Text)
+                                                           x.FirstName.Text = "Jane"
+                                                           x.LastName.Text = "Billtest"
+                                                           x.Address.Text = "1 Elm St"
+                                                           x.CityTown.Text = "Town"
+                                                           x.Province.Text = "ON"
+                                                           x.PostalCode.Text = "A1A 1A1"
+                                                           x.SalespersonName.Text = "Bob"
+                                                           x.Warr.Text = "1200"
+                                                           x.WarrCost.Text = "700"
+                                                           x.TradeIn.Text = "5000"
+                                                           x.ButtonCalc2.PerformClick()
+                                                           seen.Add(x.BalanceDue.Text)
+                                                           Ui.OnDialog(Sub(d)
+                                                                           Dim c As CustomerUpdate = d
+                                                                           seen.Add(c.LastName.Text)
+                                                                           c.HomePhone.Text = "555-0101"
+                                                                           c.License.Text = "ABC 123"
+                                                                           c.ButtonSave.PerformClick()
+                                                                       End Sub)
+                                                           x.buttonSave.PerformClick()
+                                                           t0 = Now
+                                                           Ui.OnDialog(AddressOf PressOK)
+                                                           x.buttonPrint.PerformClick()
+                                                           x.Close()
+                                                       End Sub)
+                                           w.ButtonSale.PerformClick()
+
+                                           ' 15000 + 1200 - 5000 = 11200; PST 8 % = 896, GST 5 % = 560 + 250 on the trade-in
+                                           Assert.Equal({"15000.00", "12906.00", "Billtest"}, seen)
+                                           Assert.Contains("Successfully Updated Vehicle Bill Of Sale", Ui.Messages)
+                                           Dim bill As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM BillOfSale WHERE CarID = ?", id).Rows(0)
+                                           Assert.True(CBool(bill("BillOfSale")))
+                                           Assert.Equal(Date.Today, CDate(bill("Datex")))
+                                           Assert.Equal(12906D, CDec(bill("BalanceDue")))
+                                           Dim sale As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Sales WHERE ID = ?", id).Rows(0)
+                                           Assert.Equal("Jane Billtest", sale("Customer"))
+                                           Assert.Equal(500D, CDec(sale("Back")))
+                                           Assert.Equal(2800D, CDec(sale("Front")))
+                                           Dim car As DataRow = Ui.Rows("vehicles.mdb", "SELECT Sold, SoldTo FROM Cars WHERE ID = ?", id).Rows(0)
+                                           Assert.True(CBool(car("Sold")))
+                                           Assert.Equal("Jane Billtest", car("SoldTo"))
+                                           Dim garage As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Garage WHERE CarID = ?", id).Rows(0)
+                                           Assert.Equal("Jane Billtest", garage("SName"))
+                                           Assert.Equal(45000L, CLng(garage("OdometerSold")))
+                                           Assert.Equal(1, Ui.Rows("Customer.mdb", "SELECT * FROM Customer WHERE LastName = 'Billtest'").Rows.Count)
+                                           Dim printed As String = Ui.PrintedSince(t0)
+                                           Assert.Contains("Page 1 of 2", printed)
+                                           Assert.Contains("Page 2 of 2", printed)
+                                       End Sub)
+               End Sub)
+    End Sub
+
+    ' Job 2, new car, and a quote becoming a bill: Make a Sale takes over the car's saved quote
+    ' (same row, its options kept) and saving turns it into a bill dated today.
+    <Fact>
+    Public Sub MakeASaleOfANewCarTakesOverItsQuote()
+        Ui.Run(Sub()
+                   WithRates("5", "0", Sub()
+                                           Dim id As Integer = NewCar("S-BILL2", "New")
+                                           Dim quote As Long = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, FirstName, LastName, Address, CityTown, Province, PostalCode, SalespersonName, SellingPrice, BasicVehiclePrice, TotalBasicOptions, NewVehicle, NewVehicleBOS) VALUES (?, '2026-01-05 00:00:00', 'Sam', 'Quoted', '2 Oak St', 'City', 'ON', 'B2B 2B2', 'Ann', 41000, 40000, 41000, 1, 1); SELECT last_insert_rowid()", id).Rows(0)(0)
+                                           Ui.Rows("vehicles.mdb", "INSERT INTO NewVehicleOptions (BillID, OptionDesc, OptionPrice) VALUES (?, 'Tow package', 1000)", quote)
+                                           Dim w As main_window = MainWindowWith("S-BILL2", "New")
+                                           Dim seen As New List(Of Object)
+                                           Ui.OnDialog(Sub(f)
+                                                           Dim x As BillOfSaleNV = f
+                                                           seen.Add(x.FirstName.Text)
+                                                           seen.Add(x.ListViewOptions.Items(0).Text)
+                                                           x.Freight.Text = "500"
+                                                           x.Rebate.Text = "1500"
+                                                           Ui.OnDialog(Sub(d) d.Close())
+                                                           x.buttonSave.PerformClick()
+                                                           seen.Add(x.BalanceDue.Text)
+                                                           x.ButtonLoanCalc2.PerformClick()
+                                                           seen.Add(Application.OpenForms.OfType(Of LoanCalculator)().Single().CheckBoxCompare.Enabled)
+                                                           x.Close()
+                                                       End Sub)
+                                           w.ButtonSale.PerformClick()
+
+                                           ' (41000 + 500) * 1.05 - 1500; the bill's loan calculator compares no second loan
+                                           Assert.Equal({"Sam", "Tow package", "42075.00", False}, seen)
+                                           Dim rows As DataTable = Ui.Rows("vehicles.mdb", "SELECT * FROM BillOfSale WHERE CarID = ?", id)
+                                           Assert.Equal(1, rows.Rows.Count)
+                                           Assert.Equal(quote, CLng(rows.Rows(0)("ID")))
+                                           Assert.True(CBool(rows.Rows(0)("BillOfSale")))
+                                           Assert.Equal(Date.Today, CDate(rows.Rows(0)("Datex")))
+                                           Assert.Equal(1, Ui.Rows("vehicles.mdb", "SELECT * FROM NewVehicleOptions WHERE BillID = ?", quote).Rows.Count)
+                                       End Sub)
+               End Sub)
+    End Sub
+
+    ' A sale started for a car without a quote makes a row; closing the bill unsaved removes it.
+    <Fact>
+    Public Sub AnAbandonedSaleLeavesNoRow()
+        Ui.Run(Sub()
+                   Dim id As Integer = NewCar("S-BILL3", "Used")
+                   Dim w As main_window = MainWindowWith("S-BILL3", "Used")
+                   Dim rowsWhileOpen As Integer
+                   Ui.OnDialog(Sub(f)
+                                   Dim x As BillOfSaleX = f
+                                   rowsWhileOpen = Ui.Rows("vehicles.mdb", "SELECT * FROM BillOfSale WHERE CarID = ?", id).Rows.Count
+                                   x.Close()
+                               End Sub)
+                   w.ButtonSale.PerformClick()
+                   Assert.Equal(1, rowsWhileOpen)
+                   Assert.Contains("This Bill of Sale is not saved.  Close without saving?", Ui.Messages)
+                   Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM BillOfSale WHERE CarID = ?", id).Rows.Count)
+               End Sub)
+    End Sub
+
+    ' Job 3: the list shows the quotes and bills and opens the chosen one in its form.
+    <Fact>
+    Public Sub QuotesAndBillsListReopensTheChosenBill()
+        Ui.Run(Sub()
+                   Dim id As Integer = NewCar("S-BILL4", "Used")
+                   Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, FirstName, LastName, Yearx, Make, Model, BillOfSale) VALUES (?, '2031-02-03 00:00:00', 'Lisa', 'Listed', '2018', 'Honda', 'Civic', 1)", id)
+                   Dim w As main_window = MainWindowWith("S-BILL4", "Used")
+                   Dim seen As New List(Of String)
+                   Ui.OnDialog(Sub(f)
+                                   Dim l As QBoS = f
+                                   Dim item As ListViewItem = l.ListView1.Items(0)
+                                   seen.AddRange(item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))
+                                   item.Selected = True
+                                   Ui.OnDialog(Sub(d)
+                                                   Dim x As BillOfSaleX = d
+                                                   seen.Add(x.LastName.Text)
+                                                   x.Close()
+                                               End Sub)
+                                   l.ButtonOpen.PerformClick()
+                                   l.Close()
+                               End Sub)
+                   w.MenuQBOS.PerformClick()
+                   Assert.Equal({"Feb 03, 2031", "Lisa Listed", "2018 Honda Civic", "Bill", "Listed"}, seen)
+               End Sub)
+    End Sub
+
+    ' The settlement: GST and PST on the net difference after the trade-in, GST on the trade-in
+    ' added back; the exclusions; a GST non-registrant; insurance taxed with PST.
+    <Fact>
+    Public Sub SettlementTaxesAndTotals()
+        Ui.Run(Sub()
+                   WithRates("5", "8", Sub()
+                                           Dim id As Integer = NewCar("S-BILL5", "Used")
+                                           Dim bill As Integer = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, SellingPrice, BillOfSale) VALUES (?, '2026-03-01 00:00:00', 10000, 1); SELECT last_insert_rowid()", id).Rows(0)(0)
+                                           Dim x As New BillOfSaleX
+                                           x.currCarID = id
+                                           x.currBillID = bill
+                                           x.Show()
+                                           x.AdminFee.Text = "500"
+                                           x.TradeIn.Text = "2500"
+                                           x.LicenceFee.Text = "100"
+                                           x.Deposit.Text = "1000"
+                                           x.Insurance.Text = "200"
+                                           x.BorrowCost.Text = "300"
+                                           x.ButtonCalc.PerformClick()
+                                           ' net 8000: PST 640, GST 400 + 125; insurance PST 16
+                                           Assert.Equal({"8000.00", "640.00", "400.00", "125.00", "9265.00", "16.00", "8481.00", "8781.00"},
+                                                        {x.NetDiff.Text, x.PSTNetDiff.Text, x.GSTSubtotal.Text, x.GSTPayable.Text, x.BalanceDue.Text, x.PSTInsur.Text, x.BalanceFinanced.Text, x.Total.Text})
+                                           x.CheckBoxNoPST.Checked = True
+                                           x.CheckBoxNoGST.Checked = True
+                                           x.ButtonCalc.PerformClick()
+                                           Assert.Equal({"0.00", "0.00", "8100.00", "7600.00"}, {x.PSTNetDiff.Text, x.GSTSubtotal.Text, x.BalanceDue.Text, x.Total.Text})
+                                           x.CheckBoxNoPST.Checked = False
+                                           x.CheckBoxNoGST.Checked = False
+                                           x.GSTNonReg.Checked = True
+                                           x.ButtonCalc.PerformClick()
+                                           Assert.Equal({"400.00", "0.00", "0.00", "9140.00"}, {x.GSTNetDiff.Text, x.GSTSubtotal.Text, x.GSTPayable.Text, x.BalanceDue.Text})
+                                       End Sub)
+               End Sub)
+    End Sub
+
+    ' Job 5: the appraisal sheet blank from the main menu, printed; filled from a bill's trade-in.
+    <Fact>
+    Public Sub TradeInAppraisal()
+        Ui.Run(Sub()
+                   Dim w As main_window = MainWindowWith("S-NONE", "Used")
+                   Dim t0 As Date = Now
+                   Dim seen As New List(Of String)
+                   Ui.OnDialog(Sub(f)
+                                   Dim a As TradeinAppraisal = f
+                                   seen.Add(a.TextBoxVin.Text)
+                                   a.TextBoxVin.Text = "1G1ZT53826F109149"
+                                   Ui.OnDialog(AddressOf PressOK)
+                                   a.ButtonPrint.PerformClick()
+                                   a.Close()
+                               End Sub)
+                   w.MenuItemAppraisal.PerformClick()
+                   Console.WriteLine("APP>>" & Ui.PrintedSince(t0))
+
+                   Dim id As Integer = NewCar("S-BILL6", "Used")
+                   Dim bill As Integer = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, FirstName, tVIN, tMake, BillOfSale) VALUES (?, '2026-03-01 00:00:00', 'Tina', '1G1ZT53826F109150', 'Chevrolet', 1); SELECT last_insert_rowid()", id).Rows(0)(0)
+                   Dim x As New BillOfSaleX
+                   x.currCarID = id
+                   x.currBillID = bill
+                   x.Show()
+                   Ui.OnDialog(Sub(f)
+                                   Dim a As TradeinAppraisal = f
+                                   seen.AddRange({a.TextBoxFirstName.Text, a.TextBoxVin.Text, a.TextBoxMake.Text})
+                                   a.Close()
+                               End Sub)
+                   x.ButtonAppraisal.PerformClick()
+                   Console.WriteLine("MSGS: " & String.Join(" ## ", Ui.Messages))
+                   Assert.Equal({"", "Tina", "1G1ZT53826F109150", "Chevrolet"}, seen)
+               End Sub)
+    End Sub
+
+    ' Job 6: the credit-insurance certificate of the bill's car: saved with the creditor chosen
+    ' from Creditors and the payments to the cent, printed on the PSG layout, updated, printed
+    ' on the ACE INA layout.
+    <Fact>
+    Public Sub CreditInsuranceCertificate()
+        Ui.Run(Sub()
+                   Ui.Rows("vehicles.mdb", "INSERT INTO Creditors (Name, Street, City) VALUES ('Insurance Test Bank', '9 King St', 'Toronto')")
+                   Dim id As Integer = NewCar("S-BILL7", "Used")
+                   Dim bill As Integer = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, BillOfSale) VALUES (?, '2026-03-01 00:00:00', 1); SELECT last_insert_rowid()", id).Rows(0)(0)
+                   Dim x As New BillOfSaleX
+                   x.currCarID = id
+                   x.currBillID = bill
+                   x.Show()
+                   Dim t0, t1 As Date
+                   Ui.OnDialog(Sub(f)
+                                   Dim i As ElraVex.Insurance = f
+                                   i.ComboBox2.SelectedItem = "Insurance Test Bank"
+                                   i.Comboendyear.SelectedItem = "2029"
+                                   i.Textloanterm.Text = "36"
+                                   i.TextNetamount.Text = "12000"
+                                   i.TextMonthlypayment.Text = "345.67"
+                                   i.Textresidualpayment.Text = "1500.50"
+                                   i.Textinterestrate.Text = "6.9"
+                                   i.Textamort.Text = "36"
+                                   i.TextFirstName.Text = "Ian"
+                                   i.TextLastName.Text = "Insured"
+                                   i.Combobdmonth.SelectedIndex = 4
+                                   i.Combobdday.SelectedIndex = 9
+                                   i.Textbdyear.Text = "1980"
+                                   i.Textbaptno.Text = "4"
+                                   i.Textbstreet.Text = "5 Pine St"
+                                   i.Textbcity.Text = "Town"
+                                   i.Textbprovince.Text = "ON"
+                                   i.Textbpostalcode.Text = "C3C 3C3"
+                                   i.Textbphone.Text = "555-0102"
+                                   i.ButtonSave.PerformClick()
+                                   t0 = Now
+                                   Ui.OnDialog(AddressOf PressOK)
+                                   i.ButtonPrint.PerformClick()
+                                   Console.WriteLine("PSG>>" & Ui.PrintedSince(t0))
+                                   i.TextMonthlypayment.Text = "355.25"
+                                   i.RadioButton6.Checked = True
+                                   i.Buttonupdate.PerformClick()
+                                   t1 = Now
+                                   Ui.OnDialog(AddressOf PressOK)
+                                   i.ButtonPrint.PerformClick()
+                                   i.Close()
+                               End Sub)
+                   x.ButtonInsurance.PerformClick()
+                   Dim row As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Insurance WHERE carid = ?", id).Rows(0)
+                   Assert.Equal({"Insurance Test Bank", "ACE INA", "Insured"}, {row("creditorname"), row("insurer"), row("aplname")})
+                   Assert.Equal(355.25D, CDec(row("monthlypayment")))
+                   Assert.Equal(1500.5D, CDec(row("residualvalue")))
+                   Assert.Equal(36L, CLng(row("insuranceterm")))
+                   Assert.Contains("Saved details of Insurance to Database", Ui.Messages)
+                   Console.WriteLine("ACE>>" & Ui.PrintedSince(t1))
+               End Sub)
+    End Sub
+End Class
