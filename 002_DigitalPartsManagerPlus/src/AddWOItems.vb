@@ -97,8 +97,9 @@ Partial Public Class AddWOItems
                 ' setting at the moment Add is pressed.
                 passParts = Format(Val(PartsCost.Text), "0.00")
             End If
-            ' The form is hidden, not closed, so the caller can still read the pass fields.
-            Me.Hide()
+            ' Setting DialogResult ends the dialog without disposing it (Hide would leave the caller
+            ' disabled on Mono), so the caller can still read the pass fields.
+            Me.DialogResult = DialogResult.OK
 
         Catch ex As Exception
 
@@ -109,7 +110,7 @@ Partial Public Class AddWOItems
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
         cancelFlag = True
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub AddWOItems_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -58,7 +58,7 @@ Public Class AddWOLabItems
             LabourHrs.Focus()
             Exit Sub
         End If
-        ' The caller reads cancelFlag and the pass fields once the dialog is hidden.
+        ' The caller reads cancelFlag and the pass fields once the dialog has ended.
         cancelFlag = False
         Try
             ' Only the code is trimmed, so a code of only spaces passes the check and arrives
@@ -68,7 +68,7 @@ Public Class AddWOLabItems
             passLabTech = Tech.Text
             passLabHrs = LabourHrs.Text
             passLabRate = labourCost.Text
-            Me.Hide()
+            Me.DialogResult = DialogResult.OK
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -87,6 +87,6 @@ Public Class AddWOLabItems
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
         ' cancelFlag starts True, so any close other than Add reports a cancel.
         cancelFlag = True
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 End Class

@@ -46,17 +46,17 @@ Public Class AddWOMiscItems
             ' Val reads text already accepted by Decimal.Parse; for example "12.5" is passed back
             ' as "12.50".
             passMiscAmt = Format(Val(Charges.Text), "0.00")
-            ' Hide rather than close, so the caller can still read cancelFlag and the pass fields.
-            Hide()
+            ' Ending the dialog does not dispose it, so the caller can still read cancelFlag and the pass fields.
+            Me.DialogResult = DialogResult.OK
         Catch excpt As Exception
             MsgBox(excpt.Message, MsgBoxStyle.OkOnly)
         End Try
     End Sub
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
-        ' set cancel flag and hide form
+        ' set cancel flag and end the dialog
         cancelFlag = True
-        Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub Charges_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Charges.KeyPress

@@ -282,6 +282,7 @@ Partial Public Class CreateOrder
                 With partCmd
                     .Connection = dataConnection
                     .CommandText = "INSERT INTO WOItems (WorkOrderID, Code, Description, Qty, PartsCost, TotalCost, PartsPrice, TotalPrice)VALUES (@WorkOrderID, @Code, @Description, @Qty, @PartsCost, @TotalCost, @PartsPrice, @TotalPrice)"
+                    .Parameters.Clear()
 
                     .Parameters.Add("@WorkOrderID", OleDbType.BigInt)
                     .Parameters.Add("@Code", OleDbType.VarWChar)
@@ -326,6 +327,7 @@ Partial Public Class CreateOrder
                 With labourCmd
                     .Connection = dataConnection
                     .CommandText = "INSERT INTO WOLabourItems (WorkOrderID, Code, Description, Tech, LabourHrs, LabourCost, TotalLabour)VALUES (@WorkOrderID, @Code, @Description, @Tech, @LabHrs, @LabourCost, @TotalLabour)"
+                    .Parameters.Clear()
 
                     .Parameters.Add("@WorkOrderID", OleDbType.BigInt)
                     .Parameters.Add("@Code", OleDbType.VarWChar)
@@ -366,6 +368,7 @@ Partial Public Class CreateOrder
                 With miscCmd
                     .Connection = dataConnection
                     .CommandText = "INSERT INTO WOMiscItems (WorkOrderID, Description, Total)VALUES (@WorkOrderID, @Description, @Total)"
+                    .Parameters.Clear()
 
                     .Parameters.Add("@WorkOrderID", OleDbType.BigInt)
                     .Parameters.Add("@Description", OleDbType.VarWChar)
