@@ -123,6 +123,20 @@ Public Module Ui
         Return text
     End Function
 
+    ''' <summary>A main window started behind the licence check and logged in as the administrator.</summary>
+    Public Function MainWindow() As ElraVex.main_window
+        OnDialog(Sub(f)
+                     Dim l As ElraVex.Login = f
+                     l.TextName.Text = "admin"
+                     l.TextPassword.Text = "admin"
+                     l.ButtonOK.PerformClick()
+                 End Sub)
+        Dim w As New ElraVex.main_window
+        w.Show()
+        Pump(1500)
+        Return w
+    End Function
+
     ''' <summary>Rows of a query on one of the data folder's databases (SQLite files).</summary>
     Public Function Rows(ByVal database As String, ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(DataDir, database))

@@ -38,10 +38,6 @@ Public Class Warranty
             Exit Sub
         End If
 
-        If TextBoxWarranty.Text <> "" Then
-            ComboBoxwarranty.Items.Add(TextBoxWarranty.Text)
-        End If
-
         If ListView1.Items.Count < 1 Then
             MsgBox("Please add coverage options", MsgBoxStyle.Information, "Input error")
             ListView1.Focus()
@@ -166,9 +162,14 @@ Public Class Warranty
             WarrantyID = dcm2.ExecuteScalar
         Catch ex As Exception
             MsgBox("Error Saving Warranty Database" & ex.ToString, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
         Finally
             cnn1.Close()
         End Try
+
+        If TextBoxWarranty.Visible = True And TextBoxWarranty.Text <> "" Then
+            ComboBoxwarranty.Items.Add(TextBoxWarranty.Text)
+        End If
 
         'Save Warranty Coverage Options
         Dim dcm3 As New OleDb.OleDbCommand
