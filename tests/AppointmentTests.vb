@@ -5,11 +5,15 @@ Imports ElraVex
 
 Public Class AppointmentTests
 
-    ' A click on a day of the calendar: the selection moves, then DateSelected is raised.
-    Private Shared Sub ClickDate(ByVal a As Appointment, ByVal day As Date)
+    ' Appointments > Appointments and To Do lists, then a click on a day of the calendar: the
+    ' selection moves, then DateSelected is raised.
+    Private Shared Function OpenDay(ByVal w As main_window, ByVal day As Date) As Appointment
+        w.MenuAppTodo.PerformClick()
+        Dim a = Application.OpenForms.OfType(Of Appointment)().Single()
         a.MonthCalendar1.SetDate(day)
         GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a.MonthCalendar1, {New DateRangeEventArgs(day, day)})
-    End Sub
+        Return a
+    End Function
 
     ' The user leaves a box by moving the focus to another one.
     Private Shared Sub TypeAndLeave(ByVal box As TextBox, ByVal text As String, ByVal nextBox As Control)
@@ -19,16 +23,14 @@ Public Class AppointmentTests
         Ui.Pump(100)
     End Sub
 
-    ' From the main window's menu: the day chosen on the calendar keeps what is typed in its slots
-    ' and task boxes; Next Day shows an empty day and Prev. Day brings the first one back. The
-    ' toolbar button then brings the same window to the front.
+    ' The day chosen on the calendar keeps what is typed in its slots and task boxes; Next Day
+    ' shows an empty day and Prev. Day brings the first one back. The toolbar button then brings
+    ' the same window to the front.
     <Fact>
     Public Sub KeepTheDiaryOfADay()
         Ui.Run(Sub()
                    Dim w = Ui.MainWindow()
-                   w.MenuAppTodo.PerformClick()
-                   Dim a = Application.OpenForms.OfType(Of Appointment)().Single()
-                   ClickDate(a, #3/2/2026#)
+                   Dim a = OpenDay(w, #3/2/2026#)
                    TypeAndLeave(a.two30, "Test drive, Mr Ortiz", a.task1)
                    TypeAndLeave(a.task1, "Order winter tyres", a.task2)
                    a.done1.Checked = True
@@ -55,10 +57,7 @@ Public Class AppointmentTests
     <Fact>
     Public Sub AnEmptiedSlotOrTaskDeletesItsRow()
         Ui.Run(Sub()
-                   Dim w = Ui.MainWindow()
-                   w.ButtonAppointments.PerformClick()
-                   Dim a = Application.OpenForms.OfType(Of Appointment)().Single()
-                   ClickDate(a, #3/9/2026#)
+                   Dim a = OpenDay(Ui.MainWindow(), #3/9/2026#)
                    TypeAndLeave(a.nine, "Insurance call", a.task3)
                    TypeAndLeave(a.task3, "Wash the demo car", a.task4)
                    TypeAndLeave(a.nine, "", a.task3)
