@@ -142,8 +142,8 @@ Public Class EMail
             olMsg = olApp.CreateItem(0)
 
             olMsg.Subject = TextBoxSub.Text
-            ' The Outlook path sends no Cc; TextBoxCc is read only by sendUsingDefault.
             olMsg.To = TextBoxTo.Text
+            olMsg.CC = TextBoxCc.Text
             olMsg.Body = TextBoxMessage.Text
             If CheckBoxHTML.Checked Then
                 olMsg.BodyFormat = Outlook.OlBodyFormat.olFormatHTML
@@ -204,12 +204,12 @@ Public Class EMail
             Else
                 Message.BodyFormat = Web.Mail.MailFormat.Text
             End If
+            ' Attachments from the previous send are removed before this send's list is added.
+            Message.Attachments.Clear()
             If TextBoxAttach.Text <> "" Then
                 Dim c As Char = ","
                 Dim s As String
                 Dim attachFile As String
-                ' Attachments from the previous send are removed before this send's list is added.
-                Message.Attachments.Clear()
                 For Each s In TextBoxAttach.Text.Split(c)
                     attachFile = s
                     If System.IO.File.Exists(attachFile) Then

@@ -135,6 +135,17 @@ Partial Class MassMail
                     ' each letter is one page.
                     PrintDocument1.Print()
                     ' print letter
+                    ' The vehicles that a reminder letter tells of are marked as reminded, so the
+                    ' count at start leaves them out.
+                    If RadioButtonReminder.Checked Then
+                        Dim cmdReminded As New OleDbCommand("UPDATE CustomerAuto SET ReminderSent = ? WHERE CustomerID = ? AND " & dueAutos, cnn1)
+                        cmdReminded.Parameters.Add("@ReminderSent", OleDbType.Boolean).Value = True
+                        cmdReminded.Parameters.Add("@CustomerID", OleDbType.Integer).Value = id
+                        dueParameters(cmdReminded)
+                        cnn1.Open()
+                        cmdReminded.ExecuteNonQuery()
+                        cnn1.Close()
+                    End If
                 Next i
                 MsgBox("Finished printing letters", MsgBoxStyle.Information, "Mass Mail")
                 Cursor = Cursors.Default
