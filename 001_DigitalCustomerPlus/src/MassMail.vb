@@ -216,6 +216,11 @@ Partial Class MassMail
                 ' The names do not match the alignments. drawFormatleft centres text and is used
                 ' for the letterhead; drawFormatcenter aligns to the far side.
                 drawFormatleft.Alignment = StringAlignment.Center
+                ' Each one-line area is as high as Font.Height, a little less than the line on a
+                ' printer. Windows draws such a line clipped; Mono's GDI+ leaves it out unless
+                ' NoClip is set.
+                drawFormat.FormatFlags = StringFormatFlags.NoClip
+                drawFormatleft.FormatFlags = StringFormatFlags.NoClip
                 Dim newStr As String
                 ' print dealer name and address
                 x = leftMargin
@@ -264,7 +269,7 @@ Partial Class MassMail
                 e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormat)
                 y = y + 2 * printFont.Height
                 ' The body gets all the remaining height down to bottomMargin. Any text beyond
-                ' that is clipped and not carried to a second page.
+                ' that is not carried to a second page.
                 area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(bottomMargin - y, Single))
                 'print letterbody
                 If RadioButtonGeneral.Checked = True Then
