@@ -205,7 +205,8 @@ Public Class CustomerTests
                End Sub)
     End Sub
 
-    ' Edit the letters: both texts are saved to reminder.txt and MassMail.txt.
+    ' Edit the letters: both texts are saved to reminder.txt and MassMail.txt as they stand, with no
+    ' line break added at each save.
     <Fact>
     Public Sub EditTheLetters()
         Ui.Run(Sub()
@@ -216,8 +217,8 @@ Public Class CustomerTests
                    letters.RTBMassMail.Text = "Our spring sale starts Monday."
                    letters.ButtonSave.PerformClick()
                    Assert.Contains("Changes have been successfully saved.", Ui.Messages)
-                   Assert.Equal("Your oil change is due.", File.ReadAllText(Path.Combine(Ui.DataDir, "reminder.txt")).TrimEnd())
-                   Assert.Equal("Our spring sale starts Monday.", File.ReadAllText(Path.Combine(Ui.DataDir, "MassMail.txt")).TrimEnd())
+                   Assert.Equal("Your oil change is due.", File.ReadAllText(Path.Combine(Ui.DataDir, "reminder.txt")))
+                   Assert.Equal("Our spring sale starts Monday.", File.ReadAllText(Path.Combine(Ui.DataDir, "MassMail.txt")))
                End Sub)
     End Sub
 End Class

@@ -50,14 +50,14 @@ Public Class CustomerManager
         If count < 1 Then Exit Sub
         Dim dlg As New ServiceDialog
         dlg.servicecount = count
-        Dim answer As DialogResult = dlg.ShowDialog()
+        Dim answer As DialogResult = dlg.ShowDialog(Me)
         dlg.Dispose()
         If answer = DialogResult.Yes Then showMassMail(True)
     End Sub
 
     Private Sub ButtonEMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEMail.Click
         Dim mail As New EMail
-        mail.ShowDialog()
+        mail.ShowDialog(Me)
         mail.Dispose()
     End Sub
 
@@ -69,13 +69,13 @@ Public Class CustomerManager
     Private Sub showMassMail(ByVal reminder As Boolean)
         Dim mass As New MassMail
         mass.RadioButtonReminder.Checked = reminder
-        mass.ShowDialog()
+        mass.ShowDialog(Me)
         mass.Dispose()
     End Sub
 
     Private Sub ButtonLetters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLetters.Click
         Dim letters As New ReminderLetter
-        letters.ShowDialog()
+        letters.ShowDialog(Me)
         letters.Dispose()
     End Sub
 End Class

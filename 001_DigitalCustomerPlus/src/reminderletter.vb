@@ -71,7 +71,7 @@ Public Class ReminderLetter
             configwriter = New System.IO.StreamWriter(dataPath & "\reminder.txt", False)
             configwriter.AutoFlush = True
             letterBody = RTBReminder.Text
-            configwriter.WriteLine(letterBody)
+            configwriter.Write(letterBody)
             configwriter.Close()
         Catch
             result = False
@@ -83,7 +83,7 @@ Public Class ReminderLetter
             configwriter = New System.IO.StreamWriter(dataPath & "\MassMail.txt", False)
             configwriter.AutoFlush = True
             letterBody = RTBMassMail.Text
-            configwriter.WriteLine(letterBody)
+            configwriter.Write(letterBody)
             configwriter.Close()
         Catch ex As Exception
             result = False
