@@ -169,9 +169,7 @@ Public Class CustomerTests
                    Module1.dataPath = Ui.DataDir
                    Dim mail As New EMail
                    mail.Show()
-                   mail.TextBoxSMTP.Text = "127.0.0.1"
-                   mail.TextBoxFrom.Text = "sales@example.com"
-                   mail.TextBoxDisplayName.Text = "Your Dealership"
+                   mail.RadioButtonOL.Checked = True
                    mail.TextBoxSub.Text = "Nobody"
                    mail.TextBoxMessage.Text = "Nobody reads this."
                    mail.ButtonSend.PerformClick()
