@@ -75,8 +75,10 @@ Public Class WorkOrderTests
                                    a.ButtonSave.PerformClick()
                                End Sub)
                    Dim printed As String = ""
+                   Dim order As CreateOrder = Nothing
                    Ui.OnDialog(Sub(f)
                                    Dim o As CreateOrder = f
+                                   order = o
                                    QueuePart("P1", "1", "10.00", False)
                                    o.ButtonAdd.PerformClick()
                                    QueueLabour("1")
@@ -93,6 +95,8 @@ Public Class WorkOrderTests
                    w.ButtonNewVehicle.PerformClick()
                    Assert.Equal("2HGFB2F50FH000111", w.ListViewVehicles.SelectedItems(0).SubItems(4).Text)
                    w.ButtonCreateWO.PerformClick()
+                   ' NewWorkOrder leaves the closed order form undisposed; Mono's finalizer would lay it out off this thread.
+                   order.Dispose()
 
                    Dim wo As DataRow = Ui.Rows("Autoparts.mdb", "SELECT * FROM ServiceWorkOrders WHERE LName = ?", "Orderly").Rows(0)
                    Assert.Equal("Calgary", wo("City"))
@@ -115,8 +119,10 @@ Public Class WorkOrderTests
         Ui.Run(Sub()
                    SetDataPath()
                    Dim carId As Long = Ui.Rows("vehicles.mdb", "INSERT INTO Cars (StockNumber, VinNumber, aYear, Make, Model, Colour, NewUsed, Price, Cost, Expenses) VALUES ('S-WO2', '1FTFW1ET5DFA00222', 2013, 'Ford', 'F150', 'Blue', 'Used', 10000, 7000, 500); SELECT last_insert_rowid()").Rows(0)(0)
+                   Dim order As CreateOrder = Nothing
                    Ui.OnDialog(Sub(f)
                                    Dim o As CreateOrder = f
+                                   order = o
                                    Assert.Equal(1, o.TabControl1.SelectedIndex)
                                    Assert.Equal("S-WO2", o.StockNo.Text)
                                    QueueLabour("2")
@@ -131,6 +137,7 @@ Public Class WorkOrderTests
                    w.Stock.Text = "S-WO2"
                    w.ButtonSearch2.PerformClick()
                    w.ButtonCreateWO.PerformClick()
+                   order.Dispose()
 
                    ' labour 2 h at 75.00 + 20 % = 180.00 (cost 150.00), misc 20.00, GST 5 % of 200.00
                    Dim wo As DataRow = Ui.Rows("Autoparts.mdb", "SELECT * FROM ServiceWorkOrders WHERE StockNo = ?", "S-WO2").Rows(0)
@@ -177,6 +184,7 @@ Public Class WorkOrderTests
                    Assert.Equal("157.50", e.GrandTotal.Text)
                    e.ButtonPreview.PerformClick()
                    Assert.Contains("(closed PrintPreviewDialog1)", Ui.Messages)
+                   e.PrintPreviewDialog1.Dispose()
                    Assert.Contains("123 Main Street", Print(e.ButtonPrint))
                    e.ButtonSave.PerformClick()
 
