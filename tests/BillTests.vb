@@ -5,17 +5,9 @@ Imports System.Linq
 
 Public Class BillTests
 
-    ' The main window behind its log-in, showing the car of this stock number.
+    ' The logged-in main window showing the car of this stock number.
     Private Shared Function MainWindowWith(ByVal stock As String, ByVal newUsed As String) As main_window
-        Ui.OnDialog(Sub(f)
-                        Dim l As Login = f
-                        l.TextName.Text = "admin"
-                        l.TextPassword.Text = "admin"
-                        l.ButtonOK.PerformClick()
-                    End Sub)
-        Dim w As New main_window
-        w.Show()
-        Ui.Pump(1500)
+        Dim w As main_window = Ui.MainWindow()
         w.TextBoxStock.Text = stock
         w.RadioButtonNew.Checked = newUsed = "New"
         w.RadioButtonUsed.Checked = newUsed = "Used"
@@ -256,6 +248,7 @@ Public Class BillTests
                    x.currCarID = id
                    x.currBillID = bill
                    x.Show()
+                   x.TabControl1.SelectedTab = x.TabPage5
                    Ui.OnDialog(Sub(f)
                                    Dim a As TradeinAppraisal = f
                                    seen.AddRange({a.TextBoxFirstName.Text, a.TextBoxVin.Text, a.TextBoxMake.Text})
@@ -268,8 +261,8 @@ Public Class BillTests
     End Sub
 
     ' Job 6: the credit-insurance certificate of the bill's car: saved with the creditor chosen
-    ' from Creditors and the payments to the cent, printed on the PSG layout, updated, printed
-    ' on the ACE INA layout.
+    ' from Creditors and the payments to the cent, printed on the PSG layout; opened again with
+    ' the saved row, updated and printed on the ACE INA layout.
     <Fact>
     Public Sub CreditInsuranceCertificate()
         Ui.Run(Sub()
@@ -280,11 +273,12 @@ Public Class BillTests
                    x.currCarID = id
                    x.currBillID = bill
                    x.Show()
-                   Dim t0, t1 As Date
+                   Dim psg, ace As String
+                   Dim seen As New List(Of String)
                    Ui.OnDialog(Sub(f)
                                    Dim i As ElraVex.Insurance = f
                                    i.ComboBox2.SelectedItem = "Insurance Test Bank"
-                                   i.Comboendyear.SelectedItem = "2029"
+                                   i.Comboendyear.SelectedItem = (Date.Today.Year + 3).ToString
                                    i.Textloanterm.Text = "36"
                                    i.TextNetamount.Text = "12000"
                                    i.TextMonthlypayment.Text = "345.67"
@@ -303,26 +297,35 @@ Public Class BillTests
                                    i.Textbpostalcode.Text = "C3C 3C3"
                                    i.Textbphone.Text = "555-0102"
                                    i.ButtonSave.PerformClick()
-                                   t0 = Now
+                                   Dim t0 As Date = Now
                                    Ui.OnDialog(AddressOf PressOK)
                                    i.ButtonPrint.PerformClick()
-                                   Console.WriteLine("PSG>>" & Ui.PrintedSince(t0))
-                                   i.TextMonthlypayment.Text = "355.25"
-                                   i.RadioButton6.Checked = True
-                                   i.Buttonupdate.PerformClick()
-                                   t1 = Now
-                                   Ui.OnDialog(AddressOf PressOK)
-                                   i.ButtonPrint.PerformClick()
+                                   psg = Ui.PrintedSince(t0)
                                    i.Close()
                                End Sub)
                    x.ButtonInsurance.PerformClick()
+                   Ui.OnDialog(Sub(f)
+                                   Dim i As ElraVex.Insurance = f
+                                   seen.AddRange({i.Textcreditorname.Text, i.TextMonthlypayment.Text, i.Textinsuranceterm.Text})
+                                   i.TextMonthlypayment.Text = "355.25"
+                                   i.RadioButton6.Checked = True
+                                   i.Buttonupdate.PerformClick()
+                                   Dim t1 As Date = Now
+                                   Ui.OnDialog(AddressOf PressOK)
+                                   i.ButtonPrint.PerformClick()
+                                   ace = Ui.PrintedSince(t1)
+                                   i.Close()
+                               End Sub)
+                   x.ButtonInsurance.PerformClick()
+
+                   Assert.Equal({"Insurance Test Bank", "345.67", "36"}, seen)
+                   Assert.Contains("Saved details of Insurance to Database", Ui.Messages)
                    Dim row As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Insurance WHERE carid = ?", id).Rows(0)
                    Assert.Equal({"Insurance Test Bank", "ACE INA", "Insured"}, {row("creditorname"), row("insurer"), row("aplname")})
                    Assert.Equal(355.25D, CDec(row("monthlypayment")))
                    Assert.Equal(1500.5D, CDec(row("residualvalue")))
-                   Assert.Equal(36L, CLng(row("insuranceterm")))
-                   Assert.Contains("Saved details of Insurance to Database", Ui.Messages)
-                   Console.WriteLine("ACE>>" & Ui.PrintedSince(t1))
+                   Console.WriteLine("PSG>>" & psg)
+                   Console.WriteLine("ACE>>" & ace)
                End Sub)
     End Sub
 End Class
