@@ -74,6 +74,8 @@ Public Module Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse seen.Contains(f) Then Continue For
             seen.Add(f)
+            ' A dialog shown again once hidden (one PrintDialog used twice) counts as a new one.
+            AddHandler f.VisibleChanged, Sub(x, y) If Not CType(x, Form).Visible Then seen.Remove(CType(x, Form))
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 Dim want As String = If(answers.Count > 0, answers.Dequeue(), Nothing)

@@ -313,7 +313,6 @@ Partial Public Class BillOfSale
 		'
 		'buttonPrint
 		'
-		Me.buttonPrint.DialogResult = System.Windows.Forms.DialogResult.Cancel
 		Me.buttonPrint.Location = New System.Drawing.Point(680, 14)
 		Me.buttonPrint.Name = "buttonPrint"
 		Me.buttonPrint.Size = New System.Drawing.Size(96, 26)

@@ -7,7 +7,7 @@ Partial Public Class BillOfSale
     ''' details, tax options, follow-up letter, then formatting. Each file step catches its own
     ''' failure and shows a message, so later steps still run with whatever was read before.
     ''' </summary>
-    Private Sub BillOfSale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BillOfSale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim AccessPath As String
         AccessPath = path & "\vehicles.mdb" ' specification of database
         cnn1 = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & AccessPath & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
@@ -242,6 +242,8 @@ Partial Public Class BillOfSale
         ' Read after the bindings are added, so it follows the saved record's GSTNonReg flag
         ' rather than the designer default.
         If GSTNonReg.Checked Then GSTReg = False Else GSTReg = True
+        ' Joined only now: the NoPST binding sets the box while loading, before the rates are read.
+        AddHandler CheckBoxNoPST.CheckedChanged, AddressOf ButtonCalc_Click
     End Sub
 
     ''' <summary>
@@ -264,5 +266,37 @@ Partial Public Class BillOfSale
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills das1 with the quote of the current bill and car ID.
+    ''' </summary>
+    Private Sub populatedatasets()
+        das1.Clear()
+        Try
+            dap1.SelectCommand = New OleDb.OleDbCommand("SELECT * FROM BillOfSale WHERE ID = ? AND CarID = ?", cnn1)
+            dap1.SelectCommand.Parameters.Add("@ID", OleDb.OleDbType.Integer).Value = currBillID
+            dap1.SelectCommand.Parameters.Add("@CarID", OleDb.OleDbType.Integer).Value = currCarID
+            dap1.Fill(das1, "BillOfSale")
+        Catch ex As Exception
+            MsgBox("error loading quote")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows every amount with two decimals, negatives in parentheses (Total keeps its minus sign),
+    ''' then moves the focus through the boxes, which hands their text on to das1 for printing.
+    ''' </summary>
+    Private Sub FormatData()
+        Dim amounts() As TextBox = {SellingPrice, WarrCost, ExtraCost1, AdminFee, ExtraCost2, Subtotal, TradeIn, NetDiff, PSTNetDiff, GSTSubtotal, GSTNetDiff, LicenceFee, Gas, PayoutLien, GSTPayable, GSTPayable2, BalanceDue, Deposit, PayableDel, Insurance, PSTInsur, LienRegFee, BalanceFinanced, NetAmount, BorrowCost, AmountPayments, WarrRetailValue}
+        For Each box As TextBox In amounts
+            box.Text = Format(Val(box.Text), "#####0.00;(#####0.00)")
+            box.Focus()
+        Next
+        Total.Text = Format(Val(Total.Text), "#####0.00")
+        Total.Focus()
+        NoPayments.Focus()
+        PaymentsStart.Focus()
+        buttonSave.Focus()
     End Sub
 End Class

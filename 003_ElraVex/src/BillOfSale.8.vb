@@ -14,7 +14,8 @@ Partial Public Class BillOfSale
     ''' linex_start2 to linex_end, and right (settlement) from linex_end2 to RightMargin. TopMargin
     ''' is the single vertical cursor, and it is reset at the start of each column.
     ''' </summary>
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        PrinterUnits(sender, e)
         ' A missing bitmap, an empty table or a null column passed to CType all jump to the Catch.
         ' Drawing stops at that field, and nothing after it appears. Because the handler then
         ' returns normally, whatever was drawn before the failure still makes up the printed page.
@@ -144,7 +145,7 @@ Partial Public Class BillOfSale
                 If File.Exists(Application.StartupPath + "\companylogo.gif") Then
                     ' FromFile is Shared, so calling it through the unassigned variable needs no
                     ' instance. The same holds for every CheckmarkImage.FromFile below.
-                    Header = Header.FromFile(Application.StartupPath + "\companylogo.gif")
+                    Header = Header.FromFile(Application.StartupPath + "/companylogo.gif")
                     Dim imageheight As Integer = 100
                     Dim imagewidth As Integer = 150
                     RecentGBox2 = New RectangleF(fourth_page, TopMargin, imagewidth, imageheight)
@@ -605,13 +606,13 @@ Partial Public Class BillOfSale
                 second_vertical_start = third_vertical_start + 2
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext10.Height)
-                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 ' Each "distance unknown" box follows its own Boolean column. These boxes use the
                 ' checked2/unchecked2 bitmaps, not checked/unchecked.
                 If CType(myview.Item(0)("DistUnknown1"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 2, TopMargin)
                 ' The text starts right after the bitmap's own width, so a differently sized
@@ -619,11 +620,11 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString("Distance Unknown (if unknown check one of the following)", font8billtext8b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin)
 
                 TopMargin = TopMargin + CInt(1.1 * font8billtext10.Height)
-                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 If CType(myview.Item(0)("DistUnknown2"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 2, TopMargin)
                 str1 = "Vehicle had travelled "
@@ -649,9 +650,9 @@ Partial Public Class BillOfSale
 
                 TopMargin = TopMargin + CInt(1.1 * font8billtext10.Height)
                 If CType(myview.Item(0)("DistUnknown3"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 2, TopMargin)
                 str1 = "Actual distance travelled may be  substantially higher than odometer reading"
@@ -731,9 +732,9 @@ Partial Public Class BillOfSale
                 ' The Yes/No pair follows the Yes1 control. No is drawn as its inverse, so exactly
                 ' one of the two always appears checked.
                 If Yes1.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin)
                 e.Graphics.DrawString("Yes", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin)
@@ -753,9 +754,9 @@ Partial Public Class BillOfSale
 
                 second_vertical_start = third_vertical_start + 2
                 If Not (Yes1.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 second_vertical_start = second_vertical_start + 145
                 TopMargin = TopMargin + 5
@@ -778,7 +779,7 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' This box always prints unchecked, and the MTO brand line below is always blank,
                 ' so both are left to be filled in by hand.
-                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + BrushSize.Width, TopMargin)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext10.Height)
@@ -1079,17 +1080,17 @@ Partial Public Class BillOfSale
                 GBox1 = RecentGBox2
                 ' The lien Yes/No pair follows the tLienYes control, with No drawn as its inverse.
                 If tLienYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin)
                 e.Graphics.DrawString("Yes", font8billtext10, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin)
 
                 If Not (tLienYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 50, TopMargin)
                 e.Graphics.DrawString("No", font8billtext10, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 52, TopMargin)
@@ -1101,9 +1102,9 @@ Partial Public Class BillOfSale
                 ' GSTNonReg from the row drives this box. The registrant box below uses Not on the
                 ' same column, so exactly one of the two appears checked.
                 If CType(myview.Item(0)("GSTNonReg"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin)
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 2)
@@ -1124,9 +1125,9 @@ Partial Public Class BillOfSale
 
                 second_vertical_start = LeftMargin + 4
                 If Not myview.Item(0)("GSTNonReg") Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin)
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 2)
@@ -1236,17 +1237,17 @@ Partial Public Class BillOfSale
 
                 ' The CAMVAP pair follows the CAMVAPYes control, with No drawn as its inverse.
                 If CAMVAPYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 4, TopMargin)
                 e.Graphics.DrawString("Yes", font8billtext10, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 5, TopMargin)
 
                 If Not (CAMVAPYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 70, TopMargin)
                 e.Graphics.DrawString("No", font8billtext10, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 72, TopMargin)
@@ -1507,18 +1508,18 @@ Partial Public Class BillOfSale
                 ' The Yes/No boxes follow the GuarYes control, but the days/KM text below follows
                 ' the row's DealerGuar column. The two are read separately.
                 If GuarYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 3)
                 e.Graphics.DrawString("Yes", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 3)
 
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 30)
                 If Not (GuarYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 4)
                 e.Graphics.DrawString("No", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 4)
@@ -1603,18 +1604,18 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
 
                 If WarrYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 3)
                 e.Graphics.DrawString("Yes", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 3)
 
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 30)
                 If Not (WarrYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 4)
                 e.Graphics.DrawString("No", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 4)
@@ -1830,9 +1831,9 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 If FinIncentiveYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
 
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 3)
@@ -1840,9 +1841,9 @@ Partial Public Class BillOfSale
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 30)
 
                 If Not (FinIncentiveYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 4)
                 e.Graphics.DrawString("No", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 4)
@@ -2348,9 +2349,9 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin - CInt(0.5 * font8billtext8b.Height)
 
                 If CType(myview.Item(0)("Cash"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
 
                 ' The four payment boxes form a two-by-two grid. The right column is at +70 with
@@ -2361,17 +2362,17 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
 
                 If CType(myview.Item(0)("Cheque"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 18, TopMargin + 1)
                 e.Graphics.DrawString("Cheque", font8billtext8, Brushes.Black, second_vertical_start + 28, TopMargin, myStringFormat)
 
                 If CType(myview.Item(0)("CreditCard"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 70, TopMargin + 1)
                 e.Graphics.DrawString("Credit Card", font8billtext8, Brushes.Black, second_vertical_start + 80, TopMargin, myStringFormat)
@@ -2416,9 +2417,9 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin - CInt(0.5 * font8billtext8b.Height)
 
                 If CType(myview.Item(0)("Life"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
 
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 70, TopMargin + 1)
@@ -2426,17 +2427,17 @@ Partial Public Class BillOfSale
 
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
                 If CType(myview.Item(0)("Accident"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 18, TopMargin + 1)
                 e.Graphics.DrawString("Accident", font8billtext8, Brushes.Black, second_vertical_start + 28, TopMargin, myStringFormat)
 
                 If CType(myview.Item(0)("LossInc"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\checked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked2.bmp")
+                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 70, TopMargin + 1)
                 e.Graphics.DrawString("Loss of Inc.", font8billtext8, Brushes.Black, second_vertical_start + 80, TopMargin, myStringFormat)
@@ -2608,7 +2609,7 @@ Partial Public Class BillOfSale
 
             End If
 
-            CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "\unchecked.bmp")
+            CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
         Catch E0 As Exception
             ' The full exception text is shown in a message box, and printing continues with
             ' whatever was drawn before the failure.

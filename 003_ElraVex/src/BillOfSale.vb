@@ -139,15 +139,14 @@ Partial Public Class BillOfSale
     ''' </summary>
     Friend cnn1 As OleDbConnection
     ''' <summary>
-    ''' One As clause covers all three names, so each is an OleDbDataAdapter. Each is Nothing until
-    ''' created.
+    ''' One As New clause covers all three names, so each is its own OleDbDataAdapter.
     ''' </summary>
-    Private dap1, dap2, dapsold As OleDbDataAdapter
+    Private dap1, dap2, dapsold As New OleDbDataAdapter
     ''' <summary>
     ''' These pair by suffix with the adapters above: das1 with dap1, das2 with dap2, dassold with
-    ''' dapsold. Each is Nothing until created.
+    ''' dapsold.
     ''' </summary>
-    Private das1, das2, dassold As DataSet
+    Private das1, das2, dassold As New DataSet
 
     ''' <summary>
     ''' Both IDs start at 0 until assigned.
@@ -155,9 +154,11 @@ Partial Public Class BillOfSale
     Friend currCarID As Integer
     Friend currBillID As Integer
     ''' <summary>
-    ''' All three share the one As Boolean and start False.
+    ''' BOS and IsSold start False. isSaved starts True, as in the bill forms: only the opener of a
+    ''' new quote sets it False, and closing an unsaved quote deletes its row.
     ''' </summary>
-    Friend BOS, IsSold, isSaved As Boolean
+    Friend BOS, IsSold As Boolean
+    Friend isSaved As Boolean = True
     ''' <summary>
     ''' Being a field, i is shared by every method of the form. A method looping on i must not call
     ''' another method that also loops on it, or the outer count is overwritten.
@@ -193,7 +194,7 @@ Partial Public Class BillOfSale
     ''' </summary>
     Dim gstRate As Decimal
     Dim pstRate As Decimal
-    Dim page As Integer
+    Dim page As Integer = 1
     Dim GSTReg As Boolean
     Dim DisplayGSTNo As Boolean
     Dim AdminFeeStr As String

@@ -124,17 +124,27 @@ Partial Public Class BillOfSaleNV
         End Try
     End Sub
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        ThankYouLetter(PrintDocument2, e, das1.Tables("BillOfSale"), dealerName, daddress, dphone, dfax, thankyou)
+    End Sub
+
+    ''' <summary>
+    ''' The thank-you letter of the quote and bill forms: the dealer's header, today's date, the
+    ''' purchaser's name and address from the first row of bill, then the letter text with its name
+    ''' and vehicle tags filled in.
+    ''' </summary>
+    Friend Shared Sub ThankYouLetter(ByVal document As System.Drawing.Printing.PrintDocument, ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal bill As DataTable, ByVal dealerName As String, ByVal daddress As String, ByVal dphone As String, ByVal dfax As String, ByVal thankyou As String)
+        PrinterUnits(document, e)
         Try
 
             ' *** adjust margins ***
-            With Me.PrintDocument1.DefaultPageSettings.Margins()
+            With document.DefaultPageSettings.Margins()
                 .Left = 100
                 .Right = 100
                 .Top = 100
                 .Bottom = 100
             End With
 
-            With Me.PrintDocument1.PrinterSettings.DefaultPageSettings.Margins()
+            With document.PrinterSettings.DefaultPageSettings.Margins()
                 .Left = 100
                 .Right = 100
                 .Top = 100
@@ -147,7 +157,7 @@ Partial Public Class BillOfSaleNV
             Dim topMargin As Integer
             Dim bottomMargin As Integer
 
-            With Me.PrintDocument1.DefaultPageSettings()
+            With document.DefaultPageSettings()
                 ' Example on an 850 x 1100 page: leftMargin = 0 + 100 - 10 = 90, rightMargin = 850
                 ' - 100 - 35 = 715, so lnPageWidth = 625.
                 leftMargin = .Bounds.Left + .Margins.Left - 10
@@ -183,10 +193,7 @@ Partial Public Class BillOfSaleNV
             Dim rectF As New RectangleF()
             Dim rect As New Rectangle()
 
-            Dim ivLoop As Integer
-
-            ivLoop = BindingContext(das1).Position
-            Dim yourDataView As New DataView(das1.Tables("BillOfSale"))
+            Dim yourDataView As New DataView(bill)
 
             ' *** fonts ***
             Dim font5 As New Font("Arial", 5)
@@ -241,8 +248,8 @@ Partial Public Class BillOfSaleNV
                 symbol = thankyou.Substring(pos1, (pos2 - pos1 + 1))
 
                 If symbol.Equals("<firstname>") Then
-                    ' The filled text is written back into the field, so later previews or prints
-                    ' see the names, not the tags.
+                    ' The names go into this copy of the text only, so the next print starts
+                    ' again from the tags.
                     thankyou = thankyou.Replace("<firstname>", yourDataView(0)("FirstName"))
                 ElseIf symbol.Equals("<lastname>") Then
                     thankyou = thankyou.Replace("<lastname>", yourDataView(0)("LastName"))
@@ -260,20 +267,20 @@ Partial Public Class BillOfSaleNV
             x = leftMargin + 150
 
             rectF = New RectangleF(x, y, lnPageWidth, font14b.Height)
-            e.Graphics.DrawString(Me.dealerName.ToUpper, font14b, Brushes.Black, rectF, fmtLeft)
+            e.Graphics.DrawString(dealerName.ToUpper, font14b, Brushes.Black, rectF, fmtLeft)
 
             y += font12b.Height
 
             rectF = New RectangleF(x, y, lnPageWidth, bottomMargin - y)
             ' Measuring gives the number of wrapped lines, so the address block height and the
             ' next y follow however many lines the address takes.
-            e.Graphics.MeasureString(Me.daddress.ToUpper, font12, New SizeF(rectF.Width, rectF.Height), fmtLeft, measure, countlines)
+            e.Graphics.MeasureString(daddress.ToUpper, font12, New SizeF(rectF.Width, rectF.Height), fmtLeft, measure, countlines)
             rectF = New RectangleF(x, y, lnPageWidth, countlines * font12.Height)
-            e.Graphics.DrawString(Me.daddress, font12, Brushes.Black, rectF, fmtLeft)
+            e.Graphics.DrawString(daddress, font12, Brushes.Black, rectF, fmtLeft)
 
             y += countlines * font12.Height
 
-            symbol = "Tel: " & Me.dphone & "  Fax: " & Me.dfax
+            symbol = "Tel: " & dphone & "  Fax: " & dfax
 
             rectF = New RectangleF(x, y, lnPageWidth, font12.Height)
             e.Graphics.DrawString(symbol, font12, Brushes.Black, rectF, fmtLeft)

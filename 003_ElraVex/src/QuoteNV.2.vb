@@ -6,6 +6,21 @@ Partial Public Class QuoteNV
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        InitializeComponent()
+        ' The designer's year list ends at 2015; it goes on to this year.
+        For y As Integer = 2016 To Date.Today.Year
+            Yr.Items.Add(CStr(y))
+        Next
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.Label91 = New System.Windows.Forms.Label()
         Me.Yr = New System.Windows.Forms.ComboBox()

@@ -446,7 +446,6 @@ Partial Public Class QuoteNV
         '
         'buttonPrint
         '
-        Me.buttonPrint.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.buttonPrint.Location = New System.Drawing.Point(688, 8)
         Me.buttonPrint.Name = "buttonPrint"
         Me.buttonPrint.Size = New System.Drawing.Size(96, 26)

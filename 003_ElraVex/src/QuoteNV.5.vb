@@ -11,7 +11,7 @@ Partial Public Class QuoteNV
     ''' Order matters here: the data directory is read first, the bill row is loaded before anything
     ''' is bound to it, and the dealer and options files are read before FormatData runs.
     ''' </summary>
-    Private Sub QuoteNV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub QuoteNV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim workingDirectory As String
 
 

@@ -84,7 +84,7 @@ Partial Public Class QuoteNV
     ''' Steps run in dependency order because each later step reads earlier results back from the
     ''' text boxes, not from variables.
     ''' </summary>
-    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click
+    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click, ButtonCalc2.Click, MenuCalc.Click
         Dim gstVD, pstVD As Decimal
         'set gst, pst values
         If CheckBoxNoPST.Checked = True Then

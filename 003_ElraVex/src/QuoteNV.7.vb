@@ -10,6 +10,7 @@ Partial Public Class QuoteNV
     ''' empty table, is caught below, and drawing stops where it failed.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        PrinterUnits(sender, e)
         Dim CheckImage As Image
         Try
             Dim i, charsFitted, linesFilled, pos As Integer
@@ -478,21 +479,21 @@ Partial Public Class QuoteNV
                     ' The tick images are loaded from the application's startup folder. If
                     ' checked.bmp or unchecked.bmp is missing, Image.FromFile throws and the Catch
                     ' ends the page there.
-                    CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                    CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     ' NewVehicle and Demo come from separate columns. Both boxes can show as
                     ' ticked, or neither.
                     If MyView.Item(0).Item("NewVehicle") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 2, tmTop)
                     e.Graphics.DrawString("New Vehicle", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 6, Single), CType(tmTop, Single))
 
                     If MyView.Item(0).Item("Demo") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
                     tmLeft = tmLeft + 100
 
@@ -881,18 +882,18 @@ Partial Public Class QuoteNV
                     ' Both lien boxes come from the single tLienYes control. "No" is ticked
                     ' exactly when "Yes" is not, so one of the two is always ticked.
                     If tLienYes.Checked Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop)
                     e.Graphics.DrawString("Yes", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop, Single))
 
                     If tLienYes.Checked = False Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft + 50, tmTop)
@@ -905,9 +906,9 @@ Partial Public Class QuoteNV
 
                     ' GST Non-Registrant comes from the record, not the form.
                     If MyView.Item(0).Item("GSTNonReg") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop)
@@ -930,9 +931,9 @@ Partial Public Class QuoteNV
                     ' The registrant box is the inverse of the same GSTNonReg flag, so exactly one
                     ' of the two rows is ticked.
                     If Not MyView.Item(0).Item("GSTNonReg") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop)
@@ -1038,18 +1039,18 @@ Partial Public Class QuoteNV
                     ' The Yes and No boxes come from two separate controls. Unlike the lien and
                     ' warranty pairs, both or neither can print as ticked.
                     If CAMVAPYes.Checked Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft + 4, tmTop)
                     e.Graphics.DrawString("Yes", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 5, Single), CType(tmTop, Single))
 
                     If CAMVAPNo.Checked Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop)
@@ -1566,9 +1567,9 @@ Partial Public Class QuoteNV
                     ' Both incentive boxes come from FinIncentiveYes alone. "No" is ticked
                     ' whenever "Yes" is not.
                     If FinIncentiveYes.Checked Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop + 3)
@@ -1576,9 +1577,9 @@ Partial Public Class QuoteNV
 
                     tmLeft = tmLeft + CheckImage.Width + 30
                     If FinIncentiveYes.Checked = False Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop + 4)
@@ -1633,9 +1634,9 @@ Partial Public Class QuoteNV
                     ' The Yes/No ticks come from the WarrYes control, while the terms text below
                     ' comes from the record's ExtWarr column. The two are not tied together here.
                     If WarrYes.Checked Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop + 3)
@@ -1643,9 +1644,9 @@ Partial Public Class QuoteNV
 
                     tmLeft = tmLeft + CheckImage.Width + 30
                     If WarrYes.Checked = False Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop + 4)
@@ -2047,9 +2048,9 @@ Partial Public Class QuoteNV
                     ' Cash, Cheque and CreditCard are separate flags, so any combination can show
                     ' as ticked. These rows use the smaller checked2 and unchecked2 images.
                     If MyView.Item(0).Item("Cash") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop + 1)
                     e.Graphics.DrawString("Cash", font7, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
@@ -2057,17 +2058,17 @@ Partial Public Class QuoteNV
                     tmTop += CType(1 * font7b.Height, Integer)
 
                     If MyView.Item(0).Item("Cheque") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 18, tmTop + 1)
                     e.Graphics.DrawString("Cheque", font7, Brushes.Black, CType(tmLeft + 28, Single), CType(tmTop, Single), strformat1)
 
                     If MyView.Item(0).Item("CreditCard") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop + 1)
                     e.Graphics.DrawString("Credit Card", font7, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
@@ -2106,9 +2107,9 @@ Partial Public Class QuoteNV
                     tmTop -= CType(0.5 * font7b.Height, Integer)
 
                     If MyView.Item(0).Item("Life") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop + 1)
                     e.Graphics.DrawString("Life", font7, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
@@ -2116,17 +2117,17 @@ Partial Public Class QuoteNV
                     tmTop += CType(1 * font7b.Height, Integer)
 
                     If MyView.Item(0).Item("Accident") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 18, tmTop + 1)
                     e.Graphics.DrawString("Accident", font7, Brushes.Black, CType(tmLeft + 28, Single), CType(tmTop, Single), strformat1)
 
                     If MyView.Item(0).Item("LossInc") Then
-                        CheckImage = Image.FromFile(Application.StartupPath & "\checked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
                     Else
-                        CheckImage = Image.FromFile(Application.StartupPath & "\unchecked2.bmp")
+                        CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop + 1)
                     e.Graphics.DrawString("Loss of Inc.", font7, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
@@ -2279,7 +2280,7 @@ Partial Public Class QuoteNV
                 End If
             End With
 
-            CheckImage = Image.FromFile(Application.StartupPath & "\unchecked.bmp")
+            CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
 
         Catch ex As Exception
             ' The full exception text is shown in a message box. Whatever was drawn before the

@@ -105,19 +105,20 @@ Partial Public Class QuoteNV
     ''' leave an already open connection open, so code that opens cnn1 explicitly must also close
     ''' it.
     ''' </summary>
-    Private dap1 As OleDbDataAdapter
-    Private dap2 As OleDbDataAdapter
-    Private das1 As DataSet
-    Private das2 As DataSet
+    Private dap1 As New OleDbDataAdapter
+    Private dap2 As New OleDbDataAdapter
+    Private das1 As New DataSet
+    Private das2 As New DataSet
     ''' <summary>
     ''' Integer fields start at 0 and Boolean fields at False. Until they are assigned, currCarID
-    ''' and currBillID are 0, and BOS, isSold and isSaved are False.
+    ''' and currBillID are 0, and BOS and isSold are False. isSaved starts True, as in the bill forms: only the
+    ''' opener of a new quote sets it False, and closing an unsaved quote deletes its row.
     ''' </summary>
     Friend currCarID As Integer
     Friend currBillID As Integer
     Friend BOS As Boolean
     Friend isSold As Boolean
-    Friend isSaved As Boolean
+    Friend isSaved As Boolean = True
     ''' <summary>
     ''' A single class-level counter shared by every method. If one method loops on it and calls
     ''' another that also uses it, the inner use overwrites the outer loop's value.
@@ -157,7 +158,7 @@ Partial Public Class QuoteNV
     ''' kept here has to be reset before each new job, or the next job starts where the last one
     ''' stopped.
     ''' </summary>
-    Private page As Integer
+    Private page As Integer = 1
     Private GSTReg As Boolean
     Private DisplayGSTNo As Boolean
     Private AdminFeeStr As String

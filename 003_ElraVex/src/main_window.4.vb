@@ -266,6 +266,96 @@ Partial Public Class main_window
 
     End Sub
 
+    Private Sub ButtonQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQuote.Click
+        ' Make a Quote for the selected car, as the vehicle form's "Make a Quote" does: a BillofSale
+        ' row with the car's figures and the admin fee (line 4 of options.txt), then the new-vehicle
+        ' or the used-vehicle quote on it.
+        Dim adp As New OleDbDataAdapter
+        Dim ds As New DataSet
+        Dim adminFee As String = ""
+        adp.SelectCommand = New OleDbCommand("SELECT * FROM Cars WHERE ID = ?", cnn1)
+        adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer).Value = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+        adp.Fill(ds, "Cars")
+        Dim car As DataRow = ds.Tables("Cars").Rows(0)
+        Try
+            Dim reader As New StreamReader(path & "\options.txt")
+            reader.ReadLine()
+            reader.ReadLine()
+            reader.ReadLine()
+            adminFee = reader.ReadLine()
+            reader.Close()
+        Catch ex As Exception
+        End Try
+        ' Special replaces the price unless it is 0; the finance figures come before the lease ones.
+        Dim price As Decimal = car("Price")
+        If car("Special") <> 0 Then price = car("Special")
+        Dim terms As String = ""
+        If car("Finance") Then terms = "Finance" Else If car("Lease") Then terms = "Lease"
+        Dim cmd As New OleDbCommand("INSERT INTO BillofSale(CarID, Datex, FirstName, Yearx, Make, Model, TrimLevel, Colour, Stock, VIN, Odometer, KM, tKM, Cost, SellingPrice, " & _
+            "Expenses, BorrowRate, AmountPayments, NoPayments, AdminFee, SalespersonName, BillofSale, NewVehicleBOS, NewVehicle, Demo, BasicVehiclePrice, TotalBasicOptions) " & _
+            "VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", cnn1)
+        With cmd.Parameters
+            .Add("@CarID", OleDbType.Integer).Value = car("ID")
+            .Add("@Datex", OleDbType.Date).Value = Date.Today
+            .Add("@FirstName", OleDbType.LongVarWChar).Value = car("SoldTo") & ""
+            .Add("@Yearx", OleDbType.LongVarWChar).Value = car("aYear") & ""
+            .Add("@Make", OleDbType.LongVarWChar).Value = car("Make") & ""
+            .Add("@Model", OleDbType.LongVarWChar).Value = car("Model") & ""
+            .Add("@TrimLevel", OleDbType.LongVarWChar).Value = car("TrimLevel") & ""
+            .Add("@Colour", OleDbType.LongVarWChar).Value = car("Colour") & ""
+            .Add("@Stock", OleDbType.LongVarWChar).Value = car("StockNumber") & ""
+            .Add("@VIN", OleDbType.LongVarWChar).Value = car("VinNumber") & ""
+            .Add("@Odometer", OleDbType.LongVarWChar).Value = car("Mileage") & ""
+            .Add("@KM", OleDbType.Boolean).Value = car("Km")
+            .Add("@tKM", OleDbType.Boolean).Value = True
+            .Add("@Cost", OleDbType.Currency).Value = car("Cost")
+            .Add("@SellingPrice", OleDbType.Currency).Value = price
+            .Add("@Expenses", OleDbType.Currency).Value = car("Expenses")
+            .Add("@BorrowRate", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "Rate") & ""))
+            .Add("@AmountPayments", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "Payment") & ""))
+            .Add("@NoPayments", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "NumPayments") & ""))
+            .Add("@AdminFee", OleDbType.Currency).Value = Val(adminFee)
+            .Add("@SalespersonName", OleDbType.LongVarWChar).Value = car("SoldBy") & ""
+            .Add("@BillOfSale", OleDbType.Boolean).Value = False
+            .Add("@NewVehicleBOS", OleDbType.Boolean).Value = car("NewUsed") & "" = "New"
+            .Add("@NewVehicle", OleDbType.Boolean).Value = car("NewUsed") & "" = "New"
+            .Add("@Demo", OleDbType.Boolean).Value = car("Demo")
+            .Add("@BasicVehiclePrice", OleDbType.Currency).Value = price
+            .Add("@TotalBasicOptions", OleDbType.Currency).Value = price
+        End With
+        Dim i As Integer
+        Try
+            cnn1.Open()
+            cmd.ExecuteNonQuery()
+            i = CInt(New OleDbCommand("SELECT MAX(ID) from BillOfSale", cnn1).ExecuteScalar())
+        Catch ex As Exception
+            MsgBox("Error Saving To Database", MsgBoxStyle.Exclamation, "Error")
+        Finally
+            cnn1.Close()
+        End Try
+        If car("NewUsed") & "" = "New" Then
+            Dim frm As New QuoteNV
+            frm.cnn1 = cnn1
+            frm.currBillID = i
+            frm.currCarID = car("ID")
+            frm.path = path
+            frm.isSaved = False
+            frm.isSold = car("Sold")
+            frm.ShowDialog()
+            frm.Dispose()
+        Else
+            Dim frm As New BillOfSale
+            frm.cnn1 = cnn1
+            frm.currBillID = i
+            frm.currCarID = car("ID")
+            frm.path = path
+            frm.isSaved = False
+            frm.IsSold = car("Sold")
+            frm.ShowDialog()
+            frm.Dispose()
+        End If
+    End Sub
+
     Private Sub Buttonwholesale_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles Buttonwholesale.Click
         'Copies Record to Wholesale section
         Dim adp As New oleDbDataAdapter
