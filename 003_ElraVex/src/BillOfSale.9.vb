@@ -57,31 +57,9 @@ Partial Public Class BillOfSale
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Visits every tab, so that the controls of all pages are made, then calculates: saving and
-    ''' printing take the figures that the form shows.
-    ''' </summary>
-    Private Sub CalculateAllTabs()
-        Dim currTab As Integer = TabControl1.SelectedIndex
-        For k As Integer = 0 To TabControl1.TabCount - 1
-            TabControl1.SelectedIndex = k
-        Next
-        TabControl1.SelectedIndex = currTab
-        ButtonCalc.PerformClick()
-    End Sub
-
     Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click, MenuSave.Click
-        Try
-            aMonth = Month.SelectedIndex + 1
-            aYear = Int(Yr.Text)
-            aDay = Day.SelectedIndex + 1
-            BillDate = New Date(aYear, aMonth, aDay)
-        Catch
-            MsgBox("Invalid QUOTE DATE", MsgBoxStyle.Exclamation, "Error")
-            Exit Sub
-        End Try
-        CalculateAllTabs()
-        If UpdateQuote(Me, das1, cnn1, currBillID, currCarID, "Datex", BillDate, "KM", KM.Checked, "SafetyCert", Yes1.Checked, "tKM", tKM.Checked, "tLien", tLienYes.Checked, _
+        CalculateAllTabs(TabControl1, ButtonCalc)
+        If UpdateQuote(Me, das1, cnn1, currBillID, currCarID, Month, Day, Yr, "KM", KM.Checked, "SafetyCert", Yes1.Checked, "tKM", tKM.Checked, "tLien", tLienYes.Checked, _
                        "DealerGuar", GuarYes.Checked, "Warr", WarrYes.Checked, "camvap", CAMVAPYes.Checked, "IncentiveForFinancing", FinIncentiveYes.Checked) Then
             isSaved = True
             MsgBox("Successfully Saved Vehicle Quote", MsgBoxStyle.Information, "Saved")
@@ -91,15 +69,64 @@ Partial Public Class BillOfSale
         End If
     End Sub
 
+    Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click, MenuPrintBill.Click, MenuItem2.Click
+        CalculateAllTabs(TabControl1, ButtonCalc)
+        PrintQuote(PrintDialog1, PrintPreviewDialog1, PrintDocument1, sender Is MenuItem2)
+    End Sub
+
+    Private Sub ButtonPrintTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintTY.Click, MenuPrintThankYou.Click, MenuPreviewTY.Click
+        PrintQuote(PrintDialog1, PrintPreviewDialog1, PrintDocument2, sender Is MenuPreviewTY)
+    End Sub
+
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument2.PrintPage
+        BillOfSaleNV.ThankYouLetter(PrintDocument2, e, das1.Tables("BillOfSale"), dealerName, daddress, dphone, dfax, thankyou)
+    End Sub
+
+    Private Sub ButtonLoanCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoanCalculator.Click, ButtonLoan2.Click
+        Dim loanCalc As New LoanCalculator()
+        loanCalc.CheckBoxCompare.Enabled = False
+        loanCalc.Show()
+    End Sub
+
+    Private Sub buttonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonClose.Click, MenuClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BillOfSale_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        CloseQuote(e, isSaved, cnn1, currBillID)
+    End Sub
+
+    ' What follows serves both quote forms, this one and the new-vehicle quote (QuoteNV).
+
     ''' <summary>
-    ''' Writes a quote form back to its BillOfSale row: each column that a control of the form is
-    ''' bound to, from that control (money through Val), then the pairs of column name and value
-    ''' given for the columns that the form shows without a binding. The row stays a quote
-    ''' (BillOfSale = False). Shared with the new-vehicle quote.
+    ''' Visits every tab, so that the controls of all pages are made, then calculates: saving and
+    ''' printing take the figures that the form shows.
     ''' </summary>
-    Friend Shared Function UpdateQuote(ByVal form As Form, ByVal das1 As DataSet, ByVal cnn1 As OleDbConnection, ByVal billID As Integer, ByVal carID As Integer, ByVal ParamArray columns() As Object) As Boolean
+    Friend Shared Sub CalculateAllTabs(ByVal tabs As TabControl, ByVal calculate As Button)
+        Dim currTab As Integer = tabs.SelectedIndex
+        For k As Integer = 0 To tabs.TabCount - 1
+            tabs.SelectedIndex = k
+        Next
+        tabs.SelectedIndex = currTab
+        calculate.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Writes a quote form back to its BillOfSale row: the date from the three date boxes, each
+    ''' column that a control of the form is bound to from that control (money through Val), then
+    ''' the pairs of column name and value given for the columns that the form shows without a
+    ''' binding. The row stays a quote (BillOfSale = False).
+    ''' </summary>
+    Friend Shared Function UpdateQuote(ByVal form As Form, ByVal das1 As DataSet, ByVal cnn1 As OleDbConnection, ByVal billID As Integer, ByVal carID As Integer, _
+                                       ByVal month As ComboBox, ByVal day As ComboBox, ByVal yr As ComboBox, ByVal ParamArray columns() As Object) As Boolean
         Dim cmd As New OleDbCommand("", cnn1)
-        Dim sets As String = ""
+        Dim sets As String = " Datex = ?,"
+        Try
+            cmd.Parameters.Add("@Datex", OleDbType.Date).Value = New Date(Int(yr.Text), month.SelectedIndex + 1, day.SelectedIndex + 1)
+        Catch
+            MsgBox("Invalid QUOTE DATE", MsgBoxStyle.Exclamation, "Error")
+            Return False
+        End Try
         For Each b As Binding In form.BindingContext(das1, "BillOfSale").Bindings
             Dim column As DataColumn = das1.Tables("BillOfSale").Columns(b.BindingMemberInfo.BindingField)
             ' GSTPayable is bound to two boxes: it is written once.
@@ -129,64 +156,33 @@ Partial Public Class BillOfSale
         End Try
     End Function
 
-    Private Sub PrintPreview(ByVal document As PrintDocument)
+    ''' <summary>
+    ''' Shows a document in the print preview, or prints it on the printer chosen in the print
+    ''' dialog.
+    ''' </summary>
+    Friend Shared Sub PrintQuote(ByVal dialog As PrintDialog, ByVal preview As PrintPreviewDialog, ByVal document As PrintDocument, ByVal toPreview As Boolean)
         Try
-            PrintPreviewDialog1.Document = document
-            PrintPreviewDialog1.ShowDialog()
-        Catch ex As Exception
-            Console.WriteLine(ex.Message.ToString())
-        End Try
-    End Sub
-
-    ''' <summary>Prints a document on the printer chosen in the print dialog.</summary>
-    Private Sub Print(ByVal document As PrintDocument)
-        Try
-            PrintDialog1.Document = document
-            If PrintDialog1.ShowDialog() = DialogResult.OK Then
-                document.Print()
+            If toPreview Then
+                preview.Document = document
+                preview.ShowDialog()
+            Else
+                dialog.Document = document
+                If dialog.ShowDialog() = DialogResult.OK Then document.Print()
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
     End Sub
 
-    ''' <summary>Print Quote (button and File menu) and File > Preview Quote.</summary>
-    Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click, MenuPrintBill.Click, MenuItem2.Click
-        CalculateAllTabs()
-        If sender Is MenuItem2 Then PrintPreview(PrintDocument1) Else Print(PrintDocument1)
-    End Sub
-
-    ''' <summary>The thank-you letter: Print T-Y Letter, File > Print Thank You Letter and File > Preview Letter.</summary>
-    Private Sub ButtonPrintTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintTY.Click, MenuPrintThankYou.Click, MenuPreviewTY.Click
-        If sender Is MenuPreviewTY Then PrintPreview(PrintDocument2) Else Print(PrintDocument2)
-    End Sub
-
-    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument2.PrintPage
-        BillOfSaleNV.ThankYouLetter(PrintDocument2, e, das1.Tables("BillOfSale"), dealerName, daddress, dphone, dfax, thankyou)
-    End Sub
-
-    Private Sub ButtonLoanCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoanCalculator.Click, ButtonLoan2.Click
-        Dim loanCalc As New LoanCalculator()
-        loanCalc.CheckBoxCompare.Enabled = False
-        loanCalc.Show()
-    End Sub
-
-    Private Sub buttonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonClose.Click, MenuClose.Click
-        Me.Close()
-    End Sub
-
-    Private Sub BillOfSale_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        If Not isSaved Then
-            If MsgBox("This Quote is not saved.  Close without saving?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Save") = MsgBoxResult.Yes Then
-                DeleteQuote(cnn1, currBillID)
-            Else
-                e.Cancel = True
-            End If
+    ''' <summary>
+    ''' A quote that is not saved asks before it closes: Yes deletes its row, No keeps it open.
+    ''' </summary>
+    Friend Shared Sub CloseQuote(ByVal e As System.ComponentModel.CancelEventArgs, ByVal isSaved As Boolean, ByVal cnn1 As OleDbConnection, ByVal billID As Integer)
+        If isSaved Then Exit Sub
+        If MsgBox("This Quote is not saved.  Close without saving?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Save") = MsgBoxResult.No Then
+            e.Cancel = True
+            Exit Sub
         End If
-    End Sub
-
-    ''' <summary>Deletes the row of a quote that is closed unsaved (shared with the new-vehicle quote).</summary>
-    Friend Shared Sub DeleteQuote(ByVal cnn1 As OleDbConnection, ByVal billID As Integer)
         Dim cmd As New OleDbCommand("DELETE FROM BillOfSale WHERE ID = ?", cnn1)
         cmd.Parameters.Add("@ID", OleDbType.Integer).Value = billID
         Try

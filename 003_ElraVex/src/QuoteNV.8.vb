@@ -41,31 +41,9 @@ Partial Public Class QuoteNV
         BasicVehicle_TextChanged(sender, e)
     End Sub
 
-    ''' <summary>
-    ''' Visits every tab, so that the controls of all pages are made, then calculates: saving and
-    ''' printing take the figures that the form shows.
-    ''' </summary>
-    Private Sub CalculateAllTabs()
-        Dim currTab As Integer = TabControl1.SelectedIndex
-        For k As Integer = 0 To TabControl1.TabCount - 1
-            TabControl1.SelectedIndex = k
-        Next
-        TabControl1.SelectedIndex = currTab
-        ButtonCalc.PerformClick()
-    End Sub
-
     Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click, MenuSave.Click
-        Try
-            aMonth = Month.SelectedIndex + 1
-            aYear = Int(Yr.Text)
-            aDay = Day.SelectedIndex + 1
-            BillDate = New Date(aYear, aMonth, aDay)
-        Catch
-            MsgBox("Invalid QUOTE DATE", MsgBoxStyle.Exclamation, "Error")
-            Exit Sub
-        End Try
-        CalculateAllTabs()
-        If BillOfSale.UpdateQuote(Me, das1, cnn1, currBillID, currCarID, "Datex", BillDate, "KM", KM.Checked, "tKM", tKM.Checked, "tLien", tLienYes.Checked, "ExtWarr", WarrYes.Checked, _
+        BillOfSale.CalculateAllTabs(TabControl1, ButtonCalc)
+        If BillOfSale.UpdateQuote(Me, das1, cnn1, currBillID, currCarID, Month, Day, Yr, "KM", KM.Checked, "tKM", tKM.Checked, "tLien", tLienYes.Checked, "ExtWarr", WarrYes.Checked, _
                                   "camvap", CAMVAPYes.Checked, "IncentiveForFinancing", FinIncentiveYes.Checked, "NewVehicle", RadioNewVehicle.Checked, "Demo", RadioDemo.Checked) Then
             updateOptions()
             isSaved = True
@@ -100,36 +78,13 @@ Partial Public Class QuoteNV
         End Try
     End Sub
 
-    Private Sub PrintPreview(ByVal document As PrintDocument)
-        Try
-            PrintPreviewDialog1.Document = document
-            PrintPreviewDialog1.ShowDialog()
-        Catch ex As Exception
-            Console.WriteLine(ex.Message.ToString())
-        End Try
-    End Sub
-
-    ''' <summary>Prints a document on the printer chosen in the print dialog.</summary>
-    Private Sub Print(ByVal document As PrintDocument)
-        Try
-            PrintDialog1.Document = document
-            If PrintDialog1.ShowDialog() = DialogResult.OK Then
-                document.Print()
-            End If
-        Catch ex As Exception
-            MsgBox(ex.ToString)
-        End Try
-    End Sub
-
-    ''' <summary>Print Quote (button and File menu) and File > PreviewQuote.</summary>
     Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click, MenuPrintQuote.Click, MenuPreviewQuote.Click
-        CalculateAllTabs()
-        If sender Is MenuPreviewQuote Then PrintPreview(PrintDocument1) Else Print(PrintDocument1)
+        BillOfSale.CalculateAllTabs(TabControl1, ButtonCalc)
+        BillOfSale.PrintQuote(PrintDialog1, PrintPreviewDialog1, PrintDocument1, sender Is MenuPreviewQuote)
     End Sub
 
-    ''' <summary>The thank-you letter: Print T-Y Letter, File > Print Thank You Letter and File > Preview Letter.</summary>
     Private Sub ButtonPrintTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintTY.Click, MenuPrintTY.Click, MenuPreviewTY.Click
-        If sender Is MenuPreviewTY Then PrintPreview(PrintDocument2) Else Print(PrintDocument2)
+        BillOfSale.PrintQuote(PrintDialog1, PrintPreviewDialog1, PrintDocument2, sender Is MenuPreviewTY)
     End Sub
 
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument2.PrintPage
@@ -143,12 +98,6 @@ Partial Public Class QuoteNV
     End Sub
 
     Private Sub QuoteNV_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        If Not isSaved Then
-            If MsgBox("This Quote is not saved.  Close without saving?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Save") = MsgBoxResult.Yes Then
-                BillOfSale.DeleteQuote(cnn1, currBillID)
-            Else
-                e.Cancel = True
-            End If
-        End If
+        BillOfSale.CloseQuote(e, isSaved, cnn1, currBillID)
     End Sub
 End Class
