@@ -23,15 +23,7 @@ Public Class QuoteTests
     ' A car in the inventory, and the main window logged in and searched down to it.
     Private Function Inventory(ByVal stock As String, ByVal newUsed As String, ByVal price As Decimal) As main_window
         Ui.Rows("vehicles.mdb", "INSERT INTO Cars (StockNumber, VinNumber, aYear, Make, Model, TrimLevel, Colour, NewUsed, Mileage, Km, Price, Cost, SoldBy) VALUES (?, '2T1BURHE0JC000001', 2019, 'Toyota', 'Corolla', 'LE', 'Blue', ?, 42000, 1, ?, 15000, 'Sam Seller')", stock, newUsed, price)
-        Ui.OnDialog(Sub(f)
-                        Dim l As Login = f
-                        l.TextName.Text = "admin"
-                        l.TextPassword.Text = "admin"
-                        l.ButtonOK.PerformClick()
-                    End Sub)
-        Dim w As New main_window
-        w.Show()
-        Ui.Pump(1500)
+        Dim w As main_window = Ui.MainWindow()
         w.TextBoxStock.Text = stock
         w.ButtonSearch.PerformClick()
         Return w
@@ -105,8 +97,8 @@ Public Class QuoteTests
     End Sub
 
     ' Make a Quote for a new car: the price built from the basic price, an option, the pre-delivery
-    ' expense and the discount, PST excluded; printed before it is saved, previewed, then saved with
-    ' its option.
+    ' expense and the discount, PST excluded; previewed, then printed before it is saved, then saved
+    ' with its option.
     <Fact>
     Public Sub NewCarQuoteIsPrintedAndSavedWithItsOptions()
         Ui.Run(Sub()
@@ -126,13 +118,14 @@ Public Class QuoteTests
                                            q.Discount.Text = "1000"
                                            price = q.SellingPrice.Text
                                            q.CheckBoxNoPST.Checked = True
-                                           PrintDialogOK()
-                                           q.buttonPrint.PerformClick()
                                            Ui.OnDialog(Sub(p)
                                                            preview = p.GetType().Name
+                                                           Ui.Pump(500)
                                                            p.Close()
                                                        End Sub)
                                            q.MenuPreviewQuote.PerformClick()
+                                           PrintDialogOK()
+                                           q.buttonPrint.PerformClick()
                                            q.buttonSave.PerformClick()
                                            q.Close()
                                        End Sub)

@@ -135,6 +135,17 @@ Partial Class MassMail
                     ' each letter is one page.
                     PrintDocument1.Print()
                     ' print letter
+                    ' The vehicles that a reminder letter tells of are marked as reminded, so the
+                    ' count at start leaves them out.
+                    If RadioButtonReminder.Checked Then
+                        Dim cmdReminded As New OleDbCommand("UPDATE CustomerAuto SET ReminderSent = ? WHERE CustomerID = ? AND " & dueAutos, cnn1)
+                        cmdReminded.Parameters.Add("@ReminderSent", OleDbType.Boolean).Value = True
+                        cmdReminded.Parameters.Add("@CustomerID", OleDbType.Integer).Value = id
+                        dueParameters(cmdReminded)
+                        cnn1.Open()
+                        cmdReminded.ExecuteNonQuery()
+                        cnn1.Close()
+                    End If
                 Next i
                 MsgBox("Finished printing letters", MsgBoxStyle.Information, "Mass Mail")
                 Cursor = Cursors.Default
@@ -205,6 +216,11 @@ Partial Class MassMail
                 ' The names do not match the alignments. drawFormatleft centres text and is used
                 ' for the letterhead; drawFormatcenter aligns to the far side.
                 drawFormatleft.Alignment = StringAlignment.Center
+                ' Each one-line area is as high as Font.Height, a little less than the line on a
+                ' printer. Windows draws such a line clipped; Mono's GDI+ leaves it out unless
+                ' NoClip is set.
+                drawFormat.FormatFlags = StringFormatFlags.NoClip
+                drawFormatleft.FormatFlags = StringFormatFlags.NoClip
                 Dim newStr As String
                 ' print dealer name and address
                 x = leftMargin
@@ -253,7 +269,7 @@ Partial Class MassMail
                 e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormat)
                 y = y + 2 * printFont.Height
                 ' The body gets all the remaining height down to bottomMargin. Any text beyond
-                ' that is clipped and not carried to a second page.
+                ' that is not carried to a second page.
                 area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(bottomMargin - y, Single))
                 'print letterbody
                 If RadioButtonGeneral.Checked = True Then
