@@ -111,8 +111,9 @@ Partial Public Class QuoteNV
     Private das2 As New DataSet
     ''' <summary>
     ''' Integer fields start at 0 and Boolean fields at False. Until they are assigned, currCarID
-    ''' and currBillID are 0, and BOS and isSold are False. isSaved starts True, as in the bill forms: only the
-    ''' opener of a new quote sets it False, and closing an unsaved quote deletes its row.
+    ''' and currBillID are 0, and BOS and isSold are False. isSaved starts True, as in the bill
+    ''' forms: only the opener of a new quote sets it False, and closing an unsaved quote deletes
+    ''' its row.
     ''' </summary>
     Friend currCarID As Integer
     Friend currBillID As Integer
