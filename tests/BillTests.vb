@@ -100,8 +100,10 @@ Public Class BillTests
                                            Assert.Equal(45000L, CLng(garage("OdometerSold")))
                                            Assert.Equal(1, Ui.Rows("Customer.mdb", "SELECT * FROM Customer WHERE LastName = 'Billtest'").Rows.Count)
                                            Dim printed As String = Ui.PrintedSince(t0)
-                                           Assert.Contains("Page 1 of 2", printed)
-                                           Assert.Contains("Page 2 of 2", printed)
+                                           Assert.Contains("Purchaser's Name:Jane Billtest", printed)
+                                           Assert.Contains("$896.00", printed)
+                                           Assert.Contains("$12,906.00", printed)
+                                           Assert.Contains("2 of 2", printed)
                                        End Sub)
                End Sub)
     End Sub
@@ -240,7 +242,7 @@ Public Class BillTests
                                    a.Close()
                                End Sub)
                    w.MenuItemAppraisal.PerformClick()
-                   Console.WriteLine("APP>>" & Ui.PrintedSince(t0))
+                   Assert.Contains("APPRAISAL DATE: " & Date.Today.ToString("MM/dd/yyyy"), Ui.PrintedSince(t0))
 
                    Dim id As Integer = NewCar("S-BILL6", "Used")
                    Dim bill As Integer = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, FirstName, tVIN, tMake, BillOfSale) VALUES (?, '2026-03-01 00:00:00', 'Tina', '1G1ZT53826F109150', 'Chevrolet', 1); SELECT last_insert_rowid()", id).Rows(0)(0)
@@ -255,7 +257,6 @@ Public Class BillTests
                                    a.Close()
                                End Sub)
                    x.ButtonAppraisal.PerformClick()
-                   Console.WriteLine("MSGS: " & String.Join(" ## ", Ui.Messages))
                    Assert.Equal({"", "Tina", "1G1ZT53826F109150", "Chevrolet"}, seen)
                End Sub)
     End Sub
@@ -324,8 +325,10 @@ Public Class BillTests
                    Assert.Equal({"Insurance Test Bank", "ACE INA", "Insured"}, {row("creditorname"), row("insurer"), row("aplname")})
                    Assert.Equal(355.25D, CDec(row("monthlypayment")))
                    Assert.Equal(1500.5D, CDec(row("residualvalue")))
-                   Console.WriteLine("PSG>>" & psg)
-                   Console.WriteLine("ACE>>" & ace)
+                   Assert.Contains("Mr. Insured, Ian", psg)
+                   Assert.Contains("$345.67", psg)
+                   Assert.Contains("355.25", ace)
+                   Assert.Contains("Insurance Test Bank", ace)
                End Sub)
     End Sub
 End Class

@@ -13,6 +13,7 @@ Partial Public Class BillOfSaleNV
     ''' BillOfSale table. Any exception stops the drawing and is shown in a message box.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        PrinterUnits(sender, e)
         Dim img As Image
         Dim intnear2 As Integer
         Dim signIndex As Integer

@@ -3,8 +3,9 @@ Imports System.Data.OleDb
 Partial Public Class BillOfSaleX
     Inherits System.Windows.Forms.Form
 
-    ' The members below are those of BillOfSaleNV (BillOfSaleNV.7.vb, .8.vb, .10.vb, .11.vb) for
-    ' the used-vehicle bill: no Freight, Rebate or options, and Extra2 is formatted too.
+    ' The members below are those of BillOfSaleNV (BillOfSaleNV.7.vb, .8.vb, .10.vb) for the
+    ' used-vehicle bill, which has no Freight, Rebate or options; printing goes the quotes' way
+    ' (BillOfSale.9.vb).
 
     Private Sub populateDatasets()
         ' fill datasets with information for current car
@@ -46,7 +47,7 @@ Partial Public Class BillOfSaleX
         buttonSave.Focus()
     End Sub
 
-    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click
+    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click, ButtonCalc2.Click, MenuCalculate.Click
 
         Dim RatePST, RateGST As Decimal
         If CheckBoxNoPST.Checked = True Then RatePST = 0 Else RatePST = pstRate / 100
@@ -123,51 +124,17 @@ Partial Public Class BillOfSaleX
 
     End Sub
 
-    Private Sub ButtonCalc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc2.Click, MenuCalculate.Click
-        ButtonCalc.PerformClick()
+    Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click, MenuPrintBill.Click, MenuItem2.Click
+        BillOfSale.CalculateAllTabs(TabControl1, ButtonCalc)
+        BillOfSale.PrintQuote(PrintDialog1, PrintPreviewDialog1, PrintDocument1, sender Is MenuItem2)
     End Sub
 
-    Private Sub PrintPreview()
-        Try
-            Dim PreviewDlg As New PrintPreviewDialog()
-            PreviewDlg.Document = PrintDocument1
-            PreviewDlg.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
-            PreviewDlg.WindowState = System.Windows.Forms.FormWindowState.Maximized
-            PreviewDlg.ShowDialog()
-        Catch ex As Exception
-            Console.WriteLine(ex.Message.ToString())
-        End Try
+    Private Sub ButtonPrintTY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintTY.Click, MenuPrintThankYou.Click, MenuPreviewTY.Click
+        BillOfSale.PrintQuote(PrintDialog1, PrintPreviewDialog1, PrintDocument2, sender Is MenuPreviewTY)
     End Sub
 
-    Private Sub Print()
-        Try
-            If PrintDialog1.ShowDialog() = DialogResult.OK Then
-                PrintDocument1.Print()
-            End If
-        Catch ex As Exception
-            MsgBox(ex.ToString)
-        End Try
-    End Sub
-
-    ' Visits every tab so their controls are created, then recalculates before printing.
-    Private Sub PrepareBill()
-        Dim currTab As Integer = TabControl1.SelectedIndex
-        TabControl1.Refresh()
-        For i As Integer = 0 To TabControl1.TabCount - 1
-            TabControl1.SelectedIndex = i
-        Next
-        TabControl1.SelectedIndex = currTab
-        ButtonCalc.PerformClick()
-    End Sub
-
-    Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click, MenuPrintBill.Click
-        PrepareBill()
-        Print()
-    End Sub
-
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        PrepareBill()
-        PrintPreview()
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
+        BillOfSaleNV.ThankYouLetter(PrintDocument2, e, das1.Tables("BillOfSale"), dealerName, daddress, dphone, dfax, thankyou)
     End Sub
 
     Private Sub ButtonInsurance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInsurance.Click

@@ -12,6 +12,7 @@ Partial Public Class BillOfSaleX
     ''' metrics.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        PrinterUnits(sender, e)
         Try
             ' e.MarginBounds for this page was computed before this event ran. So the layout below
             ' does not use it; it reads margins back from DefaultPageSettings, which are forced to

@@ -6,6 +6,7 @@ Imports System.IO
 Partial Public Class Insurance : Inherits System.Windows.Forms.Form
 
     Private Sub PrintDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
+        PrinterUnits(sender, e)
         Dim text As String
         Dim leftmargin, rightmargin, topmargin, bottommargin, centermargin As Integer
         Dim Width, Height As Integer
@@ -432,6 +433,9 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
                     cnn1.Open()
                     iCmdComm.ExecuteNonQuery()
                     MsgBox("Saved details of Insurance to Database", 64, "Success")
+                    ' Preview and print read das2, so it is read again as after a first save.
+                    das2.Clear()
+                    dap2.Fill(das2, "Insurance")
                     ' After a save, Save is disabled and View and Print are enabled, so printing
                     ' is only offered once a record has been written.
                     ButtonSave.Enabled = False

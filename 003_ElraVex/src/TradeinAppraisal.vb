@@ -47,6 +47,7 @@ Public Class TradeinAppraisal
     ''' keeps only what was already drawn.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        PrinterUnits(sender, e)
 
         Dim MyText As String
         Dim MyImage As Image

@@ -188,7 +188,7 @@ CREATE TABLE Insurance (
   carid INT NOT NULL, begindate DATETIME, enddate DATETIME,
   netamount CURRENCY NOT NULL DEFAULT 0, loanterm INT NOT NULL DEFAULT 0, insuranceterm INT NOT NULL DEFAULT 0,
   monthlypayment CURRENCY NOT NULL DEFAULT 0, residualvalue CURRENCY NOT NULL DEFAULT 0,
-  interestrate DOUBLE NOT NULL DEFAULT 0, amortperiod INT NOT NULL DEFAULT 0,
+  interestrate REAL NOT NULL DEFAULT 0, amortperiod INT NOT NULL DEFAULT 0,
   apfname TEXT, apmname TEXT, aplname TEXT, apdob DATETIME, apsex TEXT,
   apaptno TEXT, apstreet TEXT, apcity TEXT, approvince TEXT, appostalcode TEXT, aptelephone TEXT,
   coappresent BIT NOT NULL DEFAULT 0,
