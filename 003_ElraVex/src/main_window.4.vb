@@ -268,15 +268,44 @@ Partial Public Class main_window
 
     Private Sub ButtonQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQuote.Click
         ' Make a Quote for the selected car, as the vehicle form's "Make a Quote" does: a BillofSale
-        ' row with the car's figures and the admin fee (line 4 of options.txt), then the new-vehicle
-        ' or the used-vehicle quote on it.
+        ' row for the car, then the new-vehicle or the used-vehicle quote on it.
         Dim adp As New OleDbDataAdapter
         Dim ds As New DataSet
-        Dim adminFee As String = ""
         adp.SelectCommand = New OleDbCommand("SELECT * FROM Cars WHERE ID = ?", cnn1)
         adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer).Value = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
         adp.Fill(ds, "Cars")
         Dim car As DataRow = ds.Tables("Cars").Rows(0)
+        Dim i As Integer = NewBillOfSale(car)
+        If car("NewUsed") & "" = "New" Then
+            Dim frm As New QuoteNV
+            frm.cnn1 = cnn1
+            frm.currBillID = i
+            frm.currCarID = car("ID")
+            frm.path = path
+            frm.isSaved = False
+            frm.isSold = car("Sold")
+            frm.ShowDialog()
+            frm.Dispose()
+        Else
+            Dim frm As New BillOfSale
+            frm.cnn1 = cnn1
+            frm.currBillID = i
+            frm.currCarID = car("ID")
+            frm.path = path
+            frm.isSaved = False
+            frm.IsSold = car("Sold")
+            frm.ShowDialog()
+            frm.Dispose()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Inserts the BillofSale row of a quote for the car, as the vehicle form's "Make a Quote" does:
+    ''' the car's figures and the admin fee (line 4 of options.txt). Returns its ID; a bill form
+    ''' that saves the row makes it a bill.
+    ''' </summary>
+    Private Function NewBillOfSale(ByVal car As DataRow) As Integer
+        Dim adminFee As String = ""
         Try
             Dim reader As New StreamReader(path & "\options.txt")
             reader.ReadLine()
@@ -333,28 +362,8 @@ Partial Public Class main_window
         Finally
             cnn1.Close()
         End Try
-        If car("NewUsed") & "" = "New" Then
-            Dim frm As New QuoteNV
-            frm.cnn1 = cnn1
-            frm.currBillID = i
-            frm.currCarID = car("ID")
-            frm.path = path
-            frm.isSaved = False
-            frm.isSold = car("Sold")
-            frm.ShowDialog()
-            frm.Dispose()
-        Else
-            Dim frm As New BillOfSale
-            frm.cnn1 = cnn1
-            frm.currBillID = i
-            frm.currCarID = car("ID")
-            frm.path = path
-            frm.isSaved = False
-            frm.IsSold = car("Sold")
-            frm.ShowDialog()
-            frm.Dispose()
-        End If
-    End Sub
+        Return i
+    End Function
 
     Private Sub Buttonwholesale_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles Buttonwholesale.Click
         'Copies Record to Wholesale section
@@ -482,77 +491,6 @@ Partial Public Class main_window
         End If
         ButtonSearch.PerformClick()
     End Sub
-
-    ''' <summary>
-    ''' Inserts a BillOfSale row (a quote until a bill form saves it) for the car, from its Cars
-    ''' row as the vehicle form's "Make a Quote" does from its boxes, and returns its ID.
-    ''' </summary>
-    Private Function NewBillOfSale(ByVal car As DataRow) As Integer
-        Dim adminFee As String = ""
-        Try
-            Dim reader As New StreamReader(path & "\options.txt")
-            reader.ReadLine()
-            reader.ReadLine()
-            reader.ReadLine()
-            adminFee = reader.ReadLine()
-            reader.Close()
-        Catch ex As Exception
-        End Try
-        Dim price As Decimal = car("Price")
-        If car("Special") <> 0 Then price = car("Special")
-        ' The finance figures, or the lease figures when only leasing is offered, else none.
-        Dim terms As String = ""
-        If car("Finance") Then
-            terms = "Finance"
-        ElseIf car("Lease") Then
-            terms = "Lease"
-        End If
-        Dim cmd As New OleDbCommand("INSERT INTO BillOfSale (CarID, Datex, FirstName, Yearx, Make, Model, TrimLevel, Colour, Stock, VIN, Odometer, KM, tKM, Cost, SellingPrice, Expenses, BorrowRate, AmountPayments, NoPayments, AdminFee, SalespersonName, BillOfSale, NewVehicleBOS, NewVehicle, Demo, BasicVehiclePrice, TotalBasicOptions) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", cnn1)
-        With cmd.Parameters
-            .Add("@CarID", OleDbType.Integer).Value = car("ID")
-            .Add("@Datex", OleDbType.Date).Value = Date.Today
-            .Add("@FirstName", OleDbType.LongVarWChar).Value = car("SoldTo") & ""
-            .Add("@Yearx", OleDbType.LongVarWChar).Value = car("aYear") & ""
-            .Add("@Make", OleDbType.LongVarWChar).Value = car("Make") & ""
-            .Add("@Model", OleDbType.LongVarWChar).Value = car("Model") & ""
-            .Add("@TrimLevel", OleDbType.LongVarWChar).Value = car("TrimLevel") & ""
-            .Add("@Colour", OleDbType.LongVarWChar).Value = car("Colour") & ""
-            .Add("@Stock", OleDbType.LongVarWChar).Value = car("StockNumber") & ""
-            .Add("@VIN", OleDbType.LongVarWChar).Value = car("VinNumber") & ""
-            .Add("@Odometer", OleDbType.LongVarWChar).Value = car("Mileage") & ""
-            .Add("@KM", OleDbType.Boolean).Value = car("Km")
-            .Add("@tKM", OleDbType.Boolean).Value = True
-            .Add("@Cost", OleDbType.Currency).Value = car("Cost")
-            .Add("@SellingPrice", OleDbType.Currency).Value = price
-            .Add("@Expenses", OleDbType.Currency).Value = car("Expenses")
-            .Add("@BorrowRate", OleDbType.Currency).Value = 0
-            .Add("@AmountPayments", OleDbType.Currency).Value = 0
-            .Add("@NoPayments", OleDbType.Currency).Value = 0
-            If terms <> "" Then
-                .Item("@BorrowRate").Value = Val(car(terms & "Rate") & "")
-                .Item("@AmountPayments").Value = Val(car(terms & "Payment") & "")
-                .Item("@NoPayments").Value = Val(car(terms & "NumPayments") & "")
-            End If
-            .Add("@AdminFee", OleDbType.Currency).Value = Val(adminFee)
-            .Add("@SalespersonName", OleDbType.LongVarWChar).Value = car("SoldBy") & ""
-            .Add("@BillOfSale", OleDbType.Boolean).Value = False
-            .Add("@NewVehicleBOS", OleDbType.Boolean).Value = car("NewUsed") & "" = "New"
-            .Add("@NewVehicle", OleDbType.Boolean).Value = car("NewUsed") & "" = "New"
-            .Add("@Demo", OleDbType.Boolean).Value = car("Demo")
-            .Add("@BasicVehiclePrice", OleDbType.Currency).Value = price
-            .Add("@TotalBasicOptions", OleDbType.Currency).Value = price
-        End With
-        Try
-            cnn1.Open()
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = "SELECT MAX(ID) FROM BillOfSale"
-            NewBillOfSale = CInt(cmd.ExecuteScalar())
-        Catch ex As Exception
-            MsgBox("Error Saving To Database " & ex.Message, MsgBoxStyle.Exclamation, "Error")
-        Finally
-            cnn1.Close()
-        End Try
-    End Function
 
     Private Sub ButtonQBoS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQBoS.Click, MenuQBOS.Click
         Dim myform As New QBoS
