@@ -41,7 +41,8 @@ Public Class BillTests
     End Sub
 
     ' Job 2, used car: Make a Sale opens the used bill of sale; it is filled, saved (bill, sale
-    ' figures, car sold, garage register, new customer) and printed on two pages.
+    ' figures, car sold, garage register, new customer) and printed on two pages with the
+    ' thank-you letter.
     <Fact>
     Public Sub MakeASaleOfAUsedCar()
         Ui.Run(Sub()
@@ -77,6 +78,8 @@ Public Class BillTests
                                                            t0 = Now
                                                            Ui.OnDialog(AddressOf PressOK)
                                                            x.buttonPrint.PerformClick()
+                                                           Ui.OnDialog(AddressOf PressOK)
+                                                           x.ButtonPrintTY.PerformClick()
                                                            x.Close()
                                                        End Sub)
                                            w.ButtonSale.PerformClick()
@@ -104,6 +107,7 @@ Public Class BillTests
                                            Assert.Contains("$896.00", printed)
                                            Assert.Contains("$12,906.00", printed)
                                            Assert.Contains("2 of 2", printed)
+                                           Assert.Contains("Dear Jane Billtest,", printed)
                                        End Sub)
                End Sub)
     End Sub
@@ -165,29 +169,38 @@ Public Class BillTests
                End Sub)
     End Sub
 
-    ' Job 3: the list shows the quotes and bills and opens the chosen one in its form.
+    ' Job 3: the list shows the quotes and bills, newest first, and opens the chosen one in its
+    ' form: a bill in the used bill of sale, a quote in the used quote.
     <Fact>
-    Public Sub QuotesAndBillsListReopensTheChosenBill()
+    Public Sub QuotesAndBillsListReopensTheChosenOne()
         Ui.Run(Sub()
                    Dim id As Integer = NewCar("S-BILL4", "Used")
                    Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, FirstName, LastName, Yearx, Make, Model, BillOfSale) VALUES (?, '2031-02-03 00:00:00', 'Lisa', 'Listed', '2018', 'Honda', 'Civic', 1)", id)
+                   Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, FirstName, LastName, Yearx, Make, Model, BillOfSale) VALUES (?, '2031-01-20 00:00:00', 'Quinn', 'Quoted', '2018', 'Honda', 'Civic', 0)", id)
                    Dim w As main_window = MainWindowWith("S-BILL4", "Used")
                    Dim seen As New List(Of String)
                    Ui.OnDialog(Sub(f)
                                    Dim l As QBoS = f
-                                   Dim item As ListViewItem = l.ListView1.Items(0)
-                                   seen.AddRange(item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))
-                                   item.Selected = True
+                                   For k As Integer = 0 To 1
+                                       seen.AddRange(l.ListView1.Items(k).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text))
+                                   Next
+                                   l.ListView1.Items(0).Selected = True
                                    Ui.OnDialog(Sub(d)
-                                                   Dim x As BillOfSaleX = d
-                                                   seen.Add(x.LastName.Text)
-                                                   x.Close()
+                                                   seen.Add(CType(d, BillOfSaleX).LastName.Text)
+                                                   d.Close()
+                                               End Sub)
+                                   l.ButtonOpen.PerformClick()
+                                   l.ListView1.Items(1).Selected = True
+                                   Ui.OnDialog(Sub(d)
+                                                   seen.Add(CType(d, BillOfSale).LastName.Text)
+                                                   d.Close()
                                                End Sub)
                                    l.ButtonOpen.PerformClick()
                                    l.Close()
                                End Sub)
                    w.MenuQBOS.PerformClick()
-                   Assert.Equal({"Feb 03, 2031", "Lisa Listed", "2018 Honda Civic", "Bill", "Listed"}, seen)
+                   Assert.Equal({"Feb 03, 2031", "Lisa Listed", "2018 Honda Civic", "Bill", "Jan 20, 2031", "Quinn Quoted", "2018 Honda Civic", "Quote", "Listed", "Quoted"}, seen)
+                   Assert.Equal(2, Ui.Rows("vehicles.mdb", "SELECT * FROM BillOfSale WHERE CarID = ?", id).Rows.Count)
                End Sub)
     End Sub
 

@@ -71,6 +71,8 @@ Public Module Ui
     End Sub
 
     Private Sub Watch(ByVal sender As Object, ByVal e As EventArgs)
+        ' A dialog shown again (a PrintDialog keeps its form) is answered again.
+        seen.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse seen.Contains(f) Then Continue For
             seen.Add(f)
