@@ -21,32 +21,13 @@ Public Class BillTests
         Return id
     End Function
 
-    ' Runs body with these GST and PST rates in the data folder's options.txt (lines 8 and 9).
-    Private Shared Sub WithRates(ByVal gst As String, ByVal pst As String, ByVal body As Action)
-        Dim file As String = Path.Combine(Ui.DataDir, "options.txt")
-        Dim shipped() As String = IO.File.ReadAllLines(file)
-        Dim lines() As String = CType(shipped.Clone(), String())
-        lines(7) = "GST=" & gst
-        lines(8) = "PST=" & pst
-        IO.File.WriteAllLines(file, lines)
-        Try
-            body()
-        Finally
-            IO.File.WriteAllLines(file, shipped)
-        End Try
-    End Sub
-
-    Private Shared Sub PressOK(ByVal dialog As Form)
-        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-    End Sub
-
     ' Job 2, used car: Make a Sale opens the used bill of sale; it is filled, saved (bill, sale
     ' figures, car sold, garage register, new customer) and printed on two pages with the
     ' thank-you letter.
     <Fact>
     Public Sub MakeASaleOfAUsedCar()
         Ui.Run(Sub()
-                   WithRates("5", "8", Sub()
+                   WithOptions("0.00", "5", "8", Sub()
                                            Dim id As Integer = NewCar("S-BILL1", "Used")
                                            Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, PName) VALUES (?, 'Previous Owner')", id)
                                            Dim w As main_window = MainWindowWith("S-BILL1", "Used")
@@ -76,9 +57,9 @@ Public Class BillTests
                                                                        End Sub)
                                                            x.buttonSave.PerformClick()
                                                            t0 = Now
-                                                           Ui.OnDialog(AddressOf PressOK)
+                                                           PrintDialogOK()
                                                            x.buttonPrint.PerformClick()
-                                                           Ui.OnDialog(AddressOf PressOK)
+                                                           PrintDialogOK()
                                                            x.ButtonPrintTY.PerformClick()
                                                            x.Close()
                                                        End Sub)
@@ -117,7 +98,7 @@ Public Class BillTests
     <Fact>
     Public Sub MakeASaleOfANewCarTakesOverItsQuote()
         Ui.Run(Sub()
-                   WithRates("5", "0", Sub()
+                   WithOptions("0.00", "5", "0", Sub()
                                            Dim id As Integer = NewCar("S-BILL2", "New")
                                            Dim quote As Long = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, FirstName, LastName, Address, CityTown, Province, PostalCode, SalespersonName, SellingPrice, BasicVehiclePrice, TotalBasicOptions, NewVehicle, NewVehicleBOS) VALUES (?, '2026-01-05 00:00:00', 'Sam', 'Quoted', '2 Oak St', 'City', 'ON', 'B2B 2B2', 'Ann', 41000, 40000, 41000, 1, 1); SELECT last_insert_rowid()", id).Rows(0)(0)
                                            Ui.Rows("vehicles.mdb", "INSERT INTO NewVehicleOptions (BillID, OptionDesc, OptionPrice) VALUES (?, 'Tow package', 1000)", quote)
@@ -209,7 +190,7 @@ Public Class BillTests
     <Fact>
     Public Sub SettlementTaxesAndTotals()
         Ui.Run(Sub()
-                   WithRates("5", "8", Sub()
+                   WithOptions("0.00", "5", "8", Sub()
                                            Dim id As Integer = NewCar("S-BILL5", "Used")
                                            Dim bill As Integer = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, SellingPrice, BillOfSale) VALUES (?, '2026-03-01 00:00:00', 10000, 1); SELECT last_insert_rowid()", id).Rows(0)(0)
                                            Dim x As New BillOfSaleX
@@ -250,7 +231,7 @@ Public Class BillTests
                                    Dim a As TradeinAppraisal = f
                                    seen.Add(a.TextBoxVin.Text)
                                    a.TextBoxVin.Text = "1G1ZT53826F109149"
-                                   Ui.OnDialog(AddressOf PressOK)
+                                   PrintDialogOK()
                                    a.ButtonPrint.PerformClick()
                                    a.Close()
                                End Sub)
@@ -312,7 +293,7 @@ Public Class BillTests
                                    i.Textbphone.Text = "555-0102"
                                    i.ButtonSave.PerformClick()
                                    Dim t0 As Date = Now
-                                   Ui.OnDialog(AddressOf PressOK)
+                                   PrintDialogOK()
                                    i.ButtonPrint.PerformClick()
                                    psg = Ui.PrintedSince(t0)
                                    i.Close()
@@ -325,7 +306,7 @@ Public Class BillTests
                                    i.RadioButton6.Checked = True
                                    i.Buttonupdate.PerformClick()
                                    Dim t1 As Date = Now
-                                   Ui.OnDialog(AddressOf PressOK)
+                                   PrintDialogOK()
                                    i.ButtonPrint.PerformClick()
                                    ace = Ui.PrintedSince(t1)
                                    i.Close()

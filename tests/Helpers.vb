@@ -127,6 +127,28 @@ Public Module Ui
         Return text
     End Function
 
+    ' options.txt with this admin fee (line 4) and these GST and PST rates (lines 8 and 9) while
+    ' body runs; the shipped file comes back afterwards.
+    Public Sub WithOptions(ByVal adminFee As String, ByVal gst As String, ByVal pst As String, ByVal body As Action)
+        Dim file As String = Path.Combine(Ui.DataDir, "options.txt")
+        Dim shipped() As String = IO.File.ReadAllLines(file)
+        Dim lines() As String = CType(shipped.Clone(), String())
+        lines(3) = adminFee
+        lines(7) = "GST=" & gst
+        lines(8) = "PST=" & pst
+        IO.File.WriteAllLines(file, lines)
+        Try
+            body()
+        Finally
+            IO.File.WriteAllLines(file, shipped)
+        End Try
+    End Sub
+
+    ' The print dialog that the next print opens is answered with OK.
+    Public Sub PrintDialogOK()
+        Ui.OnDialog(Sub(p) p.AcceptButton.PerformClick())
+    End Sub
+
     ''' <summary>A main window started behind the licence check and logged in as the administrator.</summary>
     Public Function MainWindow() As ElraVex.main_window
         OnDialog(Sub(f)

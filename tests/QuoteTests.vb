@@ -3,23 +3,6 @@ Imports ElraVex
 
 Public Class QuoteTests
 
-    ' options.txt with this admin fee (line 4) and these GST and PST rates (lines 8 and 9) while
-    ' body runs; the shipped file comes back afterwards.
-    Private Sub WithOptions(ByVal adminFee As String, ByVal gst As String, ByVal pst As String, ByVal body As Action)
-        Dim file As String = Path.Combine(Ui.DataDir, "options.txt")
-        Dim shipped() As String = IO.File.ReadAllLines(file)
-        Dim lines() As String = CType(shipped.Clone(), String())
-        lines(3) = adminFee
-        lines(7) = "GST=" & gst
-        lines(8) = "PST=" & pst
-        IO.File.WriteAllLines(file, lines)
-        Try
-            body()
-        Finally
-            IO.File.WriteAllLines(file, shipped)
-        End Try
-    End Sub
-
     ' A car in the inventory, and the main window logged in and searched down to it.
     Private Function Inventory(ByVal stock As String, ByVal newUsed As String, ByVal price As Decimal) As main_window
         Ui.Rows("vehicles.mdb", "INSERT INTO Cars (StockNumber, VinNumber, aYear, Make, Model, TrimLevel, Colour, NewUsed, Mileage, Km, Price, Cost, SoldBy) VALUES (?, '2T1BURHE0JC000001', 2019, 'Toyota', 'Corolla', 'LE', 'Blue', ?, 42000, 1, ?, 15000, 'Sam Seller')", stock, newUsed, price)
@@ -28,11 +11,6 @@ Public Class QuoteTests
         w.ButtonSearch.PerformClick()
         Return w
     End Function
-
-    ' The print dialog that the next print opens is answered with OK.
-    Private Sub PrintDialogOK()
-        Ui.OnDialog(Sub(p) p.AcceptButton.PerformClick())
-    End Sub
 
     ' A used-vehicle quote row for a new car of this price, as "Make a Quote" leaves it, open in
     ' its form.

@@ -71,41 +71,65 @@ Public Class QBoS
     Private Sub ButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpen.Click
         If ListView1.SelectedIndices.Count < 1 Then Exit Sub
         Dim row As DataRow = das1.Tables("BillOfSale").Rows(ListView1.SelectedIndices(0))
-        If row("BillOfSale") And row("NewVehicleBOS") Then
-            Dim frm As New BillOfSaleNV
-            frm.currBillID = row("ID")
-            frm.currCarID = row("CarID")
-            frm.ShowDialog()
-            frm.Dispose()
-        ElseIf row("BillOfSale") Then
-            Dim frm As New BillOfSaleX
-            frm.currBillID = row("ID")
-            frm.currCarID = row("CarID")
-            frm.ShowDialog()
-            frm.Dispose()
-        ElseIf row("NewVehicleBOS") Then
-            ' A saved quote: the same fields as the vehicle form's "Make a Quote" sets.
+        If row("BillOfSale") Then
+            OpenBill(row("ID"), row("CarID"), row("NewVehicleBOS"), False, True)
+        Else
+            OpenQuote(cnn1, path, row("ID"), row("CarID"), row("NewVehicleBOS"), True, row("Sold"))
+        End If
+        FillList()
+    End Sub
+
+    ''' <summary>
+    ''' Shows a quote row in the quote form of its kind (QuoteNV for a new vehicle, BillOfSale for a
+    ''' used one) with the fields that the vehicle form's "Make a Quote" sets.
+    ''' </summary>
+    Friend Shared Sub OpenQuote(ByVal cnn1 As OleDbConnection, ByVal path As String, ByVal billID As Integer, ByVal carID As Integer, ByVal newVehicle As Boolean, ByVal isSaved As Boolean, ByVal isSold As Boolean)
+        If newVehicle Then
             Dim frm As New QuoteNV
             frm.cnn1 = cnn1
-            frm.currBillID = row("ID")
-            frm.currCarID = row("CarID")
+            frm.currBillID = billID
+            frm.currCarID = carID
             frm.path = path
-            frm.isSaved = True
-            frm.isSold = row("Sold")
+            frm.isSaved = isSaved
+            frm.isSold = isSold
             frm.ShowDialog()
             frm.Dispose()
         Else
             Dim frm As New BillOfSale
             frm.cnn1 = cnn1
-            frm.currBillID = row("ID")
-            frm.currCarID = row("CarID")
+            frm.currBillID = billID
+            frm.currCarID = carID
             frm.path = path
-            frm.isSaved = True
-            frm.IsSold = row("Sold")
+            frm.isSaved = isSaved
+            frm.IsSold = isSold
             frm.ShowDialog()
             frm.Dispose()
         End If
-        FillList()
+    End Sub
+
+    ''' <summary>
+    ''' Shows a row in the bill of sale of its kind (BillOfSaleNV for a new vehicle, BillOfSaleX for
+    ''' a used one). A new bill takes the row over from its quote; a row that is not saved is
+    ''' deleted when the bill closes unsaved.
+    ''' </summary>
+    Friend Shared Sub OpenBill(ByVal billID As Integer, ByVal carID As Integer, ByVal newVehicle As Boolean, ByVal newbill As Boolean, ByVal isSaved As Boolean)
+        If newVehicle Then
+            Dim frm As New BillOfSaleNV
+            frm.currBillID = billID
+            frm.currCarID = carID
+            frm.newbill = newbill
+            frm.isSaved = isSaved
+            frm.ShowDialog()
+            frm.Dispose()
+        Else
+            Dim frm As New BillOfSaleX
+            frm.currBillID = billID
+            frm.currCarID = carID
+            frm.newbill = newbill
+            frm.isSaved = isSaved
+            frm.ShowDialog()
+            frm.Dispose()
+        End If
     End Sub
 
 End Class

@@ -276,27 +276,7 @@ Partial Public Class main_window
         adp.Fill(ds, "Cars")
         Dim car As DataRow = ds.Tables("Cars").Rows(0)
         Dim i As Integer = NewBillOfSale(car)
-        If car("NewUsed") & "" = "New" Then
-            Dim frm As New QuoteNV
-            frm.cnn1 = cnn1
-            frm.currBillID = i
-            frm.currCarID = car("ID")
-            frm.path = path
-            frm.isSaved = False
-            frm.isSold = car("Sold")
-            frm.ShowDialog()
-            frm.Dispose()
-        Else
-            Dim frm As New BillOfSale
-            frm.cnn1 = cnn1
-            frm.currBillID = i
-            frm.currCarID = car("ID")
-            frm.path = path
-            frm.isSaved = False
-            frm.IsSold = car("Sold")
-            frm.ShowDialog()
-            frm.Dispose()
-        End If
+        QBoS.OpenQuote(cnn1, path, i, car("ID"), car("NewUsed") & "" = "New", False, car("Sold"))
     End Sub
 
     ''' <summary>
@@ -471,24 +451,7 @@ Partial Public Class main_window
             billID = NewBillOfSale(car)
             isSaved = False
         End If
-
-        If car("NewUsed") & "" = "New" Then
-            Dim frm As New BillOfSaleNV
-            frm.currCarID = carID
-            frm.currBillID = billID
-            frm.newbill = newbill
-            frm.isSaved = isSaved
-            frm.ShowDialog()
-            frm.Dispose()
-        Else
-            Dim frm As New BillOfSaleX
-            frm.currCarID = carID
-            frm.currBillID = billID
-            frm.newbill = newbill
-            frm.isSaved = isSaved
-            frm.ShowDialog()
-            frm.Dispose()
-        End If
+        QBoS.OpenBill(billID, carID, car("NewUsed") & "" = "New", newbill, isSaved)
         ButtonSearch.PerformClick()
     End Sub
 
