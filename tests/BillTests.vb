@@ -22,8 +22,8 @@ Public Class BillTests
     End Function
 
     ' Job 2, used car: Make a Sale opens the used bill of sale; it is filled, saved (bill, sale
-    ' figures, car sold, garage register, new customer) and printed on two pages with the
-    ' thank-you letter.
+    ' figures, car sold, garage register, new customer), previewed, and printed on two pages with
+    ' the thank-you letter.
     <Fact>
     Public Sub MakeASaleOfAUsedCar()
         Ui.Run(Sub()
@@ -56,6 +56,11 @@ Public Class BillTests
                                                                            c.ButtonSave.PerformClick()
                                                                        End Sub)
                                                            x.buttonSave.PerformClick()
+                                                           Ui.OnDialog(Sub(p)
+                                                                seen.Add(p.GetType().Name)
+                                                                p.Close()
+                                                            End Sub)
+                                                           x.MenuItem2.PerformClick()
                                                            t0 = Now
                                                            PrintDialogOK()
                                                            x.buttonPrint.PerformClick()
@@ -66,7 +71,7 @@ Public Class BillTests
                                            w.ButtonSale.PerformClick()
 
                                            ' 15000 + 1200 - 5000 = 11200; PST 8 % = 896, GST 5 % = 560 + 250 on the trade-in
-                                           Assert.Equal({"15000.00", "12906.00", "Billtest"}, seen)
+                                           Assert.Equal({"15000.00", "12906.00", "Billtest", "PrintPreviewDialog"}, seen)
                                            Assert.Contains("Successfully Updated Vehicle Bill Of Sale", Ui.Messages)
                                            Dim bill As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM BillOfSale WHERE CarID = ?", id).Rows(0)
                                            Assert.True(CBool(bill("BillOfSale")))

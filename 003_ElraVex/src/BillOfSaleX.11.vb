@@ -138,7 +138,7 @@ Partial Public Class BillOfSaleX
     End Sub
 
     Private Sub ButtonInsurance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonInsurance.Click
-        ' The credit-insurance certificate of this car (the form's Insurance box is the premium).
+        ' The credit-insurance certificate of this car (Insurance alone names this form's premium box).
         Dim frm As New Global.ElraVex.Insurance
         frm.carid = currCarID
         frm.ShowDialog()
