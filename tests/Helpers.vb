@@ -71,9 +71,13 @@ Public Module Ui
     End Sub
 
     Private Sub Watch(ByVal sender As Object, ByVal e As EventArgs)
+        ' A dialog shown again (a PrintDialog keeps its form) is answered again.
+        seen.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse Not f.Visible OrElse seen.Contains(f) Then Continue For
             seen.Add(f)
+            ' A dialog shown again once hidden (one PrintDialog used twice) counts as a new one.
+            AddHandler f.VisibleChanged, Sub(x, y) If Not CType(x, Form).Visible Then seen.Remove(CType(x, Form))
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 Dim want As String = If(answers.Count > 0, answers.Dequeue(), Nothing)
@@ -121,6 +125,42 @@ Public Module Ui
             Return text
         Next
         Return text
+    End Function
+
+    ' options.txt with this admin fee (line 4) and these GST and PST rates (lines 8 and 9) while
+    ' body runs; the shipped file comes back afterwards.
+    Public Sub WithOptions(ByVal adminFee As String, ByVal gst As String, ByVal pst As String, ByVal body As Action)
+        Dim file As String = Path.Combine(Ui.DataDir, "options.txt")
+        Dim shipped() As String = IO.File.ReadAllLines(file)
+        Dim lines() As String = CType(shipped.Clone(), String())
+        lines(3) = adminFee
+        lines(7) = "GST=" & gst
+        lines(8) = "PST=" & pst
+        IO.File.WriteAllLines(file, lines)
+        Try
+            body()
+        Finally
+            IO.File.WriteAllLines(file, shipped)
+        End Try
+    End Sub
+
+    ' The print dialog that the next print opens is answered with OK.
+    Public Sub PrintDialogOK()
+        Ui.OnDialog(Sub(p) p.AcceptButton.PerformClick())
+    End Sub
+
+    ''' <summary>A main window started behind the licence check and logged in as the administrator.</summary>
+    Public Function MainWindow() As ElraVex.main_window
+        OnDialog(Sub(f)
+                     Dim l As ElraVex.Login = f
+                     l.TextName.Text = "admin"
+                     l.TextPassword.Text = "admin"
+                     l.ButtonOK.PerformClick()
+                 End Sub)
+        Dim w As New ElraVex.main_window
+        w.Show()
+        Pump(1500)
+        Return w
     End Function
 
     ''' <summary>Rows of a query on one of the data folder's databases (SQLite files).</summary>

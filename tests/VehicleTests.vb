@@ -92,25 +92,6 @@ Public Class VehicleTests
         Return file
     End Function
 
-    ' The main window behind the licence check, logged in as the administrator.
-    Private Shared Function LogIn() As main_window
-        Ui.OnDialog(Sub(f)
-                        Dim l As Login = f
-                        l.TextName.Text = "admin"
-                        l.TextPassword.Text = "admin"
-                        l.ButtonOK.PerformClick()
-                    End Sub)
-        Dim w As New main_window
-        w.Show()
-        Ui.Pump(1500)
-        Return w
-    End Function
-
-    ' The print dialog prints on the default printer (PDF).
-    Private Shared Sub PrintOK(ByVal f As Form)
-        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-    End Sub
-
     <Fact>
     Public Sub AddAUsedVehicleWithItsPreviousOwnerAndAPhoto()
         Ui.Run(Sub()
@@ -313,7 +294,7 @@ Public Class VehicleTests
     Public Sub AddAnExpenseToAVehicle()
         Ui.Run(Sub()
                    Dim id As Integer = AddCar("S-EXP", "2HGFC2F59KH000008", False)
-                   Dim w As main_window = LogIn()
+                   Dim w As main_window = Ui.MainWindow()
                    w.TextBoxStock.Text = "S-EXP"
                    w.ButtonSearch.PerformClick()
                    Dim rows As New List(Of Integer)
@@ -399,13 +380,12 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
-    ' The register from the main window: edit a row, then print it. (Mono prints 1/100 inch as
-    ' 1 point, so only the left part of the landscape page reaches the PDF.)
+    ' The register from the main window: edit a row, then print it.
     <Fact>
     Public Sub EditAndPrintTheGarageRegister()
         Ui.Run(Sub()
                    Dim id As Integer = AddCar("S-GAR", "2HGFC2F59KH000010", True)
-                   Dim w As main_window = LogIn()
+                   Dim w As main_window = Ui.MainWindow()
                    Dim moment As Date = Now
                    Ui.OnDialog(Sub(d)
                                    Dim g As Garage = d
@@ -418,7 +398,7 @@ Public Class VehicleTests
                                                    ge.buttonSave.PerformClick()
                                                End Sub)
                                    g.buttonEdit.PerformClick()
-                                   Ui.OnDialog(AddressOf PrintOK)
+                                   Ui.PrintDialogOK()
                                    g.buttonPrint.PerformClick()
                                    g.buttonClose.PerformClick()
                                End Sub)
@@ -427,9 +407,10 @@ Public Class VehicleTests
                    Dim printed As String = Ui.PrintedSince(moment)
                    Assert.Contains("YOUR DEALERSHIP", printed)
                    Assert.Contains("Ministry Garage Register", printed)
-                   Assert.Contains("S-GAR", printed)
+                   Assert.Contains("2HGFC2F59KH000010", printed)
                    Assert.Contains("Pat Seller", printed)
                    Assert.Contains("Robin Buyer", printed)
+                   Assert.Contains("Winter tires", printed)
                End Sub)
     End Sub
 
@@ -455,10 +436,11 @@ Public Class VehicleTests
                        g.buttonDelete.PerformClick()
                    Next
                    Dim moment As Date = Now
-                   Ui.OnDialog(AddressOf PrintOK)
+                   Ui.PrintDialogOK()
                    g.buttonPrint.PerformClick()
                    Dim printed As String = Ui.PrintedSince(moment)
-                   Assert.Equal(2, (printed.Length - printed.Replace("Ministry Garage", "").Length) \ "Ministry Garage".Length)
+                   Assert.Contains("Page 1 of 2", printed)
+                   Assert.Contains("Vehicle Count: " & (count + add - 2), printed)
                End Sub)
     End Sub
 
@@ -466,7 +448,7 @@ Public Class VehicleTests
     <Fact>
     Public Sub ManageTheServiceSchedule()
         Ui.Run(Sub()
-                   Dim w As main_window = LogIn()
+                   Dim w As main_window = Ui.MainWindow()
                    Dim calendar As New List(Of Integer)
                    Ui.OnDialog(Sub(d)
                                    Dim sc As ScheduleCal = d
@@ -503,12 +485,12 @@ Public Class VehicleTests
     End Sub
 
     ' The selected car goes on the wholesale bill with the dealer as seller and 5 % GST; the bill
-    ' prints, and reopened from the menu the car can be taken off it.
+    ' previews and prints, and reopened from the menu the car can be taken off it.
     <Fact>
     Public Sub PrintAWholesaleBillOfSale()
         Ui.Run(Sub()
                    AddCar("S-WHL", "2HGFC2F59KH000011", False)
-                   Dim w As main_window = LogIn()
+                   Dim w As main_window = Ui.MainWindow()
                    w.TextBoxStock.Text = "S-WHL"
                    w.ButtonSearch.PerformClick()
                    Dim shown As New List(Of String)
@@ -520,7 +502,8 @@ Public Class VehicleTests
                                    shown.Add(b.TextBoxGST.Text)
                                    shown.Add(b.TextBoxTotal.Text)
                                    b.PName.Text = "Northern Auto Wholesale"
-                                   Ui.OnDialog(AddressOf PrintOK)
+                                   b.MenuPreview.PerformClick()
+                                   Ui.PrintDialogOK()
                                    b.buttonPrint.PerformClick()
                                    b.buttonClose.PerformClick()
                                End Sub)
@@ -531,7 +514,7 @@ Public Class VehicleTests
                    Assert.Contains("Northern Auto Wholesale", printed)
                    Assert.Contains("Your Dealership", printed)
                    Assert.Contains("S-WHL", printed)
-                   Assert.Contains("Civic", printed)
+                   Assert.Contains("$20,000.00", printed)
 
                    Ui.OnDialog(Sub(d)
                                    Dim b As Wholesale = d

@@ -304,7 +304,10 @@ Partial Public Class Garage
             printPreview.Document = PrintDocument1
             printPreview.FormBorderStyle = FormBorderStyle.Fixed3D
             printPreview.WindowState = FormWindowState.Maximized
+            ' Mono's preview leaves its own controller on the document; a later Print gets it back.
+            Dim controller As PrintController = PrintDocument1.PrintController
             printPreview.ShowDialog()
+            PrintDocument1.PrintController = controller
         Catch ex As Exception
             Console.WriteLine(ex.Message.ToString)
         End Try
@@ -312,6 +315,7 @@ Partial Public Class Garage
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        PrinterUnits(sender, e)
 
         Dim titleFont As New Font("Arial", 16, FontStyle.Bold)
         Dim groupFont As New Font("Arial", 12, FontStyle.Bold)
@@ -368,7 +372,6 @@ Partial Public Class Garage
 
         sf2 = New StringFormat
         sf2.Alignment = StringAlignment.Near
-        sf2.FormatFlags = StringFormatFlags.NoClip
 
         Dim tabs2() As Single = _
                 {5.0, 150.0, 250.0, 75.0, 60.0, 50.0, 120.0, 150.0, 115.0}

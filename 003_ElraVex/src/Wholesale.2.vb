@@ -12,6 +12,7 @@ Partial Public Class Wholesale
     ''' graphics).
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        PrinterUnits(sender, e)
 
         'Set print document margins
         With PrintDocument1.DefaultPageSettings.Margins
@@ -125,15 +126,12 @@ Partial Public Class Wholesale
 
 
         strF1 = New StringFormat
-        strF1.FormatFlags = StringFormatFlags.NoClip
         strF1.Alignment = StringAlignment.Near
 
         strF2 = New StringFormat
-        strF2.FormatFlags = StringFormatFlags.NoClip
         strF2.Alignment = StringAlignment.Far
 
         strF3 = New StringFormat
-        strF3.FormatFlags = StringFormatFlags.NoClip
         strF3.Alignment = StringAlignment.Center
 
         'Load images from local directory

@@ -67,22 +67,12 @@ Partial Public Class Wholesale
     End Sub
 
     Private Sub Print()
-        Try
-            If PrintDialog1.ShowDialog() = DialogResult.OK Then
-                PrintDocument1.Print()
-            End If
-        Catch ex As Exception
-            MsgBox(ex.ToString)
-        End Try
+        BillOfSale.PrintQuote(PrintDialog1, PrintPreviewDialog1, PrintDocument1, False)
     End Sub
 
     Private Sub PrintPreview()
-        Try
-            PrintPreviewDialog1.WindowState = FormWindowState.Maximized
-            PrintPreviewDialog1.ShowDialog()
-        Catch ex As Exception
-            Console.WriteLine(ex.Message.ToString())
-        End Try
+        PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+        BillOfSale.PrintQuote(PrintDialog1, PrintPreviewDialog1, PrintDocument1, True)
     End Sub
 
     Private Sub buttonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonPrint.Click

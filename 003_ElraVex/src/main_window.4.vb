@@ -266,6 +266,85 @@ Partial Public Class main_window
 
     End Sub
 
+    Private Sub ButtonQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQuote.Click
+        ' Make a Quote for the selected car, as the vehicle form's "Make a Quote" does: a BillofSale
+        ' row for the car, then the new-vehicle or the used-vehicle quote on it.
+        Dim adp As New OleDbDataAdapter
+        Dim ds As New DataSet
+        adp.SelectCommand = New OleDbCommand("SELECT * FROM Cars WHERE ID = ?", cnn1)
+        adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer).Value = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+        adp.Fill(ds, "Cars")
+        Dim car As DataRow = ds.Tables("Cars").Rows(0)
+        Dim i As Integer = NewBillOfSale(car)
+        QBoS.OpenQuote(cnn1, path, i, car("ID"), car("NewUsed") & "" = "New", False, car("Sold"))
+    End Sub
+
+    ''' <summary>
+    ''' Inserts the BillofSale row of a quote for the car, as the vehicle form's "Make a Quote" does:
+    ''' the car's figures and the admin fee (line 4 of options.txt). Returns its ID; a bill form
+    ''' that saves the row makes it a bill.
+    ''' </summary>
+    Private Function NewBillOfSale(ByVal car As DataRow) As Integer
+        Dim adminFee As String = ""
+        Try
+            Dim reader As New StreamReader(path & "\options.txt")
+            reader.ReadLine()
+            reader.ReadLine()
+            reader.ReadLine()
+            adminFee = reader.ReadLine()
+            reader.Close()
+        Catch ex As Exception
+        End Try
+        ' Special replaces the price unless it is 0; the finance figures come before the lease ones.
+        Dim price As Decimal = car("Price")
+        If car("Special") <> 0 Then price = car("Special")
+        Dim terms As String = ""
+        If car("Finance") Then terms = "Finance" Else If car("Lease") Then terms = "Lease"
+        Dim cmd As New OleDbCommand("INSERT INTO BillofSale(CarID, Datex, FirstName, Yearx, Make, Model, TrimLevel, Colour, Stock, VIN, Odometer, KM, tKM, Cost, SellingPrice, " & _
+            "Expenses, BorrowRate, AmountPayments, NoPayments, AdminFee, SalespersonName, BillofSale, NewVehicleBOS, NewVehicle, Demo, BasicVehiclePrice, TotalBasicOptions) " & _
+            "VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", cnn1)
+        With cmd.Parameters
+            .Add("@CarID", OleDbType.Integer).Value = car("ID")
+            .Add("@Datex", OleDbType.Date).Value = Date.Today
+            .Add("@FirstName", OleDbType.LongVarWChar).Value = car("SoldTo") & ""
+            .Add("@Yearx", OleDbType.LongVarWChar).Value = car("aYear") & ""
+            .Add("@Make", OleDbType.LongVarWChar).Value = car("Make") & ""
+            .Add("@Model", OleDbType.LongVarWChar).Value = car("Model") & ""
+            .Add("@TrimLevel", OleDbType.LongVarWChar).Value = car("TrimLevel") & ""
+            .Add("@Colour", OleDbType.LongVarWChar).Value = car("Colour") & ""
+            .Add("@Stock", OleDbType.LongVarWChar).Value = car("StockNumber") & ""
+            .Add("@VIN", OleDbType.LongVarWChar).Value = car("VinNumber") & ""
+            .Add("@Odometer", OleDbType.LongVarWChar).Value = car("Mileage") & ""
+            .Add("@KM", OleDbType.Boolean).Value = car("Km")
+            .Add("@tKM", OleDbType.Boolean).Value = True
+            .Add("@Cost", OleDbType.Currency).Value = car("Cost")
+            .Add("@SellingPrice", OleDbType.Currency).Value = price
+            .Add("@Expenses", OleDbType.Currency).Value = car("Expenses")
+            .Add("@BorrowRate", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "Rate") & ""))
+            .Add("@AmountPayments", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "Payment") & ""))
+            .Add("@NoPayments", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "NumPayments") & ""))
+            .Add("@AdminFee", OleDbType.Currency).Value = Val(adminFee)
+            .Add("@SalespersonName", OleDbType.LongVarWChar).Value = car("SoldBy") & ""
+            .Add("@BillOfSale", OleDbType.Boolean).Value = False
+            .Add("@NewVehicleBOS", OleDbType.Boolean).Value = car("NewUsed") & "" = "New"
+            .Add("@NewVehicle", OleDbType.Boolean).Value = car("NewUsed") & "" = "New"
+            .Add("@Demo", OleDbType.Boolean).Value = car("Demo")
+            .Add("@BasicVehiclePrice", OleDbType.Currency).Value = price
+            .Add("@TotalBasicOptions", OleDbType.Currency).Value = price
+        End With
+        Dim i As Integer
+        Try
+            cnn1.Open()
+            cmd.ExecuteNonQuery()
+            i = CInt(New OleDbCommand("SELECT MAX(ID) from BillOfSale", cnn1).ExecuteScalar())
+        Catch ex As Exception
+            MsgBox("Error Saving To Database", MsgBoxStyle.Exclamation, "Error")
+        Finally
+            cnn1.Close()
+        End Try
+        Return i
+    End Function
+
     Private Sub Buttonwholesale_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles Buttonwholesale.Click
         'Copies Record to Wholesale section
         Dim adp As New oleDbDataAdapter
@@ -379,6 +458,50 @@ Partial Public Class main_window
         ButtonSearch.PerformClick()
     End Sub
 
+
+    Private Sub ButtonSale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSale.Click
+        ' The bill of the selected car: its saved bill again, else its latest quote taken over as
+        ' a new bill, else a new row made from the car (deleted again if the bill is not saved).
+        Dim adp As New OleDbDataAdapter
+        Dim ds As New DataSet
+        Dim carID As Integer = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+        adp.SelectCommand = New OleDbCommand("SELECT ID, BillOfSale FROM BillOfSale WHERE CarID = ? ORDER BY ID", cnn1)
+        adp.SelectCommand.Parameters.Add("@CarID", OleDbType.Integer).Value = carID
+        adp.Fill(ds, "BillOfSale")
+        adp.SelectCommand = New OleDbCommand("SELECT * FROM Cars WHERE ID = ?", cnn1)
+        adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer).Value = carID
+        adp.Fill(ds, "Cars")
+        Dim car As DataRow = ds.Tables("Cars").Rows(0)
+        Dim billID As Integer
+        Dim newbill As Boolean = True
+        Dim isSaved As Boolean = True
+        For Each row As DataRow In ds.Tables("BillOfSale").Rows
+            If newbill Or CBool(row("BillOfSale")) Then
+                billID = row("ID")
+                newbill = Not CBool(row("BillOfSale"))
+            End If
+        Next
+        If billID = 0 Then
+            billID = NewBillOfSale(car)
+            isSaved = False
+        End If
+        QBoS.OpenBill(billID, carID, car("NewUsed") & "" = "New", newbill, isSaved)
+        ButtonSearch.PerformClick()
+    End Sub
+
+    Private Sub ButtonQBoS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQBoS.Click, MenuQBOS.Click
+        Dim myform As New QBoS
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.ShowDialog()
+        myform.Dispose()
+        ButtonSearch.PerformClick()
+    End Sub
+
+    Private Sub MenuCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCalculator.Click
+        Dim myform As New LoanCalculator
+        myform.Show()
+    End Sub
 
     Private Sub MenuItemAppraisal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemAppraisal.Click
         Dim myform As New TradeinAppraisal
