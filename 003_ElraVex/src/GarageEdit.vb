@@ -41,16 +41,7 @@ Public Class GarageEdit
         Me.Controls.Add(Me.labelVehicle)
         Dim values() As System.Windows.Forms.Control = {Me.PName, Me.PAddress, Me.Resale, Me.DateIntoStock, Me.DateOutOfStock, Me.OdometerSold, Me.SName, Me.SAddress, Me.Notes}
         Dim captions() As String = {"Pur. From - Name", "Pur. From - Address", "Re-sale", "Date Into Stock", "Sold Date", "Odometer (Sold)", "Sold To - Name", "Sold To - Address", "Notes"}
-        For n As Integer = 0 To values.Length - 1
-            Dim caption As New System.Windows.Forms.Label
-            caption.Location = New System.Drawing.Point(16, 44 + 28 * n)
-            caption.Size = New System.Drawing.Size(112, 20)
-            caption.Text = captions(n)
-            values(n).Location = New System.Drawing.Point(136, 44 + 28 * n)
-            values(n).Size = New System.Drawing.Size(256, 20)
-            Me.Controls.Add(caption)
-            Me.Controls.Add(values(n))
-        Next
+        AddFieldRows(Me, values, captions, 44)
         Me.PName.MaxLength = 255
         Me.PAddress.MaxLength = 255
         ' An unticked sold date is a car still in stock (no date).

@@ -42,16 +42,7 @@ Public Class GarageSold
         Me.buttonCancel = New System.Windows.Forms.Button
         Dim values() As System.Windows.Forms.Control = {Me.Stock, Me.Year, Me.Make, Me.Model, Me.Colour, Me.VIN, Me.Odometer, Me.labelSoldDate, Me.PurName, Me.PurAddress, Me.OdomSold}
         Dim captions() As String = {"Stock Number", "Year", "Make", "Model", "Colour", "VIN Number", "Odometer", "Date Sold", "Sold To - Name", "Sold To - Address", "Odometer (Sold)"}
-        For n As Integer = 0 To values.Length - 1
-            Dim caption As New System.Windows.Forms.Label
-            caption.Location = New System.Drawing.Point(16, 16 + 28 * n)
-            caption.Size = New System.Drawing.Size(112, 20)
-            caption.Text = captions(n)
-            values(n).Location = New System.Drawing.Point(136, 16 + 28 * n)
-            values(n).Size = New System.Drawing.Size(256, 20)
-            Me.Controls.Add(caption)
-            Me.Controls.Add(values(n))
-        Next
+        AddFieldRows(Me, values, captions, 16)
         Me.PurName.MaxLength = 255
         Me.PurAddress.MaxLength = 255
         Me.buttonSave.Location = New System.Drawing.Point(224, 328)

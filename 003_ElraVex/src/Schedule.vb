@@ -49,15 +49,8 @@ Public Class Schedule
         Dim names() As String = {"FirstName", "MiddleInitial", "LastName", "HomePhone", "VINNumber", "Make", "Model", "ModelYear", "DateIn", "DueDate", "DueTime", "Status", "Notes"}
         For n As Integer = 0 To values.Length - 1
             values(n).Name = names(n)
-            Dim caption As New System.Windows.Forms.Label
-            caption.Location = New System.Drawing.Point(16, 16 + 28 * n)
-            caption.Size = New System.Drawing.Size(96, 20)
-            caption.Text = captions(n)
-            values(n).Location = New System.Drawing.Point(120, 16 + 28 * n)
-            values(n).Size = New System.Drawing.Size(224, 20)
-            Me.Controls.Add(caption)
-            Me.Controls.Add(values(n))
         Next
+        AddFieldRows(Me, values, captions, 16)
         Me.DateIn.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DueDate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DueTime.Format = System.Windows.Forms.DateTimePickerFormat.Time
@@ -66,15 +59,15 @@ Public Class Schedule
         Me.Status.Items.AddRange(New Object() {"None", "Appointment", "Arrived", "In Progress", "On Hold", "Completed"})
         Me.Status.SelectedIndex = 1
         Me.Notes.Multiline = True
-        Me.Notes.Size = New System.Drawing.Size(224, 60)
-        Me.ButtonSave.Location = New System.Drawing.Point(176, 432)
+        Me.Notes.Size = New System.Drawing.Size(256, 60)
+        Me.ButtonSave.Location = New System.Drawing.Point(224, 432)
         Me.ButtonSave.Text = "&Save"
-        Me.ButtonClose.Location = New System.Drawing.Point(269, 432)
+        Me.ButtonClose.Location = New System.Drawing.Point(317, 432)
         Me.ButtonClose.Text = "&Close"
         Me.Controls.Add(Me.ButtonSave)
         Me.Controls.Add(Me.ButtonClose)
         Me.CancelButton = Me.ButtonClose
-        Me.ClientSize = New System.Drawing.Size(360, 472)
+        Me.ClientSize = New System.Drawing.Size(408, 472)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
