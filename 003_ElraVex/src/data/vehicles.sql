@@ -47,13 +47,14 @@ CREATE TABLE Cars (
 );
 
 -- Expenses: Form1, Update (delete), ExpenseEdit; Parts Manager CreateOrder/EditWO post work orders.
--- Parts*/Labour*/OtherCost stay nullable: ExpenseEdit writes NULL when "previously recorded".
+-- Parts*/Labour* stay nullable: ExpenseEdit writes NULL when "previously recorded". OtherCost, which
+-- Form1 does not write, is 0 (an empty bound cost box keeps ExpenseEdit from closing on Mono).
 CREATE TABLE Expenses (
   ExpenseID INTEGER PRIMARY KEY AUTOINCREMENT,
   CarID INT, Invoice TEXT, PO TEXT,
   Parts CURRENCY, PartsCost CURRENCY, PartsProfit CURRENCY, PartsPrevRecorded BIT NOT NULL DEFAULT 0,
   Labour CURRENCY, LabourCost CURRENCY, LabourProfit CURRENCY, LabourPrevRecorded BIT NOT NULL DEFAULT 0,
-  OtherCost CURRENCY, GSTTaxable BIT NOT NULL DEFAULT 0, PSTTaxable BIT NOT NULL DEFAULT 0,
+  OtherCost CURRENCY DEFAULT 0, GSTTaxable BIT NOT NULL DEFAULT 0, PSTTaxable BIT NOT NULL DEFAULT 0,
   TaxGST CURRENCY NOT NULL DEFAULT 0, TaxPST CURRENCY NOT NULL DEFAULT 0, TaxTotal CURRENCY NOT NULL DEFAULT 0,
   Total CURRENCY NOT NULL DEFAULT 0, TotalCost CURRENCY NOT NULL DEFAULT 0, TotalProfit CURRENCY NOT NULL DEFAULT 0,
   Description TEXT, ExpDate DATETIME, Stock TEXT, Yearx TEXT, Make TEXT, Model TEXT,
