@@ -29,7 +29,7 @@ Public Class BillTests
         Ui.Run(Sub()
                    WithOptions("0.00", "5", "8", Sub()
                                            Dim id As Integer = NewCar("S-BILL1", "Used")
-                                           Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, PName) VALUES (?, 'Previous Owner')", id)
+                                           Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, PName, DateIntoStock) VALUES (?, 'Previous Owner', '2026-01-05 00:00:00')", id)
                                            Dim w As main_window = MainWindowWith("S-BILL1", "Used")
                                            Dim t0 As Date
                                            Dim seen As New List(Of String)

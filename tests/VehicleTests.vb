@@ -68,15 +68,14 @@ Public Class VehicleTests
         Return CInt(Ui.Rows("vehicles.mdb", "SELECT ID FROM Cars WHERE StockNumber = ?", stock).Rows(0)(0))
     End Function
 
-    ' Update as main_window opens it for car id, or for browsing when id is 0; delivered picks the
-    ' delivered cars.
+    ' Update as main_window opens it for car id; delivered picks the delivered cars.
     Private Shared Function NewUpdate(ByVal id As Integer, Optional ByVal delivered As Boolean = False) As Update
         Dim u As New Update
         u.cnn1.ConnectionString = Cnn
         u.path = Ui.DataDir
         u.imageDirectory = Ui.DataDir
         u.DelFlag = delivered
-        u.hasParent = id <> 0
+        u.hasParent = True
         u.carIDpassed = id
         u.Show()
         Return u
@@ -158,19 +157,22 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
-    ' Browsing to the car (as "Update/Delete Vehicles" does), marking it sold records the buyer in
-    ' its garage register row; marking it delivered then completes its Sales row.
+    ' Moving on to the car from the one Update opened with, marking it sold records the buyer in its
+    ' garage register row; marking it delivered then completes its Sales row.
     <Fact>
     Public Sub MarkAUsedVehicleSoldThenDelivered()
         Ui.Run(Sub()
+                   Dim first As Integer = AddCar("S-SOLD0", "2HGFC2F59KH000012", False)
                    Dim id As Integer = AddCar("S-SOLD", "2HGFC2F59KH000003", True)
-                   Dim u As Update = NewUpdate(0)
-                   u.ButtonLast.PerformClick()
+                   Dim u As Update = NewUpdate(first)
+                   u.ButtonNext.PerformClick()
                    Assert.Equal(CStr(id), u.CarID.Text)
                    ' As a click does (Mono raises no CheckStateChanged for a Checked set in code).
                    u.Sold.CheckState = CheckState.Checked
                    u.SoldBy.Text = "Sam Sales"
                    u.SoldTo.Text = "Terry Buyer"
+                   ' Leaving the boxes writes them into the bound row, which the save moves away from and back to.
+                   u.ValidateChildren()
                    Dim buyer As String = ""
                    Ui.OnDialog(Sub(d)
                                    Dim g As GarageSold = d
