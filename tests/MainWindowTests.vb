@@ -1,27 +1,469 @@
+Imports System.IO
 Imports ElraVex
 
 Public Class MainWindowTests
+
+    ' The main window, shown and logged in through its Login dialog.
+    Private Shared Function LoggedIn(ByVal name As String, ByVal password As String) As main_window
+        Ui.OnDialog(Sub(f)
+                        Dim l As Login = f
+                        l.TextName.Text = name
+                        l.TextPassword.Text = password
+                        l.ButtonOK.PerformClick()
+                    End Sub)
+        Dim w As New main_window
+        w.Show()
+        Ui.Pump(1500)
+        Return w
+    End Function
+
+    Private Shared Function AddCar(ByVal stock As String, ByVal values As String) As Long
+        Return Ui.Rows("vehicles.mdb", "INSERT INTO Cars (InvDate, StockNumber, VinNumber, aYear, Make, Model, Colour, NewUsed, AutoDelete, Sold, SoldDate) VALUES ('2024-06-01 00:00:00', ?, " & values & "); SELECT last_insert_rowid()", stock).Rows(0)(0)
+    End Function
+
+    Private Shared Function Found(ByVal w As main_window) As String()
+        Return CType(w.DataGrid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("StockNumber"))).ToArray()
+    End Function
 
     ' Start behind the licence check: the main window logs in through its Login dialog, then its
     ' search fills the grid from Cars with Cars.ID in column 0.
     <Fact>
     Public Sub LogInAndSearchTheInventory()
         Ui.Run(Sub()
-                   Dim id As Long = Ui.Rows("vehicles.mdb", "INSERT INTO Cars (StockNumber, VinNumber, aYear, Make, Model, Colour, NewUsed) VALUES ('S-LOGIN', '1HGCM82633A004352', 2020, 'Honda', 'Accord', 'Red', 'Used'); SELECT last_insert_rowid()").Rows(0)(0)
+                   Dim id As Long = AddCar("S-LOGIN", "'1HGCM82633A004352', 2020, 'Honda', 'Accord', 'Red', 'Used', 0, 0, NULL")
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Assert.Equal("admin", Module1.usrname)
+                   Assert.Equal(0, Module1.accesstype)
+                   w.TextBoxStock.Text = "S-LOGIN"
+                   w.ButtonSearch.PerformClick()
+                   Assert.Equal(CStr(id), w.DataGrid.Item(0, 0).ToString)
+               End Sub)
+    End Sub
+
+    ' Without vehicles.mdb in the folder of path.txt, the start asks for the folder (AppPath).
+    <Fact>
+    Public Sub StartAsksForTheDatabaseFolderWhenItIsMissing()
+        Dim pathFile As String = Path.Combine(Ui.DataDir, "path.txt")
+        File.WriteAllText(pathFile, Path.GetTempPath() & "no-vehicles-here" & vbLf)
+        Try
+            Ui.Run(Sub()
+                       Ui.OnDialog(Sub(f)
+                                       Dim p As AppPath = f
+                                       p.TextBoxPath.Text = Ui.DataDir
+                                       p.ButtonOK.PerformClick()
+                                   End Sub)
+                       Dim w As main_window = LoggedIn("admin", "admin")
+                       Assert.Equal(Ui.DataDir, File.ReadAllLines(pathFile)(0))
+                       Assert.Equal("admin", Module1.usrname)
+                       Assert.NotNull(w.DataGrid.DataSource)
+                   End Sub)
+        Finally
+            File.WriteAllText(pathFile, Ui.DataDir & vbLf)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LogInRefusesAWrongPassword()
+        Ui.Run(Sub()
+                   Dim refusedName As String = "?"
+                   Module1.usrname = Nothing
                    Ui.OnDialog(Sub(f)
                                    Dim l As Login = f
                                    l.TextName.Text = "admin"
+                                   l.TextPassword.Text = "Admin"
+                                   l.ButtonOK.PerformClick()
+                                   refusedName = If(l.Visible, Module1.usrname, "closed")
                                    l.TextPassword.Text = "admin"
                                    l.ButtonOK.PerformClick()
                                End Sub)
                    Dim w As New main_window
                    w.Show()
                    Ui.Pump(1500)
+                   Assert.Contains("User name or password is invalid", Ui.Messages)
+                   Assert.Null(refusedName)
                    Assert.Equal("admin", Module1.usrname)
-                   Assert.Equal(0, Module1.accesstype)
-                   w.TextBoxStock.Text = "S-LOGIN"
+               End Sub)
+    End Sub
+
+    ' 0 administrator (Upgrade License only with an upgradable licence), 1 user (no user
+    ' administration or auto delete), 2 view only (search and view).
+    <Fact>
+    Public Sub LogInAppliesTheRoleRules()
+        Ui.Run(Sub()
+                   Ui.Rows("vehicles.mdb", "INSERT INTO Users (Name, Pasword, Access) VALUES ('role-user', 'pw1', 1), ('role-view', 'pw2', 2)")
+                   main_window.upgrade = True
+                   main_window.maxCar = 50
+                   Assert.True(LoggedIn("admin", "admin").MenuItem2.Enabled)
+                   main_window.maxCar = 10000
+                   Assert.False(LoggedIn("admin", "admin").MenuItem2.Enabled)
+
+                   Dim w As main_window = LoggedIn("role-user", "pw1")
+                   Assert.Equal({False, False, False, True, True}, {w.MenuAdduser.Enabled, w.Menudeleteuser.Enabled, w.MenuAutoDelete.Enabled, w.MenuAdd.Enabled, w.ButtonUpdate.Enabled})
+
+                   w = LoggedIn("role-view", "pw2")
+                   Assert.Equal({False, False, False, False, False, True, True}, {w.MenuAdd.Enabled, w.ButtonAddVehicles.Enabled, w.ButtonUpdate.Enabled, w.MenuItem4.Enabled, w.ButtonSale.Enabled, w.ButtonSearch.Enabled, w.ButtonShow.Enabled})
+               End Sub)
+    End Sub
+
+    ' The boxes match from the start of the text; New/Used/All; sold cars only with "Search Sold Vehicles".
+    <Fact>
+    Public Sub SearchFiltersByTextNewUsedAndSold()
+        Ui.Run(Sub()
+                   AddCar("F-NEW", "'VINFNEW', 2024, 'Filtermake', 'One', 'Blue', 'New', 0, 0, NULL")
+                   AddCar("F-USED", "'VINFUSED', 2018, 'Filtermake', 'Two', 'Blue', 'Used', 0, 0, NULL")
+                   AddCar("F-SOLD", "'VINFSOLD', 2015, 'Filtermake', 'Three', 'Blue', 'Used', 0, 1, '2024-01-02 00:00:00'")
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   w.TextBoxMake.Text = "Filterm"
+                   w.RadioButtonAll.Checked = True
                    w.ButtonSearch.PerformClick()
-                   Assert.Equal(CStr(id), w.DataGrid.Item(0, 0).ToString)
+                   Assert.Equal({"F-NEW", "F-USED"}, Found(w))
+                   w.RadioButtonNew.Checked = True
+                   w.ButtonSearch.PerformClick()
+                   Assert.Equal({"F-NEW"}, Found(w))
+                   w.RadioButtonUsed.Checked = True
+                   w.CheckBoxSold.Checked = True
+                   w.ButtonSearch.PerformClick()
+                   Assert.Equal({"F-SOLD"}, Found(w))
+                   w.TextBoxYear.Text = "2016"
+                   w.ButtonSearch.PerformClick()
+                   Assert.Empty(Found(w))
+               End Sub)
+    End Sub
+
+    ' Add Vehicles opens Form1 with the window's connection and folders, unless the licence's
+    ' vehicle count is reached.
+    <Fact>
+    Public Sub AddVehiclesOpensForm1WithinTheLicensedCount()
+        Ui.Run(Sub()
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim cars As Integer = Ui.Rows("vehicles.mdb", "SELECT COUNT(*) FROM Cars").Rows(0)(0)
+                   main_window.maxCar = cars
+                   w.MenuAdd.PerformClick()
+                   Assert.Equal("Your licence allows up to " & cars & " vehicles." & vbCrLf & "Upgrade your licence to add more vehicles.", Ui.Messages.Last())
+                   main_window.maxCar = cars + 1
+                   Dim opened As Form1 = Nothing
+                   Ui.OnDialog(Sub(f)
+                                   opened = f
+                                   f.Close()
+                               End Sub)
+                   w.ButtonAddVehicles.PerformClick()
+                   Assert.Equal(Ui.DataDir, opened.path)
+                   Assert.Equal(Ui.DataDir, opened.imageDirectory)
+                   Assert.Contains("vehicles.mdb", opened.cnn1.ConnectionString)
+               End Sub)
+    End Sub
+
+    ' Update Vehicle opens the selected car; Update/Delete Vehicles browses the stock.
+    <Fact>
+    Public Sub UpdateOpensTheSelectedCar()
+        Ui.Run(Sub()
+                   Dim id As Long = AddCar("S-UPDATE", "'VINUPDATE', 2019, 'Mazda', 'Three', 'Grey', 'Used', 0, 0, NULL")
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   w.TextBoxStock.Text = "S-UPDATE"
+                   w.ButtonSearch.PerformClick()
+                   Dim shown As String = Nothing
+                   Ui.OnDialog(Sub(f)
+                                   shown = CType(f, Update).CarID.Text
+                                   f.DialogResult = DialogResult.Cancel
+                               End Sub)
+                   w.ButtonUpdate.PerformClick()
+                   Assert.Equal(CStr(id), shown)
+                   Dim browse As Boolean = True
+                   Ui.OnDialog(Sub(f)
+                                   browse = CType(f, Update).hasParent
+                                   f.DialogResult = DialogResult.Cancel
+                               End Sub)
+                   w.MenuDelUpdate.PerformClick()
+                   Assert.False(browse)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ViewDetailsShowsTheSelectedCar()
+        Ui.Run(Sub()
+                   Dim id As Long = AddCar("S-DETAIL", "'VINDETAIL', 2017, 'Kia', 'Rio', 'White', 'Used', 0, 0, NULL")
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   w.TextBoxStock.Text = "S-DETAIL"
+                   w.ButtonSearch.PerformClick()
+                   Dim shown As Integer
+                   Ui.OnDialog(Sub(f)
+                                   shown = CType(f, DetailView).carIDPassed
+                                   f.DialogResult = DialogResult.Cancel
+                               End Sub)
+                   w.ButtonShow.PerformClick()
+                   Assert.Equal(CInt(id), shown)
+               End Sub)
+    End Sub
+
+    ' Print Inventory prints the cars of the search, as many pages as they need.
+    <Fact>
+    Public Sub PrintInventoryPrintsEveryFoundCarOnPages()
+        Ui.Run(Sub()
+                   For i As Integer = 1 To 70
+                       AddCar("P-" & i.ToString("000"), "'VINPRINT" & i & "', 2020, 'Printmake', 'Model" & i & "', 'Black', 'New', 0, 0, NULL")
+                   Next
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   w.TextBoxStock.Text = "P-"
+                   w.ButtonSearch.PerformClick()
+                   Ui.OnDialog(Sub(f) f.AcceptButton.PerformClick())
+                   Dim t0 As Date = Now
+                   w.MenuItem4.PerformClick()
+                   Dim text As String = Ui.PrintedSince(t0)
+                   Assert.Contains("Vehicle Inventory", text)
+                   Assert.Contains("P-001", text)
+                   Assert.Contains("P-070", text)
+                   Assert.True(text.Split(ChrW(12)).Length >= 3, text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReportManagerPreviewsTheInventory()
+        Ui.Run(Sub()
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim previewed As Object = Nothing
+                   Ui.OnDialog(Sub(f)
+                                   previewed = CType(f, PrintPreviewDialog).Document
+                                   Ui.Pump(500)
+                                   f.Close()
+                               End Sub)
+                   w.buttonReport.PerformClick()
+                   Assert.Same(w.PrintDocument1, previewed)
+               End Sub)
+    End Sub
+
+    ' Auto Delete removes the marked cars sold over 365 days ago, with their photos, expenses and
+    ' garage entry; a car sold 364 days ago, or not marked, stays.
+    <Fact>
+    Public Sub AutoDeleteRemovesMarkedCarsSoldOver365DaysAgo()
+        Ui.Run(Sub()
+                   Dim old As Long = AddCar("A-OLD", "'VINAUTOOLD', 2010, 'Ford', 'Focus', 'Red', 'Used', 1, 1, '" & Date.Today.AddDays(-366).ToString("yyyy-MM-dd HH:mm:ss") & "'")
+                   Dim recent As Long = AddCar("A-RECENT", "'VINAUTORECENT', 2010, 'Ford', 'Focus', 'Red', 'Used', 1, 1, '" & Date.Today.AddDays(-364).ToString("yyyy-MM-dd HH:mm:ss") & "'")
+                   Dim kept As Long = AddCar("A-KEPT", "'VINAUTOKEPT', 2010, 'Ford', 'Focus', 'Red', 'Used', 0, 1, '" & Date.Today.AddDays(-400).ToString("yyyy-MM-dd HH:mm:ss") & "'")
+                   Ui.Rows("vehicles.mdb", "INSERT INTO Expenses (CarID, Description) VALUES (?, 'Cleanup')", old)
+                   Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, StockNumber) VALUES (?, 'A-OLD')", old)
+                   Dim photo As String = Path.Combine(Ui.DataDir, "VINAUTOOLD_1.jpg")
+                   File.WriteAllText(photo, "jpg")
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   w.MenuAutoDelete.PerformClick()
+                   Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Cars WHERE ID = ?", old).Rows.Count)
+                   Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Expenses WHERE CarID = ?", old).Rows.Count)
+                   Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Garage WHERE CarID = ?", old).Rows.Count)
+                   Assert.False(File.Exists(photo))
+                   Assert.Equal(2, Ui.Rows("vehicles.mdb", "SELECT * FROM Cars WHERE ID IN (?, ?)", recent, kept).Rows.Count)
+               End Sub)
+    End Sub
+
+    ' Help opens the network help, Client Info shows clientinfo.txt, About names the program.
+    <Fact>
+    Public Sub HelpMenuOpensHelpClientInfoAndAbout()
+        Ui.Run(Sub()
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   w.Button2.PerformClick()
+                   Assert.Equal("(closed NetworkHelp)", Ui.Messages.Last())
+                   Dim company As String = Nothing
+                   Ui.OnDialog(Sub(f)
+                                   company = CType(f, ClientInfo).lblcompany.Text
+                                   f.Close()
+                               End Sub)
+                   w.ClientInfo.PerformClick()
+                   Assert.Equal(File.ReadAllLines(Path.Combine(Ui.DataDir, "clientinfo.txt"))(0), company)
+                   w.MenuAbout.PerformClick()
+                   Assert.StartsWith("ElraVex", Ui.Messages.Last())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitEndsTheProgram()
+        Ui.Run(Sub()
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   w.Button1.PerformClick()
+                   Ui.Pump(300)
+                   Assert.False(w.Visible)
+               End Sub)
+    End Sub
+
+    ' Open Service and Parts Manager goes through ButtonParts's edition check: without a
+    ' product code the module does not load.
+    <Fact>
+    Public Sub OpenPartsChecksTheEdition()
+        Ui.Run(Sub()
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   w.MenuOpenParts.PerformClick()
+                   Assert.Equal("Error... Unable to load parts manager module", Ui.Messages.Last())
+               End Sub)
+    End Sub
+
+    ' Upgrade License refuses a code that is not a registration code.
+    <Fact>
+    Public Sub UpgradeRefusesAWrongCode()
+        Ui.Run(Sub()
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Ui.OnDialog(Sub(f)
+                                   Dim u As Upgrade = f
+                                   u.txtkeycode.Text = "ABCDEFGHIJKLM"
+                                   u.Button1.PerformClick()
+                                   f.Close()
+                               End Sub)
+                   w.MenuItem2.PerformClick()
+                   Assert.Equal("Invalid registration code.", Ui.Messages.Last())
+               End Sub)
+    End Sub
+
+    ' Dealer Info reads and writes dealerInfo.txt in the data folder, under the name the bills read.
+    <Fact>
+    Public Sub DealerInfoSavesToTheDataFolder()
+        Dim file As String = Path.Combine(Ui.DataDir, "dealerInfo.txt")
+        Dim before As String = IO.File.ReadAllText(file)
+        Try
+            Ui.Run(Sub()
+                       Dim w As main_window = LoggedIn("admin", "admin")
+                       Dim loaded As String = Nothing
+                       Ui.OnDialog(Sub(f)
+                                       Dim d As Form11 = f
+                                       loaded = d.dealerName.Text
+                                       d.dealerName.Text = "Test Motors"
+                                       d.ButtonSave.PerformClick()
+                                   End Sub)
+                       w.MenuItem3.PerformClick()
+                       Assert.Equal(before.Split(vbLf)(0).TrimEnd(vbCr), loaded)
+                       Assert.Equal("Test Motors", IO.File.ReadAllLines(file)(0))
+                   End Sub)
+        Finally
+            IO.File.WriteAllText(file, before)
+        End Try
+    End Sub
+
+    ' Options reads options.txt; its save writes the file and the province's PST.
+    <Fact>
+    Public Sub OptionsSaveTheFileAndTheProvincialTax()
+        Dim file As String = Path.Combine(Ui.DataDir, "options.txt")
+        Dim before As String = IO.File.ReadAllText(file)
+        Try
+            Ui.Run(Sub()
+                       Dim w As main_window = LoggedIn("admin", "admin")
+                       Dim fee As String = Nothing
+                       Ui.OnDialog(Sub(f)
+                                       Dim o As Options = f
+                                       fee = o.AdminFee.Text
+                                       o.ComboProvince.SelectedItem = "Yukon"
+                                       o.PST.Text = "7.5"
+                                       o.ButtonSave.PerformClick()
+                                   End Sub)
+                       w.MenuOpt.PerformClick()
+                       Assert.Equal(IO.File.ReadAllLines(file)(3), fee)
+                       Assert.Contains("Province=Yukon", IO.File.ReadAllLines(file))
+                       Assert.Equal(7.5, CDbl(Ui.Rows("vehicles.mdb", "SELECT PSTax FROM ProvincialTaxes WHERE Province = 'Yukon'").Rows(0)(0)))
+                   End Sub)
+        Finally
+            IO.File.WriteAllText(file, before)
+            Ui.Rows("vehicles.mdb", "UPDATE ProvincialTaxes SET PSTax = 0 WHERE Province = 'Yukon'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ThankYouLetterSavesTyletter()
+        Dim file As String = Path.Combine(Ui.DataDir, "tyletter.txt")
+        Dim before As String = IO.File.ReadAllText(file)
+        Try
+            Ui.Run(Sub()
+                       Dim w As main_window = LoggedIn("admin", "admin")
+                       Ui.OnDialog(Sub(f)
+                                       Dim t As TYOptions = f
+                                       t.Body.Text = "Dear "
+                                       t.Body.SelectionStart = 5
+                                       t.ButtonFName.PerformClick()
+                                       t.ButtonSave.PerformClick()
+                                   End Sub)
+                       w.MenuThankYou.PerformClick()
+                       Assert.Equal("Dear <firstname>", IO.File.ReadAllText(file).TrimEnd())
+                   End Sub)
+        Finally
+            IO.File.WriteAllText(file, before)
+        End Try
+    End Sub
+
+    ' Add New User, Change Password (of the logged-in user) and Delete User work on Users.
+    <Fact>
+    Public Sub UsersAreAddedChangedAndDeleted()
+        Ui.Run(Sub()
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Ui.OnDialog(Sub(f)
+                                   Dim a As AddUser = f
+                                   a.TextName.Text = "new-user"
+                                   a.TextPassword.Text = "first"
+                                   a.ComboAccess.SelectedIndex = 1
+                                   a.ButtonAdd.PerformClick()
+                               End Sub)
+                   w.MenuAdduser.PerformClick()
+                   Assert.Equal(1, Ui.Rows("vehicles.mdb", "SELECT Access FROM Users WHERE Name = 'new-user' AND Pasword = 'first'").Rows(0)(0))
+
+                   w = LoggedIn("new-user", "first")
+                   Ui.OnDialog(Sub(f)
+                                   Dim c As ChangePassword = f
+                                   c.TextOldPassword.Text = "first"
+                                   c.TextNewPassword.Text = "second"
+                                   c.TextConfirm.Text = "second"
+                                   c.ButtonChange.PerformClick()
+                                   f.Close()
+                               End Sub)
+                   w.Menuchangepassword.PerformClick()
+                   Assert.Equal("second", Ui.Rows("vehicles.mdb", "SELECT Pasword FROM Users WHERE Name = 'new-user'").Rows(0)(0))
+
+                   Ui.OnDialog(Sub(f)
+                                   Dim d As DeleteUser = f
+                                   d.ListView1.Items.Cast(Of ListViewItem)().First(Function(x) x.Text = "new-user").Selected = True
+                                   d.ButtonDelete.PerformClick()
+                                   f.Close()
+                               End Sub)
+                   w.Menudeleteuser.PerformClick()
+                   Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Users WHERE Name = 'new-user'").Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddCreditorsAddsACreditor()
+        Ui.Run(Sub()
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Ui.OnDialog(Sub(f)
+                                   Dim c As AddCreditor = f
+                                   c.Boxes(0).Text = "Test Credit Union"
+                                   c.Boxes(3).Text = "Calgary"
+                                   c.Boxes(6).Text = "555-0150"
+                                   c.ButtonAdd.PerformClick()
+                               End Sub)
+                   w.Menuaddcreditor.PerformClick()
+                   Dim row As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Creditors WHERE Name = 'Test Credit Union'").Rows(0)
+                   Assert.Equal({"Calgary", "555-0150"}, {row("City"), row("Telephone")})
+               End Sub)
+    End Sub
+
+    ' FTP and MySQL Settings are saved; Upload Data sends the photos to the FTP host's image folder
+    ' and starts the data program with acc2sqlp.a2s (its stand-in writes <dest>.sql).
+    <Fact>
+    Public Sub UploadDataSendsThePhotosAndStartsTheDataProgram()
+        Ui.Run(Sub()
+                   Dim photo As String = "VINUPLOAD" & Now.Ticks & "_1.jpg"
+                   File.WriteAllBytes(Path.Combine(Ui.DataDir, photo), {1, 2, 3, 255})
+                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Ui.OnDialog(Sub(f)
+                                   Dim s As Ftp = f
+                                   s.TextBoxHost.Text = "127.0.0.1:2121"
+                                   s.TextBoxUser.Text = "elravex"
+                                   s.TextBoxPass.Text = "elravex"
+                                   s.TextBoxDir.Text = "images"
+                                   s.MySQLDest.Text = "upload_test"
+                                   s.ButtonSave.PerformClick()
+                               End Sub)
+                   w.MenuFTP.PerformClick()
+                   w.MenuUpload.PerformClick()
+                   Dim client As New System.Net.WebClient With {.Credentials = New System.Net.NetworkCredential("elravex", "elravex")}
+                   Assert.Equal(New Byte() {1, 2, 3, 255}, client.DownloadData("ftp://127.0.0.1:2121/images/" & photo))
+                   Dim dump As String = Path.Combine(Ui.DataDir, "upload_test.sql")
+                   For i As Integer = 1 To 50
+                       If File.Exists(dump) AndAlso New FileInfo(dump).Length > 0 Then Exit For
+                       Threading.Thread.Sleep(100)
+                   Next
+                   Assert.Contains("CREATE TABLE Cars", File.ReadAllText(dump))
                End Sub)
     End Sub
 End Class

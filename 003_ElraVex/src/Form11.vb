@@ -2,12 +2,13 @@ Imports System.IO
 Public Class Form11
 
     Dim tempStr As String
+    Friend path As String
 
     Private Sub Form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             ' One field per line, in the same order ButtonSave_Click writes them.
-            Dim inStream As New StreamReader(Application.StartupPath & "\dealerInfo.txt")
+            Dim inStream As New StreamReader(path & "\dealerInfo.txt")
             dealerName.Text = inStream.ReadLine()
             Address.Text = inStream.ReadLine()
             CityTown.Text = inStream.ReadLine()
@@ -36,7 +37,7 @@ Public Class Form11
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
         Try
             ' Append is 0 (False), so each save overwrites the file.
-            Dim outStream As New StreamWriter(Application.StartupPath & "\dealerinfo.txt", 0)
+            Dim outStream As New StreamWriter(path & "\dealerInfo.txt", 0)
             outStream.AutoFlush = True
             outStream.WriteLine(dealerName.Text)
             outStream.WriteLine(Address.Text)

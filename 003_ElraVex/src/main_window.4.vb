@@ -12,6 +12,7 @@ Partial Public Class main_window
     Dim cnn2 As oleDbConnection
     Dim path As String 'Inventory Directory 
     Dim imageDirectory As String
+    Dim printRow As Integer 'next row of the inventory print
     Friend WithEvents MenuUpload As System.Windows.Forms.MenuItem
     Friend WithEvents MenuPref As System.Windows.Forms.MenuItem
     Friend WithEvents DataGrid As System.Windows.Forms.DataGrid
@@ -39,10 +40,19 @@ Partial Public Class main_window
         Catch
             MsgBox("Error: Cannot read path", MsgBoxStyle.Exclamation + vbOKOnly, "Error")
         End Try
+        ' Without the database the user first picks its folder; AppPath rewrites path.txt.
+        If Not File.Exists(path & "\vehicles.mdb") Then
+            Dim pathform As New AppPath
+            pathform.ShowDialog()
+            pathform.Dispose()
+            path = File.ReadAllLines(Application.StartupPath & "\path.txt")(0)
+        End If
         cnn1 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path & "\vehicles.mdb")
         cnn2 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\appointment.mdb")
         ' The vehicle photos (<VIN>_<n>.jpg) are kept in the data folder.
         imageDirectory = path
+        MenuItem4.Enabled = True
+        MenuItem5.Enabled = True
         Timer1.Enabled = True
         Timer2.Enabled = True
     End Sub
@@ -54,7 +64,7 @@ Partial Public Class main_window
         If RadioButtonNew.Checked Then newUsed = "New"
         If RadioButtonUsed.Checked Then newUsed = "Used"
         ' Column 0 is Cars.ID: every handler of the selected car reads it.
-        adp.SelectCommand = New OleDbCommand("SELECT ID, StockNumber, VinNumber, aYear, Make, Model, TrimLevel, Colour, NewUsed, Mileage, Price, InvDate FROM Cars WHERE StockNumber LIKE ? AND VinNumber LIKE ? AND Colour LIKE ? AND aYear LIKE ? AND Make LIKE ? AND Model LIKE ? AND NewUsed LIKE ? AND Sold LIKE ? ORDER BY StockNumber", cnn1)
+        adp.SelectCommand = New OleDbCommand("SELECT ID, StockNumber, VinNumber, aYear, Make, Model, TrimLevel, Colour, NewUsed, Mileage, Price, InvDate, Delivered FROM Cars WHERE StockNumber LIKE ? AND VinNumber LIKE ? AND Colour LIKE ? AND aYear LIKE ? AND Make LIKE ? AND Model LIKE ? AND NewUsed LIKE ? AND Sold LIKE ? ORDER BY StockNumber", cnn1)
         adp.SelectCommand.Parameters.Add("@StockNumber", OleDbType.VarWChar).Value = TextBoxStock.Text & "%"
         adp.SelectCommand.Parameters.Add("@VinNumber", OleDbType.VarWChar).Value = TextBoxVin.Text & "%"
         adp.SelectCommand.Parameters.Add("@Colour", OleDbType.VarWChar).Value = TextBoxColour.Text & "%"
@@ -70,6 +80,120 @@ Partial Public Class main_window
         Catch ex As Exception
             MsgBox("Error searching the inventory " & ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
+    End Sub
+
+    Private Sub ButtonAddVehicles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddVehicles.Click, MenuAdd.Click, MenuItemAdd.Click
+        ' The licence code allows maxCar vehicles (10000 for unlimited).
+        Dim cars As Integer
+        Dim command As New OleDbCommand("SELECT COUNT(*) FROM Cars", cnn1)
+        Try
+            cnn1.Open()
+            cars = command.ExecuteScalar()
+        Finally
+            cnn1.Close()
+        End Try
+        If cars >= maxCar Then
+            MsgBox("Your licence allows up to " & maxCar & " vehicles." + vbCrLf + "Upgrade your licence to add more vehicles.", MsgBoxStyle.Exclamation, "Add Vehicles")
+            Exit Sub
+        End If
+        Dim myform As New Form1
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.imageDirectory = imageDirectory
+        myform.ShowDialog()
+        myform.Dispose()
+        ButtonSearch.PerformClick()
+    End Sub
+
+    Private Sub ButtonUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click, MenuItemUpdate.Click, MenuDelUpdate.Click
+        Dim myform As New Update
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.imageDirectory = imageDirectory
+        ' Update/Delete Vehicles browses the stock; the others open the selected car.
+        If sender IsNot MenuDelUpdate Then
+            myform.hasParent = True
+            myform.carIDpassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+            myform.DelFlag = DataGrid.Item(DataGrid.CurrentCell.RowNumber, 12)
+        End If
+        myform.ShowDialog()
+        myform.Dispose()
+        ButtonSearch.PerformClick()
+    End Sub
+
+    Private Sub ButtonShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShow.Click, MenuItemDetails.Click
+        Dim myform As New DetailView
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.imagedirectory = imageDirectory
+        myform.carIDPassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click, MenuItemPrint.Click
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
+    End Sub
+
+    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click, buttonReport.Click, MenuReportManager.Click, MenuItemReport.Click
+        PrintPreviewDialog1.Document = PrintDocument1
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    ' The vehicles of the last search, as many to a page as fit.
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim titleFont As New Font("Arial", 14, FontStyle.Bold)
+        Dim boldFont As New Font("Arial", 9, FontStyle.Bold)
+        Dim textFont As New Font("Arial", 9)
+        Dim cars As DataTable = DataGrid.DataSource
+        Dim tabs As New StringFormat
+        tabs.SetTabStops(0, New Single() {70, 150, 45, 90, 100, 80, 60})
+        Dim x As Single = e.MarginBounds.Left
+        Dim y As Single = e.MarginBounds.Top
+        e.Graphics.DrawString("Vehicle Inventory", titleFont, Brushes.Black, x, y)
+        e.Graphics.DrawString(Date.Today.ToLongDateString, textFont, Brushes.Black, e.MarginBounds.Right - 150, y)
+        y = y + 2 * titleFont.Height
+        e.Graphics.DrawString("Stock #" & vbTab & "VIN" & vbTab & "Year" & vbTab & "Make" & vbTab & "Model" & vbTab & "Colour" & vbTab & "New/Used" & vbTab & "Price", boldFont, Brushes.Black, x, y, tabs)
+        y = y + 1.5 * boldFont.Height
+        Do While printRow < cars.Rows.Count AndAlso y + textFont.Height < e.MarginBounds.Bottom
+            Dim car As DataRow = cars.Rows(printRow)
+            e.Graphics.DrawString(car("StockNumber") & vbTab & car("VinNumber") & vbTab & car("aYear") & vbTab & car("Make") & vbTab & car("Model") & vbTab & car("Colour") & vbTab & car("NewUsed") & vbTab & FormatCurrency(car("Price")), textFont, Brushes.Black, x, y, tabs)
+            y = y + textFont.Height
+            printRow = printRow + 1
+        Loop
+        e.HasMorePages = printRow < cars.Rows.Count
+        If Not e.HasMorePages Then printRow = 0
+    End Sub
+
+    Private Sub MenuAutoDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAutoDelete.Click
+        ' Cars marked Auto Delete go once they were sold over 365 days ago, with what Update's
+        ' Delete removes for one car: the photos, the expenses and the garage register entry.
+        Dim adp As New OleDbDataAdapter
+        Dim ds As New DataSet
+        adp.SelectCommand = New OleDbCommand("SELECT ID, VinNumber FROM Cars WHERE AutoDelete = ? AND Sold = ? AND SoldDate < ?", cnn1)
+        adp.SelectCommand.Parameters.Add("@AutoDelete", OleDbType.Boolean).Value = True
+        adp.SelectCommand.Parameters.Add("@Sold", OleDbType.Boolean).Value = True
+        adp.SelectCommand.Parameters.Add("@SoldDate", OleDbType.Date).Value = Date.Today.AddDays(-365)
+        adp.Fill(ds, "Cars")
+        If MessageBox.Show("Delete " & ds.Tables("Cars").Rows.Count & " vehicle(s) sold over 365 days ago?", "Auto Delete", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
+        Try
+            cnn1.Open()
+            For Each car As DataRow In ds.Tables("Cars").Rows
+                For I As Integer = 1 To 10
+                    If File.Exists(imageDirectory & "\" & car("VinNumber") & "_" & I & ".jpg") Then File.Delete(imageDirectory & "\" & car("VinNumber") & "_" & I & ".jpg")
+                Next
+                For Each sql As String In New String() {"DELETE FROM Cars WHERE ID = ?", "DELETE FROM Expenses WHERE CarID = ?", "DELETE FROM Garage WHERE CarID = ?"}
+                    Dim command As New OleDbCommand(sql, cnn1)
+                    command.Parameters.Add("@ID", OleDbType.Integer).Value = car("ID")
+                    command.ExecuteNonQuery()
+                Next
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            cnn1.Close()
+        End Try
+        ButtonSearch.PerformClick()
     End Sub
 
     Private Sub ButtonParts_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles ButtonParts.Click
@@ -107,6 +231,24 @@ Partial Public Class main_window
             MsgBox("Error... Unable to load parts manager module", 64, "Error")
         End If
         
+    End Sub
+
+    Private Sub MenuOpenParts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenParts.Click
+        ButtonParts.PerformClick()
+    End Sub
+
+    Private Sub ButtonCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCustomer.Click, MenuOpenCustomer.Click
+        Try
+            Dim procCustomer() As Process = Process.GetProcessesByName("DigitalCustomerPlus")
+            If procCustomer.Length = 0 Then
+                Process.Start(Application.StartupPath + "/DigitalCustomerPlus.exe")
+            Else
+                OpenIcon(procCustomer(0).MainWindowHandle.ToInt32())
+                SetForegroundWindow(procCustomer(0).MainWindowHandle.ToInt32())
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -373,6 +515,117 @@ Partial Public Class main_window
         Dim myform As New UpgradeToPremium
         myform.ShowDialog()
         myform.Dispose()
+    End Sub
+
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+        Dim myform As New Upgrade
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuDatabase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDatabase.Click
+        Dim myform As New AppPath
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFTP.Click
+        Dim myform As New Ftp
+        myform.path = path
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        Dim myform As New Form11
+        myform.path = path
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuOpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpt.Click
+        Dim myform As New Options
+        myform.path = path
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuThankYou_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuThankYou.Click
+        Dim myform As New TYOptions
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUpload.Click
+        ' FTP.txt: host, user, password, image folder, data program.
+        Dim settings() As String
+        Try
+            settings = File.ReadAllLines(path & "\FTP.txt")
+        Catch
+            MsgBox("Error cannot read FTP settings", MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
+        End Try
+        Cursor = Cursors.WaitCursor
+        Try
+            Dim client As New System.Net.WebClient
+            client.Credentials = New System.Net.NetworkCredential(settings(1), settings(2))
+            For Each photo As String In Directory.GetFiles(imageDirectory, "*.jpg")
+                client.UploadFile("ftp://" & settings(0) & "/" & settings(3) & "/" & IO.Path.GetFileName(photo), photo)
+            Next
+            ' The data program sends the database to MySQL with the settings of acc2sqlp.a2s.
+            Process.Start(IO.Path.Combine(Application.StartupPath, settings(4)), """" & path & "/acc2sqlp.a2s""")
+            MsgBox("Photos uploaded; the data program is sending the database.", MsgBoxStyle.Information, "Upload Data")
+        Catch ex As Exception
+            MsgBox("Error uploading data " & ex.Message, MsgBoxStyle.Exclamation, "Error")
+        End Try
+        Cursor = Cursors.Default
+    End Sub
+
+    Private Sub MenuAdduser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAdduser.Click
+        Dim myform As New AddUser
+        myform.cnn1 = cnn1
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub Menudeleteuser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menudeleteuser.Click
+        Dim myform As New DeleteUser
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub Menuchangepassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menuchangepassword.Click
+        Dim myform As New ChangePassword
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub Menuaddcreditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menuaddcreditor.Click
+        Dim myform As New AddCreditor
+        myform.cnn1 = cnn1
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, MenuItem1.Click
+        Dim myform As New NetworkHelp
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub ClientInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientInfo.Click
+        Dim myform As New ClientInfo
+        myform.path = path
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
+    Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
+        MsgBox("ElraVex" + vbCrLf + "Version " + Application.ProductVersion, MsgBoxStyle.Information, "About ElraVex")
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, MenuExit.Click
+        Application.Exit()
     End Sub
 
 End Class
