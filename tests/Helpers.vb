@@ -123,12 +123,12 @@ Public Module Ui
         Return text
     End Function
 
-    ''' <summary>A main window started behind the licence check and logged in as the administrator.</summary>
-    Public Function MainWindow() As ElraVex.main_window
+    ''' <summary>A main window started behind the licence check and logged in (as the administrator unless a user is given).</summary>
+    Public Function MainWindow(Optional ByVal name As String = "admin", Optional ByVal password As String = "admin") As ElraVex.main_window
         OnDialog(Sub(f)
                      Dim l As ElraVex.Login = f
-                     l.TextName.Text = "admin"
-                     l.TextPassword.Text = "admin"
+                     l.TextName.Text = name
+                     l.TextPassword.Text = password
                      l.ButtonOK.PerformClick()
                  End Sub)
         Dim w As New ElraVex.main_window

@@ -3,20 +3,6 @@ Imports ElraVex
 
 Public Class MainWindowTests
 
-    ' The main window, shown and logged in through its Login dialog.
-    Private Shared Function LoggedIn(ByVal name As String, ByVal password As String) As main_window
-        Ui.OnDialog(Sub(f)
-                        Dim l As Login = f
-                        l.TextName.Text = name
-                        l.TextPassword.Text = password
-                        l.ButtonOK.PerformClick()
-                    End Sub)
-        Dim w As New main_window
-        w.Show()
-        Ui.Pump(1500)
-        Return w
-    End Function
-
     Private Shared Function AddCar(ByVal stock As String, ByVal values As String) As Long
         Return Ui.Rows("vehicles.mdb", "INSERT INTO Cars (InvDate, StockNumber, VinNumber, aYear, Make, Model, Colour, NewUsed, AutoDelete, Sold, SoldDate) VALUES ('2024-06-01 00:00:00', ?, " & values & "); SELECT last_insert_rowid()", stock).Rows(0)(0)
     End Function
@@ -31,7 +17,7 @@ Public Class MainWindowTests
     Public Sub LogInAndSearchTheInventory()
         Ui.Run(Sub()
                    Dim id As Long = AddCar("S-LOGIN", "'1HGCM82633A004352', 2020, 'Honda', 'Accord', 'Red', 'Used', 0, 0, NULL")
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    Assert.Equal("admin", Module1.usrname)
                    Assert.Equal(0, Module1.accesstype)
                    w.TextBoxStock.Text = "S-LOGIN"
@@ -52,7 +38,7 @@ Public Class MainWindowTests
                                        p.TextBoxPath.Text = Ui.DataDir
                                        p.ButtonOK.PerformClick()
                                    End Sub)
-                       Dim w As main_window = LoggedIn("admin", "admin")
+                       Dim w As main_window = Ui.MainWindow()
                        Assert.Equal(Ui.DataDir, File.ReadAllLines(pathFile)(0))
                        Assert.Equal("admin", Module1.usrname)
                        Assert.NotNull(w.DataGrid.DataSource)
@@ -93,14 +79,14 @@ Public Class MainWindowTests
                    Ui.Rows("vehicles.mdb", "INSERT INTO Users (Name, Pasword, Access) VALUES ('role-user', 'pw1', 1), ('role-view', 'pw2', 2)")
                    main_window.upgrade = True
                    main_window.maxCar = 50
-                   Assert.True(LoggedIn("admin", "admin").MenuItem2.Enabled)
+                   Assert.True(Ui.MainWindow().MenuItem2.Enabled)
                    main_window.maxCar = 10000
-                   Assert.False(LoggedIn("admin", "admin").MenuItem2.Enabled)
+                   Assert.False(Ui.MainWindow().MenuItem2.Enabled)
 
-                   Dim w As main_window = LoggedIn("role-user", "pw1")
+                   Dim w As main_window = Ui.MainWindow("role-user", "pw1")
                    Assert.Equal({False, False, False, True, True}, {w.MenuAdduser.Enabled, w.Menudeleteuser.Enabled, w.MenuAutoDelete.Enabled, w.MenuAdd.Enabled, w.ButtonUpdate.Enabled})
 
-                   w = LoggedIn("role-view", "pw2")
+                   w = Ui.MainWindow("role-view", "pw2")
                    Assert.Equal({False, False, False, False, False, True, True}, {w.MenuAdd.Enabled, w.ButtonAddVehicles.Enabled, w.ButtonUpdate.Enabled, w.MenuItem4.Enabled, w.ButtonSale.Enabled, w.ButtonSearch.Enabled, w.ButtonShow.Enabled})
                End Sub)
     End Sub
@@ -112,7 +98,7 @@ Public Class MainWindowTests
                    AddCar("F-NEW", "'VINFNEW', 2024, 'Filtermake', 'One', 'Blue', 'New', 0, 0, NULL")
                    AddCar("F-USED", "'VINFUSED', 2018, 'Filtermake', 'Two', 'Blue', 'Used', 0, 0, NULL")
                    AddCar("F-SOLD", "'VINFSOLD', 2015, 'Filtermake', 'Three', 'Blue', 'Used', 0, 1, '2024-01-02 00:00:00'")
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    w.TextBoxMake.Text = "Filterm"
                    w.RadioButtonAll.Checked = True
                    w.ButtonSearch.PerformClick()
@@ -135,7 +121,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AddVehiclesOpensForm1WithinTheLicensedCount()
         Ui.Run(Sub()
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    Dim cars As Integer = Ui.Rows("vehicles.mdb", "SELECT COUNT(*) FROM Cars").Rows(0)(0)
                    main_window.maxCar = cars
                    w.MenuAdd.PerformClick()
@@ -158,7 +144,7 @@ Public Class MainWindowTests
     Public Sub UpdateOpensTheSelectedCar()
         Ui.Run(Sub()
                    Dim id As Long = AddCar("S-UPDATE", "'VINUPDATE', 2019, 'Mazda', 'Three', 'Grey', 'Used', 0, 0, NULL")
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    w.TextBoxStock.Text = "S-UPDATE"
                    w.ButtonSearch.PerformClick()
                    Dim shown As String = Nothing
@@ -182,7 +168,7 @@ Public Class MainWindowTests
     Public Sub ViewDetailsShowsTheSelectedCar()
         Ui.Run(Sub()
                    Dim id As Long = AddCar("S-DETAIL", "'VINDETAIL', 2017, 'Kia', 'Rio', 'White', 'Used', 0, 0, NULL")
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    w.TextBoxStock.Text = "S-DETAIL"
                    w.ButtonSearch.PerformClick()
                    Dim shown As Integer
@@ -195,16 +181,21 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ' Print Inventory prints the cars of the search, as many pages as they need.
+    ' Print Inventory prints the cars of the search, as many pages as they need (also after a preview).
     <Fact>
     Public Sub PrintInventoryPrintsEveryFoundCarOnPages()
         Ui.Run(Sub()
                    For i As Integer = 1 To 70
                        AddCar("P-" & i.ToString("000"), "'VINPRINT" & i & "', 2020, 'Printmake', 'Model" & i & "', 'Black', 'New', 0, 0, NULL")
                    Next
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    w.TextBoxStock.Text = "P-"
                    w.ButtonSearch.PerformClick()
+                   Ui.OnDialog(Sub(f)
+                                   Ui.Pump(500)
+                                   f.DialogResult = DialogResult.Cancel
+                               End Sub)
+                   w.MenuItem5.PerformClick()
                    Ui.OnDialog(Sub(f) f.AcceptButton.PerformClick())
                    Dim t0 As Date = Now
                    w.MenuItem4.PerformClick()
@@ -219,7 +210,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ReportManagerPreviewsTheInventory()
         Ui.Run(Sub()
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    Dim previewed As Object = Nothing
                    Ui.OnDialog(Sub(f)
                                    previewed = CType(f, PrintPreviewDialog).Document
@@ -243,7 +234,7 @@ Public Class MainWindowTests
                    Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, StockNumber) VALUES (?, 'A-OLD')", old)
                    Dim photo As String = Path.Combine(Ui.DataDir, "VINAUTOOLD_1.jpg")
                    File.WriteAllText(photo, "jpg")
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    w.MenuAutoDelete.PerformClick()
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Cars WHERE ID = ?", old).Rows.Count)
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Expenses WHERE CarID = ?", old).Rows.Count)
@@ -257,7 +248,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub HelpMenuOpensHelpClientInfoAndAbout()
         Ui.Run(Sub()
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    w.Button2.PerformClick()
                    Assert.Equal("(closed NetworkHelp)", Ui.Messages.Last())
                    Dim company As String = Nothing
@@ -275,7 +266,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ExitEndsTheProgram()
         Ui.Run(Sub()
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    w.Button1.PerformClick()
                    Ui.Pump(300)
                    Assert.False(w.Visible)
@@ -287,9 +278,26 @@ Public Class MainWindowTests
     <Fact>
     Public Sub OpenPartsChecksTheEdition()
         Ui.Run(Sub()
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    w.MenuOpenParts.PerformClick()
                    Assert.Equal("Error... Unable to load parts manager module", Ui.Messages.Last())
+               End Sub)
+    End Sub
+
+    ' Customer Manager starts DigitalCustomerPlus.exe from the program folder (ended here by its id).
+    <Fact>
+    Public Sub CustomerManagerStartsTheCustomerProgram()
+        Ui.Run(Sub()
+                   Dim w As main_window = Ui.MainWindow()
+                   w.ButtonCustomer.PerformClick()
+                   Ui.Pump(1000)
+                   Dim pgrep As Process = Process.Start(New ProcessStartInfo("pgrep", "-f " & Path.Combine(Ui.DataDir, "DigitalCustomerPlus.exe")) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                   Dim started() As String = pgrep.StandardOutput.ReadToEnd().Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+                   For Each id As String In started
+                       Process.GetProcessById(CInt(id)).Kill()
+                   Next
+                   Assert.Empty(Ui.Messages)
+                   Assert.Single(started)
                End Sub)
     End Sub
 
@@ -297,7 +305,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub UpgradeRefusesAWrongCode()
         Ui.Run(Sub()
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    Ui.OnDialog(Sub(f)
                                    Dim u As Upgrade = f
                                    u.txtkeycode.Text = "ABCDEFGHIJKLM"
@@ -316,7 +324,7 @@ Public Class MainWindowTests
         Dim before As String = IO.File.ReadAllText(file)
         Try
             Ui.Run(Sub()
-                       Dim w As main_window = LoggedIn("admin", "admin")
+                       Dim w As main_window = Ui.MainWindow()
                        Dim loaded As String = Nothing
                        Ui.OnDialog(Sub(f)
                                        Dim d As Form11 = f
@@ -340,7 +348,7 @@ Public Class MainWindowTests
         Dim before As String = IO.File.ReadAllText(file)
         Try
             Ui.Run(Sub()
-                       Dim w As main_window = LoggedIn("admin", "admin")
+                       Dim w As main_window = Ui.MainWindow()
                        Dim fee As String = Nothing
                        Ui.OnDialog(Sub(f)
                                        Dim o As Options = f
@@ -366,7 +374,7 @@ Public Class MainWindowTests
         Dim before As String = IO.File.ReadAllText(file)
         Try
             Ui.Run(Sub()
-                       Dim w As main_window = LoggedIn("admin", "admin")
+                       Dim w As main_window = Ui.MainWindow()
                        Ui.OnDialog(Sub(f)
                                        Dim t As TYOptions = f
                                        t.Body.Text = "Dear "
@@ -386,7 +394,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub UsersAreAddedChangedAndDeleted()
         Ui.Run(Sub()
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    Ui.OnDialog(Sub(f)
                                    Dim a As AddUser = f
                                    a.TextName.Text = "new-user"
@@ -397,7 +405,7 @@ Public Class MainWindowTests
                    w.MenuAdduser.PerformClick()
                    Assert.Equal(1, Ui.Rows("vehicles.mdb", "SELECT Access FROM Users WHERE Name = 'new-user' AND Pasword = 'first'").Rows(0)(0))
 
-                   w = LoggedIn("new-user", "first")
+                   w = Ui.MainWindow("new-user", "first")
                    Ui.OnDialog(Sub(f)
                                    Dim c As ChangePassword = f
                                    c.TextOldPassword.Text = "first"
@@ -423,7 +431,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AddCreditorsAddsACreditor()
         Ui.Run(Sub()
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    Ui.OnDialog(Sub(f)
                                    Dim c As AddCreditor = f
                                    c.Boxes(0).Text = "Test Credit Union"
@@ -444,7 +452,7 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Dim photo As String = "VINUPLOAD" & Now.Ticks & "_1.jpg"
                    File.WriteAllBytes(Path.Combine(Ui.DataDir, photo), {1, 2, 3, 255})
-                   Dim w As main_window = LoggedIn("admin", "admin")
+                   Dim w As main_window = Ui.MainWindow()
                    Ui.OnDialog(Sub(f)
                                    Dim s As Ftp = f
                                    s.TextBoxHost.Text = "127.0.0.1:2121"

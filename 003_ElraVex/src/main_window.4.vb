@@ -137,7 +137,11 @@ Partial Public Class main_window
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click, buttonReport.Click, MenuReportManager.Click, MenuItemReport.Click
         PrintPreviewDialog1.Document = PrintDocument1
+        ' Mono's preview leaves its own controller on the document, so a later Print would only
+        ' preview again: the document gets its controller back.
+        Dim controller As System.Drawing.Printing.PrintController = PrintDocument1.PrintController
         PrintPreviewDialog1.ShowDialog()
+        PrintDocument1.PrintController = controller
     End Sub
 
     ' The vehicles of the last search, as many to a page as fit.
@@ -621,7 +625,7 @@ Partial Public Class main_window
     End Sub
 
     Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
-        MsgBox("ElraVex" + vbCrLf + "Version " + Application.ProductVersion, MsgBoxStyle.Information, "About ElraVex")
+        MsgBox("ElraVex" + vbCrLf + "Version " + My.Application.Info.Version.ToString, MsgBoxStyle.Information, "About ElraVex")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, MenuExit.Click
