@@ -317,77 +317,72 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    ' Runs body with the main window and the full name of a settings file of the data folder, then
+    ' puts that file back as it was.
+    Private Shared Sub RunKeeping(ByVal file As String, ByVal body As Action(Of main_window, String))
+        Dim full As String = Path.Combine(Ui.DataDir, file)
+        Dim before As String = IO.File.ReadAllText(full)
+        Try
+            Ui.Run(Sub() body(Ui.MainWindow(), full))
+        Finally
+            IO.File.WriteAllText(full, before)
+        End Try
+    End Sub
+
     ' Dealer Info reads and writes dealerInfo.txt in the data folder, under the name the bills read.
     <Fact>
     Public Sub DealerInfoSavesToTheDataFolder()
-        Dim file As String = Path.Combine(Ui.DataDir, "dealerInfo.txt")
-        Dim before As String = IO.File.ReadAllText(file)
-        Try
-            Ui.Run(Sub()
-                       Dim w As main_window = Ui.MainWindow()
-                       Dim loaded As String = Nothing
-                       Ui.OnDialog(Sub(f)
-                                       Dim d As Form11 = f
-                                       loaded = d.dealerName.Text
-                                       d.dealerName.Text = "Test Motors"
-                                       d.ButtonSave.PerformClick()
-                                   End Sub)
-                       w.MenuItem3.PerformClick()
-                       Assert.Equal(before.Split(vbLf)(0).TrimEnd(vbCr), loaded)
-                       Assert.Equal("Test Motors", IO.File.ReadAllLines(file)(0))
-                   End Sub)
-        Finally
-            IO.File.WriteAllText(file, before)
-        End Try
+        RunKeeping("dealerInfo.txt", Sub(w, file)
+                                         Dim name As String = IO.File.ReadAllLines(file)(0)
+                                         Dim loaded As String = Nothing
+                                         Ui.OnDialog(Sub(f)
+                                                         Dim d As Form11 = f
+                                                         loaded = d.dealerName.Text
+                                                         d.dealerName.Text = "Test Motors"
+                                                         d.ButtonSave.PerformClick()
+                                                     End Sub)
+                                         w.MenuItem3.PerformClick()
+                                         Assert.Equal(name, loaded)
+                                         Assert.Equal("Test Motors", IO.File.ReadAllLines(file)(0))
+                                     End Sub)
     End Sub
 
     ' Options reads options.txt; its save writes the file and the province's PST.
     <Fact>
     Public Sub OptionsSaveTheFileAndTheProvincialTax()
-        Dim file As String = Path.Combine(Ui.DataDir, "options.txt")
-        Dim before As String = IO.File.ReadAllText(file)
         Try
-            Ui.Run(Sub()
-                       Dim w As main_window = Ui.MainWindow()
-                       Dim fee As String = Nothing
-                       Ui.OnDialog(Sub(f)
-                                       Dim o As Options = f
-                                       fee = o.AdminFee.Text
-                                       o.ComboProvince.SelectedItem = "Yukon"
-                                       o.PST.Text = "7.5"
-                                       o.ButtonSave.PerformClick()
-                                   End Sub)
-                       w.MenuOpt.PerformClick()
-                       Assert.Equal(IO.File.ReadAllLines(file)(3), fee)
-                       Assert.Contains("Province=Yukon", IO.File.ReadAllLines(file))
-                       Assert.Equal(7.5, CDbl(Ui.Rows("vehicles.mdb", "SELECT PSTax FROM ProvincialTaxes WHERE Province = 'Yukon'").Rows(0)(0)))
-                   End Sub)
+            RunKeeping("options.txt", Sub(w, file)
+                                          Dim fee As String = Nothing
+                                          Ui.OnDialog(Sub(f)
+                                                          Dim o As Options = f
+                                                          fee = o.AdminFee.Text
+                                                          o.ComboProvince.SelectedItem = "Yukon"
+                                                          o.PST.Text = "7.5"
+                                                          o.ButtonSave.PerformClick()
+                                                      End Sub)
+                                          w.MenuOpt.PerformClick()
+                                          Assert.Equal(IO.File.ReadAllLines(file)(3), fee)
+                                          Assert.Contains("Province=Yukon", IO.File.ReadAllLines(file))
+                                          Assert.Equal(7.5, CDbl(Ui.Rows("vehicles.mdb", "SELECT PSTax FROM ProvincialTaxes WHERE Province = 'Yukon'").Rows(0)(0)))
+                                      End Sub)
         Finally
-            IO.File.WriteAllText(file, before)
             Ui.Rows("vehicles.mdb", "UPDATE ProvincialTaxes SET PSTax = 0 WHERE Province = 'Yukon'")
         End Try
     End Sub
 
     <Fact>
     Public Sub ThankYouLetterSavesTyletter()
-        Dim file As String = Path.Combine(Ui.DataDir, "tyletter.txt")
-        Dim before As String = IO.File.ReadAllText(file)
-        Try
-            Ui.Run(Sub()
-                       Dim w As main_window = Ui.MainWindow()
-                       Ui.OnDialog(Sub(f)
-                                       Dim t As TYOptions = f
-                                       t.Body.Text = "Dear "
-                                       t.Body.SelectionStart = 5
-                                       t.ButtonFName.PerformClick()
-                                       t.ButtonSave.PerformClick()
+        RunKeeping("tyletter.txt", Sub(w, file)
+                                       Ui.OnDialog(Sub(f)
+                                                       Dim t As TYOptions = f
+                                                       t.Body.Text = "Dear "
+                                                       t.Body.SelectionStart = 5
+                                                       t.ButtonFName.PerformClick()
+                                                       t.ButtonSave.PerformClick()
+                                                   End Sub)
+                                       w.MenuThankYou.PerformClick()
+                                       Assert.Equal("Dear <firstname>", IO.File.ReadAllText(file).TrimEnd())
                                    End Sub)
-                       w.MenuThankYou.PerformClick()
-                       Assert.Equal("Dear <firstname>", IO.File.ReadAllText(file).TrimEnd())
-                   End Sub)
-        Finally
-            IO.File.WriteAllText(file, before)
-        End Try
     End Sub
 
     ' Add New User, Change Password (of the logged-in user) and Delete User work on Users.

@@ -37,16 +37,14 @@ Partial Public Class main_window
             Dim reader As New StreamReader(Application.StartupPath & "\path.txt")
             path = reader.ReadLine
             reader.Close()
+            ' Without the database the user first picks its folder; AppPath rewrites path.txt.
+            If Not File.Exists(path & "\vehicles.mdb") Then
+                ShowDialogOf(New AppPath)
+                path = File.ReadAllLines(Application.StartupPath & "\path.txt")(0)
+            End If
         Catch
             MsgBox("Error: Cannot read path", MsgBoxStyle.Exclamation + vbOKOnly, "Error")
         End Try
-        ' Without the database the user first picks its folder; AppPath rewrites path.txt.
-        If Not File.Exists(path & "\vehicles.mdb") Then
-            Dim pathform As New AppPath
-            pathform.ShowDialog()
-            pathform.Dispose()
-            path = File.ReadAllLines(Application.StartupPath & "\path.txt")(0)
-        End If
         cnn1 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path & "\vehicles.mdb")
         cnn2 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\appointment.mdb")
         ' The vehicle photos (<VIN>_<n>.jpg) are kept in the data folder.
@@ -82,6 +80,12 @@ Partial Public Class main_window
         End Try
     End Sub
 
+    ' Shows one of the program's dialogs, then lets it go.
+    Private Sub ShowDialogOf(ByVal myform As Form)
+        myform.ShowDialog()
+        myform.Dispose()
+    End Sub
+
     Private Sub ButtonAddVehicles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddVehicles.Click, MenuAdd.Click, MenuItemAdd.Click
         ' The licence code allows maxCar vehicles (10000 for unlimited).
         Dim cars As Integer
@@ -96,39 +100,24 @@ Partial Public Class main_window
             MsgBox("Your licence allows up to " & maxCar & " vehicles." + vbCrLf + "Upgrade your licence to add more vehicles.", MsgBoxStyle.Exclamation, "Add Vehicles")
             Exit Sub
         End If
-        Dim myform As New Form1
-        myform.cnn1 = cnn1
-        myform.path = path
-        myform.imageDirectory = imageDirectory
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New Form1 With {.cnn1 = cnn1, .path = path, .imageDirectory = imageDirectory})
         ButtonSearch.PerformClick()
     End Sub
 
     Private Sub ButtonUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click, MenuItemUpdate.Click, MenuDelUpdate.Click
-        Dim myform As New Update
-        myform.cnn1 = cnn1
-        myform.path = path
-        myform.imageDirectory = imageDirectory
+        Dim myform As New Update With {.cnn1 = cnn1, .path = path, .imageDirectory = imageDirectory}
         ' Update/Delete Vehicles browses the stock; the others open the selected car.
         If sender IsNot MenuDelUpdate Then
             myform.hasParent = True
             myform.carIDpassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
             myform.DelFlag = DataGrid.Item(DataGrid.CurrentCell.RowNumber, 12)
         End If
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(myform)
         ButtonSearch.PerformClick()
     End Sub
 
     Private Sub ButtonShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShow.Click, MenuItemDetails.Click
-        Dim myform As New DetailView
-        myform.cnn1 = cnn1
-        myform.path = path
-        myform.imagedirectory = imageDirectory
-        myform.carIDPassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New DetailView With {.cnn1 = cnn1, .path = path, .imagedirectory = imageDirectory, .carIDPassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)})
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click, MenuItemPrint.Click
@@ -522,42 +511,27 @@ Partial Public Class main_window
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        Dim myform As New Upgrade
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New Upgrade)
     End Sub
 
     Private Sub MenuDatabase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDatabase.Click
-        Dim myform As New AppPath
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New AppPath)
     End Sub
 
     Private Sub MenuFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFTP.Click
-        Dim myform As New Ftp
-        myform.path = path
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New Ftp With {.path = path})
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
-        Dim myform As New Form11
-        myform.path = path
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New Form11 With {.path = path})
     End Sub
 
     Private Sub MenuOpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpt.Click
-        Dim myform As New Options
-        myform.path = path
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New Options With {.path = path})
     End Sub
 
     Private Sub MenuThankYou_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuThankYou.Click
-        Dim myform As New TYOptions
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New TYOptions)
     End Sub
 
     Private Sub MenuUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuUpload.Click
@@ -586,42 +560,27 @@ Partial Public Class main_window
     End Sub
 
     Private Sub MenuAdduser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAdduser.Click
-        Dim myform As New AddUser
-        myform.cnn1 = cnn1
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New AddUser With {.cnn1 = cnn1})
     End Sub
 
     Private Sub Menudeleteuser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menudeleteuser.Click
-        Dim myform As New DeleteUser
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New DeleteUser)
     End Sub
 
     Private Sub Menuchangepassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menuchangepassword.Click
-        Dim myform As New ChangePassword
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New ChangePassword)
     End Sub
 
     Private Sub Menuaddcreditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menuaddcreditor.Click
-        Dim myform As New AddCreditor
-        myform.cnn1 = cnn1
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New AddCreditor With {.cnn1 = cnn1})
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, MenuItem1.Click
-        Dim myform As New NetworkHelp
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New NetworkHelp)
     End Sub
 
     Private Sub ClientInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientInfo.Click
-        Dim myform As New ClientInfo
-        myform.path = path
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New ClientInfo With {.path = path})
     End Sub
 
     Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
