@@ -196,7 +196,7 @@ Public Class MainWindowTests
                                    f.DialogResult = DialogResult.Cancel
                                End Sub)
                    w.MenuItem5.PerformClick()
-                   Ui.OnDialog(Sub(f) f.AcceptButton.PerformClick())
+                   Ui.PrintDialogOK()
                    Dim t0 As Date = Now
                    w.MenuItem4.PerformClick()
                    Dim text As String = Ui.PrintedSince(t0)
