@@ -141,7 +141,7 @@ Partial Public Class main_window
         Dim textFont As New Font("Arial", 9)
         Dim cars As DataTable = DataGrid.DataSource
         Dim tabs As New StringFormat
-        tabs.SetTabStops(0, New Single() {70, 150, 45, 90, 100, 80, 60})
+        tabs.SetTabStops(0, New Single() {70, 150, 45, 90, 100, 80, 70})
         Dim x As Single = e.MarginBounds.Left
         Dim y As Single = e.MarginBounds.Top
         e.Graphics.DrawString("Vehicle Inventory", titleFont, Brushes.Black, x, y)
