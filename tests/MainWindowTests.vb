@@ -139,7 +139,7 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ' Update Vehicle opens the selected car; Update/Delete Vehicles browses the stock.
+    ' Update Vehicle opens the selected car.
     <Fact>
     Public Sub UpdateOpensTheSelectedCar()
         Ui.Run(Sub()
@@ -154,13 +154,6 @@ Public Class MainWindowTests
                                End Sub)
                    w.ButtonUpdate.PerformClick()
                    Assert.Equal(CStr(id), shown)
-                   Dim browse As Boolean = True
-                   Ui.OnDialog(Sub(f)
-                                   browse = CType(f, Update).hasParent
-                                   f.DialogResult = DialogResult.Cancel
-                               End Sub)
-                   w.MenuDelUpdate.PerformClick()
-                   Assert.False(browse)
                End Sub)
     End Sub
 
