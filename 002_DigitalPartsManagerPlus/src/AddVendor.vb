@@ -14,6 +14,8 @@ Partial Public Class AddVendor
     ' We initialize this variable to a "dummy" connection, so we don't have to
     ' worry about the connection ever being nothing
     Dim dataConnection As New OleDbConnection
+    ' The vendor row that EditVendor shows and saves; 0 adds a new vendor.
+    Friend recordId As Integer
 
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
 
@@ -92,6 +94,11 @@ Partial Public Class AddVendor
                 ' become "0".
                 .Parameters("@CreditLimit").Value = CType(CreditLimit.Text.Trim, Decimal)
                 .Parameters("@AvlCredit").Value = CType(CrAvailable.Text.Trim, Decimal)
+                If recordId <> 0 Then
+                    .CommandText = "UPDATE vendor SET Name = ?, Address = ?, City = ?, Province = ?, AreaCode = ?, Contact = ?, " _
+                        & "Phone = ?, Fax = ?, email = ?, CreditLimit = ?, AvlCredit = ? WHERE ID = ?"
+                    .Parameters.Add("@ID", OleDbType.Integer).Value = recordId
+                End If
 
             End With
 
@@ -109,10 +116,15 @@ Partial Public Class AddVendor
             command.ExecuteNonQuery()
 
             ' message if successful
-            MsgBox("Added new vendor", MsgBoxStyle.Information, "New Record")
-            ' Fields are cleared only after a successful insert, so on an error the entries stay
-            ' on the form to be corrected.
-            clearFields()
+            If recordId <> 0 Then
+                MsgBox("Updated vendor", MsgBoxStyle.Information, "Edit Record")
+                Me.Close()
+            Else
+                MsgBox("Added new vendor", MsgBoxStyle.Information, "New Record")
+                ' Fields are cleared only after a successful insert, so on an error the entries
+                ' stay on the form to be corrected.
+                clearFields()
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -138,6 +150,29 @@ Partial Public Class AddVendor
             ' save raises an error that is shown by a message box.
             dataConnection = New OleDbConnection(connectionString)
 
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+        If recordId = 0 Then Exit Sub
+        Try
+            Dim dap1 As New OleDbDataAdapter
+            Dim das1 As New DataSet
+            dap1.SelectCommand = New OleDbCommand("SELECT * from vendor WHERE ID = ?", dataConnection)
+            dap1.SelectCommand.Parameters.Add("@ID", OleDbType.Integer).Value = recordId
+            dap1.Fill(das1, "vendor")
+            Dim row As DataRow = das1.Tables("vendor").Rows(0)
+            CName.Text = row("Name").ToString
+            CAddress.Text = row("Address").ToString
+            City.Text = row("City").ToString
+            Province.Text = row("Province").ToString
+            AreaCode.Text = row("AreaCode").ToString
+            Contact.Text = row("Contact").ToString
+            Phone.Text = row("Phone").ToString
+            Fax.Text = row("Fax").ToString
+            email.Text = row("email").ToString
+            CreditLimit.Text = Format(row("CreditLimit"), "0.00")
+            CrAvailable.Text = Format(row("AvlCredit"), "0.00")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -499,7 +499,7 @@ Public Class EditPO
                 .Parameters.Add("@Contact", OleDb.OleDbType.LongVarWChar)
                 .Parameters.Add("@DeliveryAddress", OleDb.OleDbType.LongVarWChar)
                 .Parameters.Add("@Subtotal", OleDb.OleDbType.Currency)
-                .Parameters.Add("@TaxPercent", OleDb.OleDbType.Integer)
+                .Parameters.Add("@TaxPercent", OleDb.OleDbType.Double)
                 .Parameters.Add("@TaxAmount", OleDb.OleDbType.Currency)
                 .Parameters.Add("@Shipping", OleDb.OleDbType.Currency)
                 .Parameters.Add("@TotalCost", OleDb.OleDbType.Currency)
@@ -633,7 +633,7 @@ Public Class EditPO
                 .CommandText = "UPDATE PurchaseOrder SET SubTotal = ?, TaxPercent = ?, TaxAmount = ?, Shipping = ?, TotalCost = ? WHERE PONumber = ?"
 
                 .Parameters.Add("@Subtotal", OleDb.OleDbType.Currency)
-                .Parameters.Add("@TaxPercent", OleDb.OleDbType.Integer)
+                .Parameters.Add("@TaxPercent", OleDb.OleDbType.Double)
                 .Parameters.Add("@TaxAmount", OleDb.OleDbType.Currency)
                 .Parameters.Add("@Shipping", OleDb.OleDbType.Currency)
                 .Parameters.Add("@TotalCost", OleDb.OleDbType.Currency)

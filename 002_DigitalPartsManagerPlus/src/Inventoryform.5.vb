@@ -127,7 +127,8 @@ Partial Public Class Inventoryform
         'populate datagrid and texboxes
         Try
             DataGrid1.DataSource() = das2.Tables("parts")
-            If DataGrid1.CurrentRowIndex >= 0 Then
+            ' Mono's grid refuses a current row until its tab page has been shown.
+            If DataGrid1.CurrentRowIndex >= 0 AndAlso DataGrid1.IsHandleCreated Then
                 DataGrid1.CurrentRowIndex() = 0
                 DataGrid1.Select(0)
             End If
@@ -147,8 +148,8 @@ Partial Public Class Inventoryform
         Catch ex As Exception
         End Try
         ' This is reached only when the table has at least one row, or when the row count could
-        ' not be read.
-        ButtonPartNo.PerformClick()
+        ' not be read. Called directly: Mono performs no click on a form that is still loading.
+        ButtonPartNo_Click(ButtonPartNo, EventArgs.Empty)
     End Sub
     Private Sub MenuPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPrint.Click
         ButtonPrint.PerformClick()

@@ -36,6 +36,10 @@ Partial Class ServiceAndParts
     Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonNewWO As System.Windows.Forms.Button
+    Friend WithEvents ButtonOpenWO As System.Windows.Forms.Button
+    Friend WithEvents MenuNewWO As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuOpenWO As System.Windows.Forms.MenuItem
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
@@ -64,6 +68,10 @@ Partial Class ServiceAndParts
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.StatusBar1 = New System.Windows.Forms.StatusBar
         Me.Button1 = New System.Windows.Forms.Button
+        Me.ButtonNewWO = New System.Windows.Forms.Button
+        Me.ButtonOpenWO = New System.Windows.Forms.Button
+        Me.MenuNewWO = New System.Windows.Forms.MenuItem
+        Me.MenuOpenWO = New System.Windows.Forms.MenuItem
         Me.SuspendLayout()
         '
         'MainMenu1
@@ -73,7 +81,7 @@ Partial Class ServiceAndParts
         'MenuFile
         '
         Me.MenuFile.Index = 0
-        Me.MenuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuInventory, Me.MenuItem4, Me.MenuPO, Me.MenuReceive, Me.MenuItem3, Me.MenuVendors, Me.MenuItem1, Me.MenuExit})
+        Me.MenuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuInventory, Me.MenuItem4, Me.MenuPO, Me.MenuReceive, Me.MenuItem3, Me.MenuVendors, Me.MenuNewWO, Me.MenuOpenWO, Me.MenuItem1, Me.MenuExit})
         Me.MenuFile.Text = "&File"
         '
         'MenuInventory
@@ -106,14 +114,24 @@ Partial Class ServiceAndParts
         Me.MenuVendors.Index = 5
         Me.MenuVendors.Text = "Add/Update &Vendors"
         '
+        'MenuNewWO
+        '
+        Me.MenuNewWO.Index = 6
+        Me.MenuNewWO.Text = "&New Work Order"
+        '
+        'MenuOpenWO
+        '
+        Me.MenuOpenWO.Index = 7
+        Me.MenuOpenWO.Text = "Open &Work Order"
+        '
         'MenuItem1
         '
-        Me.MenuItem1.Index = 6
+        Me.MenuItem1.Index = 8
         Me.MenuItem1.Text = "-"
         '
         'MenuExit
         '
-        Me.MenuExit.Index = 7
+        Me.MenuExit.Index = 9
         Me.MenuExit.Text = "E&xit"
         '
         'MenuTools
@@ -226,12 +244,36 @@ Partial Class ServiceAndParts
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Button1.Location = New System.Drawing.Point(439, 3)
+        Me.Button1.Location = New System.Drawing.Point(663, 3)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(88, 48)
-        Me.Button1.TabIndex = 5
+        Me.Button1.TabIndex = 6
         Me.Button1.Text = "E&xit"
         Me.Button1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        '
+        'ButtonNewWO
+        '
+        Me.ButtonNewWO.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonNewWO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonNewWO.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonNewWO.Location = New System.Drawing.Point(439, 3)
+        Me.ButtonNewWO.Name = "ButtonNewWO"
+        Me.ButtonNewWO.Size = New System.Drawing.Size(112, 48)
+        Me.ButtonNewWO.TabIndex = 4
+        Me.ButtonNewWO.Text = "&New Work Order"
+        Me.ButtonNewWO.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        '
+        'ButtonOpenWO
+        '
+        Me.ButtonOpenWO.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonOpenWO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonOpenWO.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonOpenWO.Location = New System.Drawing.Point(551, 3)
+        Me.ButtonOpenWO.Name = "ButtonOpenWO"
+        Me.ButtonOpenWO.Size = New System.Drawing.Size(113, 48)
+        Me.ButtonOpenWO.TabIndex = 5
+        Me.ButtonOpenWO.Text = "Open &Work Order"
+        Me.ButtonOpenWO.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '
         'MainForm
         '
@@ -239,6 +281,8 @@ Partial Class ServiceAndParts
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(872, 550)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.ButtonNewWO)
+        Me.Controls.Add(Me.ButtonOpenWO)
         Me.Controls.Add(Me.StatusBar1)
         Me.Controls.Add(Me.ButtonVendors)
         Me.Controls.Add(Me.ButtonInventory)

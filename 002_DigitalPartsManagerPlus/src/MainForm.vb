@@ -114,6 +114,57 @@ Public Class ServiceAndParts
         inventory.Dispose()
     End Sub
 
+    Private Sub ButtonNewWO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewWO.Click
+        StatusBar1.Panels(0).Text = "New Work Order"
+        Dim newOrder As NewWorkOrder = New NewWorkOrder
+        newOrder.ShowDialog()
+        newOrder.Dispose()
+    End Sub
+
+    ' An existing work order is found by the number printed on it, then opened in EditWO by its ID.
+    Private Sub ButtonOpenWO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpenWO.Click
+        StatusBar1.Panels(0).Text = "Open Work Order"
+        Dim number As String = InputBox("Work order number", "Open Work Order").Trim
+        If number = String.Empty Then Exit Sub
+        Dim dataConnection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dataPath & "\Autoparts.mdb")
+        Dim command As New OleDb.OleDbCommand("SELECT ID FROM ServiceWorkOrders WHERE WorkOrderNo = ?", dataConnection)
+        command.Parameters.Add("@WorkOrderNo", OleDb.OleDbType.VarWChar).Value = number
+        Dim id As Object = Nothing
+        Try
+            dataConnection.Open()
+            id = command.ExecuteScalar()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            dataConnection.Close()
+        End Try
+        If id Is Nothing OrElse IsDBNull(id) Then
+            MsgBox("No work order numbered " & number, MsgBoxStyle.Information, "Open Work Order")
+            Exit Sub
+        End If
+        Dim editOrder As EditWO = New EditWO
+        editOrder.WOID = CInt(id)
+        editOrder.ShowDialog()
+        editOrder.Dispose()
+    End Sub
+
+    Private Sub MenuNewWO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuNewWO.Click
+        Me.ButtonNewWO.PerformClick()
+    End Sub
+
+    Private Sub MenuOpenWO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpenWO.Click
+        Me.ButtonOpenWO.PerformClick()
+    End Sub
+
+    ' The options that the work orders read (markups, taxes, labour rate in options.txt) are set in
+    ' ElraVex's Options dialog, as CreateOrder's message tells.
+    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+        Dim opt As New ElraVex.Options
+        opt.path = dataPath
+        opt.ShowDialog()
+        opt.Dispose()
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub

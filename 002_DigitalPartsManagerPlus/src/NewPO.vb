@@ -327,9 +327,67 @@ Partial Public Class NewPO
         End If
 
         Me.Cursor = Cursors.WaitCursor
+        ' insert the purchase order header into the purchaseorder table
+        Dim command2 As New System.Data.OleDb.OleDbCommand
+        Try
+            With command2
+                .Connection = dataConnection
+                .CommandText = "INSERT INTO PurchaseOrder (PONumber, PODate, Vendor, VendorAddress, Contact, DeliveryAddress, SubTotal, TaxPercent, TaxAmount, Shipping, TotalCost, Received, Notes)" & _
+                 "VALUES (@PONumber, @PODate, @Vendor, @VendorAddress, @Contact, @DeliveryAddress, @SubTotal, @TaxPercent, @TaxAmount, @Shipping, @TotalCost, @Received, @Notes)"
+
+                ' Bound by position as with the item insert, so this order must match the column
+                ' list, from PONumber to Notes.
+                .Parameters.Add("@PONumber", OleDb.OleDbType.VarChar)
+                .Parameters.Add("@PODate", OleDb.OleDbType.Date)
+                .Parameters.Add("@Vendor", OleDb.OleDbType.VarChar)
+                .Parameters.Add("@VendorAddress", OleDb.OleDbType.VarChar)
+                .Parameters.Add("@Contact", OleDb.OleDbType.VarChar)
+                .Parameters.Add("@DeliveryAddress", OleDb.OleDbType.VarChar)
+                .Parameters.Add("@Subtotal", OleDb.OleDbType.Currency)
+                .Parameters.Add("@TaxPercent", OleDb.OleDbType.Double)
+                .Parameters.Add("@TaxAmount", OleDb.OleDbType.Currency)
+                .Parameters.Add("@Shipping", OleDb.OleDbType.Currency)
+                .Parameters.Add("@TotalCost", OleDb.OleDbType.Currency)
+                .Parameters.Add("@Received", OleDb.OleDbType.Boolean)
+                .Parameters.Add("@Notes", OleDb.OleDbType.VarChar)
+
+                .Parameters("@PONumber").Value = LabelPONumber.Text.Trim
+                .Parameters("@PODate").Value = DateTimePicker1.Value.ToShortDateString
+                .Parameters("@Vendor").Value = ComboVendor.Text.Trim
+                .Parameters("@VendorAddress").Value = VendorAddress.Text
+                .Parameters("@Contact").Value = LabelContact.Text.Trim
+                .Parameters("@DeliveryAddress").Value = DeliveryAddress.Text
+                .Parameters("@SubTotal").Value = Val(Subtotal.Text.Trim)
+                .Parameters("@TaxPercent").Value = Val(TaxPer.Text.Trim)
+                .Parameters("@TaxAmount").Value = Val(Tax.Text.Trim)
+                .Parameters("@Shipping").Value = Val(Shipping.Text.Trim)
+                .Parameters("@TotalCost").Value = Val(Total.Text.Trim)
+                ' A new PO is always saved as not yet received.
+                .Parameters("@Received").Value = False
+                .Parameters("@Notes").Value = Notes.Text
+
+            End With
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Runtime error")
+            Me.Cursor = Cursors.Default
+        End Try
+
+        ' execute the purchase order command; when it fails, no lines are written either
+        Try
+            dataConnection.Open()
+            command2.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Runtime error")
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        Finally
+            dataConnection.Close()
+        End Try
+
         Dim command1 As New System.Data.OleDb.OleDbCommand
         Dim i As Integer
-        ' Lines are written before the header, each with its own open and close of the connection.
+        ' Lines are written after the header, each with its own open and close of the connection.
         ' A line that fails shows its message and the loop goes on to the next one.
         For i = 0 To ListView1.Items.Count - 1
             Dim lstitem As System.Windows.Forms.ListViewItem
@@ -374,69 +432,13 @@ Partial Public Class NewPO
             End Try
         Next
 
-        ' insert the purchase order header into the purchaseorder table
-        Dim command2 As New System.Data.OleDb.OleDbCommand
-        Try
-            With command2
-                .Connection = dataConnection
-                .CommandText = "INSERT INTO PurchaseOrder (PONumber, PODate, Vendor, VendorAddress, Contact, DeliveryAddress, SubTotal, TaxPercent, TaxAmount, Shipping, TotalCost, Received, Notes)" & _
-                 "VALUES (@PONumber, @PODate, @Vendor, @VendorAddress, @Contact, @DeliveryAddress, @SubTotal, @TaxPercent, @TaxAmount, @Shipping, @TotalCost, @Received, @Notes)"
 
-                ' Bound by position as with the item insert, so this order must match the column
-                ' list, from PONumber to Notes.
-                .Parameters.Add("@PONumber", OleDb.OleDbType.VarChar)
-                .Parameters.Add("@PODate", OleDb.OleDbType.Date)
-                .Parameters.Add("@Vendor", OleDb.OleDbType.VarChar)
-                .Parameters.Add("@VendorAddress", OleDb.OleDbType.VarChar)
-                .Parameters.Add("@Contact", OleDb.OleDbType.VarChar)
-                .Parameters.Add("@DeliveryAddress", OleDb.OleDbType.VarChar)
-                .Parameters.Add("@Subtotal", OleDb.OleDbType.Currency)
-                .Parameters.Add("@TaxPercent", OleDb.OleDbType.Integer)
-                .Parameters.Add("@TaxAmount", OleDb.OleDbType.Currency)
-                .Parameters.Add("@Shipping", OleDb.OleDbType.Currency)
-                .Parameters.Add("@TotalCost", OleDb.OleDbType.Currency)
-                .Parameters.Add("@Received", OleDb.OleDbType.Boolean)
-                .Parameters.Add("@Notes", OleDb.OleDbType.VarChar)
-
-                .Parameters("@PONumber").Value = LabelPONumber.Text.Trim
-                .Parameters("@PODate").Value = DateTimePicker1.Value.ToShortDateString
-                .Parameters("@Vendor").Value = ComboVendor.Text.Trim
-                .Parameters("@VendorAddress").Value = VendorAddress.Text
-                .Parameters("@Contact").Value = LabelContact.Text.Trim
-                .Parameters("@DeliveryAddress").Value = DeliveryAddress.Text
-                .Parameters("@SubTotal").Value = Val(Subtotal.Text.Trim)
-                .Parameters("@TaxPercent").Value = Val(TaxPer.Text.Trim)
-                .Parameters("@TaxAmount").Value = Val(Tax.Text.Trim)
-                .Parameters("@Shipping").Value = Val(Shipping.Text.Trim)
-                .Parameters("@TotalCost").Value = Val(Total.Text.Trim)
-                ' A new PO is always saved as not yet received.
-                .Parameters("@Received").Value = False
-                .Parameters("@Notes").Value = Notes.Text
-
-            End With
-
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "Runtime error")
-            Me.Cursor = Cursors.Default
-        End Try
-
-        ' execute the purchase order command
-        Try
-            dataConnection.Open()
-            command2.ExecuteNonQuery()
-            MsgBox("Saved Purchase Order", MsgBoxStyle.Information, "Success")
-            ' The flags are set before Me.Close so the Closing path sees the order as saved and
-            ' does not prompt again.
-            savedFlag = True
-            changedFlag = False
-            Me.Close()
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "Runtime error")
-            Me.Cursor = Cursors.Default
-            Exit Sub
-        Finally
-            dataConnection.Close()
-        End Try
+        MsgBox("Saved Purchase Order", MsgBoxStyle.Information, "Success")
+        ' The flags are set before Me.Close so the Closing path sees the order as saved and
+        ' does not prompt again.
+        savedFlag = True
+        changedFlag = False
+        Me.Close()
 
         Me.Cursor = Cursors.Default
     End Sub

@@ -156,6 +156,7 @@ Public Class Vendors
         ' ShowDialog blocks until the dialog closes, so the reload sees any saved vendor. It also
         ' reloads after a cancel.
         AddVendor.ShowDialog()
+        AddVendor.Dispose()
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -257,6 +258,7 @@ Public Class Vendors
         edtVendor.recordId = CInt(Val(DataGrid1.Item(DataGrid1.CurrentCell.RowNumber, 0).ToString))
 
         edtVendor.ShowDialog()
+        edtVendor.Dispose()
 
         Me.Cursor = Cursors.WaitCursor
 

@@ -76,7 +76,7 @@ CREATE TABLE PurchaseOrder (
     Contact         TEXT NOT NULL DEFAULT '',
     DeliveryAddress TEXT NOT NULL DEFAULT '',
     SubTotal        CURRENCY NOT NULL DEFAULT 0,
-    TaxPercent      INT NOT NULL DEFAULT 0,
+    TaxPercent      DOUBLE NOT NULL DEFAULT 0,
     TaxAmount       CURRENCY NOT NULL DEFAULT 0,
     Shipping        CURRENCY NOT NULL DEFAULT 0,
     TotalCost       CURRENCY NOT NULL DEFAULT 0,
