@@ -32,7 +32,8 @@ Public Class PartsTests
     End Function
 
     ' The main window sets the data folder from path.txt, and its "open an existing work order"
-    ' entry finds the order by the number printed on it and opens EditWO on its ID.
+    ' entry finds the order by the number printed on it and opens EditWO on its ID; Tools > Options
+    ' is ElraVex's Options dialog.
     <Fact>
     Public Sub MainWindowReadsTheDataFolderAndOpensAWorkOrderByNumber()
         Ui.Run(Sub()
@@ -50,6 +51,13 @@ Public Class PartsTests
                                End Sub)
                    w.MenuOpenWO.PerformClick()
                    Assert.Equal(CInt(id), opened)
+                   Dim options As String = ""
+                   OnForm(Sub(f)
+                              options = f.GetType().FullName
+                              f.Close()
+                          End Sub)
+                   w.MenuItem6.PerformClick()
+                   Assert.Equal("ElraVex.Options", options)
                End Sub)
     End Sub
 
@@ -105,6 +113,39 @@ Public Class PartsTests
                    Dim part As DataRow = Ui.Rows("Autoparts.mdb", "SELECT * FROM parts WHERE PartNumber = 'P-ADD-1'").Rows(0)
                    Assert.Equal(3L, part("Quantity"))
                    Assert.Equal(37.5D, CDec(part("TotalCost")))
+               End Sub)
+    End Sub
+
+    ' Edit Record opens a part with more on hand than its boxes first allowed (100) and saves it;
+    ' Delete Record removes the part.
+    <Fact>
+    Public Sub EditAndDeleteAPart()
+        Ui.Run(Sub()
+                   NewPart("P-ED-1", 150, 1D)
+                   Dim shownQty As Decimal
+                   Dim savedNotes As String = ""
+                   OnForm(Sub(f)
+                              Dim inv As Inventoryform = f
+                              inv.ListBox1.SelectedIndex = inv.ListBox1.Items.IndexOf("P-ED-1")
+                              OnForm(Sub(g)
+                                         Dim ed As EditRecord = g
+                                         shownQty = ed.Qty.Value
+                                         ed.Notes.Text = "shelf 4"
+                                         ed.ButtonSave.PerformClick()
+                                         ed.Close()
+                                     End Sub)
+                              inv.ButtonEdit.PerformClick()
+                              savedNotes = Ui.Rows("Autoparts.mdb", "SELECT Notes FROM parts WHERE PartNumber = 'P-ED-1'").Rows(0)(0)
+                              inv.ListBox1.SelectedIndex = inv.ListBox1.Items.IndexOf("P-ED-1")
+                              Ui.Pump(300)
+                              inv.ButtonDelete.PerformClick()
+                              inv.Close()
+                          End Sub)
+                   Dim w As ServiceAndParts = Start()
+                   w.ButtonInventory.PerformClick()
+                   Assert.Equal(150D, shownQty)
+                   Assert.Equal("shelf 4", savedNotes)
+                   Assert.Equal(0, Ui.Rows("Autoparts.mdb", "SELECT * FROM parts WHERE PartNumber = 'P-ED-1'").Rows.Count)
                End Sub)
     End Sub
 

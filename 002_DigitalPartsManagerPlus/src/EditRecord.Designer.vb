@@ -107,6 +107,7 @@ Partial Class EditRecord
         '
         Me.Qty.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Qty.Location = New System.Drawing.Point(360, 26)
+        Me.Qty.Maximum = New Decimal(New Integer() {32767, 0, 0, 0})
         Me.Qty.Name = "Qty"
         Me.Qty.Size = New System.Drawing.Size(72, 20)
         Me.Qty.TabIndex = 8
@@ -291,6 +292,7 @@ Partial Class EditRecord
         '
         Me.MinQty.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MinQty.Location = New System.Drawing.Point(360, 104)
+        Me.MinQty.Maximum = New Decimal(New Integer() {32767, 0, 0, 0})
         Me.MinQty.Name = "MinQty"
         Me.MinQty.Size = New System.Drawing.Size(72, 20)
         Me.MinQty.TabIndex = 10
@@ -300,6 +302,7 @@ Partial Class EditRecord
         '
         Me.Reorder.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Reorder.Location = New System.Drawing.Point(360, 128)
+        Me.Reorder.Maximum = New Decimal(New Integer() {32767, 0, 0, 0})
         Me.Reorder.Name = "Reorder"
         Me.Reorder.Size = New System.Drawing.Size(72, 20)
         Me.Reorder.TabIndex = 11
@@ -318,6 +321,7 @@ Partial Class EditRecord
         '
         Me.BackOrder.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BackOrder.Location = New System.Drawing.Point(360, 152)
+        Me.BackOrder.Maximum = New Decimal(New Integer() {32767, 0, 0, 0})
         Me.BackOrder.Name = "BackOrder"
         Me.BackOrder.Size = New System.Drawing.Size(72, 20)
         Me.BackOrder.TabIndex = 12

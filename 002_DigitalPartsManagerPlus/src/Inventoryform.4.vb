@@ -267,6 +267,7 @@ Partial Public Class Inventoryform
     ''' calls, so they must be 0 and 1 before the first page.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ElraVex.PrinterUnits(sender, e)
 
         Try
             Dim leftMargin As Integer

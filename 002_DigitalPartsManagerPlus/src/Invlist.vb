@@ -219,6 +219,7 @@ Public Class Invlist
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ElraVex.PrinterUnits(sender, e)
 
         Dim descfont As Font            'font for data text
         Dim descfontbold As Font        'font for heading text

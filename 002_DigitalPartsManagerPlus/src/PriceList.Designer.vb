@@ -43,7 +43,8 @@ Partial Class PriceList
         Me.DataGrid1.ReadOnly = True
         Me.DataGrid1.RowHeaderWidth = 30
         Me.DataGrid1.Size = New System.Drawing.Size(720, 384)
-        Me.DataGrid1.TabIndex = 0
+        ' After the buttons: Mono's grid fails when it takes the focus first while it has no rows.
+        Me.DataGrid1.TabIndex = 5
         '
         'ButtonClose
         '

@@ -112,6 +112,7 @@ Public Class PurchaseOrder
     ''' subtotal, tax, shipping and total as saved.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ElraVex.PrinterUnits(sender, e)
         Dim fnt As New Font("Arial", 9, FontStyle.Regular)
         Dim fntBold As New Font("Arial", 9, FontStyle.Bold)
         Dim left As Single = e.MarginBounds.Left
@@ -119,17 +120,17 @@ Public Class PurchaseOrder
         Dim sfRight As New StringFormat
         sfRight.Alignment = StringAlignment.Far
         ' Part number and description start at their x; the four amounts end at theirs.
-        Dim columns() As Single = {left, left + 90, left + 300, left + 370, left + 420, left + 480}
+        Dim columns() As Single = {left, left + 100, left + 380, left + 470, left + 540, left + 620}
 
         e.Graphics.DrawString("PURCHASE ORDER", New Font("Arial", 14, FontStyle.Bold), Brushes.Black, left, y)
         y += 30
         e.Graphics.DrawString("PO Number: " & printOrder("PONumber").ToString & "    Date: " & Format(printOrder("PODate"), "MMM dd, yyyy"), fntBold, Brushes.Black, left, y)
         y += 30
         e.Graphics.DrawString("Vendor", fntBold, Brushes.Black, left, y)
-        e.Graphics.DrawString("Deliver To", fntBold, Brushes.Black, left + 250, y)
+        e.Graphics.DrawString("Deliver To", fntBold, Brushes.Black, left + 300, y)
         y += fntBold.Height
         e.Graphics.DrawString(printOrder("VendorAddress").ToString & vbCrLf & "Contact: " & printOrder("Contact").ToString, fnt, Brushes.Black, left, y)
-        e.Graphics.DrawString(printOrder("DeliveryAddress").ToString, fnt, Brushes.Black, left + 250, y)
+        e.Graphics.DrawString(printOrder("DeliveryAddress").ToString, fnt, Brushes.Black, left + 300, y)
         y += 8 * fnt.Height
 
         Dim headers() As String = {"Part Number", "Description", "Qty", "Unit Price $", "Disc %", "Extended $"}

@@ -42,7 +42,8 @@ Partial Class Vendors
         Me.DataGrid1.Name = "DataGrid1"
         Me.DataGrid1.ReadOnly = True
         Me.DataGrid1.Size = New System.Drawing.Size(752, 336)
-        Me.DataGrid1.TabIndex = 0
+        ' After the buttons: Mono's grid fails when it takes the focus first while it has no rows.
+        Me.DataGrid1.TabIndex = 5
         '
         'ButtonNew
         '
