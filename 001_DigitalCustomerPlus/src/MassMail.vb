@@ -161,6 +161,7 @@ Partial Class MassMail
     End Sub
     ' on  print  page event
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        PrinterUnits(sender, e)
         Try
 
             ' set new margin for the print page so that not printer page margin can be changed

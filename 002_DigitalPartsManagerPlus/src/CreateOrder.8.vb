@@ -11,6 +11,7 @@ Partial Public Class CreateOrder
     ''' printing always ends after this page. Item rows are never split onto a second page.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ElraVex.PrinterUnits(sender, e)
         Try
             Dim items As Integer
             Dim items_v As Single

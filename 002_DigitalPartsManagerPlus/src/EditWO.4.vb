@@ -12,6 +12,7 @@ Partial Public Class EditWO
 #Region "Print Work Order"
     'printing document -- GDI
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ElraVex.PrinterUnits(sender, e)
         ' Draws the whole work order or invoice on one page. HasMorePages is never set, so the
         ' print job always ends after this call. Any exception is caught below, and whatever was
         ' drawn before it is still printed.
