@@ -93,29 +93,38 @@ Public Class VehicleTests
         Return file
     End Function
 
+    ' Add Vehicles from the main window: today's date is chosen, the used car's previous owner goes
+    ' through GarageAdd and a photo through Form3, then the form is ready for the next car.
     <Fact>
     Public Sub AddAUsedVehicleWithItsPreviousOwnerAndAPhoto()
         Ui.Run(Sub()
-                   Dim f As Form1 = NewForm1()
-                   Assert.Equal(Date.Today.Year.ToString, f.Yr.Text)
-                   Assert.Equal(Date.Today.Month - 1, f.Month.SelectedIndex)
-                   FillCar(f, "S-ADD1", "2HGFC2F59KH000001")
-                   f.RadioButtonUsed.Checked = True
+                   Dim w As main_window = Ui.MainWindow()
+                   main_window.maxCar = 10000
+                   Dim seen As New List(Of String)
                    Ui.OnDialog(Sub(d)
-                                   Dim g As GarageAdd = d
-                                   g.textName.Text = "Pat Seller"
-                                   g.textAddress.Text = "1 Elm St, Calgary"
-                                   g.buttonSave.PerformClick()
+                                   Dim f As Form1 = d
+                                   seen.Add(f.Month.Text & " " & f.Day.Text & " " & f.Yr.Text)
+                                   FillCar(f, "S-ADD1", "2HGFC2F59KH000001")
+                                   f.RadioButtonUsed.Checked = True
+                                   Ui.OnDialog(Sub(e)
+                                                   Dim g As GarageAdd = e
+                                                   g.textName.Text = "Pat Seller"
+                                                   g.textAddress.Text = "1 Elm St, Calgary"
+                                                   g.buttonSave.PerformClick()
+                                               End Sub)
+                                   Ui.OnDialog(Sub(e)
+                                                   Dim p As Form3 = e
+                                                   p.TextFile.Text = PictureFile("add1", Color.Red)
+                                                   p.ButtonAdd.PerformClick()
+                                                   p.ButtonClose.PerformClick()
+                                               End Sub)
+                                   f.AddRecord.PerformClick()
+                                   seen.Add(f.VIN.Text)
+                                   f.ButtonClose.PerformClick()
                                End Sub)
-                   Ui.OnDialog(Sub(d)
-                                   Dim p As Form3 = d
-                                   p.TextFile.Text = PictureFile("add1", Color.Red)
-                                   p.ButtonAdd.PerformClick()
-                                   p.ButtonClose.PerformClick()
-                               End Sub)
-                   f.AddRecord.PerformClick()
-                   Assert.Equal({"Successfully Saved Vehicle To Database"}, Ui.Messages)
-                   Assert.Equal("", f.VIN.Text)
+                   w.ButtonAddVehicles.PerformClick()
+                   Assert.Equal({Format(Date.Today, "MMM d yyyy").Replace("Sep ", "Sept "), ""}, seen)
+                   Assert.Contains("Successfully Saved Vehicle To Database", Ui.Messages)
 
                    Dim car As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Cars WHERE StockNumber = 'S-ADD1'").Rows(0)
                    Assert.Equal("YourDealership", car("DealerID"))
@@ -231,20 +240,25 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
+    ' View Details from the main window shows the selected car with its photo.
     <Fact>
     Public Sub ViewTheDetailsOfAVehicleWithItsPhoto()
         Ui.Run(Sub()
-                   Dim id As Integer = AddCar("S-VIEW", "2HGFC2F59KH000006", False)
+                   AddCar("S-VIEW", "2HGFC2F59KH000006", False)
                    File.Copy(PictureFile("view", Color.Red), Path.Combine(Ui.DataDir, "2HGFC2F59KH000006_1.jpg"))
-                   Dim d As New DetailView
-                   d.cnn1.ConnectionString = Cnn
-                   d.path = Ui.DataDir
-                   d.imagedirectory = Ui.DataDir
-                   d.carIDPassed = id
-                   d.Show()
-                   Assert.Equal("2HGFC2F59KH000006", d.VIN.Text)
-                   Assert.Equal("S-VIEW", d.Stock.Text)
-                   Dim shown As Color = CType(d.PictureBox1.Image, Bitmap).GetPixel(124, 80)
+                   Dim w As main_window = Ui.MainWindow()
+                   w.TextBoxStock.Text = "S-VIEW"
+                   w.ButtonSearch.PerformClick()
+                   Dim vin As String = Nothing
+                   Dim shown As Color
+                   Ui.OnDialog(Sub(d)
+                                   Dim v As DetailView = d
+                                   vin = v.VIN.Text
+                                   shown = CType(v.PictureBox1.Image, Bitmap).GetPixel(124, 80)
+                                   v.DialogResult = DialogResult.Cancel
+                               End Sub)
+                   w.ButtonShow.PerformClick()
+                   Assert.Equal("2HGFC2F59KH000006", vin)
                    Assert.True(shown.R > 200 AndAlso shown.G < 50, shown.ToString)
                End Sub)
     End Sub

@@ -561,36 +561,20 @@ Partial Public Class main_window
     End Sub
 
     Private Sub MenuWholesale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuWholesale.Click
-        Dim myform As New Wholesale
-        myform.cnn1 = cnn1
-        myform.path = path
-        myform.imageDirectory = imageDirectory
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New Wholesale With {.cnn1 = cnn1, .path = path, .imageDirectory = imageDirectory})
     End Sub
 
     Private Sub buttonGarage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonGarage.Click, MenuGarageRegister.Click, MenuItemgarage.Click
-        Dim myform As New Garage
-        myform.cnn1 = cnn1
-        myform.path = path
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New Garage With {.cnn1 = cnn1, .path = path})
     End Sub
 
     Private Sub ButtonSchedule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSchedule.Click, MenuItem17.Click
-        Dim myform As New ScheduleCal
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New ScheduleCal)
     End Sub
 
     ' The expenses of the selected car.
     Private Sub buttonAccounting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonAccounting.Click, MenuAccounting.Click, MenuItemAccount.Click
-        Dim myform As New Form10
-        myform.cnn1 = cnn1
-        myform.path = path
-        myform.carIDpassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(New Form10 With {.cnn1 = cnn1, .path = path, .carIDpassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)})
         ButtonSearch.PerformClick()
     End Sub
 
