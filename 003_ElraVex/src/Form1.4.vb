@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -9,7 +8,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim reader As New StreamReader(path & "\options.txt")
+            Dim reader As New IO.StreamReader(path & "\options.txt")
             For i = 1 To 4
                 reader.ReadLine()
             Next
@@ -26,7 +25,7 @@ Partial Public Class Form1
             MsgBox("Error cannot read from options file", MsgBoxStyle.Exclamation, "Error")
         End Try
         Try
-            Dim sr As New StreamReader(path & "\dealerInfo.txt")
+            Dim sr As New IO.StreamReader(path & "\dealerInfo.txt")
             dealerName = sr.ReadLine()
             sr.Close()
         Catch

@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.IO
 
 Partial Public Class Wholesale
     Inherits System.Windows.Forms.Form
@@ -10,7 +9,7 @@ Partial Public Class Wholesale
     ''' </summary>
     Private Sub Wholesale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim sr As New StreamReader(path & "\dealerInfo.txt")
+            Dim sr As New IO.StreamReader(path & "\dealerInfo.txt")
             SName.Text = sr.ReadLine
             SAddress.Text = sr.ReadLine
             SCityTown.Text = sr.ReadLine
@@ -23,7 +22,7 @@ Partial Public Class Wholesale
             MsgBox("Error cannot read from dealerinfo.txt", MsgBoxStyle.Exclamation, "Error")
         End Try
         Try
-            Dim options As New StreamReader(path & "\options.txt")
+            Dim options As New IO.StreamReader(path & "\options.txt")
             options.ReadLine()
             GSTNo = options.ReadLine
             SRegNo.Text = options.ReadLine
