@@ -117,10 +117,11 @@ Public Class PartsTests
     End Sub
 
     ' Edit Record opens a part with more on hand than its boxes first allowed (100) and saves it;
-    ' Delete Record removes the part.
+    ' Delete Record removes the part picked in the list view, not the one listed before it.
     <Fact>
     Public Sub EditAndDeleteAPart()
         Ui.Run(Sub()
+                   NewPart("P-ED-0", 1, 1D)
                    NewPart("P-ED-1", 150, 1D)
                    Dim shownQty As Decimal
                    Dim savedNotes As String = ""
@@ -136,8 +137,9 @@ Public Class PartsTests
                                      End Sub)
                               inv.ButtonEdit.PerformClick()
                               savedNotes = Ui.Rows("Autoparts.mdb", "SELECT Notes FROM parts WHERE PartNumber = 'P-ED-1'").Rows(0)(0)
-                              inv.ListBox1.SelectedIndex = inv.ListBox1.Items.IndexOf("P-ED-1")
+                              inv.TabControl1.SelectedIndex = 1
                               Ui.Pump(300)
+                              Pick(inv.DataGrid1, "PartNumber", "P-ED-1")
                               inv.ButtonDelete.PerformClick()
                               inv.Close()
                           End Sub)
@@ -146,6 +148,7 @@ Public Class PartsTests
                    Assert.Equal(150D, shownQty)
                    Assert.Equal("shelf 4", savedNotes)
                    Assert.Equal(0, Ui.Rows("Autoparts.mdb", "SELECT * FROM parts WHERE PartNumber = 'P-ED-1'").Rows.Count)
+                   Assert.Equal(1, Ui.Rows("Autoparts.mdb", "SELECT * FROM parts WHERE PartNumber = 'P-ED-0'").Rows.Count)
                End Sub)
     End Sub
 
@@ -188,11 +191,14 @@ Public Class PartsTests
                End Sub)
     End Sub
 
-    ' Vendors: New adds a vendor, Edit loads it into EditVendor and saves the change, Delete
-    ' removes it.
+    ' Vendors, in one window: New adds a vendor, Edit loads the vendor picked into EditVendor and
+    ' saves the change, Delete removes the vendor picked; a vendor listed before it stays.
     <Fact>
     Public Sub AddEditAndDeleteAVendor()
         Ui.Run(Sub()
+                   NewVendor("Vendor Kept Co")
+                   Dim loaded As String = ""
+                   Dim rows As DataTable = Nothing
                    OnForm(Sub(f)
                               Dim v As Vendors = f
                               OnForm(Sub(g)
@@ -204,16 +210,7 @@ Public Class PartsTests
                                          a.Close()
                                      End Sub)
                               v.ButtonNew.PerformClick()
-                              v.Close()
-                          End Sub)
-                   Dim w As ServiceAndParts = Start()
-                   w.ButtonVendors.PerformClick()
-                   Assert.Equal(1, Ui.Rows("Autoparts.mdb", "SELECT * FROM vendor WHERE Name = 'Vendor Edit Co'").Rows.Count)
-
-                   Dim loaded As String = ""
-                   OnForm(Sub(f)
-                              Dim v As Vendors = f
-                              PickVendor(v, "Vendor Edit Co")
+                              Pick(v.DataGrid1, "Name", "Vendor Edit Co")
                               OnForm(Sub(g)
                                          Dim ed As EditVendor = g
                                          loaded = ed.CName.Text & "/" & ed.City.Text & "/" & ed.CreditLimit.Text
@@ -221,29 +218,75 @@ Public Class PartsTests
                                          ed.ButtonSave.PerformClick()
                                      End Sub)
                               v.ButtonEdit.PerformClick()
-                              v.Close()
-                          End Sub)
-                   w.ButtonVendors.PerformClick()
-                   Assert.Equal("Vendor Edit Co/Moose Jaw/500.00", loaded)
-                   Dim rows As DataTable = Ui.Rows("Autoparts.mdb", "SELECT * FROM vendor WHERE Name = 'Vendor Edit Co'")
-                   Assert.Equal(1, rows.Rows.Count)
-                   Assert.Equal("Swift Current", rows.Rows(0)("City"))
-                   Assert.Equal(500D, CDec(rows.Rows(0)("CreditLimit")))
-
-                   OnForm(Sub(f)
-                              Dim v As Vendors = f
-                              PickVendor(v, "Vendor Edit Co")
+                              rows = Ui.Rows("Autoparts.mdb", "SELECT * FROM vendor WHERE Name = 'Vendor Edit Co'")
+                              Pick(v.DataGrid1, "Name", "Vendor Edit Co")
                               v.ButtonDelete.PerformClick()
                               v.Close()
                           End Sub)
-                   w.ButtonVendors.PerformClick()
+                   Start().ButtonVendors.PerformClick()
+                   Assert.Equal("Vendor Edit Co/Moose Jaw/500.00", loaded)
+                   Assert.Equal(1, rows.Rows.Count)
+                   Assert.Equal("Swift Current", rows.Rows(0)("City"))
+                   Assert.Equal(500D, CDec(rows.Rows(0)("CreditLimit")))
                    Assert.Equal(0, Ui.Rows("Autoparts.mdb", "SELECT * FROM vendor WHERE Name = 'Vendor Edit Co'").Rows.Count)
+                   Assert.Equal(1, Ui.Rows("Autoparts.mdb", "SELECT * FROM vendor WHERE Name = 'Vendor Kept Co'").Rows.Count)
                End Sub)
     End Sub
 
-    Private Shared Sub PickVendor(ByVal v As Vendors, ByVal name As String)
-        Dim table As DataTable = v.DataGrid1.DataSource
-        v.DataGrid1.CurrentRowIndex = table.Rows.IndexOf(table.Select("Name = '" & name & "'")(0))
+    ' The Price List, opened from the inventory: Add saves an item through AddEditPriceList, Edit
+    ' loads the item picked and saves its new price, Delete removes the item picked.
+    <Fact>
+    Public Sub AddEditAndDeleteAPriceListItem()
+        Ui.Run(Sub()
+                   NewVendor("Price List Vendor")
+                   Ui.Rows("Autoparts.mdb", "INSERT INTO PriceList (PartNumber, Description, Category, Vendor) VALUES ('PL-KEEP', 'Kept', 'Wipers', 'Acme'), ('PL-GONE', 'Gone', 'Wipers', 'Acme')")
+                   Dim loaded As String = ""
+                   OnForm(Sub(f)
+                              Dim inv As Inventoryform = f
+                              OnForm(Sub(g)
+                                         Dim p As PriceList = g
+                                         OnForm(Sub(h)
+                                                    Dim a As AddEditPriceList = h
+                                                    a.PartNumber.Text = "PL-NEW"
+                                                    a.Description.Text = "New wiper"
+                                                    a.Category.Text = "Wipers"
+                                                    a.Vendor.SelectedItem = "Price List Vendor"
+                                                    a.UnitCost.Text = "3"
+                                                    a.ListPrice.Text = "5"
+                                                    ' Save takes the focus, as a click gives it.
+                                                    a.ButtonSave.Focus()
+                                                    a.ButtonSave.PerformClick()
+                                                    a.Close()
+                                                End Sub)
+                                         p.ButtonAdd.PerformClick()
+                                         Pick(p.DataGrid1, "PartNumber", "PL-NEW")
+                                         OnForm(Sub(h)
+                                                    Dim a As AddEditPriceList = h
+                                                    loaded = a.PartNumber.Text
+                                                    a.ListPrice.Text = "9"
+                                                    a.ButtonSave.PerformClick()
+                                                    a.Close()
+                                                End Sub)
+                                         p.ButtonEdit.PerformClick()
+                                         Pick(p.DataGrid1, "PartNumber", "PL-GONE")
+                                         p.ButtonDelete.PerformClick()
+                                         p.Close()
+                                     End Sub)
+                              inv.ButtonPriceList.PerformClick()
+                              inv.Close()
+                          End Sub)
+                   Start().ButtonInventory.PerformClick()
+                   Assert.Equal("PL-NEW", loaded)
+                   Assert.Equal(9D, CDec(Ui.Rows("Autoparts.mdb", "SELECT ListPrice FROM PriceList WHERE PartNumber = 'PL-NEW'").Rows(0)(0)))
+                   Assert.Equal(0, Ui.Rows("Autoparts.mdb", "SELECT * FROM PriceList WHERE PartNumber = 'PL-GONE'").Rows.Count)
+                   Assert.Equal(1, Ui.Rows("Autoparts.mdb", "SELECT * FROM PriceList WHERE PartNumber = 'PL-KEEP'").Rows.Count)
+               End Sub)
+    End Sub
+
+    ' The grid's current row is the row of its table whose column holds value.
+    Private Shared Sub Pick(ByVal grid As DataGrid, ByVal column As String, ByVal value As String)
+        Dim table As DataTable = grid.DataSource
+        grid.CurrentRowIndex = table.Rows.IndexOf(table.Select(column & " = '" & value & "'")(0))
     End Sub
 
     ' Purchase Orders > New: the next PO number, a line with a discount, tax at 7.5 %; the order is

@@ -296,7 +296,8 @@ Public Class VehicleTests
 
     ' An expense added in the car's Expenses (opened from the main window for the selected car)
     ' raises the car's Expenses by its total and lowers its Profit: parts 80 and labour 40 at 20 %
-    ' markup, other 10, GST 5 %: 96 + 48 + 10 = 154, + 7.70 = 161.70.
+    ' markup, other 10, GST 5 %: 96 + 48 + 10 = 154, + 7.70 = 161.70. A line picked afterwards is
+    ' the one Edit opens.
     <Fact>
     Public Sub AddAnExpenseToAVehicle()
         Ui.Run(Sub()
@@ -320,11 +321,20 @@ Public Class VehicleTests
                                                    ee.ButtonSave.PerformClick()
                                                End Sub)
                                    x.ButtonAdd.PerformClick()
-                                   rows.Add(CType(x.DataGrid1.DataSource, DataTable).Rows.Count)
+                                   Dim lines As DataTable = x.DataGrid1.DataSource
+                                   rows.Add(lines.Rows.Count)
+                                   x.DataGrid1.CurrentRowIndex = 1
+                                   rows.Add(lines.Rows(1)("ExpenseID"))
+                                   Ui.OnDialog(Sub(e)
+                                                   rows.Add(CType(e, ExpenseEdit).expenseID)
+                                                   CType(e, ExpenseEdit).ButtonClose.PerformClick()
+                                               End Sub)
+                                   x.ButtonEdit.PerformClick()
                                    x.ButtonClose.PerformClick()
                                End Sub)
                    w.buttonAccounting.PerformClick()
-                   Assert.Equal({3, 4}, rows)
+                   Assert.Equal({3, 4}, rows.Take(2))
+                   Assert.Equal(rows(2), rows(3))
                    Dim expense As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Expenses WHERE CarID = ? AND Description = 'Brakes'", id).Rows(0)
                    Assert.Equal(161.7D, CDec(expense("Total")))
                    Dim car As DataRow = Ui.Rows("vehicles.mdb", "SELECT Expenses, Profit FROM Cars WHERE ID = ?", id).Rows(0)
@@ -387,12 +397,14 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
-    ' The register from the main window: edit a row, then print it. (Mono prints the pages after
-    ' the first in portrait, so the Notes at the right of the sale pages stay off the paper.)
+    ' The register from the main window: edit a row, delete the row then picked, and print. (Mono
+    ' prints the pages after the first in portrait, so the Notes at the right of the sale pages
+    ' stay off the paper.)
     <Fact>
-    Public Sub EditAndPrintTheGarageRegister()
+    Public Sub EditDeleteAndPrintTheGarageRegister()
         Ui.Run(Sub()
                    Dim id As Integer = AddCar("S-GAR", "2HGFC2F59KH000010", True)
+                   Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, PName, VIN) VALUES (?, 'Gone Seller', 'GONE')", id + 700000)
                    Dim w As main_window = Ui.MainWindow()
                    Dim moment As Date = Now
                    Ui.OnDialog(Sub(d)
@@ -406,12 +418,18 @@ Public Class VehicleTests
                                                    ge.buttonSave.PerformClick()
                                                End Sub)
                                    g.buttonEdit.PerformClick()
+                                   t = g.DataGrid.DataSource
+                                   g.DataGrid.CurrentRowIndex = t.Rows.IndexOf(t.Select("VIN = 'GONE'")(0))
+                                   g.MenuItem6.PerformClick()
+                                   Ui.Answer("Yes")
+                                   g.buttonDelete.PerformClick()
                                    Ui.PrintDialogOK()
                                    g.buttonPrint.PerformClick()
                                    g.buttonClose.PerformClick()
                                End Sub)
                    w.buttonGarage.PerformClick()
                    Assert.Equal("Winter tires", Ui.Rows("vehicles.mdb", "SELECT Notes FROM Garage WHERE CarID = ?", id).Rows(0)(0))
+                   Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Garage WHERE VIN = 'GONE'").Rows.Count)
                    Dim printed As String = Ui.PrintedSince(moment)
                    Assert.Contains("YOUR DEALERSHIP", printed)
                    Assert.Contains("Ministry Garage Register", printed)
@@ -451,10 +469,12 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
-    ' A service appointment is added, found, edited, shown on the calendar for its day and deleted.
+    ' A service appointment is added, found beside another, picked, edited, shown on the calendar
+    ' for its day and deleted; the other one stays.
     <Fact>
     Public Sub ManageTheServiceSchedule()
         Ui.Run(Sub()
+                   Ui.Rows("vehicles.mdb", "INSERT INTO Schedule (FirstName, LastName) VALUES ('Kim', 'Schedkeep')")
                    Dim w As main_window = Ui.MainWindow()
                    Dim calendar As New List(Of Integer)
                    Ui.OnDialog(Sub(d)
@@ -469,8 +489,10 @@ Public Class VehicleTests
                                                    s.ButtonSave.PerformClick()
                                                End Sub)
                                    sc.ButtonNew.PerformClick()
-                                   sc.TextLastName.Text = "Schedtest"
+                                   sc.TextLastName.Text = "Sched"
                                    sc.ButtonSearch.PerformClick()
+                                   Dim found As DataTable = sc.DataGrid1.DataSource
+                                   sc.DataGrid1.CurrentRowIndex = found.Rows.IndexOf(found.Select("LastName = 'Schedtest'")(0))
                                    Ui.OnDialog(Sub(e)
                                                    Dim s As Schedule = e
                                                    s.Status.SelectedItem = "Arrived"
@@ -481,6 +503,7 @@ Public Class VehicleTests
                                    Dim day As DataView = sc.DataGrid2.DataSource
                                    calendar.Add(day.Cast(Of DataRowView).Count(Function(r) CStr(r("LastName")) = "Schedtest"))
                                    sc.TabControl1.SelectedIndex = 0
+                                   sc.DataGrid1.CurrentRowIndex = found.Rows.IndexOf(found.Select("LastName = 'Schedtest'")(0))
                                    Ui.Answer("Yes")
                                    sc.ButtonDelete.PerformClick()
                                    sc.ButtonClose.PerformClick()
@@ -488,6 +511,7 @@ Public Class VehicleTests
                    w.ButtonSchedule.PerformClick()
                    Assert.Equal({1}, calendar)
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Schedule WHERE LastName = 'Schedtest'").Rows.Count)
+                   Assert.Equal(1, Ui.Rows("vehicles.mdb", "SELECT * FROM Schedule WHERE LastName = 'Schedkeep' AND Status IS NULL").Rows.Count)
                End Sub)
     End Sub
 

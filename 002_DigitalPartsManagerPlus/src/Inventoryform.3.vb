@@ -349,8 +349,12 @@ Partial Public Class Inventoryform
     Private Sub fillDataSets()
         Try
             dap2.SelectCommand = New OleDbCommand("SELECT * from parts", cnn1)
+            ' The grid is unbound while the table is refilled: Mono's read-only grid keeps the
+            ' emptied table's rows otherwise.
+            DataGrid1.DataSource = Nothing
             das2.Clear()
             dap2.Fill(das2, "parts")
+            DataGrid1.DataSource = das2.Tables("parts")
             ' totalRecords counts the whole table, unlike the view count, which follows the active
             ' filter.
             totalRecords = das2.Tables("parts").Rows.Count()

@@ -127,7 +127,9 @@ Public Class PriceList
             dap1.SelectCommand = New OleDb.OleDbCommand( _
              "SELECT * FROM PriceList", _
              cnn1)
-            'clear dataset
+            'clear dataset, with the grid unbound: Mono's read-only grid keeps the emptied
+            'table's rows otherwise
+            DataGrid1.DataSource = Nothing
             das1.Clear()
             'fill dataset
             dap1.Fill(das1, "PriceList")

@@ -174,7 +174,9 @@ Public Class Vendors
             ' the caller already opened it.
             dap1.SelectCommand = New OleDb.OleDbCommand("SELECT * from vendor", cnn1)
             ' Clear first so a reload replaces the rows instead of adding them to the ones already
-            ' loaded.
+            ' loaded. The grid is unbound meanwhile: Mono's read-only grid keeps the emptied
+            ' table's rows otherwise.
+            DataGrid1.DataSource = Nothing
             das1.Clear()
             dap1.Fill(das1, "vendor")
             DataGrid1.DataSource = das1.Tables("vendor")

@@ -136,6 +136,8 @@ Public Class Form10
     End Sub
 
     Private Sub fillExpenses()
+        ' Unbound while refilled: Mono's read-only grid keeps the emptied table's rows otherwise.
+        DataGrid1.DataSource = Nothing
         das1.Clear()
         dap1.SelectCommand = New OleDbCommand("SELECT * FROM Expenses WHERE CarID = ? ORDER BY ExpDate, ExpenseID", cnn1)
         dap1.SelectCommand.Parameters.Add("@CarID", OleDbType.Integer).Value = carIDpassed

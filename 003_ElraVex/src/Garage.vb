@@ -682,10 +682,14 @@ Partial Public Class Garage
         gEdit.currCarID = CInt(Int(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString))
         gEdit.ShowDialog()
 
-        ' Reload after the dialog closes so the grid shows changes made in GarageEdit.
+        ' Reload after the dialog closes so the grid shows changes made in GarageEdit. The grid is
+        ' unbound meanwhile: Mono's read-only grid keeps the emptied table's rows otherwise, and
+        ' Delete then takes row 0.
+        DataGrid.DataSource = Nothing
         das1.Clear()
         dap1.SelectCommand = New OleDbCommand("SELECT * FROM Garage", cnn1)
         dap1.Fill(das1, "Garage")
+        DataGrid.DataSource = das1.Tables("Garage")
         DataGrid.Refresh()
 
     End Sub

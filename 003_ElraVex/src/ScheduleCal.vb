@@ -205,7 +205,9 @@ Partial Public Class ScheduleCal
             MonthCalendar1.TitleForeColor = System.Drawing.Color.Blue
             MonthCalendar1.TrailingForeColor = Color.FromArgb(192, 192, 0)
 
-            ' Clear the previous day's rows, since Fill appends.
+            ' Clear the previous day's rows, since Fill appends; the grid is unbound meanwhile, as in
+            ' ButtonSearch_Click.
+            DataGrid2.DataSource = Nothing
             das2.Clear()
             DataGrid2.CaptionText = Format(MonthCalendar1.TodayDate, "MMM dd,  yyyy")
             dap2.SelectCommand = New OleDbCommand("SELECT DueTime, FirstName, LastName, Make, Model, Status FROM Schedule WHERE DueDate = ?", cnn1)
@@ -226,6 +228,7 @@ Partial Public Class ScheduleCal
         ' MaxSelectionCount is 1, so e.Start is the single selected day.
         DataGrid2.CaptionText = Format(e.Start, "MMM dd,  yyyy")
 
+        DataGrid2.DataSource = Nothing
         das2.Clear()
         dap2.SelectCommand = New OleDbCommand("SELECT DueTime, FirstName, LastName, Make, Model, Status FROM Schedule WHERE DueDate = ?", cnn1)
         dap2.SelectCommand.Parameters.Add("@DueDate", OleDbType.Date)
@@ -237,7 +240,9 @@ Partial Public Class ScheduleCal
     End Sub
 
     Private Sub ButtonSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSearch.Click
-        ' Fill appends rows, so the old results are cleared first.
+        ' Fill appends rows, so the old results are cleared first, with the grid unbound: Mono's
+        ' read-only grid keeps the emptied table's rows otherwise.
+        DataGrid1.DataSource = Nothing
         das1.Clear()
         ' OLE DB binds ? markers by position, not by name, so the parameters must be added in the
         ' same order as the markers.
