@@ -144,6 +144,12 @@ Public Module Ui
         End Try
     End Sub
 
+    ' The grid's current row is the first row of its table that the filter selects.
+    Public Sub PickRow(ByVal grid As DataGrid, ByVal filter As String)
+        Dim table As DataTable = grid.DataSource
+        grid.CurrentRowIndex = table.Rows.IndexOf(table.Select(filter)(0))
+    End Sub
+
     ' The print dialog that the next print opens is answered with OK.
     Public Sub PrintDialogOK()
         Ui.OnDialog(Sub(p) p.AcceptButton.PerformClick())

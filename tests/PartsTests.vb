@@ -139,7 +139,7 @@ Public Class PartsTests
                               savedNotes = Ui.Rows("Autoparts.mdb", "SELECT Notes FROM parts WHERE PartNumber = 'P-ED-1'").Rows(0)(0)
                               inv.TabControl1.SelectedIndex = 1
                               Ui.Pump(300)
-                              Pick(inv.DataGrid1, "PartNumber", "P-ED-1")
+                              Ui.PickRow(inv.DataGrid1, "PartNumber = 'P-ED-1'")
                               inv.ButtonDelete.PerformClick()
                               inv.Close()
                           End Sub)
@@ -210,7 +210,7 @@ Public Class PartsTests
                                          a.Close()
                                      End Sub)
                               v.ButtonNew.PerformClick()
-                              Pick(v.DataGrid1, "Name", "Vendor Edit Co")
+                              Ui.PickRow(v.DataGrid1, "Name = 'Vendor Edit Co'")
                               OnForm(Sub(g)
                                          Dim ed As EditVendor = g
                                          loaded = ed.CName.Text & "/" & ed.City.Text & "/" & ed.CreditLimit.Text
@@ -219,7 +219,7 @@ Public Class PartsTests
                                      End Sub)
                               v.ButtonEdit.PerformClick()
                               rows = Ui.Rows("Autoparts.mdb", "SELECT * FROM vendor WHERE Name = 'Vendor Edit Co'")
-                              Pick(v.DataGrid1, "Name", "Vendor Edit Co")
+                              Ui.PickRow(v.DataGrid1, "Name = 'Vendor Edit Co'")
                               v.ButtonDelete.PerformClick()
                               v.Close()
                           End Sub)
@@ -259,7 +259,7 @@ Public Class PartsTests
                                                     a.Close()
                                                 End Sub)
                                          p.ButtonAdd.PerformClick()
-                                         Pick(p.DataGrid1, "PartNumber", "PL-NEW")
+                                         Ui.PickRow(p.DataGrid1, "PartNumber = 'PL-NEW'")
                                          OnForm(Sub(h)
                                                     Dim a As AddEditPriceList = h
                                                     loaded = a.PartNumber.Text
@@ -268,7 +268,7 @@ Public Class PartsTests
                                                     a.Close()
                                                 End Sub)
                                          p.ButtonEdit.PerformClick()
-                                         Pick(p.DataGrid1, "PartNumber", "PL-GONE")
+                                         Ui.PickRow(p.DataGrid1, "PartNumber = 'PL-GONE'")
                                          p.ButtonDelete.PerformClick()
                                          p.Close()
                                      End Sub)
@@ -281,12 +281,6 @@ Public Class PartsTests
                    Assert.Equal(0, Ui.Rows("Autoparts.mdb", "SELECT * FROM PriceList WHERE PartNumber = 'PL-GONE'").Rows.Count)
                    Assert.Equal(1, Ui.Rows("Autoparts.mdb", "SELECT * FROM PriceList WHERE PartNumber = 'PL-KEEP'").Rows.Count)
                End Sub)
-    End Sub
-
-    ' The grid's current row is the row of its table whose column holds value.
-    Private Shared Sub Pick(ByVal grid As DataGrid, ByVal column As String, ByVal value As String)
-        Dim table As DataTable = grid.DataSource
-        grid.CurrentRowIndex = table.Rows.IndexOf(table.Select(column & " = '" & value & "'")(0))
     End Sub
 
     ' Purchase Orders > New: the next PO number, a line with a discount, tax at 7.5 %; the order is

@@ -306,6 +306,7 @@ Public Class VehicleTests
                    w.TextBoxStock.Text = "S-EXP"
                    w.ButtonSearch.PerformClick()
                    Dim rows As New List(Of Integer)
+                   Dim picked, opened As Integer
                    Ui.OnDialog(Sub(d)
                                    Dim x As Form10 = d
                                    rows.Add(CType(x.DataGrid1.DataSource, DataTable).Rows.Count)
@@ -324,17 +325,17 @@ Public Class VehicleTests
                                    Dim lines As DataTable = x.DataGrid1.DataSource
                                    rows.Add(lines.Rows.Count)
                                    x.DataGrid1.CurrentRowIndex = 1
-                                   rows.Add(lines.Rows(1)("ExpenseID"))
+                                   picked = CInt(lines.Rows(1)("ExpenseID"))
                                    Ui.OnDialog(Sub(e)
-                                                   rows.Add(CType(e, ExpenseEdit).expenseID)
+                                                   opened = CType(e, ExpenseEdit).expenseID
                                                    CType(e, ExpenseEdit).ButtonClose.PerformClick()
                                                End Sub)
                                    x.ButtonEdit.PerformClick()
                                    x.ButtonClose.PerformClick()
                                End Sub)
                    w.buttonAccounting.PerformClick()
-                   Assert.Equal({3, 4}, rows.Take(2))
-                   Assert.Equal(rows(2), rows(3))
+                   Assert.Equal({3, 4}, rows)
+                   Assert.Equal(picked, opened)
                    Dim expense As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Expenses WHERE CarID = ? AND Description = 'Brakes'", id).Rows(0)
                    Assert.Equal(161.7D, CDec(expense("Total")))
                    Dim car As DataRow = Ui.Rows("vehicles.mdb", "SELECT Expenses, Profit FROM Cars WHERE ID = ?", id).Rows(0)
@@ -409,8 +410,7 @@ Public Class VehicleTests
                    Dim moment As Date = Now
                    Ui.OnDialog(Sub(d)
                                    Dim g As Garage = d
-                                   Dim t As DataTable = g.DataGrid.DataSource
-                                   g.DataGrid.CurrentRowIndex = t.Rows.IndexOf(t.Select("CarID = " & id)(0))
+                                   Ui.PickRow(g.DataGrid, "CarID = " & id)
                                    Ui.OnDialog(Sub(e)
                                                    Dim ge As GarageEdit = e
                                                    ge.SName.Text = "Robin Buyer"
@@ -418,8 +418,7 @@ Public Class VehicleTests
                                                    ge.buttonSave.PerformClick()
                                                End Sub)
                                    g.buttonEdit.PerformClick()
-                                   t = g.DataGrid.DataSource
-                                   g.DataGrid.CurrentRowIndex = t.Rows.IndexOf(t.Select("VIN = 'GONE'")(0))
+                                   Ui.PickRow(g.DataGrid, "VIN = 'GONE'")
                                    g.MenuItem6.PerformClick()
                                    Ui.Answer("Yes")
                                    g.buttonDelete.PerformClick()
@@ -454,9 +453,8 @@ Public Class VehicleTests
                    g.path = Ui.DataDir
                    g.Show()
                    g.MenuItem6.PerformClick()
-                   Dim t As DataTable = g.DataGrid.DataSource
                    For Each carID As Integer In {900001, 900002}
-                       g.DataGrid.CurrentRowIndex = t.Rows.IndexOf(t.Select("CarID = " & carID)(0))
+                       Ui.PickRow(g.DataGrid, "CarID = " & carID)
                        Ui.Answer("Yes")
                        g.buttonDelete.PerformClick()
                    Next
@@ -491,8 +489,7 @@ Public Class VehicleTests
                                    sc.ButtonNew.PerformClick()
                                    sc.TextLastName.Text = "Sched"
                                    sc.ButtonSearch.PerformClick()
-                                   Dim found As DataTable = sc.DataGrid1.DataSource
-                                   sc.DataGrid1.CurrentRowIndex = found.Rows.IndexOf(found.Select("LastName = 'Schedtest'")(0))
+                                   Ui.PickRow(sc.DataGrid1, "LastName = 'Schedtest'")
                                    Ui.OnDialog(Sub(e)
                                                    Dim s As Schedule = e
                                                    s.Status.SelectedItem = "Arrived"
@@ -503,7 +500,7 @@ Public Class VehicleTests
                                    Dim day As DataView = sc.DataGrid2.DataSource
                                    calendar.Add(day.Cast(Of DataRowView).Count(Function(r) CStr(r("LastName")) = "Schedtest"))
                                    sc.TabControl1.SelectedIndex = 0
-                                   sc.DataGrid1.CurrentRowIndex = found.Rows.IndexOf(found.Select("LastName = 'Schedtest'")(0))
+                                   Ui.PickRow(sc.DataGrid1, "LastName = 'Schedtest'")
                                    Ui.Answer("Yes")
                                    sc.ButtonDelete.PerformClick()
                                    sc.ButtonClose.PerformClick()
