@@ -174,7 +174,8 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ' Print Inventory prints the cars of the search, as many pages as they need (also after a preview).
+    ' Print Inventory prints the cars of the search, as many pages as they need; a preview between
+    ' two prints shows those pages and prints nothing, and each print prints once.
     <Fact>
     Public Sub PrintInventoryPrintsEveryFoundCarOnPages()
         Ui.Run(Sub()
@@ -184,19 +185,28 @@ Public Class MainWindowTests
                    Dim w As main_window = Ui.MainWindow()
                    w.TextBoxStock.Text = "P-"
                    w.ButtonSearch.PerformClick()
+                   Ui.PrintDialogOK()
+                   Dim t0 As Date = Now
+                   w.MenuItem4.PerformClick()
+                   Dim lastPage As Integer = -1
                    Ui.OnDialog(Sub(f)
                                    Ui.Pump(500)
+                                   Dim preview As PrintPreviewControl = CType(f, PrintPreviewDialog).PrintPreviewControl
+                                   preview.StartPage = 99
+                                   lastPage = preview.StartPage
                                    f.DialogResult = DialogResult.Cancel
                                End Sub)
                    w.MenuItem5.PerformClick()
                    Ui.PrintDialogOK()
-                   Dim t0 As Date = Now
                    w.MenuItem4.PerformClick()
+                   Ui.Pump(5000)
                    Dim text As String = Ui.PrintedSince(t0)
+                   Assert.Empty(Ui.Messages)
+                   Assert.True(lastPage >= 1, "preview pages: " & (lastPage + 1))
                    Assert.Contains("Vehicle Inventory", text)
                    Assert.Contains("P-001", text)
-                   Assert.Contains("P-070", text)
-                   Assert.True(text.Split(ChrW(12)).Length >= 3, text)
+                   Assert.Equal(2, text.Split(New String() {"P-070"}, StringSplitOptions.None).Length - 1)
+                   Assert.Equal(2 * (lastPage + 1), text.Split(ChrW(12)).Length - 1)
                End Sub)
     End Sub
 

@@ -13,11 +13,7 @@ Partial Public Class CreateOrder
         ' The preview pages come from PrintDocument1's print handling, not from this method.
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
-        ' Mono's preview leaves its own controller on the document, so a later Print would only
-        ' preview again; the document gets back the controller it had.
-        Dim controller As System.Drawing.Printing.PrintController = PrintDocument1.PrintController
-        PrintPreviewDialog1.ShowDialog()
-        PrintDocument1.PrintController = controller
+        ElraVex.ShowPreview(PrintPreviewDialog1)
 
     End Sub
 

@@ -31,11 +31,7 @@ Partial Public Class EditWO
         PrintPreviewDialog1.Document = PrintDocument1
         ' Maximize the PrintPreviewDialog1 to the whole screen
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
-        ' Mono's preview leaves its own controller on the document, so a later Print would only
-        ' preview again; the document gets back the controller it had.
-        Dim controller As System.Drawing.Printing.PrintController = PrintDocument1.PrintController
-        PrintPreviewDialog1.ShowDialog()
-        PrintDocument1.PrintController = controller
+        ElraVex.ShowPreview(PrintPreviewDialog1)
     End Sub
 
 

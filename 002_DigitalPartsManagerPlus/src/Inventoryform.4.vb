@@ -520,7 +520,7 @@ Partial Public Class Inventoryform
 
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
 
-        PrintPreviewDialog1.ShowDialog()
+        ElraVex.ShowPreview(PrintPreviewDialog1)
 
     End Sub
 

@@ -456,7 +456,7 @@ Public Class Invlist
         ' Preview runs the same PrintPage handler and paging state as printing.
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
-        PrintPreviewDialog1.ShowDialog()
+        ElraVex.ShowPreview(PrintPreviewDialog1)
 
     End Sub
 

@@ -163,12 +163,8 @@ Partial Public Class BillOfSale
     Friend Shared Sub PrintQuote(ByVal dialog As PrintDialog, ByVal preview As PrintPreviewDialog, ByVal document As PrintDocument, ByVal toPreview As Boolean)
         Try
             If toPreview Then
-                ' Mono's preview leaves its own controller on the document, so a later Print would
-                ' only preview again; the document gets back the controller it had.
-                Dim controller As PrintController = document.PrintController
                 preview.Document = document
-                preview.ShowDialog()
-                document.PrintController = controller
+                ShowPreview(preview)
             Else
                 dialog.Document = document
                 If dialog.ShowDialog() = DialogResult.OK Then document.Print()

@@ -7,7 +7,7 @@ Partial Public Class BillOfSaleNV
             PreviewDlg.Document = PrintDocument1
             PreviewDlg.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
             PreviewDlg.WindowState = System.Windows.Forms.FormWindowState.Maximized
-            PreviewDlg.ShowDialog()
+            ShowPreview(PreviewDlg)
         Catch ex As Exception
             ' Preview errors go only to the console, and the user sees nothing.
             Console.WriteLine(ex.Message.ToString())
@@ -122,7 +122,7 @@ Partial Public Class BillOfSaleNV
             PreviewDlg.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
             PreviewDlg.WindowState = System.Windows.Forms.FormWindowState.Maximized
 
-            PreviewDlg.ShowDialog()
+            ShowPreview(PreviewDlg)
         Catch ex As Exception
             Console.WriteLine(ex.Message.ToString())
         End Try

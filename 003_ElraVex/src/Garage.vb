@@ -304,10 +304,7 @@ Partial Public Class Garage
             printPreview.Document = PrintDocument1
             printPreview.FormBorderStyle = FormBorderStyle.Fixed3D
             printPreview.WindowState = FormWindowState.Maximized
-            ' Mono's preview leaves its own controller on the document; a later Print gets it back.
-            Dim controller As PrintController = PrintDocument1.PrintController
-            printPreview.ShowDialog()
-            PrintDocument1.PrintController = controller
+            ShowPreview(printPreview)
         Catch ex As Exception
             Console.WriteLine(ex.Message.ToString)
         End Try

@@ -17,7 +17,7 @@ Partial Public Class Insurance
                 PrintPreviewDialog1.Document = PrintDocument1
                 PrintPreviewDialog1.FormBorderStyle = FormBorderStyle.Fixed3D
                 PrintPreviewDialog1.WindowState = FormWindowState.Maximized
-                PrintPreviewDialog1.ShowDialog()
+                ShowPreview(PrintPreviewDialog1)
             Catch objex As Exception
                 Console.WriteLine(objex.Message.ToString)
             End Try
@@ -26,7 +26,7 @@ Partial Public Class Insurance
                 PrintPreviewDialog1.Document = PrintDocument2
                 PrintPreviewDialog1.FormBorderStyle = FormBorderStyle.Fixed3D
                 PrintPreviewDialog1.WindowState = FormWindowState.Maximized
-                PrintPreviewDialog1.ShowDialog()
+                ShowPreview(PrintPreviewDialog1)
             Catch objex As Exception
                 Console.WriteLine(objex.Message.ToString)
             End Try

@@ -14,4 +14,18 @@ Module MonoPrint
         e.Graphics.PageUnit = GraphicsUnit.Point
         e.Graphics.ScaleTransform(0.72F, 0.72F)
     End Sub
+
+    ''' <summary>
+    ''' Shows the preview's document. On Mono, OK in a PrintDialog wraps the document's controller in
+    ''' a status-dialog controller, which the preview keeps and prints through instead of drawing
+    ''' its pages, and the preview leaves its own controller on the document, through which a later
+    ''' Print only previews. The preview gets the document with no controller, and the document
+    ''' gets its own back after.
+    ''' </summary>
+    Sub ShowPreview(ByVal preview As PrintPreviewDialog)
+        Dim controller As PrintController = preview.Document.PrintController
+        preview.Document.PrintController = Nothing
+        preview.ShowDialog()
+        preview.Document.PrintController = controller
+    End Sub
 End Module

@@ -1608,7 +1608,7 @@ Public Class TradeinAppraisal
             ' until the preview is closed.
             newPPDialog.WindowState = FormWindowState.Maximized
 
-            newPPDialog.ShowDialog()
+            ShowPreview(newPPDialog)
 
         Catch ex As Exception
             System.Console.WriteLine(ex.Message.ToString)

@@ -126,11 +126,7 @@ Partial Public Class main_window
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click, buttonReport.Click, MenuReportManager.Click, MenuItemReport.Click
         PrintPreviewDialog1.Document = PrintDocument1
-        ' Mono's preview leaves its own controller on the document, so a later Print would only
-        ' preview again: the document gets its controller back.
-        Dim controller As System.Drawing.Printing.PrintController = PrintDocument1.PrintController
-        PrintPreviewDialog1.ShowDialog()
-        PrintDocument1.PrintController = controller
+        ShowPreview(PrintPreviewDialog1)
     End Sub
 
     ' The vehicles of the last search, as many to a page as fit.
