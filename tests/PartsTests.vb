@@ -284,14 +284,14 @@ Public Class PartsTests
     End Sub
 
     ' Purchase Orders > New: the next PO number, a line with a discount, tax at 7.5 %; the order is
-    ' saved header and lines, reopens in EditPO with the same tax, and prints.
+    ' saved header and lines, and reopens in EditPO with the same tax.
     <Fact>
-    Public Sub NewPurchaseOrderIsNumberedTotalledSavedAndPrinted()
+    Public Sub NewPurchaseOrderIsNumberedTotalledAndSaved()
         Ui.Run(Sub()
                    NewVendor("PO Vendor One")
                    NewPart("P-PO-1", 1, 20D)
                    Dim nextNo As String = Format(CLng(Ui.Rows("Autoparts.mdb", "SELECT IFNULL(MAX(ID), 0) FROM PurchaseOrder").Rows(0)(0)) + 1, "0000")
-                   Dim shownNo, editTax, editTotal, printed As String
+                   Dim shownNo, editTax, editTotal As String
                    OnForm(Sub(f)
                                    Dim list As PurchaseOrder = f
                                    OnForm(Sub(g)
@@ -319,11 +319,6 @@ Public Class PartsTests
                                                    ed.Close()
                                                End Sub)
                                    list.ButtonEdit.PerformClick()
-                                   list.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = nextNo).Selected = True
-                                   OnForm(Sub(p) p.AcceptButton.PerformClick())
-                                   Dim t0 As Date = Now
-                                   list.ButtonPrint.PerformClick()
-                                   printed = Ui.PrintedSince(t0)
                                    list.Close()
                                End Sub)
                    Start().ButtonPurchase.PerformClick()
@@ -336,10 +331,6 @@ Public Class PartsTests
                    Assert.Equal(90D, CDec(Ui.Rows("Autoparts.mdb", "SELECT TotalPrice FROM POItems WHERE PONumber = ?", nextNo).Rows(0)(0)))
                    Assert.Equal("7.50/6.75", editTax)
                    Assert.Equal("101.75", editTotal)
-                   Assert.Contains("PURCHASE ORDER", printed)
-                   Assert.Contains("PO Vendor One", printed)
-                   Assert.Contains("Total : $", printed)
-                   Assert.Contains("101.75", printed)
                End Sub)
     End Sub
 

@@ -17,19 +17,13 @@ Partial Class PurchaseOrder
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
     Friend WithEvents ButtonNew As System.Windows.Forms.Button
     Friend WithEvents ButtonEdit As System.Windows.Forms.Button
-    Friend WithEvents ButtonPrint As System.Windows.Forms.Button
     Friend WithEvents ButtonClose As System.Windows.Forms.Button
-    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
-    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.ListView1 = New System.Windows.Forms.ListView
         Me.ButtonNew = New System.Windows.Forms.Button
         Me.ButtonEdit = New System.Windows.Forms.Button
-        Me.ButtonPrint = New System.Windows.Forms.Button
         Me.ButtonClose = New System.Windows.Forms.Button
-        Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
-        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
         Me.SuspendLayout()
         '
         'ListView1
@@ -60,14 +54,6 @@ Partial Class PurchaseOrder
         Me.ButtonEdit.TabIndex = 2
         Me.ButtonEdit.Text = "&Edit"
         '
-        'ButtonPrint
-        '
-        Me.ButtonPrint.Location = New System.Drawing.Point(208, 352)
-        Me.ButtonPrint.Name = "ButtonPrint"
-        Me.ButtonPrint.Size = New System.Drawing.Size(88, 24)
-        Me.ButtonPrint.TabIndex = 3
-        Me.ButtonPrint.Text = "&Print"
-        '
         'ButtonClose
         '
         Me.ButtonClose.DialogResult = System.Windows.Forms.DialogResult.Cancel
@@ -85,7 +71,6 @@ Partial Class PurchaseOrder
         Me.Controls.Add(Me.ListView1)
         Me.Controls.Add(Me.ButtonNew)
         Me.Controls.Add(Me.ButtonEdit)
-        Me.Controls.Add(Me.ButtonPrint)
         Me.Controls.Add(Me.ButtonClose)
         Me.MaximizeBox = False
         Me.Name = "PurchaseOrder"
