@@ -18,27 +18,20 @@ Public Class AddCreditor
         MyBase.New()
         Dim captions() As String = {"Name", "Suite No.", "Street", "City", "Province", "Postal Code", "Telephone"}
         For i As Integer = 0 To 6
-            Dim caption As New System.Windows.Forms.Label
-            caption.Location = New System.Drawing.Point(16, 16 + 28 * i)
-            caption.Size = New System.Drawing.Size(80, 20)
-            caption.Text = captions(i)
             Boxes(i) = New System.Windows.Forms.TextBox
-            Boxes(i).Location = New System.Drawing.Point(104, 16 + 28 * i)
-            Boxes(i).Size = New System.Drawing.Size(200, 20)
-            Me.Controls.Add(caption)
-            Me.Controls.Add(Boxes(i))
         Next
+        AddFieldRows(Me, Boxes, captions, 16)
         Me.ButtonAdd = New System.Windows.Forms.Button
         Me.ButtonCancel = New System.Windows.Forms.Button
-        Me.ButtonAdd.Location = New System.Drawing.Point(144, 216)
+        Me.ButtonAdd.Location = New System.Drawing.Point(224, 216)
         Me.ButtonAdd.Text = "&Add"
-        Me.ButtonCancel.Location = New System.Drawing.Point(229, 216)
+        Me.ButtonCancel.Location = New System.Drawing.Point(317, 216)
         Me.ButtonCancel.Text = "&Cancel"
         Me.Controls.Add(Me.ButtonAdd)
         Me.Controls.Add(Me.ButtonCancel)
         Me.AcceptButton = Me.ButtonAdd
         Me.CancelButton = Me.ButtonCancel
-        Me.ClientSize = New System.Drawing.Size(320, 256)
+        Me.ClientSize = New System.Drawing.Size(408, 256)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Lays out the one-column entry forms (GarageSold, GarageEdit, Schedule): each control in a row of
-''' its own, 28 pixels below the last, with its caption on the left.
+''' Lays out the one-column entry forms (GarageSold, GarageEdit, Schedule, AddCreditor): each control
+''' in a row of its own, 28 pixels below the last, with its caption on the left.
 ''' </summary>
 Module FieldRows
     Sub AddFieldRows(ByVal form As Form, ByVal values() As Control, ByVal captions() As String, ByVal top As Integer)
