@@ -139,14 +139,19 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly list As New List(Of OleDbParameter)
 
         Public Function Add(ByVal name As String, ByVal type As OleDbType) As OleDbParameter
-            Dim p As New OleDbParameter With {.ParameterName = name, .OleDbType = type}
+            Dim p As New OleDbParameter
+            p.ParameterName = name
+            p.OleDbType = type
             list.Add(p)
             Return p
         End Function
 
         ' The value's own type is kept (OleDbType.Empty converts nothing).
         Public Function Add(ByVal name As String, ByVal value As Object) As OleDbParameter
-            Dim p As New OleDbParameter With {.ParameterName = name, .OleDbType = OleDbType.Empty, .Value = value}
+            Dim p As New OleDbParameter
+            p.ParameterName = name
+            p.OleDbType = OleDbType.Empty
+            p.Value = value
             list.Add(p)
             Return p
         End Function

@@ -28,10 +28,10 @@ Module Module1
 
     Friend Sub dueParameters(ByVal cmd As OleDbCommand)
         cmd.Parameters.Add("@ReminderSent", OleDbType.Boolean).Value = False
-        For Each due As String In New String() {"@OilChangeDue", "@ServiceDue"}
-            cmd.Parameters.Add(due & "From", OleDbType.Date).Value = Date.Today
-            cmd.Parameters.Add(due & "To", OleDbType.Date).Value = Date.Today.AddDays(8)
-        Next
+        cmd.Parameters.Add("@OilChangeDueFrom", OleDbType.Date).Value = Date.Today
+        cmd.Parameters.Add("@OilChangeDueTo", OleDbType.Date).Value = Date.Today.AddDays(8)
+        cmd.Parameters.Add("@ServiceDueFrom", OleDbType.Date).Value = Date.Today
+        cmd.Parameters.Add("@ServiceDueTo", OleDbType.Date).Value = Date.Today.AddDays(8)
     End Sub
 
     ''' <summary>The number of vehicles in dueAutos, for ServiceDialog at start.</summary>

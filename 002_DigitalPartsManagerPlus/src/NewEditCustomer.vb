@@ -33,9 +33,17 @@ Partial Public Class NewEditCustomer
         Next
 
         Dim cmd As New OleDbCommand("INSERT INTO Customer (FirstName, LastName, StreetAddress, City, Province, AreaCode, HomePhone, WorkPhone, CellPhone, EMail, Notes) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", dataConnection)
-        For Each box As TextBox In New TextBox() {FirstName, LastName, Address, City, Province, AreaCode, HomePhone, WorkPhone, CellPhone, EMail, Notes}
-            cmd.Parameters.Add("@" & box.Name, OleDbType.VarWChar).Value = box.Text.Trim
-        Next
+        cmd.Parameters.Add("@FirstName", OleDbType.VarWChar).Value = FirstName.Text.Trim
+        cmd.Parameters.Add("@LastName", OleDbType.VarWChar).Value = LastName.Text.Trim
+        cmd.Parameters.Add("@Address", OleDbType.VarWChar).Value = Address.Text.Trim
+        cmd.Parameters.Add("@City", OleDbType.VarWChar).Value = City.Text.Trim
+        cmd.Parameters.Add("@Province", OleDbType.VarWChar).Value = Province.Text.Trim
+        cmd.Parameters.Add("@AreaCode", OleDbType.VarWChar).Value = AreaCode.Text.Trim
+        cmd.Parameters.Add("@HomePhone", OleDbType.VarWChar).Value = HomePhone.Text.Trim
+        cmd.Parameters.Add("@WorkPhone", OleDbType.VarWChar).Value = WorkPhone.Text.Trim
+        cmd.Parameters.Add("@CellPhone", OleDbType.VarWChar).Value = CellPhone.Text.Trim
+        cmd.Parameters.Add("@EMail", OleDbType.VarWChar).Value = EMail.Text.Trim
+        cmd.Parameters.Add("@Notes", OleDbType.VarWChar).Value = Notes.Text.Trim
         Try
             dataConnection.Open()
             cmd.ExecuteNonQuery()

@@ -46,10 +46,6 @@ Public Class Schedule
         Me.ButtonClose = New System.Windows.Forms.Button
         Dim values() As System.Windows.Forms.Control = {Me.FirstName, Me.MiddleInitial, Me.LastName, Me.HomePhone, Me.VINNumber, Me.Make, Me.Model, Me.ModelYear, Me.DateIn, Me.DueDate, Me.DueTime, Me.Status, Me.Notes}
         Dim captions() As String = {"First Name", "Middle Initial", "Last Name", "Home Phone", "VIN #", "Make", "Model", "Year", "Date In", "Due Date", "Due Time", "Status", "Notes"}
-        Dim names() As String = {"FirstName", "MiddleInitial", "LastName", "HomePhone", "VINNumber", "Make", "Model", "ModelYear", "DateIn", "DueDate", "DueTime", "Status", "Notes"}
-        For n As Integer = 0 To values.Length - 1
-            values(n).Name = names(n)
-        Next
         AddFieldRows(Me, values, captions, 16)
         Me.DateIn.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DueDate.Format = System.Windows.Forms.DateTimePickerFormat.Short
@@ -100,9 +96,15 @@ Public Class Schedule
         End Try
         If das1.Tables("Schedule").Rows.Count = 0 Then Return
         Dim row As DataRow = das1.Tables("Schedule").Rows(0)
-        For Each c As String In New String() {"FirstName", "MiddleInitial", "LastName", "HomePhone", "VINNumber", "Make", "Model", "ModelYear", "Notes"}
-            Me.Controls(c).Text = row(c).ToString
-        Next
+        FirstName.Text = row("FirstName").ToString
+        MiddleInitial.Text = row("MiddleInitial").ToString
+        LastName.Text = row("LastName").ToString
+        HomePhone.Text = row("HomePhone").ToString
+        VINNumber.Text = row("VINNumber").ToString
+        Make.Text = row("Make").ToString
+        Model.Text = row("Model").ToString
+        ModelYear.Text = row("ModelYear").ToString
+        Notes.Text = row("Notes").ToString
         If Not IsDBNull(row("DateIn")) Then DateIn.Value = row("DateIn")
         If Not IsDBNull(row("DueDate")) Then DueDate.Value = row("DueDate")
         If Not IsDBNull(row("DueTime")) Then DueTime.Value = Date.Today + DateTime.Parse(row("DueTime")).TimeOfDay
@@ -117,9 +119,14 @@ Public Class Schedule
         Else
             cmd.CommandText = "INSERT INTO Schedule (VINNumber, Make, Model, ModelYear, FirstName, MiddleInitial, LastName, HomePhone, DateIn, DueDate, DueTime, Status, Notes) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         End If
-        For Each c As String In New String() {"VINNumber", "Make", "Model", "ModelYear", "FirstName", "MiddleInitial", "LastName", "HomePhone"}
-            cmd.Parameters.Add("@" & c, OleDbType.VarWChar).Value = Me.Controls(c).Text
-        Next
+        cmd.Parameters.Add("@VINNumber", OleDbType.VarWChar).Value = VINNumber.Text
+        cmd.Parameters.Add("@Make", OleDbType.VarWChar).Value = Make.Text
+        cmd.Parameters.Add("@Model", OleDbType.VarWChar).Value = Model.Text
+        cmd.Parameters.Add("@ModelYear", OleDbType.VarWChar).Value = ModelYear.Text
+        cmd.Parameters.Add("@FirstName", OleDbType.VarWChar).Value = FirstName.Text
+        cmd.Parameters.Add("@MiddleInitial", OleDbType.VarWChar).Value = MiddleInitial.Text
+        cmd.Parameters.Add("@LastName", OleDbType.VarWChar).Value = LastName.Text
+        cmd.Parameters.Add("@HomePhone", OleDbType.VarWChar).Value = HomePhone.Text
         cmd.Parameters.Add("@DateIn", OleDbType.Date).Value = DateIn.Value.Date
         cmd.Parameters.Add("@DueDate", OleDbType.Date).Value = DueDate.Value.Date
         cmd.Parameters.Add("@DueTime", OleDbType.VarWChar).Value = DueTime.Value.ToLongTimeString

@@ -51,9 +51,14 @@ Partial Public Class Wholesale
             dap1.Fill(das1, "Wholesale")
             For Each row As DataRow In das1.Tables("Wholesale").Rows
                 Dim item As New ListViewItem(row("ID").ToString)
-                For Each c As String In New String() {"Stock", "aYear", "Make", "Model", "TrimLevel", "Colour", "Odometer", "VIN"}
-                    item.SubItems.Add(row(c).ToString)
-                Next
+                item.SubItems.Add(row("Stock").ToString)
+                item.SubItems.Add(row("aYear").ToString)
+                item.SubItems.Add(row("Make").ToString)
+                item.SubItems.Add(row("Model").ToString)
+                item.SubItems.Add(row("TrimLevel").ToString)
+                item.SubItems.Add(row("Colour").ToString)
+                item.SubItems.Add(row("Odometer").ToString)
+                item.SubItems.Add(row("VIN").ToString)
                 item.SubItems.Add(Format(row("Price"), "$###,##0.00"))
                 ListView1.Items.Add(item)
                 vehicleprice = row("Price")

@@ -100,12 +100,19 @@ Partial Public Class main_window
             MsgBox("Your licence allows up to " & maxCar & " vehicles." + vbCrLf + "Upgrade your licence to add more vehicles.", MsgBoxStyle.Exclamation, "Add Vehicles")
             Exit Sub
         End If
-        ShowDialogOf(New Form1 With {.cnn1 = cnn1, .path = path, .imageDirectory = imageDirectory})
+        Dim myform As New Form1
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.imageDirectory = imageDirectory
+        ShowDialogOf(myform)
         ButtonSearch.PerformClick()
     End Sub
 
     Private Sub ButtonUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click, MenuItemUpdate.Click, MenuDelUpdate.Click
-        Dim myform As New Update With {.cnn1 = cnn1, .path = path, .imageDirectory = imageDirectory}
+        Dim myform As New Update
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.imageDirectory = imageDirectory
         ' Update/Delete Vehicles browses the stock; the others open the selected car.
         If sender IsNot MenuDelUpdate Then
             myform.hasParent = True
@@ -117,7 +124,12 @@ Partial Public Class main_window
     End Sub
 
     Private Sub ButtonShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShow.Click, MenuItemDetails.Click
-        ShowDialogOf(New DetailView With {.cnn1 = cnn1, .path = path, .imagedirectory = imageDirectory, .carIDPassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)})
+        Dim myform As New DetailView
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.imagedirectory = imageDirectory
+        myform.carIDPassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click, MenuItemPrint.Click
@@ -176,11 +188,13 @@ Partial Public Class main_window
                 For I As Integer = 1 To 10
                     If File.Exists(imageDirectory & "\" & car("VinNumber") & "_" & I & ".jpg") Then File.Delete(imageDirectory & "\" & car("VinNumber") & "_" & I & ".jpg")
                 Next
-                For Each sql As String In New String() {"DELETE FROM Cars WHERE ID = ?", "DELETE FROM Expenses WHERE CarID = ?", "DELETE FROM Garage WHERE CarID = ?"}
-                    Dim command As New OleDbCommand(sql, cnn1)
-                    command.Parameters.Add("@ID", OleDbType.Integer).Value = car("ID")
-                    command.ExecuteNonQuery()
-                Next
+                Dim command As New OleDbCommand("DELETE FROM Cars WHERE ID = ?", cnn1)
+                command.Parameters.Add("@ID", OleDbType.Integer).Value = car("ID")
+                command.ExecuteNonQuery()
+                command.CommandText = "DELETE FROM Expenses WHERE CarID = ?"
+                command.ExecuteNonQuery()
+                command.CommandText = "DELETE FROM Garage WHERE CarID = ?"
+                command.ExecuteNonQuery()
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -456,9 +470,15 @@ Partial Public Class main_window
             .Add("@Cost", OleDbType.Currency).Value = car("Cost")
             .Add("@SellingPrice", OleDbType.Currency).Value = price
             .Add("@Expenses", OleDbType.Currency).Value = car("Expenses")
-            .Add("@BorrowRate", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "Rate") & ""))
-            .Add("@AmountPayments", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "Payment") & ""))
-            .Add("@NoPayments", OleDbType.Currency).Value = If(terms = "", 0, Val(car(terms & "NumPayments") & ""))
+            If terms = "" Then
+                .Add("@BorrowRate", OleDbType.Currency).Value = 0
+                .Add("@AmountPayments", OleDbType.Currency).Value = 0
+                .Add("@NoPayments", OleDbType.Currency).Value = 0
+            Else
+                .Add("@BorrowRate", OleDbType.Currency).Value = Val(car(terms & "Rate") & "")
+                .Add("@AmountPayments", OleDbType.Currency).Value = Val(car(terms & "Payment") & "")
+                .Add("@NoPayments", OleDbType.Currency).Value = Val(car(terms & "NumPayments") & "")
+            End If
             .Add("@AdminFee", OleDbType.Currency).Value = Val(adminFee)
             .Add("@SalespersonName", OleDbType.LongVarWChar).Value = car("SoldBy") & ""
             .Add("@BillOfSale", OleDbType.Boolean).Value = False
@@ -561,11 +581,18 @@ Partial Public Class main_window
     End Sub
 
     Private Sub MenuWholesale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuWholesale.Click
-        ShowDialogOf(New Wholesale With {.cnn1 = cnn1, .path = path, .imageDirectory = imageDirectory})
+        Dim myform As New Wholesale
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.imageDirectory = imageDirectory
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub buttonGarage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonGarage.Click, MenuGarageRegister.Click, MenuItemgarage.Click
-        ShowDialogOf(New Garage With {.cnn1 = cnn1, .path = path})
+        Dim myform As New Garage
+        myform.cnn1 = cnn1
+        myform.path = path
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub ButtonSchedule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSchedule.Click, MenuItem17.Click
@@ -574,7 +601,11 @@ Partial Public Class main_window
 
     ' The expenses of the selected car.
     Private Sub buttonAccounting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonAccounting.Click, MenuAccounting.Click, MenuItemAccount.Click
-        ShowDialogOf(New Form10 With {.cnn1 = cnn1, .path = path, .carIDpassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)})
+        Dim myform As New Form10
+        myform.cnn1 = cnn1
+        myform.path = path
+        myform.carIDpassed = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+        ShowDialogOf(myform)
         ButtonSearch.PerformClick()
     End Sub
 
@@ -661,15 +692,21 @@ Partial Public Class main_window
     End Sub
 
     Private Sub MenuFTP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFTP.Click
-        ShowDialogOf(New Ftp With {.path = path})
+        Dim myform As New Ftp
+        myform.path = path
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
-        ShowDialogOf(New Form11 With {.path = path})
+        Dim myform As New Form11
+        myform.path = path
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub MenuOpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpt.Click
-        ShowDialogOf(New Options With {.path = path})
+        Dim myform As New Options
+        myform.path = path
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub MenuThankYou_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuThankYou.Click
@@ -702,7 +739,9 @@ Partial Public Class main_window
     End Sub
 
     Private Sub MenuAdduser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAdduser.Click
-        ShowDialogOf(New AddUser With {.cnn1 = cnn1})
+        Dim myform As New AddUser
+        myform.cnn1 = cnn1
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub Menudeleteuser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menudeleteuser.Click
@@ -714,7 +753,9 @@ Partial Public Class main_window
     End Sub
 
     Private Sub Menuaddcreditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menuaddcreditor.Click
-        ShowDialogOf(New AddCreditor With {.cnn1 = cnn1})
+        Dim myform As New AddCreditor
+        myform.cnn1 = cnn1
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, MenuItem1.Click
@@ -722,7 +763,9 @@ Partial Public Class main_window
     End Sub
 
     Private Sub ClientInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientInfo.Click
-        ShowDialogOf(New ClientInfo With {.path = path})
+        Dim myform As New ClientInfo
+        myform.path = path
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
