@@ -40,7 +40,7 @@ Namespace Global.System.Data.OleDb
                 Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
             End If
             Dim source As String = ""
-            For Each part As String In If(ConnectionString, "").Split(";"c)
+            For Each part As String In (ConnectionString & "").Split(";"c)
                 Dim eq As Integer = part.IndexOf("="c)
                 If eq > 0 AndAlso part.Substring(0, eq).Trim().ToLowerInvariant() = "data source" Then
                     source = part.Substring(eq + 1).Trim()
@@ -57,7 +57,8 @@ Namespace Global.System.Data.OleDb
             path = path.Replace("\"c, "/"c)
             If path = "" Then Return Nothing
             If File.Exists(path) Then Return path
-            Dim current As String = If(path.StartsWith("/"), "/", ".")
+            Dim current As String = "."
+            If path.StartsWith("/") Then current = "/"
             For Each name As String In path.Split("/"c)
                 If name = "" Then Continue For
                 Dim exact As String = IO.Path.Combine(current, name)
@@ -76,7 +77,7 @@ Namespace Global.System.Data.OleDb
                 If found Is Nothing Then Return Nothing
                 current = found
             Next
-            Return If(File.Exists(current), current, Nothing)
+            If File.Exists(current) Then Return current Else Return Nothing
         End Function
 
         Public Sub Close()
@@ -124,7 +125,9 @@ Namespace Global.System.Data.OleDb
                         v.GetType().Name & " to a " & target.Name & ".", ex)
                 End Try
             End If
-            If TypeOf v Is Boolean Then Return If(CBool(v), 1, 0)
+            If TypeOf v Is Boolean Then
+                If CBool(v) Then Return 1 Else Return 0
+            End If
             If TypeOf v Is DateTime Then
                 Dim d As DateTime = CDate(v)
                 ' An OLE date has no year 1: the empty Date goes in as day 0, 30 December 1899.
@@ -202,7 +205,7 @@ Namespace Global.System.Data.OleDb
             If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then
                 Throw New InvalidOperationException(caller & " requires an open and available Connection. The connection's current state is closed.")
             End If
-            Dim sql As String = If(CommandText, "")
+            Dim sql As String = CommandText & ""
             Dim sb As New StringBuilder
             Dim values As New List(Of Object)
             Dim i As Integer = 0
@@ -210,7 +213,8 @@ Namespace Global.System.Data.OleDb
                 Dim c As Char = sql(i)
                 Dim j As Integer = i + 1
                 If c = "'"c OrElse c = """"c OrElse c = "["c Then
-                    Dim close As Char = If(c = "["c, "]"c, c)
+                    Dim close As Char = c
+                    If c = "["c Then close = "]"c
                     While j < sql.Length AndAlso sql(j) <> close
                         j += 1
                     End While
@@ -243,7 +247,7 @@ Namespace Global.System.Data.OleDb
                             If Not Char.IsDigit(ch) Then quote = True
                         Next
                     End If
-                    sb.Append(If(quote, "[" & word & "]", word))
+                    If quote Then sb.Append("[" & word & "]") Else sb.Append(word)
                 Else
                     sb.Append(c)
                 End If
@@ -317,9 +321,11 @@ Namespace Global.System.Data.OleDb
             Try
                 For Each row As DataRow In rows
                     If row.RowState <> DataRowState.Deleted Then
-                        Dim kind As String = If(row.RowState = DataRowState.Added, "Insert", "Update")
-                        Throw New InvalidOperationException("Update requires a valid " & kind & "Command when passed DataRow collection with " &
-                                                            If(kind = "Insert", "new", "modified") & " rows.")
+                        If row.RowState = DataRowState.Added Then
+                            Throw New InvalidOperationException("Update requires a valid InsertCommand when passed DataRow collection with new rows.")
+                        Else
+                            Throw New InvalidOperationException("Update requires a valid UpdateCommand when passed DataRow collection with modified rows.")
+                        End If
                     End If
                     If DeleteCommand Is Nothing Then
                         Throw New InvalidOperationException("Update requires a valid DeleteCommand when passed DataRow collection with deleted rows.")
