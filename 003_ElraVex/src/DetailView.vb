@@ -290,7 +290,7 @@ Partial Public Class DetailView
                 ' Only the first slot falls back to the placeholder. IsImage stays False for it,
                 ' so hovering does not try to enlarge it.
                 If imageNumber = 1 Then
-                    If File.Exists(Application.StartupPath & "/no_image.gif") Then
+                    If File.Exists(Application.StartupPath & "\no_image.gif") Then
                         ' load image as a thumbnail
                         IsImage = False
                         Dim img As Image = Image.FromFile(Application.StartupPath & "/no_image.gif")
@@ -439,10 +439,10 @@ Partial Public Class DetailView
     Private Function getimagePath(ByVal imageno As Integer) As String
         Dim ipath As String
         Try
-            ' The slash is added to the field itself, so later calls find it already there.
+            ' A slash (Windows reads "/" as "\") is added to the field itself, so later calls find it there.
             If imagedirectory.EndsWith("/") = False Then imagedirectory = imagedirectory & "/"
             ' For example, a directory of "C:\Images" with VIN "ABC123" and imageno 3 gives
-            ' "C:\Images/ABC123_3.jpg". The name comes from the VIN label, so the label must
+            ' "C:\Images\ABC123_3.jpg". The name comes from the VIN label, so the label must
             ' already show the current row.
             ipath = imagedirectory & VIN.Text & "_" & imageno & ".jpg"
         Catch ex As Exception

@@ -136,7 +136,7 @@ Partial Public Class Wholesale
 
         'Load images from local directory
         'First we'll set the logo location in the upper left
-        If System.IO.File.Exists(Application.StartupPath & "/UCDA_logo.gif") Then
+        If System.IO.File.Exists(Application.StartupPath & "\UCDA_logo.gif") Then
             ' The logo is scaled to an eighth in both directions to keep its aspect ratio.
             ' Assigning the Double quotient to an Integer rounds it, so a width of 100 becomes 12.
             ' The image is disposed right after drawing, which releases the file.
@@ -1201,7 +1201,7 @@ Partial Public Class Wholesale
         'Add Copyright symbol on lower left page
         e.Graphics.DrawString(Page2, FontType1, System.Drawing.Brushes.Black, Mx, Bottom_Y, strF1)
 
-        If System.IO.File.Exists(Application.StartupPath & "/UCDA_Logo.gif") Then
+        If System.IO.File.Exists(Application.StartupPath & "\UCDA_Logo.gif") Then
             img = Bitmap.FromFile(Application.StartupPath & "/UCDA_Logo.gif")
             LogoHeight = 12
             Rx2 = 44
