@@ -1,5 +1,5 @@
 -- vehicles.mdb stand-in (SQLite). Built into bin/ when bin/vehicles.mdb is not there yet.
--- Types: see DESIGN.md "Data" (BIT = Yes/No, CURRENCY = money, DATETIME = date).
+-- Types as Access had them: BIT = Yes/No, CURRENCY = money (read back as Decimal), DATETIME = date.
 
 -- Cars: Form1 (insert), Update, DetailView, main_window, BillOfSale*, Parts Manager work orders.
 -- ID must stay the first column: the main grid reads column 0 as Cars.ID.
