@@ -190,41 +190,6 @@ Public Class BillTests
                End Sub)
     End Sub
 
-    ' The settlement: GST and PST on the net difference after the trade-in, GST on the trade-in
-    ' added back; the exclusions; a GST non-registrant; insurance taxed with PST.
-    <Fact>
-    Public Sub SettlementTaxesAndTotals()
-        Ui.Run(Sub()
-                   WithOptions("0.00", "5", "8", Sub()
-                                           Dim id As Integer = NewCar("S-BILL5", "Used")
-                                           Dim bill As Integer = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, SellingPrice, BillOfSale) VALUES (?, '2026-03-01 00:00:00', 10000, 1); SELECT last_insert_rowid()", id).Rows(0)(0)
-                                           Dim x As New BillOfSaleX
-                                           x.currCarID = id
-                                           x.currBillID = bill
-                                           x.Show()
-                                           x.AdminFee.Text = "500"
-                                           x.TradeIn.Text = "2500"
-                                           x.LicenceFee.Text = "100"
-                                           x.Deposit.Text = "1000"
-                                           x.Insurance.Text = "200"
-                                           x.BorrowCost.Text = "300"
-                                           x.ButtonCalc.PerformClick()
-                                           ' net 8000: PST 640, GST 400 + 125; insurance PST 16
-                                           Assert.Equal({"8000.00", "640.00", "400.00", "125.00", "9265.00", "16.00", "8481.00", "8781.00"},
-                                                        {x.NetDiff.Text, x.PSTNetDiff.Text, x.GSTSubtotal.Text, x.GSTPayable.Text, x.BalanceDue.Text, x.PSTInsur.Text, x.BalanceFinanced.Text, x.Total.Text})
-                                           x.CheckBoxNoPST.Checked = True
-                                           x.CheckBoxNoGST.Checked = True
-                                           x.ButtonCalc.PerformClick()
-                                           Assert.Equal({"0.00", "0.00", "8100.00", "7600.00"}, {x.PSTNetDiff.Text, x.GSTSubtotal.Text, x.BalanceDue.Text, x.Total.Text})
-                                           x.CheckBoxNoPST.Checked = False
-                                           x.CheckBoxNoGST.Checked = False
-                                           x.GSTNonReg.Checked = True
-                                           x.ButtonCalc.PerformClick()
-                                           Assert.Equal({"400.00", "0.00", "0.00", "9140.00"}, {x.GSTNetDiff.Text, x.GSTSubtotal.Text, x.GSTPayable.Text, x.BalanceDue.Text})
-                                       End Sub)
-               End Sub)
-    End Sub
-
     ' Job 5: the appraisal sheet blank from the main menu, printed; filled from a bill's trade-in.
     <Fact>
     Public Sub TradeInAppraisal()

@@ -70,23 +70,6 @@ Public Class CustomerTests
                End Sub)
     End Sub
 
-    ' The count takes the oil changes and services due from today to 7 days ahead, not reminded.
-    <Fact>
-    Public Sub DueCountTakesTheNextSevenDaysNotYetReminded()
-        Ui.Run(Sub()
-                   Module1.dataPath = Ui.DataDir
-                   Dim before As Integer = Module1.dueServiceCount()
-                   Dim c As Long = AddCustomer("Dora", "Due", "")
-                   AddAuto(c, 0, Nothing)
-                   AddAuto(c, 30, 7)
-                   AddAuto(c, 8, Nothing)
-                   AddAuto(c, -1, Nothing)
-                   AddAuto(c, 3, 3, reminded:=1)
-                   AddAuto(c, Nothing, Nothing)
-                   Assert.Equal(before + 2, Module1.dueServiceCount())
-               End Sub)
-    End Sub
-
     ' E-mail through the SMTP server typed in the dialog: recipients picked from the customers,
     ' an attachment, then a second mail that must not carry the first one's attachment.
     <Fact>

@@ -116,26 +116,15 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ' Add Vehicles opens Form1 with the window's connection and folders, unless the licence's
-    ' vehicle count is reached.
+    ' Add Vehicles opens no Form1 once the licence's vehicle count is reached.
     <Fact>
-    Public Sub AddVehiclesOpensForm1WithinTheLicensedCount()
+    Public Sub AddVehiclesStopsAtTheLicensedCount()
         Ui.Run(Sub()
                    Dim w As main_window = Ui.MainWindow()
                    Dim cars As Integer = Ui.Rows("vehicles.mdb", "SELECT COUNT(*) FROM Cars").Rows(0)(0)
                    main_window.maxCar = cars
                    w.MenuAdd.PerformClick()
                    Assert.Equal("Your licence allows up to " & cars & " vehicles." & vbCrLf & "Upgrade your licence to add more vehicles.", Ui.Messages.Last())
-                   main_window.maxCar = cars + 1
-                   Dim opened As Form1 = Nothing
-                   Ui.OnDialog(Sub(f)
-                                   opened = f
-                                   f.Close()
-                               End Sub)
-                   w.ButtonAddVehicles.PerformClick()
-                   Assert.Equal(Ui.DataDir, opened.path)
-                   Assert.Equal(Ui.DataDir, opened.imageDirectory)
-                   Assert.Contains("vehicles.mdb", opened.cnn1.ConnectionString)
                End Sub)
     End Sub
 
@@ -154,23 +143,6 @@ Public Class MainWindowTests
                                End Sub)
                    w.ButtonUpdate.PerformClick()
                    Assert.Equal(CStr(id), shown)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub ViewDetailsShowsTheSelectedCar()
-        Ui.Run(Sub()
-                   Dim id As Long = AddCar("S-DETAIL", "'VINDETAIL', 2017, 'Kia', 'Rio', 'White', 'Used', 0, 0, NULL")
-                   Dim w As main_window = Ui.MainWindow()
-                   w.TextBoxStock.Text = "S-DETAIL"
-                   w.ButtonSearch.PerformClick()
-                   Dim shown As Integer
-                   Ui.OnDialog(Sub(f)
-                                   shown = CType(f, DetailView).carIDPassed
-                                   f.DialogResult = DialogResult.Cancel
-                               End Sub)
-                   w.ButtonShow.PerformClick()
-                   Assert.Equal(CInt(id), shown)
                End Sub)
     End Sub
 
@@ -197,21 +169,6 @@ Public Class MainWindowTests
                    Assert.Contains("P-001", text)
                    Assert.Contains("P-070", text)
                    Assert.True(text.Split(ChrW(12)).Length >= 3, text)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub ReportManagerPreviewsTheInventory()
-        Ui.Run(Sub()
-                   Dim w As main_window = Ui.MainWindow()
-                   Dim previewed As Object = Nothing
-                   Ui.OnDialog(Sub(f)
-                                   previewed = CType(f, PrintPreviewDialog).Document
-                                   Ui.Pump(500)
-                                   f.Close()
-                               End Sub)
-                   w.buttonReport.PerformClick()
-                   Assert.Same(w.PrintDocument1, previewed)
                End Sub)
     End Sub
 

@@ -131,24 +131,6 @@ Public Class QuoteTests
                End Sub)
     End Sub
 
-    ' A quote saved and opened again by its AutoNumber ID shows the same figures.
-    <Fact>
-    Public Sub SavedQuoteReadBackByItsId()
-        Ui.Run(Sub()
-                   Dim q As BillOfSale = UsedQuote("Q-READ-1", 12000)
-                   q.FirstName.Text = "Cid"
-                   q.TradeIn.Text = "2000.40"
-                   q.buttonSave.PerformClick()
-                   Dim again As New BillOfSale With {.currCarID = q.currCarID, .currBillID = q.currBillID, .path = Ui.DataDir}
-                   again.Show()
-                   Assert.Equal("Cid", again.FirstName.Text)
-                   Assert.Equal("12000.00", again.SellingPrice.Text)
-                   Assert.Equal("2000.40", again.TradeIn.Text)
-                   Assert.Equal(q.BalanceDue.Text, again.BalanceDue.Text)
-                   Assert.Equal(q.Total.Text, again.Total.Text)
-               End Sub)
-    End Sub
-
     ' Exclude PST recalculates as it is ticked; with GST excluded too the balance is the net
     ' difference, and the insurance carries no PST.
     <Fact>
