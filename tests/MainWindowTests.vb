@@ -175,10 +175,9 @@ Public Class MainWindowTests
                    Dim text As String = Ui.PrintedSince(t0)
                    Assert.Empty(Ui.Messages)
                    Assert.True(lastPage >= 1, "preview pages: " & (lastPage + 1))
-                   Assert.Contains("Vehicle Inventory", text)
                    Assert.Contains("P-001", text)
                    Assert.Equal(2, text.Split(New String() {"P-070"}, StringSplitOptions.None).Length - 1)
-                   Assert.Equal(2 * (lastPage + 1), text.Split(ChrW(12)).Length - 1)
+                   Assert.Equal(2 * (lastPage + 1), text.Split(New String() {"Vehicle Inventory"}, StringSplitOptions.None).Length - 1)
                End Sub)
     End Sub
 
