@@ -140,14 +140,21 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
+    ' A VIN of 16 characters is refused, and so is a transmission left at the text the form opens with.
     <Fact>
-    Public Sub AVinOf16CharactersIsRefused()
+    Public Sub AVinOf16CharactersOrATransmissionLeftAsOpenedIsRefused()
         Ui.Run(Sub()
                    Dim f As Form1 = NewForm1()
+                   Dim opened As String = f.Transmission.Text
                    FillCar(f, "S-VIN16", "2HGFC2F59KH00001")
                    f.AddRecord.PerformClick()
-                   Assert.Equal(1, Ui.Messages.Count)
+                   f.VIN.Text = "2HGFC2F59KH000013"
+                   f.Transmission.Text = opened
+                   f.AddRecord.PerformClick()
+                   Assert.Equal(2, Ui.Messages.Count)
                    Assert.Contains("Invalid VIN Number", Ui.Messages(0))
+                   Assert.Contains("Please Select a TRANSMISSION", Ui.Messages(1))
+                   Assert.DoesNotContain("Invalid VIN Number", Ui.Messages(1))
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Cars WHERE StockNumber = 'S-VIN16'").Rows.Count)
                End Sub)
     End Sub

@@ -574,7 +574,7 @@ Partial Public Class Form1
         Me.Transmission.Name = "Transmission"
         Me.Transmission.Size = New System.Drawing.Size(120, 21)
         Me.Transmission.TabIndex = 9
-        Me.Transmission.Text = "Select..."
+        Me.Transmission.Text = "Select...."
         '
         'Label6
         '
