@@ -868,7 +868,7 @@ Public Class Appointment
         End If
     End Sub
 
-    Private Sub MonthCalendar1_DateSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateSelected
+    Private Sub MonthCalendar1_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateChanged
         LabelDate.Text = (MonthCalendar1.SelectionStart.ToLongDateString)
         Me.Cursor = Cursors.WaitCursor
         ' The boxes are blanked before the query, so nothing from the old day stays on screen if
@@ -888,12 +888,6 @@ Public Class Appointment
             MsgBox(ex.Message)
             Exit Sub
         End Try
-        LabelDate.Text = (MonthCalendar1.SelectionStart.ToLongDateString)
-        Me.Cursor = Cursors.WaitCursor
-        clearTextboxes()
-        clearTasks()
-        Me.Cursor = Cursors.Default
-        fillDataSet()
     End Sub
 
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
@@ -905,12 +899,6 @@ Public Class Appointment
             MsgBox(ex.Message)
             Exit Sub
         End Try
-        LabelDate.Text = (MonthCalendar1.SelectionStart.ToLongDateString)
-        Me.Cursor = Cursors.WaitCursor
-        clearTextboxes()
-        clearTasks()
-        Me.Cursor = Cursors.Default
-        fillDataSet()
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
