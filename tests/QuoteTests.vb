@@ -219,14 +219,22 @@ Public Class QuoteTests
                End Sub)
     End Sub
 
-    ' A quote closed without saving asks, and Yes deletes its row.
+    ' Make a Quote closed without saving asks once a click: No keeps it open, Yes deletes its row.
     <Fact>
     Public Sub UnsavedQuoteClosedIsDeleted()
         Ui.Run(Sub()
-                   Dim q As BillOfSale = UsedQuote("Q-UNSAVED-1", 9000)
-                   q.isSaved = False
-                   q.buttonClose.PerformClick()
-                   Assert.Equal({"This Quote is not saved.  Close without saving?"}, Ui.Messages)
+                   Dim w As main_window = Inventory("Q-UNSAVED-1", "Used", 9000)
+                   Dim afterNo As Integer
+                   Ui.OnDialog(Sub(f)
+                                   Dim q As BillOfSale = f
+                                   Ui.Answer("No")
+                                   q.buttonClose.PerformClick()
+                                   afterNo = Ui.Messages.Count
+                                   q.buttonClose.PerformClick()
+                               End Sub)
+                   w.ButtonQuote.PerformClick()
+                   Assert.Equal(1, afterNo)
+                   Assert.Equal({"This Quote is not saved.  Close without saving?", "This Quote is not saved.  Close without saving?"}, Ui.Messages)
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT ID FROM BillOfSale WHERE Stock = 'Q-UNSAVED-1'").Rows.Count)
                End Sub)
     End Sub

@@ -88,7 +88,7 @@ Partial Public Class BillOfSale
         loanCalc.Show()
     End Sub
 
-    Private Sub buttonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonClose.Click, MenuClose.Click
+    Private Sub MenuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuClose.Click
         Me.Close()
     End Sub
 
