@@ -292,25 +292,21 @@ Partial Public Class main_window
         '
         Me.MenuFTP.Index = 1
         Me.MenuFTP.Text = "FTP and MySQL Settings"
-        Me.MenuFTP.Visible = False
         '
         'MenuItem3
         '
         Me.MenuItem3.Index = 2
         Me.MenuItem3.Text = "Dealer Info"
-        Me.MenuItem3.Visible = False
         '
         'MenuOpt
         '
         Me.MenuOpt.Index = 3
         Me.MenuOpt.Text = "Options"
-        Me.MenuOpt.Visible = False
         '
         'MenuThankYou
         '
         Me.MenuThankYou.Index = 4
         Me.MenuThankYou.Text = "Thank You Letter"
-        Me.MenuThankYou.Visible = False
         '
         'MenuItem11
         '
