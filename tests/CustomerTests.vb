@@ -44,15 +44,19 @@ Public Class CustomerTests
     Private Shared ReadOnly smtpInbox As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "Mail", "new")
 
     ' Start: vehicles due and not reminded are counted and ServiceDialog shows the count; Yes opens
-    ' the mass mail on the reminder letter.
+    ' the mass mail on the reminder letter with the customers of the due vehicles checked.
     <Fact>
     Public Sub StartAsksToSendTheDueReminders()
         Ui.Run(Sub()
                    Module1.dataPath = Ui.DataDir
-                   AddAuto(AddCustomer("Sam", "Start", ""), 2, Nothing)
+                   Dim due As Long = AddCustomer("Sam", "Start", "")
+                   AddAuto(due, 2, Nothing)
+                   Dim notDue As Long = AddCustomer("Nell", "Start", "")
+                   AddAuto(notDue, 30, Nothing)
                    Dim expected As Integer = Module1.dueServiceCount()
                    Dim text As String = Nothing
                    Dim reminder As Boolean = False
+                   Dim checkedIds As New List(Of String)
                    Ui.OnDialog(Sub(f)
                                    Dim d As ServiceDialog = f
                                    text = d.Label1.Text
@@ -60,6 +64,7 @@ Public Class CustomerTests
                                End Sub)
                    Ui.OnDialog(Sub(f)
                                    reminder = CType(f, MassMail).RadioButtonReminder.Checked
+                                   checkedIds.AddRange(CType(f, MassMail).ListView1.CheckedItems.Cast(Of ListViewItem)().Select(Function(x) x.SubItems(1).Text))
                                    f.Close()
                                End Sub)
                    Dim w As New CustomerManager
@@ -67,6 +72,8 @@ Public Class CustomerTests
                    Ui.Pump(3000)
                    Assert.StartsWith("Oil change and/or service of " & expected & " auto(s) are due in next 7 days", text)
                    Assert.True(reminder)
+                   Assert.Contains(CStr(due), checkedIds)
+                   Assert.DoesNotContain(CStr(notDue), checkedIds)
                End Sub)
     End Sub
 

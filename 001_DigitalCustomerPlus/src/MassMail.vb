@@ -36,6 +36,10 @@ Partial Class MassMail
         Try
             dapCustomer.SelectCommand = New OleDbCommand("SELECT * FROM Customer", cnn1)
             dapCustomer.Fill(dasCustomer, "Customer")
+            ' The customers whose autos the start counted as due, checked for the reminder letter.
+            dapCustomer.SelectCommand = New OleDbCommand("SELECT CustomerID FROM CustomerAuto WHERE " & dueAutos, cnn1)
+            dueParameters(dapCustomer.SelectCommand)
+            dapCustomer.Fill(dasCustomer, "Due")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -48,6 +52,7 @@ Partial Class MassMail
                 ' reads it back from there. Items(i) stays aligned with the item just added only
                 ' while every Add succeeds.
                 ListView1.Items(i).SubItems.Add(row1("ID"))
+                ListView1.Items(i).Checked = RadioButtonReminder.Checked AndAlso dasCustomer.Tables("Due").Select("CustomerID = " & row1("ID")).Length > 0
                 i = i + 1
             Next row1
         Catch ex As Exception
