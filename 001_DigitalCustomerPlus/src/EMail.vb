@@ -192,7 +192,7 @@ Public Class EMail
 
             ' SmtpServer is a shared property, so this setting applies to every later send in the
             ' process.
-            System.Web.Mail.SmtpMail.SmtpServer = TextBoxSMTP.Text
+            System.Web.Mail.SmtpMail.SmtpServer = IIf(TextBoxSMTP.Text = String.Empty, "localhost", TextBoxSMTP.Text)
             ' This produces a quoted display name followed by the address in angle brackets.
             Message.From = """" & TextBoxDisplayName.Text & """ <" & TextBoxFrom.Text & ">"
             Message.To = TextBoxTo.Text
