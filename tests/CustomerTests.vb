@@ -8,12 +8,9 @@ Public Class CustomerTests
         Return Ui.Rows("Customer.mdb", "INSERT INTO Customer (FirstName, LastName, StreetAddress, City, Province, AreaCode, EMail) VALUES (?, ?, '12 Elm Road', 'Red Deer', 'Alberta', 'T4N 1A1', ?); SELECT last_insert_rowid()", first, last, email).Rows(0)(0)
     End Function
 
-    ' A vehicle of the customer with its oil change due in oilDays days (none when Nothing) and its
-    ' service due in serviceDays days.
-    Private Shared Function AddAuto(ByVal customer As Long, ByVal oilDays As Object, ByVal serviceDays As Object, Optional ByVal reminded As Integer = 0) As Long
-        Dim oil As Object = If(oilDays Is Nothing, DBNull.Value, CObj(Date.Today.AddDays(oilDays).AddHours(15).ToString("yyyy-MM-dd HH:mm:ss")))
-        Dim service As Object = If(serviceDays Is Nothing, DBNull.Value, CObj(Date.Today.AddDays(serviceDays).AddHours(15).ToString("yyyy-MM-dd HH:mm:ss")))
-        Return Ui.Rows("Customer.mdb", "INSERT INTO CustomerAuto (CustomerID, Make, Model, OilChangeDue, ServiceDue, ReminderSent) VALUES (?, 'Ford', 'Focus', ?, ?, ?); SELECT last_insert_rowid()", customer, oil, service, reminded).Rows(0)(0)
+    ' A vehicle of the customer with its oil change due in oilDays days.
+    Private Shared Function AddAuto(ByVal customer As Long, ByVal oilDays As Integer) As Long
+        Return Ui.Rows("Customer.mdb", "INSERT INTO CustomerAuto (CustomerID, Make, Model, OilChangeDue, ReminderSent) VALUES (?, 'Ford', 'Focus', ?, 0); SELECT last_insert_rowid()", customer, Date.Today.AddDays(oilDays).AddHours(15).ToString("yyyy-MM-dd HH:mm:ss")).Rows(0)(0)
     End Function
 
     Private Shared Sub Click(ByVal parent As Control, ByVal text As String)
@@ -50,9 +47,9 @@ Public Class CustomerTests
         Ui.Run(Sub()
                    Module1.dataPath = Ui.DataDir
                    Dim due As Long = AddCustomer("Sam", "Start", "")
-                   AddAuto(due, 2, Nothing)
+                   AddAuto(due, 2)
                    Dim notDue As Long = AddCustomer("Nell", "Start", "")
-                   AddAuto(notDue, 30, Nothing)
+                   AddAuto(notDue, 30)
                    Dim expected As Integer = Module1.dueServiceCount()
                    Dim text As String = Nothing
                    Dim reminder As Boolean = False
@@ -174,8 +171,8 @@ Public Class CustomerTests
         Ui.Run(Sub()
                    Module1.dataPath = Ui.DataDir
                    Dim c As Long = AddCustomer("Mia", "Massmail", "")
-                   Dim due As Long = AddAuto(c, 3, Nothing)
-                   Dim later As Long = AddAuto(c, 40, Nothing)
+                   Dim due As Long = AddAuto(c, 3)
+                   Dim later As Long = AddAuto(c, 40)
                    Dim mass As New MassMail
                    mass.Show()
                    mass.ListView1.Items.Cast(Of ListViewItem)().First(Function(x) x.SubItems(1).Text = CStr(c)).Checked = True
