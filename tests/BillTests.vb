@@ -66,7 +66,7 @@ Public Class BillTests
                                                            x.buttonPrint.PerformClick()
                                                            PrintDialogOK()
                                                            x.ButtonPrintTY.PerformClick()
-                                                           x.Close()
+                                                           x.MenuClose.PerformClick()
                                                        End Sub)
                                            w.ButtonSale.PerformClick()
 
@@ -136,21 +136,25 @@ Public Class BillTests
                End Sub)
     End Sub
 
-    ' A sale started for a car without a quote makes a row; closing the bill unsaved removes it.
+    ' A sale started for a car without a quote makes a row; Close on the unsaved bill asks once a
+    ' click: No keeps it open, Yes removes the row.
     <Fact>
     Public Sub AnAbandonedSaleLeavesNoRow()
         Ui.Run(Sub()
                    Dim id As Integer = NewCar("S-BILL3", "Used")
                    Dim w As main_window = MainWindowWith("S-BILL3", "Used")
-                   Dim rowsWhileOpen As Integer
+                   Dim rowsWhileOpen, afterNo As Integer
                    Ui.OnDialog(Sub(f)
                                    Dim x As BillOfSaleX = f
                                    rowsWhileOpen = Ui.Rows("vehicles.mdb", "SELECT * FROM BillOfSale WHERE CarID = ?", id).Rows.Count
-                                   x.Close()
+                                   Ui.Answer("No")
+                                   x.buttonClose.PerformClick()
+                                   afterNo = Ui.Messages.Count
+                                   x.buttonClose.PerformClick()
                                End Sub)
                    w.ButtonSale.PerformClick()
-                   Assert.Equal(1, rowsWhileOpen)
-                   Assert.Contains("This Bill of Sale is not saved.  Close without saving?", Ui.Messages)
+                   Assert.Equal({1, 1}, {rowsWhileOpen, afterNo})
+                   Assert.Equal({"This Bill of Sale is not saved.  Close without saving?", "This Bill of Sale is not saved.  Close without saving?"}, Ui.Messages)
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM BillOfSale WHERE CarID = ?", id).Rows.Count)
                End Sub)
     End Sub

@@ -405,15 +405,38 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
-    ' The register from the main window: edit a row, delete the row then picked, and print. (Mono
-    ' prints the pages after the first in portrait, so the Notes at the right of the sale pages
-    ' stay off the paper.)
+    ' The register from the main window: its last entry deleted, and opened again empty, it has
+    ' nothing to edit, delete or print and closes; then edit a row, delete the row then picked, and
+    ' print. (Mono prints the pages after the first in portrait, so the Notes at the right of the
+    ' sale pages stay off the paper.)
     <Fact>
     Public Sub EditDeleteAndPrintTheGarageRegister()
         Ui.Run(Sub()
+                   Ui.Rows("vehicles.mdb", "DELETE FROM Garage")
+                   Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, PName, VIN) VALUES (0, 'Last Seller', 'LAST')")
+                   Dim w As main_window = Ui.MainWindow()
+                   Dim empty As New List(Of Boolean)
+                   Dim closeEmpty As Action(Of Garage) = Sub(g)
+                                                             g.buttonClose.Select()
+                                                             g.DataGrid.Focus()
+                                                             empty.AddRange({g.buttonEdit.Enabled, g.buttonDelete.Enabled, g.buttonPrint.Enabled})
+                                                             g.buttonClose.Select()
+                                                             g.buttonClose.PerformClick()
+                                                         End Sub
+                   Ui.OnDialog(Sub(d)
+                                   Dim g As Garage = d
+                                   g.MenuItem6.PerformClick()
+                                   Ui.Answer("Yes")
+                                   g.buttonDelete.PerformClick()
+                                   closeEmpty(g)
+                               End Sub)
+                   w.buttonGarage.PerformClick()
+                   Ui.OnDialog(Sub(d) closeEmpty(d))
+                   w.buttonGarage.PerformClick()
+                   Assert.Equal(New Boolean(5) {}, empty)
+                   Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Garage").Rows.Count)
                    Dim id As Integer = AddCar("S-GAR", "2HGFC2F59KH000010", True)
                    Ui.Rows("vehicles.mdb", "INSERT INTO Garage (CarID, PName, VIN) VALUES (?, 'Gone Seller', 'GONE')", id + 700000)
-                   Dim w As main_window = Ui.MainWindow()
                    Dim moment As Date = Now
                    Ui.OnDialog(Sub(d)
                                    Dim g As Garage = d

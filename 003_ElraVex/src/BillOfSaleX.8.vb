@@ -8,7 +8,7 @@ Partial Public Class BillOfSaleX
     ''' <summary>
     ''' Close raises FormClosing, so a handler there can still cancel it.
     ''' </summary>
-    Private Sub buttonClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles buttonClose.Click, MenuClose.Click
+    Private Sub MenuClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuClose.Click
     'Exit from Bills
         Me.Close()
     End Sub

@@ -210,7 +210,7 @@ Partial Public Class Garage
         sr1.Close()
 
         DataGrid.DataSource = das1.Tables("Garage")
-        DataGrid.CurrentRowIndex = 0
+        If das1.Tables("Garage").Rows.Count > 0 Then DataGrid.CurrentRowIndex = 0
         ' An empty table has no row 0 to select. The Try lets the load carry on in that case.
         Try
             DataGrid.Select(0)
@@ -244,6 +244,7 @@ Partial Public Class Garage
             buttonPrint.Enabled = False
             MenuItem2.Enabled = False 'switches off the print that brings up the preview
             MenuItem3.Enabled = False 'switches off the print preview for the report
+            DataGrid.Enabled = False 'an empty grid fails when it takes the focus
         End If
 
         ' When accesstype is 1 the Allow Delete item is disabled, so delete can never be switched
@@ -713,6 +714,7 @@ Partial Public Class Garage
                 buttonPrint.Enabled = False
                 MenuItem2.Enabled = False 'switches off the print that brings up the preview
                 MenuItem3.Enabled = False 'switches off the print preview for the report
+                DataGrid.Enabled = False 'an empty grid fails when it takes the focus
             End If
 
         End If
