@@ -198,8 +198,7 @@ Partial Class MassMail
                 size = Nothing
                 Dim x As Integer = leftMargin
                 Dim y As Integer = topMargin
-                Dim linepen As New Pen(Color.Black, 1)
-                Dim linepen2 As New Pen(Color.Black, 2)
+                Using linepen As New Pen(Color.Black, 1), linepen2 As New Pen(Color.Black, 2)
                 Dim area As New RectangleF
 
                 area = Nothing
@@ -210,15 +209,10 @@ Partial Class MassMail
                 ' called. An ID with no matching row leaves the table empty, so this throws and
                 ' the catch below reports it.
                 Dim letterRow As DataRow = dasPrint.Tables("Customer").Rows(0)
-                Dim printFont As Font = New Font("Arial", 11)
-                Dim printFontbig As Font = New Font("Arial", 14)
-                Dim printFontsmall As Font = New Font("Arial", 12)
-                Dim printFontbold As Font = New Font("Arial", 14, FontStyle.Bold)
-                Dim drawFormat As StringFormat = New StringFormat()
+                Using printFont As Font = New Font("Arial", 11), printFontbig As Font = New Font("Arial", 14), printFontsmall As Font = New Font("Arial", 12), printFontbold As Font = New Font("Arial", 14, FontStyle.Bold)
+                Using drawFormat As StringFormat = New StringFormat(), drawFormatcenter As StringFormat = New StringFormat(), drawFormatleft As StringFormat = New StringFormat()
                 drawFormat.Alignment = StringAlignment.Near
-                Dim drawFormatcenter As StringFormat = New StringFormat()
                 drawFormatcenter.Alignment = StringAlignment.Far
-                Dim drawFormatleft As StringFormat = New StringFormat()
                 ' The names do not match the alignments. drawFormatleft centres text and is used
                 ' for the letterhead; drawFormatcenter aligns to the far side.
                 drawFormatleft.Alignment = StringAlignment.Center
@@ -284,6 +278,9 @@ Partial Class MassMail
                 Else
                     e.Graphics.DrawString(letterbodyreminder, printFont, Brushes.Black, area, drawFormat)
                 End If
+                End Using
+                End Using
+                End Using
 
             End With ' printdocument
         Catch ex As Exception
