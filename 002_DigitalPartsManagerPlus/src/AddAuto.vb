@@ -31,6 +31,7 @@ Partial Public Class AddAuto
     ''' Set by the due-date TextChanged handlers and reset at the end of Load.
     ''' </summary>
     Private dateChangeFlag As Boolean = False
+    Private addFailed As Boolean = False
 
     Private Sub AddAuto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -213,7 +214,7 @@ Partial Public Class AddAuto
         ' record closes the form, while an edit leaves it open for further changes.
         If Not editFlag And Me.Text = "Add Auto Record" Then
             addAutoRecord()
-            Me.Close()
+            If Not addFailed Then Me.Close()
         ElseIf editFlag And Me.Text = "Edit Auto Record" Then
             updateAutoRecord()
         End If
@@ -296,8 +297,10 @@ Partial Public Class AddAuto
         Try
             dataConnection.Open()
             scmd1.ExecuteNonQuery()
+            addFailed = False
             MsgBox("Saved new auto record", MsgBoxStyle.Information, "New Record")
         Catch exc As Exception
+            addFailed = True
             MsgBox(exc.Message)
         Finally
             dataConnection.Close()
@@ -423,15 +426,15 @@ Partial Public Class AddAuto
     End Sub
 
     ''' <summary>
-    ''' The picker writes MM/dd/yyyy text into the box, which is what IsDate and CDate read back
-    ''' on save.
+    ''' The picker writes the current culture's short date into the box, which is what IsDate and
+    ''' CDate read back on save.
     ''' </summary>
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        OilDue.Text = Format(DateTimePicker1.Value, "MM/dd/yyyy")
+        OilDue.Text = Format(DateTimePicker1.Value, "d")
     End Sub
 
     Private Sub DateTimePicker2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
-        ServiceDue.Text = Format(DateTimePicker2.Value, "MM/dd/yyyy")
+        ServiceDue.Text = Format(DateTimePicker2.Value, "d")
     End Sub
 
     ''' <summary>
@@ -439,11 +442,11 @@ Partial Public Class AddAuto
     ''' reminder flag.
     ''' </summary>
     Private Sub DateTimePicker3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker3.ValueChanged
-        LastOil.Text = Format(DateTimePicker3.Value, "MM/dd/yyyy")
+        LastOil.Text = Format(DateTimePicker3.Value, "d")
     End Sub
 
     Private Sub DateTimePicker4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker4.ValueChanged
-        LastService.Text = Format(DateTimePicker4.Value, "MM/dd/yyyy")
+        LastService.Text = Format(DateTimePicker4.Value, "d")
     End Sub
 
     ''' <summary>
