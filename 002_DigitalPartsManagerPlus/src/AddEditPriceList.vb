@@ -140,7 +140,7 @@ Public Class AddEditPriceList
             Exit Sub
         End If
         ' Only unit cost must be non-zero. List price may stay at its 0.00 default.
-        If UnitCost.Text = "0.00" Or UnitCost.Text = String.Empty Then
+        If UnitCost.Text = String.Empty OrElse CDbl(UnitCost.Text) = 0 Then
             MsgBox("Unit Cost is a required field", MsgBoxStyle.Information, "Input error")
             UnitCost.Focus()
             UnitCost.SelectAll()
@@ -148,6 +148,12 @@ Public Class AddEditPriceList
         End If
 
         If Not (editFlag) And Me.Text = "Add Price List Item" Then
+            If itemExists() Then
+                MsgBox("This item is already entered to Price List", _
+                MsgBoxStyle.Information, "Record exists")
+                PartNumber.Focus()
+                Exit Sub
+            End If
             addRecord()
         ElseIf (editFlag) And Me.Text = "Edit Price List Item" Then
             updateRecord()
@@ -176,7 +182,7 @@ Public Class AddEditPriceList
         If PartNumber.Text = String.Empty Or editFlag = True Then
             Exit Sub
         End If
-        ' This only warns and moves focus back; ButtonSave_Click does not repeat the check.
+        ' This warns and moves focus back; ButtonSave_Click repeats the check before adding.
         If itemExists() Then
             MsgBox("This item is already entered to Price List", _
             MsgBoxStyle.Information, "Record exists")

@@ -73,9 +73,9 @@ Public Class AddParts
             Exit Sub
         End If
 
-        ' IsNumeric has already passed here, so the text is a number. Only the exact default text
-        ' "0.00" counts as an unset cost.
-        If UnitCost.Text = "0.00" Or UnitCost.Text = String.Empty Then
+        ' IsNumeric has already passed here, so the text is a number. Any zero counts as an unset
+        ' cost.
+        If UnitCost.Text = String.Empty OrElse CDbl(UnitCost.Text) = 0 Then
             MsgBox("Unit Cost is a required field", MsgBoxStyle.Information, "Input error")
             UnitCost.Focus()
             UnitCost.SelectAll()
