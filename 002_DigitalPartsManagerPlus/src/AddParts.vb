@@ -29,6 +29,7 @@ Public Class AddParts
                 da.Fill(ds, "parts")
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
             If ds.Tables("parts").Rows.Count > 0 Then
                 MsgBox("This Part Number is already present in the Inventory", MsgBoxStyle.Information, "Record exists")
@@ -130,6 +131,7 @@ Public Class AddParts
 
         Catch
             MsgBox("Error....")
+            Exit Sub
         End Try
 
         ' The connection is opened only around the insert and always closed in Finally, even when
@@ -208,7 +210,7 @@ Public Class AddParts
             da2.Fill(ds2, "vendor")
             VendorTel.Text = ""
             ' Only the first matching vendor row is used. A null phone leaves the box empty.
-            If Not IsDBNull(ds2.Tables("vendor").Rows(0).Item("Phone")) Then
+            If ds2.Tables("vendor").Rows.Count > 0 AndAlso Not IsDBNull(ds2.Tables("vendor").Rows(0).Item("Phone")) Then
                 VendorTel.Text = CStr(ds2.Tables("vendor").Rows(0).Item("Phone"))
             End If
         Catch ex As Exception
