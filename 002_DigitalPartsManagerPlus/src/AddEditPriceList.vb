@@ -254,6 +254,7 @@ Public Class AddEditPriceList
             End With
         Catch
             MsgBox("Error....")
+            Exit Sub
         End Try
 
         ' Open the connection, add the record, close the connection
@@ -303,6 +304,7 @@ Public Class AddEditPriceList
             End With
         Catch
             MsgBox("Error....")
+            Exit Sub
         End Try
 
         ' Open the connection, update the record, display a message

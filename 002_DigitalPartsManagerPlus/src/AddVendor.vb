@@ -104,6 +104,7 @@ Partial Public Class AddVendor
 
         Catch
             MsgBox("Error....")
+            Exit Sub
         End Try
 
         ' at runtime the insert statement will be executed
