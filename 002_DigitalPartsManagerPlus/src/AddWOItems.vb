@@ -25,7 +25,7 @@ Partial Public Class AddWOItems
 
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
 
-        If Code.Text = String.Empty Then
+        If Code.Text.Trim = String.Empty Then
             MsgBox("Code is a required field", MsgBoxStyle.Information, "Input error")
             Code.Focus()
             Return

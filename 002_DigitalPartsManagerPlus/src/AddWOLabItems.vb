@@ -43,7 +43,7 @@ Public Class AddWOLabItems
     End Sub
 
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
-        If Code.Text = vbNullString Then
+        If Code.Text.Trim = vbNullString Then
             MsgBox("Code is a required field", MsgBoxStyle.Information, "Input error")
             Code.Focus()
             Exit Sub
@@ -61,8 +61,7 @@ Public Class AddWOLabItems
         ' The caller reads cancelFlag and the pass fields once the dialog has ended.
         cancelFlag = False
         Try
-            ' Only the code is trimmed, so a code of only spaces passes the check and arrives
-            ' empty.
+            ' Only the code is trimmed.
             passLabCode = Code.Text.Trim
             passLabDesc = Description.Text
             passLabTech = Tech.Text
