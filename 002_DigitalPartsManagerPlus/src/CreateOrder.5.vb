@@ -22,10 +22,10 @@ Partial Public Class CreateOrder
             MsgBox("Error... cannot read  dealer information", MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
 
+        Dim io As System.IO.StreamReader = Nothing
         Try
             Dim optionspos As Integer
             Dim dataFile As String
-            Dim io As System.IO.StreamReader
             io = New System.IO.StreamReader(Application.StartupPath & "\options.txt")
             io.ReadLine()
             io.ReadLine()
@@ -56,6 +56,8 @@ Partial Public Class CreateOrder
             io.Close()
         Catch
             MsgBox("Error cannot read  options", MsgBoxStyle.Exclamation, "Runtime Error")
+        Finally
+            If io IsNot Nothing Then io.Close()
         End Try
 
         Try
@@ -275,8 +277,10 @@ RemoveSelection:
             ListView2.Items.Add(WOLabourForm.passLabCode)
             ListView2.Items(rowcount).SubItems.Add(WOLabourForm.passLabDesc)
             ListView2.Items(rowcount).SubItems.Add(WOLabourForm.passLabTech)
-            ' Hours are shown to one decimal, and that text is what the delete handler reads back.
+            ' Hours are shown to one decimal; the unrounded hours are kept in the row's Tag for the
+            ' delete handler.
             ListView2.Items(rowcount).SubItems.Add(Format(Val(WOLabourForm.passLabHrs), "0.0"))
+            ListView2.Items(rowcount).Tag = Val(WOLabourForm.passLabHrs)
             labAmount = Val(WOLabourForm.passLabHrs) * Val(WOLabourForm.passLabRate)
             ListView2.Items(rowcount).SubItems.Add(Format(labAmount, "0.00"))
 
@@ -382,9 +386,9 @@ RemoveSelection:
                 ' Column 4 is the labour amount written by ButtonAddLabour_Click.
                 labTot = labTot - Decimal.Parse(ListView2.SelectedItems(0).SubItems(4).Text)
 
-                ' The cost is reversed from the hours column, which holds the one-decimal display
-                ' text, multiplied by the base LabourRate.
-                labCost = labCost - Decimal.Parse(ListView2.SelectedItems(0).SubItems(3).Text) * LabourRate
+                ' The cost is reversed from the unrounded hours kept in the row's Tag, multiplied
+                ' by the base LabourRate.
+                labCost = labCost - Convert.ToDecimal(ListView2.SelectedItems(0).Tag) * LabourRate
                 LabourTotal.Text = Format(labTot, "0.00")
 
                 UpdateTotals()

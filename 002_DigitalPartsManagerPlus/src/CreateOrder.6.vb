@@ -341,10 +341,10 @@ Partial Public Class CreateOrder
                     .Parameters("@Code").Value = ListView2.Items(idx).Text
                     .Parameters("@Description").Value = ListView2.Items(idx).SubItems(1).Text
                     .Parameters("@Tech").Value = ListView2.Items(idx).SubItems(2).Text
-                    .Parameters("@LabourHrs").Value = Val(ListView2.Items(idx).SubItems(3).Text)
+                    .Parameters("@LabourHrs").Value = ListView2.Items(idx).Tag
                     ' Cost is hours times LabourRate. For example, 2.5 hours at 30.00 gives 75.00.
                     ' The charged total comes from column 4 instead.
-                    .Parameters("@LabourCost").Value = Val(ListView2.Items(idx).SubItems(3).Text) * LabourRate
+                    .Parameters("@LabourCost").Value = Convert.ToDecimal(ListView2.Items(idx).Tag) * LabourRate
                     .Parameters("@TotalLabour").Value = Val(ListView2.Items(idx).SubItems(4).Text)
                 End With
 

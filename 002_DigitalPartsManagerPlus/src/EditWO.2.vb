@@ -172,9 +172,10 @@ Partial Public Class EditWO
             Me.ListView2.Items.Add(ResourceAdd.passLabCode)
             Me.ListView2.Items(t).SubItems.Add(ResourceAdd.passLabDesc)
             Me.ListView2.Items(t).SubItems.Add(ResourceAdd.passLabTech)
-            ' Hours are displayed to one decimal place. Delete reads this column back, so it
-            ' removes the cost of the displayed hours, for example 1.3 for an entry of 1.33.
+            ' Hours are displayed to one decimal place; the unrounded hours are kept in the row's
+            ' Tag for the delete and the save.
             Me.ListView2.Items(t).SubItems.Add(Format(Val(ResourceAdd.passLabHrs), "0.0"))
+            Me.ListView2.Items(t).Tag = Val(ResourceAdd.passLabHrs)
             tot = CDec(Val(ResourceAdd.passLabHrs) * Val(ResourceAdd.passLabRate))
             Me.ListView2.Items(t).SubItems.Add(Format(tot, "0.00"))
             Me.ListView2.Items(t).Selected = True
@@ -216,12 +217,11 @@ Partial Public Class EditWO
             Try
                 Dim t As Integer = Me.ListView2.SelectedIndices(0)
 
-                ' Column 4 is the billed amount rounded to cents, and column 3 is the
-                ' displayed hours.
+                ' Column 4 is the billed amount rounded to cents, and the Tag holds the hours.
                 Me.labTot = Me.labTot - Decimal.Parse(Me.ListView2.SelectedItems(0).SubItems(4).Text)
                 ' LabourRate must be the same value that was used when the row was added, or
                 ' labCost will not return to its earlier value.
-                Me.labCost = Me.labCost - Decimal.Parse(Me.ListView2.SelectedItems(0).SubItems(3).Text) * Me.LabourRate
+                Me.labCost = Me.labCost - Convert.ToDecimal(Me.ListView2.SelectedItems(0).Tag) * Me.LabourRate
                 Me.LabourTotal.Text = Format(Me.labTot, "0.00")
                 UpdateTotals()
                 Me.ListView2.Items.RemoveAt(t)

@@ -146,9 +146,9 @@ Partial Public Class EditWO
                     'Tech
                     .Parameters("@Tech").Value = ListView2.Items(i).SubItems(2).Text
                     'LabourHrs
-                    .Parameters("@LabourHrs").Value = Val(ListView2.Items(i).SubItems(3).Text)
+                    .Parameters("@LabourHrs").Value = ListView2.Items(i).Tag
                     'LabourCost
-                    .Parameters("@LabourCost").Value = Val(ListView2.Items(i).SubItems(3).Text) * LabourRate
+                    .Parameters("@LabourCost").Value = Convert.ToDecimal(ListView2.Items(i).Tag) * LabourRate
                     'TotalLabour
                     .Parameters("@TotalLabour").Value = Val(ListView2.Items(i).SubItems(4).Text)
 

@@ -319,6 +319,7 @@ Partial Public Class EditWO
                 ListView2.Items(idx).SubItems.Add(dr("Description"))
                 ListView2.Items(idx).SubItems.Add(dr("Tech"))
                 ListView2.Items(idx).SubItems.Add(Format(dr("LabourHrs"), "0.0"))
+                ListView2.Items(idx).Tag = dr("LabourHrs")
                 ListView2.Items(idx).SubItems.Add(Format(dr("TotalLabour"), "0.00"))
             Next
         Catch ex As Exception
