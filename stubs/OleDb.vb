@@ -7,6 +7,7 @@
 '  - values are converted by the parameter's OleDbType; booleans are stored as 1/0, dates as
 '    'yyyy-MM-dd HH:mm:ss' text, money as numbers.
 '  - names that begin with a digit (14Rims) are put in brackets.
+'  - SELECT @@IDENTITY gives the ID that the connection's last insert generated.
 ' SQLite errors come back as OleDbException.
 Imports System.Collections.Generic
 Imports System.Data
@@ -205,7 +206,7 @@ Namespace Global.System.Data.OleDb
             If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then
                 Throw New InvalidOperationException(caller & " requires an open and available Connection. The connection's current state is closed.")
             End If
-            Dim sql As String = CommandText & ""
+            Dim sql As String = (CommandText & "").Replace("@@IDENTITY", "last_insert_rowid()")
             Dim sb As New StringBuilder
             Dim values As New List(Of Object)
             Dim i As Integer = 0

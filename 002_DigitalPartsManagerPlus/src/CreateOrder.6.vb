@@ -189,7 +189,7 @@ Partial Public Class CreateOrder
 
 
         Try
-            ' The connection stays open from here until Finally. The MAX(ID) read and all three
+            ' The connection stays open from here until Finally. The ID read and all three
             ' item saves depend on it being open.
             dataConnection.Open()
 
@@ -200,9 +200,9 @@ Partial Public Class CreateOrder
             With idCommand
                 .Connection = dataConnection
                 .CommandType = CommandType.Text
-                ' The highest ID is taken as the ID of the row just inserted. Every item row is
-                ' linked to the order through maxID.
-                .CommandText = "SELECT MAX(ID) from ServiceWorkOrders"
+                ' The identity generated on this connection is taken as the ID of the row just
+                ' inserted. Every item row is linked to the order through maxID.
+                .CommandText = "SELECT @@IDENTITY"
                 maxID = .ExecuteScalar
             End With
 

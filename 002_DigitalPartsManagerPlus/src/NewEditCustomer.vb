@@ -47,7 +47,7 @@ Partial Public Class NewEditCustomer
         Try
             dataConnection.Open()
             cmd.ExecuteNonQuery()
-            newcustID = New OleDbCommand("SELECT MAX(ID) FROM Customer", dataConnection).ExecuteScalar
+            newcustID = New OleDbCommand("SELECT @@IDENTITY", dataConnection).ExecuteScalar
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Runtime Error")
             Exit Sub

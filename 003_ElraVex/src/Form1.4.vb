@@ -675,16 +675,14 @@ Partial Public Class Form1
             End Try
             'gets the current Car ID from the Cars table
             Dim curPos As OleDbCommand
-            ' The new car's ID is read as the highest ID in Cars. This is the row just inserted
-            ' only when IDs increase and no other insert happens between the two commands.
-            curPos = New OleDbCommand("SELECT MAX(ID) from Cars", cnn1)
+            ' The new car's ID is the identity that the insert generated on this connection.
+            curPos = New OleDbCommand("SELECT @@IDENTITY", cnn1)
             Try
                 cnn1.Open()
                 ' The insert and the ID lookup share one open connection, and the lookup runs only
                 ' if the insert did not throw.
                 command.ExecuteNonQuery()
-                ' After a successful insert the table has at least one row, so MAX(ID) is not null
-                ' here.
+                ' After a successful insert the identity is not null here.
                 currCarID = CInt(curPos.ExecuteScalar())
                 MsgBox("Successfully Saved Vehicle To Database", MsgBoxStyle.Information, "Success")
             Catch

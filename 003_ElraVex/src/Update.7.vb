@@ -232,9 +232,9 @@ Partial Public Class Update
             MsgBox("Error")
         End Try
 
-        ' MAX(ID) is read right after the insert, on the same open connection, to get the ID of
-        ' the new bill for the form opened below. If the insert or this read fails, i stays 0.
-        Dim cmd As New OleDbCommand("SELECT MAX(ID) from BillOfSale", cnn1)
+        ' The identity is read right after the insert, on the same open connection, to get the ID
+        ' of the new bill for the form opened below. If the insert or this read fails, i stays 0.
+        Dim cmd As New OleDbCommand("SELECT @@IDENTITY", cnn1)
         Dim i As Integer
         Try
             ' cnn1 is shared with the other forms and is opened and closed around each use here,

@@ -153,7 +153,7 @@ Public Class Warranty
 
         'Get warranty ID
 
-        Dim dcm2 As New OleDb.OleDbCommand("SELECT MAX(ID) from Warranty", cnn1)
+        Dim dcm2 As New OleDb.OleDbCommand("SELECT @@IDENTITY", cnn1)
         Try
             cnn1.Open()
             ' The plan insert built above runs only here, on the connection opened in this block,

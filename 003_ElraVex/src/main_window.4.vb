@@ -488,7 +488,7 @@ Partial Public Class main_window
         Try
             cnn1.Open()
             cmd.ExecuteNonQuery()
-            i = CInt(New OleDbCommand("SELECT MAX(ID) from BillOfSale", cnn1).ExecuteScalar())
+            i = CInt(New OleDbCommand("SELECT @@IDENTITY", cnn1).ExecuteScalar())
         Catch ex As Exception
             MsgBox("Error Saving To Database", MsgBoxStyle.Exclamation, "Error")
         Finally
