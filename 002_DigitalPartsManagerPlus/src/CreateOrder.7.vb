@@ -109,6 +109,7 @@ Partial Public Class CreateOrder
 
         Catch myCommandExecuteNonQueryError As Exception
             MsgBox("Error Saving Expense To Database", MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
 
         Finally
             dataConnection2.Close()
@@ -131,6 +132,7 @@ Partial Public Class CreateOrder
 
         Catch myError As Exception
             MsgBox(myError.Message, MsgBoxStyle.Exclamation, "Runtime Error")
+            Exit Sub
         End Try
 
         ' The expense row has already been inserted by now. If no car matches internalID, the
