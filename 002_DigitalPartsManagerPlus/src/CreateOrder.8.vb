@@ -677,6 +677,17 @@ Partial Public Class CreateOrder
             rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
             e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignRight)
 
+            underlinetitle.Dispose()
+            date_print.Dispose()
+            font_main.Dispose()
+            font_small.Dispose()
+            grey_bline.Dispose()
+            black_pen.Dispose()
+            alignhClient.Dispose()
+            alignLeft.Dispose()
+            alignRight.Dispose()
+            h.Dispose()
+
         Catch t As System.Exception
             MsgBox(t.ToString(), MsgBoxStyle.Critical, "Print error")
 
