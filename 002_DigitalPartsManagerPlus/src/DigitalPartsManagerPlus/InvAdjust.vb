@@ -222,6 +222,18 @@ Public Class InvAdjust
 
         Next i
 
+        Try
+            dasAdjust.Clear()
+            dapAdjust.Fill(dasAdjust, "parts")
+            ComboPartNo.SelectedIndex = -1
+            Description.Text = String.Empty
+            UCost.Text = String.Empty
+            OnHand.Text = String.Empty
+            NewQty.Text = String.Empty
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
         If bSuccess = True Then
             MsgBox("Updated database", 64, "Success")
             ' The list is cleared only when every row succeeded. Quantities are written as
