@@ -133,9 +133,8 @@ Public Class EditRecord
             Exit Sub
         End If
 
-        ' Only an empty box or the literal default text "0.00" counts as missing here. Other
-        ' spellings of zero pass this check.
-        If UnitCost.Text = "0.00" Or UnitCost.Text = String.Empty Then
+        ' An empty box or any zero counts as missing here.
+        If UnitCost.Text = String.Empty OrElse (IsNumeric(UnitCost.Text) AndAlso CDbl(UnitCost.Text) = 0) Then
             MsgBox("Unit Cost is a required field", MsgBoxStyle.Information, "Input error")
             UnitCost.Focus()
             UnitCost.SelectAll()
@@ -191,7 +190,7 @@ Public Class EditRecord
                 .Parameters.Add("@SupTel", OleDbType.LongVarWChar)
                 .Parameters.Add("@TotalCost", OleDbType.Currency)
                 .Parameters.Add("@Notes", OleDbType.LongVarWChar)
-                .Parameters.Add("@ID", OleDbType.SmallInt)
+                .Parameters.Add("@ID", OleDbType.Integer)
 
                 .Parameters("@PartNumber").Value = PartNo.Text.Trim
                 .Parameters("@Description").Value = Description.Text.Trim
@@ -221,6 +220,7 @@ Public Class EditRecord
 
         Catch
             MsgBox("Run time Error.... Save Failed")
+            Exit Sub
         End Try
 
 
