@@ -646,6 +646,9 @@ Partial Public Class EditWO
             s = Format(Val(GrandTotal.Text), "$###,##0.00")
             R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
             e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, MoneyFormat)
+            FontHead14Bold.Dispose() : FontHead9Bold.Dispose() : FontHead9.Dispose() : FontHead11Bold.Dispose()
+            GrayPen.Dispose() : BlackPen.Dispose()
+            TextFormat.Dispose() : DescriptionFormat.Dispose() : MoneyFormat.Dispose() : ListViewFormat.Dispose()
 
         Catch ex As Exception
             ' Shows the full exception text, stack trace included. The page is still sent with
