@@ -105,6 +105,7 @@ Partial Public Class EditWO
             expenseCommand.ExecuteNonQuery()
         Catch x As Exception
             MsgBox("Error Saving Expense To Database" & x.ToString, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
         Finally
             dataconnection2.Close()
         End Try
@@ -125,6 +126,7 @@ Partial Public Class EditWO
             vehicleData.Fill(myDataSet, "Cars")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Runtime Error")
+            Exit Sub
         End Try
 
         If myDataSet.Tables("Cars").Rows.Count > 0 Then
@@ -187,6 +189,7 @@ Partial Public Class EditWO
             expenseData.Fill(expenseSset, "Expenses")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Runtime Error")
+            Exit Sub
 
         End Try
         ' When no expense row matches InvNo, vehicleID, expenseID and vehExpense keep whatever
