@@ -38,7 +38,7 @@ Partial Public Class EditWO
             ' options.txt is read by line position. The first seven lines are skipped, GST and PST
             ' come from lines eight and nine, and the labour rate is the bare number on line
             ' twelve.
-            Dim sr As New System.IO.StreamReader(Application.StartupPath & "\options.txt")
+            Using sr As New System.IO.StreamReader(Application.StartupPath & "\options.txt")
             sr.ReadLine()
             sr.ReadLine()
             sr.ReadLine()
@@ -66,6 +66,7 @@ Partial Public Class EditWO
             LabourRate = CDec(sr.ReadLine()) 'read labour rate
 
             sr.Close()
+            End Using
         Catch
             MsgBox("Error cannot read  options", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Runtime Error")
         End Try
@@ -100,6 +101,7 @@ Partial Public Class EditWO
             dap1.Fill(das1, "ServiceWorkOrders")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Runtime Error")
+            Exit Sub
         End Try
 
 
@@ -279,6 +281,7 @@ Partial Public Class EditWO
             dap2.Fill(ds2, "WOItems")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Runtime Error")
+            Exit Sub
         End Try
 
         ' Items are appended without clearing the list. Each row adds one item plus subitems in
@@ -339,6 +342,7 @@ Partial Public Class EditWO
             dap2.Fill(ds2, "WOMiscItems")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Runtime Error")
+            Exit Sub
         End Try
 
         For Each dr In ds2.Tables("WOMiscItems").Rows
