@@ -17,6 +17,7 @@ Partial Public Class Inventoryform
         modelFlag = False
         Try
             Cursor = Cursors.WaitCursor
+            myDataView.RowFilter = ""
             ' An empty view leaves the list and label as they were, though the mode flags above
             ' are already switched.
             If myDataView.Count < 1 Then
@@ -24,7 +25,6 @@ Partial Public Class Inventoryform
                 Exit Sub
             End If
             ListBox1.Items.Clear()
-            myDataView.RowFilter = ""
             Dim counter As Integer
             For counter = 0 To myDataView.Count - 1
                 ' One entry per view row, in view order; displayCurrentRecord relies on the list
@@ -478,13 +478,16 @@ Partial Public Class Inventoryform
         End If
         Try
             If TabControl1.SelectedIndex = 0 Then
-                ' If the ID cannot be read, or another tab is open, recid stays 0 and the delete
-                ' below runs with ID 0.
+                ' If the ID cannot be read, or another tab is open, nothing is deleted.
                 recid = CInt(Me.LabelId.Text)
             ElseIf TabControl1.SelectedIndex = 1 Then
                 recid = CInt(DataGrid1.Item(DataGrid1.CurrentRowIndex, 0))
+            Else
+                Exit Sub
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         Dim r As MsgBoxResult = MsgBox("Are you sure you want to delete this record?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirm delete")
         If r = MsgBoxResult.Yes Then
@@ -497,9 +500,8 @@ Partial Public Class Inventoryform
                     ' OLE DB parameters are positional: the ? takes the first parameter, and the
                     ' name @ID is only a label.
                     .CommandText = "DELETE FROM parts WHERE ID = ?"
-                    ' The parameter is typed SmallInt, so the ID is passed as a 16-bit value,
-                    ' -32768 to 32767.
-                    .Parameters.Add("@ID", OleDbType.SmallInt)
+                    ' The parameter is typed Integer, so the ID is passed as a 32-bit value.
+                    .Parameters.Add("@ID", OleDbType.Integer)
                     .Parameters("@ID").Value = recid
                 Catch
                 End Try
