@@ -46,12 +46,13 @@ Partial Public Class Inventoryform
 
                     ' The new total cost is the count received times the unit cost plus the
                     ' current total, for example 3 * 2.50 + 12.50 = 20.00.
-                    .Parameters("@TotalCost").Value = UnitsUpDown.Value * Convert.ToDecimal(UnitCost.Text.Trim) + Convert.ToDecimal(CurrentTotal.Text.Trim)
+                    .Parameters("@TotalCost").Value = UnitsUpDown.Value * Convert.ToDecimal(UnitCostIn.Text.Trim) + Convert.ToDecimal(CurrentTotal.Text.Trim)
                     .Parameters("@DateLastAdded").Value = DateTimePicker1.Value
                     .Parameters("@ID").Value = LabelId.Text
 
                 Catch
                     MsgBox("error in adding")
+                    Exit Sub
                 End Try
             End With
             Dim myCommand4 As New OleDbCommand
@@ -79,11 +80,16 @@ Partial Public Class Inventoryform
             End With
 
             Try
-                ' Both commands run on the one open connection, the parts update first and the log
-                ' row second. The reload also runs before Finally closes the connection.
+                ' Both commands run on the one open connection in one transaction, the parts update
+                ' first and the log row second. The reload also runs before Finally closes the
+                ' connection.
                 cnn1.Open()
+                Dim trans As OleDbTransaction = cnn1.BeginTransaction()
+                myCommand.Transaction = trans
+                myCommand4.Transaction = trans
                 myCommand.ExecuteNonQuery()
                 myCommand4.ExecuteNonQuery()
+                trans.Commit()
                 Call fillDataSets()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -137,6 +143,7 @@ Partial Public Class Inventoryform
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+                Exit Sub
             End Try
             Dim myCommand As New OleDbCommand
             With myCommand
@@ -163,6 +170,7 @@ Partial Public Class Inventoryform
 
                 Catch
                     MsgBox("error in removing")
+                    Exit Sub
                 End Try
             End With
 
@@ -190,8 +198,12 @@ Partial Public Class Inventoryform
             End With
             Try
                 cnn1.Open()
+                Dim trans As OleDbTransaction = cnn1.BeginTransaction()
+                myCommand.Transaction = trans
+                myCommand4.Transaction = trans
                 myCommand.ExecuteNonQuery()
                 myCommand4.ExecuteNonQuery()
+                trans.Commit()
                 Call fillDataSets()
 
             Catch ex As Exception
@@ -339,6 +351,11 @@ Partial Public Class Inventoryform
             ' With no rows, the handler returns before drawing anything, and HasMorePages stays
             ' false, so a single blank page results.
             If totalRecords = 0 Then
+                fnt.Dispose()
+                fntBig.Dispose()
+                fntBold.Dispose()
+                myPen.Dispose()
+                myPen2.Dispose()
                 Exit Sub
             End If
             Dim pages As Single 'Computes pages required
@@ -410,7 +427,7 @@ Partial Public Class Inventoryform
             ' the tab stops and is reset after the row.
             For row = startRecord To endRecord
 
-                rectangleF1 = New RectangleF(xF_Coord, yF_Coord, xF_Coord + 108, fntBold.Height)
+                rectangleF1 = New RectangleF(xF_Coord, yF_Coord, 108, fntBold.Height)
 
                 rec1 = rectangleF1
                 PartNumber = CType(aDataView(row)("PartNumber"), String)
@@ -432,7 +449,7 @@ Partial Public Class Inventoryform
 
                 xF_Coord = xF_Coord + 100
                 tmpStr = CType(aDataView(row)("Quantity"), String)
-                rectangleF1 = New RectangleF(xF_Coord, yF_Coord, xF_Coord + 50, fntBold.Height)
+                rectangleF1 = New RectangleF(xF_Coord, yF_Coord, 50, fntBold.Height)
 
                 rec1 = rectangleF1
                 e.Graphics.DrawString(tmpStr, fntBold, Brushes.Black, rec1, sf2)
@@ -440,7 +457,7 @@ Partial Public Class Inventoryform
                 xF_Coord = xF_Coord + 50
                 ' The values are formatted as currency text, for example 1234.5 becomes $1,234.50.
                 tmpStr = Format(aDataView(row)("ListPrice"), "$###,##0.00")
-                rectangleF1 = New RectangleF(xF_Coord, yF_Coord, xF_Coord + 80, fntBold.Height)
+                rectangleF1 = New RectangleF(xF_Coord, yF_Coord, 80, fntBold.Height)
 
                 rec1 = rectangleF1
                 e.Graphics.DrawString(tmpStr, fntBold, Brushes.Black, rec1, sf2)
@@ -509,6 +526,15 @@ Partial Public Class Inventoryform
                 e.HasMorePages = True
 
             End If
+            fnt.Dispose()
+            fntBig.Dispose()
+            fntBold.Dispose()
+            myPen.Dispose()
+            myPen2.Dispose()
+            sf1.Dispose()
+            sf2.Dispose()
+            sf_Right.Dispose()
+            sf_align.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "error")
         End Try
