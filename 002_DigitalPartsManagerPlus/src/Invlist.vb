@@ -51,7 +51,7 @@ Public Class Invlist
 
         ' With no parts both report buttons stay disabled and the grid style, view and combo box
         ' are never set up.
-        If das1.Tables("parts").Rows.Count < 1 Then
+        If das1.Tables("parts") Is Nothing OrElse das1.Tables("parts").Rows.Count < 1 Then
             ButtonView.Enabled = False
             ButtonPrint.Enabled = False
             Exit Sub    'If no records to display on datagrid don't bother to do all the rest of below
@@ -345,7 +345,7 @@ Public Class Invlist
 
             For partid = startRecord To endRecord
 
-                rectF = New RectangleF(x, y, x + 108, descfontsmall.Height)
+                rectF = New RectangleF(x, y, 108, descfontsmall.Height)
 
                 prnstring = CStr(newdataview.Item(partid).Item("PartNumber"))
                 e.Graphics.DrawString(prnstring, descfontsmall, Brushes.Black, rectF, printfmt2)
@@ -364,12 +364,12 @@ Public Class Invlist
                 x += 100
 
                 prnstring = CStr(newdataview.Item(partid).Item("Quantity"))
-                rectF = New RectangleF(x, y, x + 50, descfontsmall.Height)
+                rectF = New RectangleF(x, y, 50, descfontsmall.Height)
                 e.Graphics.DrawString(prnstring, descfontsmall, Brushes.Black, rectF, printfmt2)
 
                 x += 50
                 prnstring = Format(newdataview.Item(partid).Item("ListPrice"), "$###,##0.00")
-                rectF = New RectangleF(x, y, x + 80, descfontsmall.Height)
+                rectF = New RectangleF(x, y, 80, descfontsmall.Height)
                 e.Graphics.DrawString(prnstring, descfontsmall, Brushes.Black, rectF, printfmt2)
 
                 x += 80
@@ -441,6 +441,16 @@ Public Class Invlist
         Catch ex As Exception
             MsgBox(ex.Message)
 
+        Finally
+            If Not descfont Is Nothing Then descfont.Dispose()
+            If Not descfontbold Is Nothing Then descfontbold.Dispose()
+            If Not descfontsmall Is Nothing Then descfontsmall.Dispose()
+            If Not textPenGray Is Nothing Then textPenGray.Dispose()
+            If Not textpen Is Nothing Then textpen.Dispose()
+            If Not printfmt1 Is Nothing Then printfmt1.Dispose()
+            If Not printfmt2 Is Nothing Then printfmt2.Dispose()
+            If Not printfmt3 Is Nothing Then printfmt3.Dispose()
+            If Not printfmt4 Is Nothing Then printfmt4.Dispose()
         End Try
 
     End Sub
