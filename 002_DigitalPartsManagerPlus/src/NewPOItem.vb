@@ -12,7 +12,7 @@ Partial Public Class NewPOItem
     Friend passUnitPrice As String
     Friend passTotal As String
     Friend passDiscPer As String
-    Friend cancelflag As Boolean = False
+    Friend cancelflag As Boolean = True
     Dim dataConnection As New OleDbConnection
     Dim POView As New DataView
     Dim myadapter As New OleDbDataAdapter
@@ -167,7 +167,7 @@ Partial Public Class NewPOItem
             UnitPrice.SelectAll()
             Exit Sub
         End If
-        If UnitPrice.Text = "0.00" Or UnitPrice.Text = String.Empty Then
+        If UnitPrice.Text = String.Empty OrElse CDbl(UnitPrice.Text) = 0 Then
             MsgBox("Unit price is a required field", MsgBoxStyle.Information, "Input error")
             UnitPrice.Focus()
             UnitPrice.SelectAll()
