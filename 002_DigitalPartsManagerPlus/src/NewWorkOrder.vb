@@ -276,7 +276,7 @@ Public Class NewWorkOrder
         ListViewCustomers.Items.Clear()
         ListViewVehicles.Items.Clear()
 
-        If das1.Tables("Customer").Rows.Count < 1 Then
+        If das1.Tables("Customer") Is Nothing OrElse das1.Tables("Customer").Rows.Count < 1 Then
             MsgBox("No customers found.  Try another search or click the New Customer button to add a customer", MsgBoxStyle.Information, "Search Customers")
             Exit Sub
         End If
@@ -336,7 +336,7 @@ Public Class NewWorkOrder
         ' inventory order.
         ListViewCustomers.Items.Clear()
         ListViewVehicles.Items.Clear()
-        If das1.Tables("Cars").Rows.Count < 1 Then
+        If das1.Tables("Cars") Is Nothing OrElse das1.Tables("Cars").Rows.Count < 1 Then
             MsgBox("No vehicles found.  Try another search.", MsgBoxStyle.Information, "Search Vehicle")
             Exit Sub
         End If
@@ -381,7 +381,7 @@ Public Class NewWorkOrder
         End Try
 
         ' When no row matches the returned ID, the lists are left as they were.
-        If das1.Tables("Customer").Rows.Count < 1 Then Exit Sub
+        If das1.Tables("Customer") Is Nothing OrElse das1.Tables("Customer").Rows.Count < 1 Then Exit Sub
 
         ListViewCustomers.Items.Clear()
         ListViewVehicles.Items.Clear()
@@ -455,7 +455,7 @@ Public Class NewWorkOrder
         End Try
         ListViewVehicles.Items.Clear()
         ' With no vehicles, the list is left empty.
-        If das2.Tables("CustomerAuto").Rows.Count < 1 Then Exit Sub
+        If das2.Tables("CustomerAuto") Is Nothing OrElse das2.Tables("CustomerAuto").Rows.Count < 1 Then Exit Sub
 
         Try
             For Each Row As DataRow In das2.Tables("CustomerAuto").Rows
