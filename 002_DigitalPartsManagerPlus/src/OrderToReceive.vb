@@ -40,6 +40,7 @@ Public Class OrderToReceive
             dapreceive.Fill(dasreceive, "POItems")
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         'fill the list view
@@ -79,6 +80,8 @@ Public Class OrderToReceive
         Dim unitCost As Decimal
         Dim updateCommand As OleDbCommand
         Dim inCommand As OleDbCommand
+        Dim trans As OleDbTransaction
+        Dim receivedItems As New ArrayList
         For x = 0 To ListView1.Items.Count - 1
             'read the data from the actual parts table to update it
             Try
@@ -93,6 +96,11 @@ Public Class OrderToReceive
                 MsgBox(ex.Message)
                 properUpdate = False
             End Try
+
+            If dataSet.Tables("parts") Is Nothing OrElse dataSet.Tables("parts").Rows.Count = 0 Then
+                properUpdate = False
+                Continue For
+            End If
 
             'get the current quantity of the part
             currentQuantity = CType(dataSet.Tables("parts").Rows(0).Item("Quantity"), Integer)
@@ -152,10 +160,15 @@ Public Class OrderToReceive
             End Try
             Try
                 If cnn1.State <> ConnectionState.Open Then cnn1.Open()
-                ' The stock update runs before the PartsIn insert; if the insert fails, the stock
-                ' update stays applied.
+                ' The stock update runs before the PartsIn insert in one transaction; if either
+                ' fails, closing the connection rolls back the uncommitted work.
+                trans = cnn1.BeginTransaction()
+                updateCommand.Transaction = trans
+                inCommand.Transaction = trans
                 updateCommand.ExecuteNonQuery()
                 inCommand.ExecuteNonQuery()
+                trans.Commit()
+                receivedItems.Add(ListView1.Items(x))
             Catch ex As Exception
                 MsgBox(ex.Message)
                 properUpdate = False
@@ -168,9 +181,11 @@ Public Class OrderToReceive
             End Try
         Next
 
-        ' Emptying the list makes a second click stop at the empty check, so the same items are
-        ' not received twice from this window.
-        ListView1.Items.Clear()
+        ' Removing the received items means a second click only retries the items that failed,
+        ' so the same items are not received twice from this window.
+        For Each receivedItem As ListViewItem In receivedItems
+            ListView1.Items.Remove(receivedItem)
+        Next
         cmd1 = New OleDbCommand
         'change the status of the purchase order to received and set today
         Try
