@@ -140,7 +140,7 @@ Public Class PriceList
         DataGrid1.DataSource = das1.Tables("PriceList")
 
         'disable edit and delete buttons if there are no records in the table
-        If das1.Tables("PriceList").Rows.Count < 1 Then
+        If das1.Tables("PriceList") Is Nothing OrElse das1.Tables("PriceList").Rows.Count < 1 Then
             ButtonEdit.Enabled = False
             ButtonDelete.Enabled = False
         Else

@@ -55,6 +55,7 @@ Public Class QBoS
             dap1.Fill(das1, "BillOfSale")
         Catch ex As Exception
             MsgBox("Error reading the bills of sale " & ex.Message, MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
         End Try
         For Each row As DataRow In das1.Tables("BillOfSale").Rows
             Dim item As ListViewItem = ListView1.Items.Add(Format(row("Datex"), "MMM dd, yyyy"))
