@@ -186,7 +186,7 @@ Public Class Vendors
         End Try
 
         ' Edit and Delete are enabled only while at least one row is loaded.
-        If das1.Tables("vendor").Rows.Count < 1 Then
+        If das1.Tables("vendor") Is Nothing OrElse das1.Tables("vendor").Rows.Count < 1 Then
             ButtonEdit.Enabled = False
             ButtonDelete.Enabled = False
         Else
@@ -213,8 +213,8 @@ Public Class Vendors
                     .Connection = cnn1
                     ' OleDb binds "?" by position, not by the "@ID" name.
                     .CommandText = "DELETE FROM vendor WHERE ID = ?"
-                    ' SmallInt limits the ID to -32768 to 32767.
-                    .Parameters.Add("@ID", OleDb.OleDbType.SmallInt)
+                    ' Integer holds the full 32-bit ID range, as Edit does.
+                    .Parameters.Add("@ID", OleDb.OleDbType.Integer)
                     ' CurrentCell.RowNumber indexes the displayed order, so this reads the
                     ' selected row even after sorting. Val gives 0 for non-numeric text.
                     .Parameters("@ID").Value = Val(DataGrid1.Item(DataGrid1.CurrentCell.RowNumber, 0).ToString)
