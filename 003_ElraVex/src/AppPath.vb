@@ -43,6 +43,7 @@ Public Class AppPath
                 Me.Close()
             Catch
                 MsgBox("Error cannot write to path.txt", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "Error")
+                Return
             End Try
             Me.Close()
 

@@ -64,7 +64,7 @@ Public Class Ftp
             SettingsOK = False
 		End Try
         If SettingsOK = True Then MsgBox("FTP and MySQL Settings Saved." & Chr(13) & Chr(10) & "You must restart the program for changes to take affect.", MsgBoxStyle.Information, "Settings Saved")
-		Me.Close()
+		If SettingsOK = True Then Me.Close()
 	End Sub
 	
 	Private Sub Ftp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
