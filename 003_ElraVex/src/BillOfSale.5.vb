@@ -413,7 +413,7 @@ Partial Public Class BillOfSale
 		Label122.Text = "Retail Value if included in vehicle selling price"
 		WarrCompany.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		WarrCompany.Location = New System.Drawing.Point(16, 112)
-		WarrCompany.MaxLength = 17
+		WarrCompany.MaxLength = 255
 		WarrCompany.Name = "WarrCompany"
 		WarrCompany.Size = New System.Drawing.Size(256, 20)
 		WarrCompany.TabIndex = 2
