@@ -190,7 +190,7 @@ Partial Public Class BillOfSale
             MsgBox("Error cannot read from dealerinfo.txt", MsgBoxStyle.Exclamation, "Error")
         End Try
 
-        Dim options As System.IO.StreamReader
+        Dim options As System.IO.StreamReader = Nothing
         Dim s As String, pos As Integer
         Try
             ' options.txt is positional too: GST number display flag, GST number, dealer
@@ -225,6 +225,7 @@ Partial Public Class BillOfSale
             options.Close()
 
         Catch
+            If options IsNot Nothing Then options.Close()
             MsgBox("Error cannot read  options", MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
         If tempStr IsNot Nothing AndAlso tempStr.Equals("Yes") Then DisplayGSTNo = True

@@ -69,7 +69,7 @@ Public Class Form10
 
     Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim reader As New StreamReader(path & "\options.txt")
+            Using reader As New StreamReader(path & "\options.txt")
             For n As Integer = 1 To 4
                 reader.ReadLine()
             Next
@@ -80,7 +80,7 @@ Public Class Form10
             gstRate = Val(s.Remove(0, s.IndexOf("=") + 1))
             s = reader.ReadLine()
             pstRate = Val(s.Remove(0, s.IndexOf("=") + 1))
-            reader.Close()
+            End Using
         Catch
             MsgBox("Error cannot read from options file", MsgBoxStyle.Exclamation, "Error")
         End Try

@@ -22,7 +22,7 @@ Partial Public Class Wholesale
             MsgBox("Error cannot read from dealerinfo.txt", MsgBoxStyle.Exclamation, "Error")
         End Try
         Try
-            Dim options As New IO.StreamReader(path & "\options.txt")
+            Using options As New IO.StreamReader(path & "\options.txt")
             options.ReadLine()
             GSTNo = options.ReadLine
             SRegNo.Text = options.ReadLine
@@ -31,7 +31,7 @@ Partial Public Class Wholesale
             Next
             Dim s As String = options.ReadLine
             GSTRate = Val(s.Remove(0, s.IndexOf("=") + 1))
-            options.Close()
+            End Using
         Catch
             MsgBox("Error cannot read  options", MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
