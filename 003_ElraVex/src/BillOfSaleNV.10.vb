@@ -75,6 +75,7 @@ Partial Public Class BillOfSaleNV
             cmd2.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Error..." & ex.ToString)
+            Exit Sub
         Finally
             If cnn1.State <> ConnectionState.Closed Then cnn1.Close()
         End Try

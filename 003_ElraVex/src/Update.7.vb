@@ -331,12 +331,13 @@ Partial Public Class Update
                         .CommandText = "DELETE FROM Wholesale"
                     End With
                     ' The delete and the insert run on separate opens of the connection, with no
-                    ' transaction. A failed delete is swallowed and the insert still runs.
+                    ' transaction. A failed delete is reported and the insert does not run.
                     cnn1.Open()
                     cmd1.ExecuteNonQuery()
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
+                    Exit Sub
                 Finally
                     cnn1.Close()
                 End Try
