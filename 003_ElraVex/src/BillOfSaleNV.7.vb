@@ -201,9 +201,10 @@ Partial Public Class BillOfSaleNV
             MsgBox("Error... cannot read  dealer information", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
 
+        Dim sr3 As System.IO.StreamReader = Nothing
         Try
             ' read the options
-            Dim sr3 As New System.IO.StreamReader(path + "\options.txt")
+            sr3 = New System.IO.StreamReader(path + "\options.txt")
             Dim tmp As String
             tempStr = sr3.ReadLine()
             GSTNo = sr3.ReadLine()
@@ -233,6 +234,8 @@ Partial Public Class BillOfSaleNV
             sr3.Close()
         Catch
             MsgBox("Error cannot read options", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "Runtime Error")
+        Finally
+            If sr3 IsNot Nothing Then sr3.Close()
         End Try
         ' tempStr is also the dealer-terms loop variable, so if options.txt cannot be opened it
         ' still holds "" or Nothing from that loop. The IsNot Nothing test guards the Equals call.
