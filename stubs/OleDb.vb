@@ -81,6 +81,10 @@ Namespace Global.System.Data.OleDb
             If File.Exists(current) Then Return current Else Return Nothing
         End Function
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Me)
+        End Function
+
         Public Sub Close()
             If Lite IsNot Nothing Then
                 Lite.Dispose()
@@ -191,6 +195,7 @@ Namespace Global.System.Data.OleDb
         Public Property Connection As OleDbConnection
         Public Property CommandType As CommandType = CommandType.Text
         Public ReadOnly Property Parameters As New OleDbParameterCollection
+        Public Property Transaction As OleDbTransaction
 
         Public Sub New()
         End Sub
@@ -350,6 +355,31 @@ Namespace Global.System.Data.OleDb
             End Try
             Return rows.Length
         End Function
+    End Class
+
+    ' A transaction holds the whole connection, as in SQLite; closing the connection before
+    ' Commit rolls it back.
+    Public Class OleDbTransaction
+        Private ReadOnly connection As OleDbConnection
+
+        Friend Sub New(ByVal connection As OleDbConnection)
+            Me.connection = connection
+            Run("BEGIN")
+        End Sub
+
+        Public Sub Commit()
+            Run("COMMIT")
+        End Sub
+
+        Public Sub Rollback()
+            Run("ROLLBACK")
+        End Sub
+
+        Private Sub Run(ByVal sql As String)
+            Using cmd As New SqliteCommand(sql, connection.Lite)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Sub
     End Class
 
     ' Jet reports each failure as one error in the exception's Errors list.

@@ -467,13 +467,20 @@ Partial Public Class BillOfSaleNV
             Catch ex As Exception
                 MsgBox("Error..." & ex.ToString)
             End Try
+            Dim trans As OleDbTransaction = Nothing
             Try
                 ' Open Database
                 cnn1.Open()
+                trans = cnn1.BeginTransaction()
+                cmd.Transaction = trans
+                cmd2.Transaction = trans
+                cmd3.Transaction = trans
                 ' Sets records into database cars, sales, Bill of Sale
                 cmd.ExecuteNonQuery()
                 cmd2.ExecuteNonQuery()
                 cmd3.ExecuteNonQuery()
+                trans.Commit()
+                trans = Nothing
                 updateOptions()
                 MsgBox("Successfully Updated Vehicle Bill Of Sale", MsgBoxStyle.Information, "Success")
                 ' newbill and isSaved change only after all three updates and updateOptions finish
@@ -481,6 +488,7 @@ Partial Public Class BillOfSaleNV
                 newbill = False
                 isSaved = True
             Catch ex As OleDbException
+                If trans IsNot Nothing Then trans.Rollback()
                 Dim Exceptionx As OleDbException = CType(ex, OleDbException)
                 ' Shows the list of errors returned by the database.
                 For i = 0 To Exceptionx.Errors.Count - 1
