@@ -189,6 +189,7 @@ Partial Public Class BillOfSale
             cnn1.Open()
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+            MsgBox("Error... " + ex.Message, 16, "Error")
         Finally
             cnn1.Close()
         End Try

@@ -352,9 +352,10 @@ Partial Public Class BillOfSaleNV
                     ' The connection is opened just for this command and closed in Finally, so a
                     ' failed delete does not leave it open.
                     cnn1.Open()
-                    ' Errors from the delete are ignored, and the form still closes.
+                    ' Errors from the delete are reported, and the form still closes.
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
+                    MsgBox("Error... " + ex.Message, 16, "Error")
                 Finally
                     cnn1.Close()
                 End Try

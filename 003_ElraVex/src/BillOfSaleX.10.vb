@@ -46,6 +46,7 @@ Partial Public Class BillOfSaleX
             daMechU.Fill(dsMechU, "Garage")
         Catch ex As Exception
             MsgBox("Error... " + ex.Message, 16, "Error")
+            Exit Sub
         End Try
 
         ' Can't delete: item may be sold or in transit. but update seller info
@@ -123,6 +124,7 @@ Partial Public Class BillOfSaleX
                     cnn1.Open()
                     cmdD.ExecuteNonQuery()
                 Catch ex As Exception
+                    MsgBox("Error... " + ex.Message, 16, "Error")
                 Finally
                     cnn1.Close()
                 End Try
