@@ -536,7 +536,7 @@ Partial Public Class BillOfSaleX
         '
         Me.WarrCompany.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WarrCompany.Location = New System.Drawing.Point(16, 112)
-        Me.WarrCompany.MaxLength = 17
+        Me.WarrCompany.MaxLength = 255
         Me.WarrCompany.Name = "WarrCompany"
         Me.WarrCompany.Size = New System.Drawing.Size(256, 20)
         Me.WarrCompany.TabIndex = 1
