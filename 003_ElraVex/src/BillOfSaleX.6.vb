@@ -195,7 +195,7 @@ Partial Public Class BillOfSaleX
             MsgBox("Error... cannot read  dealer information", 48, "Runtime Error")
         End Try
         Try
-            Dim sr As New System.IO.StreamReader(path & "\options.txt")
+            Using sr As New System.IO.StreamReader(path & "\options.txt")
             ' The first line of options.txt decides whether the GST number is displayed; "Yes"
             ' turns it on.
             tempStr = sr.ReadLine()
@@ -220,7 +220,7 @@ Partial Public Class BillOfSaleX
             j = hold.IndexOf("=")
             hold = hold.Remove(0, j + 1)
             pstRate = CDec(hold.Trim)
-            sr.Close()
+            End Using
         Catch
             MsgBox("Error cannot read options", 48, "Runtime Error")
         End Try
@@ -228,7 +228,7 @@ Partial Public Class BillOfSaleX
 
         ' The match is exact and case-sensitive. DisplayGSTNo is only ever set to True here,
         ' never cleared.
-        If tempStr.Equals("Yes") Then DisplayGSTNo = True
+        If String.Equals(tempStr, "Yes") Then DisplayGSTNo = True
         Try
             ' The letter is read from the program folder, not from the data path used for the
             ' other files.
