@@ -11,6 +11,7 @@ Partial Public Class CustomerUpdate
     ''' Set by addNewCustomer and read by addAuto.
     ''' </summary>
     Private custID As Integer
+    Private saveFailed As Boolean
 
     Public Sub New()
         MyBase.New()
@@ -156,10 +157,11 @@ Partial Public Class CustomerUpdate
         End If
 
 
+        saveFailed = False
         addNewCustomer()
-        ' Errors inside the inserts are reported by message box and not passed back, so the form
-        ' closes whether or not the rows were saved.
-        Me.Close()
+        ' A failed customer insert keeps the form open with what was typed; errors in the later
+        ' steps are reported by message box and the form closes.
+        If Not saveFailed Then Me.Close()
 
 
     End Sub
@@ -216,6 +218,8 @@ Partial Public Class CustomerUpdate
             cmd.ExecuteNonQuery()
         Catch ex As System.Exception
             MsgBox(ex.ToString)
+            saveFailed = True
+            Exit Sub
         Finally
             dataConnection.Close()
         End Try
@@ -322,20 +326,20 @@ Partial Public Class CustomerUpdate
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        ' The picker value is written as month/day/year text, for example 03/04/2024. IsDate and
+        ' The picker value is written as short date text in the current culture. IsDate and
         ' CDate later parse it using the current culture's date order.
-        OilDue.Text = Format(DateTimePicker1.Value, "MM/dd/yyyy")
+        OilDue.Text = Format(DateTimePicker1.Value, "d")
     End Sub
 
     Private Sub DateTimePicker2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
-        ServiceDue.Text = Format(DateTimePicker2.Value, "MM/dd/yyyy")
+        ServiceDue.Text = Format(DateTimePicker2.Value, "d")
     End Sub
 
     Private Sub DateTimePicker3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker3.ValueChanged
-        LastOil.Text = Format(DateTimePicker3.Value, "MM/dd/yyyy")
+        LastOil.Text = Format(DateTimePicker3.Value, "d")
     End Sub
 
     Private Sub DateTimePicker4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker4.ValueChanged
-        LastService.Text = Format(DateTimePicker4.Value, "MM/dd/yyyy")
+        LastService.Text = Format(DateTimePicker4.Value, "d")
     End Sub
 End Class
