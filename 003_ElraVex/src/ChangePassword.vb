@@ -22,6 +22,8 @@ Public Class ChangePassword
             reader.Close()
         Catch
             MsgBox("Error: Cannot Read From path.txt", 48, "Error")
+            Me.Close()
+            Exit Sub
         End Try
         stg = path + "\vehicles.mdb"
         cnn1 = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + stg + ";Jet OLEDB:Database Password=DATABASE_PASSWORD")

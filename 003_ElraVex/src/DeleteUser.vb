@@ -36,6 +36,8 @@ Public Class DeleteUser
             srfile.Close()
         Catch
             MsgBox("Error: Cannot Read From path.txt", vbExclamation, "Error")
+            Me.Close()
+            Exit Sub
         End Try
 
         cnnLocation = path & "\vehicles.mdb"
@@ -115,6 +117,7 @@ Public Class DeleteUser
                         ' user still shows in the list.
                         ListView1.Items(currentrecord).Remove()
                     Catch
+                        das1.RejectChanges()
                         MsgBox("Error: Cannot delete record", MsgBoxStyle.Exclamation, "Error")
                     End Try
 

@@ -15,13 +15,14 @@ Partial Public Class Insurance
         Try
 
             ' The first line of path.txt names the folder that holds both vehicles.mdb and
-            ' dealerInfo.txt. If the read fails, a message is shown but loading carries on with
-            ' whatever path already holds.
+            ' dealerInfo.txt. If the read fails, a message is shown and the form closes.
             Dim sr As New System.IO.StreamReader(Application.StartupPath & "\path.txt")
             path = sr.ReadLine()
             sr.Close()
         Catch
             MsgBox("Error: Cannot Read From path.txt", MsgBoxStyle.Exclamation, "Error")
+            Me.Close()
+            Exit Sub
         End Try
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         Dim databseName As String

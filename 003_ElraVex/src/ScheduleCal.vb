@@ -184,6 +184,7 @@ Partial Public Class ScheduleCal
                     das1.AcceptChanges()
                     ButtonSearch.PerformClick()
                 Catch ex As Exception
+                    das1.RejectChanges()
                     MsgBox("Error: Cannot delete record" & ex.Message, MsgBoxStyle.Exclamation, "Error")
                 End Try
             End If
