@@ -178,10 +178,9 @@ Partial Public Class BillOfSale
             dterms = sr.ReadLine
 
             tempStr = sr.ReadLine
-            ' ReadLine returns Nothing at end of file, and in VB Nothing = "" is True. The terms
-            ' block therefore ends at the first blank line or at end of file, whichever comes
-            ' first.
-            Do Until tempStr = ""
+            ' ReadLine returns Nothing at end of file, where the terms block ends; blank lines
+            ' inside it are kept.
+            Do Until tempStr Is Nothing
                 dterms &= vbCrLf & tempStr
                 tempStr = sr.ReadLine
             Loop

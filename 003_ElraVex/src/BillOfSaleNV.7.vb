@@ -190,9 +190,9 @@ Partial Public Class BillOfSaleNV
             Dim tmp As String = sr.ReadLine()
             dterms = sr.ReadLine()
             tempStr = sr.ReadLine()
-            ' ReadLine returns Nothing at end of file, and VB compares Nothing as equal to "", so
-            ' the terms end at the first blank line or at end of file.
-            While tempStr <> ""
+            ' ReadLine returns Nothing at end of file, where the terms end; blank lines inside them
+            ' are kept.
+            While tempStr IsNot Nothing
                 dterms += vbNewLine + tempStr
                 tempStr = sr.ReadLine()
             End While

@@ -184,9 +184,9 @@ Partial Public Class BillOfSaleX
             sr.ReadLine() ' dealer reg num currently not used
             dterms = sr.ReadLine()
             tempStr = sr.ReadLine()
-            ' The terms run to the first blank line. At end of file ReadLine returns Nothing,
-            ' which VB's "=" treats as equal to "", so the loop also stops there.
-            Do Until tempStr = ""
+            ' The terms run to end of file, where ReadLine returns Nothing; blank lines inside
+            ' them are kept.
+            Do Until tempStr Is Nothing
                 dterms = dterms & vbCrLf & tempStr
                 tempStr = sr.ReadLine()
             Loop

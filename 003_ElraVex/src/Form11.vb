@@ -21,10 +21,9 @@ Public Class Form11
             inStream.ReadLine()
             terms.Text = inStream.ReadLine()
             tempStr = inStream.ReadLine()
-            ' Stops at the first empty line or at end of file, where ReadLine returns Nothing,
-            ' which VB compares equal to "". A blank line inside the terms therefore cuts them
-            ' short on the next load.
-            Do While tempStr <> ""
+            ' Reads to end of file, where ReadLine returns Nothing, so blank lines
+            ' inside the terms are kept.
+            Do While tempStr IsNot Nothing
                 terms.Text &= vbCrLf & tempStr
                 tempStr = inStream.ReadLine()
             Loop

@@ -200,9 +200,9 @@ Partial Public Class QuoteNV
             tempStreamReader.ReadLine()
             dterms = tempStreamReader.ReadLine
             tempStr = tempStreamReader.ReadLine
-            ' ReadLine returns Nothing at end of file, and Nothing = "" is True in VB, so the
-            ' terms block ends at the first blank line or at end of file.
-            While Not tempStr = ""
+            ' ReadLine returns Nothing at end of file, where the terms block ends; blank lines
+            ' inside it are kept.
+            While tempStr IsNot Nothing
                 dterms = dterms & vbCrLf & tempStr
                 tempStr = tempStreamReader.ReadLine
             End While
