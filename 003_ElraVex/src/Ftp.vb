@@ -82,7 +82,7 @@ Public Class Ftp
             MsgBox("Error cannot read FTP settings", MsgBoxStyle.Exclamation, "Error")
         End Try
 		Try
-			Dim inFile As New StreamReader(path & "\" & "acc2sqlp.a2s")
+			Using inFile As New StreamReader(path & "\" & "acc2sqlp.a2s")
             tamp = inFile.ReadLine 'section 1
 			tamp = inFile.ReadLine 'host
 			indexofTamp = tamp.IndexOf("=")
@@ -113,6 +113,7 @@ Public Class Ftp
 			tamp = tamp.Remove(0, indexofTamp + 1)
 			MySQLDest.Text = tamp
 			inFile.Close()
+			End Using
 		Catch
             MsgBox("Error.. cannot read from MySQL settings", MsgBoxStyle.Exclamation, "Error")
 		End Try
