@@ -2610,6 +2610,26 @@ Partial Public Class BillOfSale
             End If
 
             CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+
+            p1.Dispose()
+            p2.Dispose()
+            font8billb.Dispose()
+            font8grey.Dispose()
+            font8billbgrey.Dispose()
+            font8billtext10.Dispose()
+            font8billtext10b.Dispose()
+            font8billtext8.Dispose()
+            font8billtext8b.Dispose()
+            font8billtext7.Dispose()
+            font8billtext7b.Dispose()
+            font8billtext.Dispose()
+            font8billtextb.Dispose()
+            font8billtextr.Dispose()
+            font8total10b.Dispose()
+            font8total12b.Dispose()
+            myStringFormat.Dispose()
+            myStringFormat2.Dispose()
+            myStringFormat3.Dispose()
         Catch E0 As Exception
             ' The full exception text is shown in a message box, and printing continues with
             ' whatever was drawn before the failure.

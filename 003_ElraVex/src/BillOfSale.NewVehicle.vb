@@ -2714,6 +2714,23 @@ Partial Public Class BillOfSaleNV
                 e.HasMorePages = False
             End If
             img = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
+
+            border.Dispose()
+            doubleborder.Dispose()
+            fontMed.Dispose()
+            fontBig.Dispose()
+            fontSmall.Dispose()
+            fontLarge.Dispose()
+            fontSmallBold.Dispose()
+            fontHuge.Dispose()
+            fontHugeBold.Dispose()
+            fontTiny.Dispose()
+            fontTinyBold.Dispose()
+            fontLargeBold.Dispose()
+            fontLargeBoldBold.Dispose()
+            strFormat.Dispose()
+            strFormat2.Dispose()
+            strFormat3.Dispose()
         Catch ex As Exception
             ' ex.ToString shows the exception type, message and stack trace. On page one
             ' HasMorePages is only set at the very end, so an exception there ends the job after

@@ -9,8 +9,7 @@ Partial Public Class BillOfSaleNV
             PreviewDlg.WindowState = System.Windows.Forms.FormWindowState.Maximized
             ShowPreview(PreviewDlg)
         Catch ex As Exception
-            ' Preview errors go only to the console, and the user sees nothing.
-            Console.WriteLine(ex.Message.ToString())
+            MessageBox.Show(ex.Message.ToString())
         End Try
     End Sub
     Private Sub Print()
@@ -124,7 +123,7 @@ Partial Public Class BillOfSaleNV
 
             ShowPreview(PreviewDlg)
         Catch ex As Exception
-            Console.WriteLine(ex.Message.ToString())
+            MessageBox.Show(ex.Message.ToString())
         End Try
     End Sub
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
@@ -323,6 +322,27 @@ Partial Public Class BillOfSaleNV
 
             ' MultiLine
             e.Graphics.DrawString(thankyou, Font12t, Brushes.Black, rectF, fmtLeft)
+
+            penDrawing.Dispose()
+            penDrawing2.Dispose()
+            font5.Dispose()
+            font5b.Dispose()
+            font6.Dispose()
+            font6b.Dispose()
+            font7.Dispose()
+            font7b.Dispose()
+            font8.Dispose()
+            font8b.Dispose()
+            font10.Dispose()
+            font10b.Dispose()
+            font12.Dispose()
+            font12b.Dispose()
+            font14.Dispose()
+            font14b.Dispose()
+            Font12t.Dispose()
+            fmtLeft.Dispose()
+            fmtRight.Dispose()
+            fmtCenter.Dispose()
 
         Catch ex As Exception
             ' Any drawing or placeholder error ends the page with only this message.

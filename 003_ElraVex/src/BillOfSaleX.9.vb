@@ -2458,6 +2458,26 @@ Partial Public Class BillOfSaleX
             End If
             pic1 = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
 
+            pen.Dispose()
+            thickpen.Dispose()
+            FontDealerName.Dispose()
+            FontSS.Dispose()
+            FontSSbold.Dispose()
+            FontSmaller.Dispose()
+            FontSmallerBold.Dispose()
+            FontSmallest.Dispose()
+            FontSmallestBold.Dispose()
+            FontSmallerMicro.Dispose()
+            FontSmallerMicroBold.Dispose()
+            FontSmallMicro.Dispose()
+            FontSmallMicroBold.Dispose()
+            fntTotals.Dispose()
+            fntTotalsBold.Dispose()
+            fntTotalsXBold.Dispose()
+            sf1.Dispose()
+            sf2.Dispose()
+            sf3.Dispose()
+
         Catch ex As Exception
             ' An exception anywhere above stops drawing and shows only its message. Whatever was
             ' already drawn stays on the page. HasMorePages keeps its default False, so the job

@@ -307,7 +307,7 @@ Partial Public Class Garage
             printPreview.WindowState = FormWindowState.Maximized
             ShowPreview(printPreview)
         Catch ex As Exception
-            Console.WriteLine(ex.Message.ToString)
+            MessageBox.Show(ex.Message.ToString)
         End Try
 
     End Sub
@@ -668,6 +668,22 @@ Partial Public Class Garage
             End If
 
         End If
+
+        titleFont.Dispose()
+        groupFont.Dispose()
+        subtitle.Dispose()
+        textFont.Dispose()
+        boldFont.Dispose()
+        sFont.Dispose()
+        pen.Dispose()
+        penBlack.Dispose()
+        hLinePen.Dispose()
+        sf1.Dispose()
+        sf2.Dispose()
+        sf3.Dispose()
+        sf4.Dispose()
+        sf5.Dispose()
+        sfPage.Dispose()
 
     End Sub
 

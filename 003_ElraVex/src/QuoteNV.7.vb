@@ -2278,9 +2278,27 @@ Partial Public Class QuoteNV
                     e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat11)
 
                 End If
+
+                f1.Dispose()
+                f2.Dispose()
+                f2b.Dispose()
+                font8.Dispose()
+                font8b.Dispose()
+                font7.Dispose()
+                font7b.Dispose()
+                font6.Dispose()
+                font6b.Dispose()
+                font5.Dispose()
+                font5b.Dispose()
+                strformat1.Dispose()
+                strformat11.Dispose()
+                strformat12.Dispose()
             End With
 
             CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
+
+            ThinPen.Dispose()
+            BoldPen.Dispose()
 
         Catch ex As Exception
             ' The full exception text is shown in a message box. Whatever was drawn before the

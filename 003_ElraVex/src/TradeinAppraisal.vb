@@ -1583,6 +1583,30 @@ Public Class TradeinAppraisal
             MyText = "Printed by ElraVex - www.elravex.example"
             e.Graphics.DrawString(MyText, FontSize5, Brushes.Black, MyRectangleF, sf)
 
+            Pen1.Dispose()
+            Pen2.Dispose()
+            Pen3.Dispose()
+            Pen4.Dispose()
+            FontSize5.Dispose()
+            FontSize5_Bold.Dispose()
+            FontSize6.Dispose()
+            FontSize6_Bold.Dispose()
+            FontSize7.Dispose()
+            FontSize7_Bold.Dispose()
+            FontSize10.Dispose()
+            FontSize10_Bold.Dispose()
+            FontSize11.Dispose()
+            FontSize11_Bold.Dispose()
+            FontSize12.Dispose()
+            FontSize12_Bold.Dispose()
+            FontSize14.Dispose()
+            FontSize14_Bold.Dispose()
+            FontSize16.Dispose()
+            FontSize16_Bold.Dispose()
+            sf.Dispose()
+            sf_Center.Dispose()
+            sf_Center_Middle.Dispose()
+
         Catch ex As Exception
             ' Any failure while drawing, including a missing checkbox bitmap, ends up here.
             ' Preview and print both show this same message, and the page keeps whatever was drawn
@@ -1611,7 +1635,7 @@ Public Class TradeinAppraisal
             ShowPreview(newPPDialog)
 
         Catch ex As Exception
-            System.Console.WriteLine(ex.Message.ToString)
+            MessageBox.Show(ex.Message.ToString)
 
         End Try
 

@@ -1230,6 +1230,27 @@ Partial Public Class Wholesale
             e.Graphics.DrawString(Page2, FontType1, System.Drawing.Brushes.Black, rectF1, strF2)
         End If
 
+        P1.Dispose()
+        P2.Dispose()
+        FontType1.Dispose()
+        FontType2.Dispose()
+        FontType3.Dispose()
+        FontType4.Dispose()
+        FontType5.Dispose()
+        FontType6.Dispose()
+        FontType7.Dispose()
+        FontType8.Dispose()
+        FontType9.Dispose()
+        FontType10.Dispose()
+        FontType11.Dispose()
+        FontType12.Dispose()
+        FontType13.Dispose()
+        FontType14.Dispose()
+        FontType15.Dispose()
+        strF1.Dispose()
+        strF2.Dispose()
+        strF3.Dispose()
+
     End Sub
 
 

@@ -165,6 +165,10 @@ Partial Public Class main_window
         Loop
         e.HasMorePages = printRow < cars.Rows.Count
         If Not e.HasMorePages Then printRow = 0
+        titleFont.Dispose()
+        boldFont.Dispose()
+        textFont.Dispose()
+        tabs.Dispose()
     End Sub
 
     Private Sub MenuAutoDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAutoDelete.Click
