@@ -104,11 +104,12 @@ Partial Public Class GarageAdd
         Catch objException As Exception
             ' Style 48 shows an exclamation icon.
             MsgBox("Error Saving To Garage Database", 48, "Error")
+            Return
         Finally
             cnn1.Close()
         End Try
-            ' The form closes after the attempt even if the insert failed; the message box is the
-            ' only sign of failure.
+            ' The form closes only after a successful insert; on failure it stays open with the
+            ' typed data after the message box.
             Me.Close()
         Else
             MsgBox(strInputErrMessage, 48, "Input Errors")

@@ -119,6 +119,7 @@ Public Class GarageEdit
             sqlCmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Error Saving To Garage Database", 48, "Error")
+            Return
         Finally
             cnn1.Close()
         End Try

@@ -84,6 +84,7 @@ Public Class GarageSold
             sqlCmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox("Error Saving To Garage Database", 48, "Error")
+            Return
         Finally
             cnn1.Close()
         End Try
