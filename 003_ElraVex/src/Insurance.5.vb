@@ -189,7 +189,7 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
         text = CStr((dv.Item(0).Row("creditorname")))
         ' The creditor's address and phone come from the form's text boxes, not from the stored
         ' row. Only the creditor name comes from the row.
-        text = text & ", " & Textcreditorsuiteno.Text & Textcreditorstreet.Text & "'" & " " & Textcreditorcity.Text & ", " & Textcreditorprovince.Text & ", " & Textcreditorpostalcode.Text
+        text = text & ", " & Textcreditorsuiteno.Text & " " & Textcreditorstreet.Text & "'" & " " & Textcreditorcity.Text & ", " & Textcreditorprovince.Text & ", " & Textcreditorpostalcode.Text
         e.Graphics.DrawString(text, font, Brushes.Black, targetRect, left)
 
         x = x + 570
@@ -207,6 +207,11 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
         rectsize = New RectangleF(x, y, (Width / 4), font.Height) : targetRect = rectsize
         text = dphone
         e.Graphics.DrawString(text, font, Brushes.Black, targetRect, left)
+        cellpen.Dispose()
+        tablepen.Dispose()
+        font.Dispose()
+        left.Dispose()
+        right.Dispose()
     End Sub
 
     Private Sub Buttonupdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonupdate.Click

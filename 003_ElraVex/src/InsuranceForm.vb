@@ -546,13 +546,13 @@ Partial Public Class Insurance
 
         PointY = PointY + CInt(1.1 * FPen.Height)
         rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
-        sentence = Textcreditorsuiteno.Text & Textcreditorstreet.Text
+        sentence = Textcreditorsuiteno.Text & " " & Textcreditorstreet.Text
         e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
 
 
         PointY = PointY + CInt(1.1 * FPen.Height)
         rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
-        sentence = Textcreditorcity.Text & " " & Textcreditorprovince.Text & Textcreditorpostalcode.Text
+        sentence = Textcreditorcity.Text & " " & Textcreditorprovince.Text & " " & Textcreditorpostalcode.Text
         e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
 
         PointY = PointY + CInt(1.2 * FPen.Height)
@@ -585,6 +585,11 @@ Partial Public Class Insurance
         rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, FPen.Height)
         sentence = dphone
         e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+
+        pnPen.Dispose()
+        FPen.Dispose()
+        sfL.Dispose()
+        sfR.Dispose()
 
     End Sub
 
