@@ -69,9 +69,14 @@ Partial Public Class LoanCalculator
             n = NumMonths
             ' This is the standard amortized payment. For example, 25000 at 6% over 60 months
             ' gives r = 0.005, a payment of about 483.32 and a total borrowing cost of about 3999.
-            ' A rate of 0 makes this 0/0, which in Double gives NaN rather than an exception.
-            AmtOfPayment = r * L / (1 - (1.0 + r) ^ -n)
-            TotalBorrowCost = AmtOfPayment * NumMonths - L
+            ' A rate of 0 would make this 0/0, so that case splits the loan evenly over the months.
+            If r = 0 Then
+                AmtOfPayment = L / n
+                TotalBorrowCost = 0.0
+            Else
+                AmtOfPayment = r * L / (1 - (1.0 + r) ^ -n)
+                TotalBorrowCost = AmtOfPayment * NumMonths - L
+            End If
         Catch Ex As Exception
             MsgBox("Error in calculation.  Check values", MsgBoxStyle.Information, "Loan Calculator")
         End Try
@@ -108,9 +113,13 @@ Partial Public Class LoanCalculator
                 Dim NumMonths1 As Integer = (ComboTerm2.SelectedIndex + 1) * 12
                 Dim n1 As Integer = NumMonths1
                 Dim AmtOfPayment1 As Double
-                AmtOfPayment1 = r1 * L1 / (1 - (1.0 + r1) ^ -n1)
                 Dim TotalBorrowCost1 As Double = 0.0
-                TotalBorrowCost1 = AmtOfPayment1 * NumMonths1 - L1
+                If r1 = 0 Then
+                    AmtOfPayment1 = L1 / n1
+                Else
+                    AmtOfPayment1 = r1 * L1 / (1 - (1.0 + r1) ^ -n1)
+                    TotalBorrowCost1 = AmtOfPayment1 * NumMonths1 - L1
+                End If
                 Payment2.Text = Format(AmtOfPayment1, "0.00")
                 BorrowCost2.Text = Format(TotalBorrowCost1, "0.00")
                 ' This is the absolute difference, so the display never shows which loan costs
@@ -203,7 +212,7 @@ Partial Public Class LoanCalculator
             Dim n As Integer = NumMonths
             ' This is the present value of the payment stream, the inverse of the payment formula.
             ' For example, 250 a month at 6% over 60 months gives about 12931.
-            p = (Pay * (1 - (1 + r) ^ -n)) / r
+            If r = 0 Then p = Pay * n Else p = (Pay * (1 - (1 + r) ^ -n)) / r
 
             PurchasePrice.Text = Format(CDec(p), "0.00")
         Catch Ex As Exception
