@@ -34,11 +34,12 @@ Public Class Options
 
         End Try
 
+        Dim reader As StreamReader = Nothing
         Try
             ' Fields are read by position, so this order must match the order written in
             ' ButtonSave_Click. A missing line gives Nothing, and the next IndexOf throws into the
             ' Catch.
-            Dim reader As New StreamReader(path & "\options.txt")
+            reader = New StreamReader(path & "\options.txt")
             Me.DisplayGSTNo.SelectedItem = reader.ReadLine
             Me.GSTNo.Text = reader.ReadLine
             Me.DealerRegNo.Text = reader.ReadLine
@@ -85,6 +86,8 @@ Public Class Options
             reader.Close()
         Catch
             MsgBox("Error cannot read from options file", MsgBoxStyle.Exclamation, "Error")
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
     End Sub
