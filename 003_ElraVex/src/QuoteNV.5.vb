@@ -215,7 +215,7 @@ Partial Public Class QuoteNV
         Try
             Dim workingDirectoryOptions As String
             workingDirectoryOptions = path & "\options.txt"
-            Dim tempStreamReader As New IO.StreamReader(workingDirectoryOptions)
+            Using tempStreamReader As New IO.StreamReader(workingDirectoryOptions)
             ' The first line of options.txt is kept in tempStr and later decides whether the GST
             ' number is displayed. If this file fails to open, tempStr still holds whatever the
             ' dealer file left in it.
@@ -244,6 +244,7 @@ Partial Public Class QuoteNV
             h = h.Remove(0, g + 1)
             pstRate = CType(h.Trim, Decimal)
             tempStreamReader.Close()
+            End Using
         Catch
             MsgBox("Error cannot read options", MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
