@@ -31,8 +31,10 @@ Partial Public Class ScheduleCal
             sr.Close()
         Catch
             MsgBox("Error: Cannot read path", MsgBoxStyle.Exclamation, "Error")
+            Me.Close()
+            Exit Sub
         End Try
-        ' If path.txt could not be read, path is Nothing and this becomes "\vehicles.mdb".
+        ' path.txt was read here, so path holds the folder of vehicles.mdb.
         myconnect = path & "\vehicles.mdb"
         cnn1 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
                         myconnect & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
@@ -126,7 +128,7 @@ Partial Public Class ScheduleCal
         ' This loads the grid on open. Fill opens and closes the closed connection itself.
         ButtonSearch.PerformClick()
 
-        ' This must come after the search, because the search enables Delete whenever rows are
+        ' Delete stays off for this access type; the search also leaves it off when rows are
         ' found.
         If accesstype = 2 Then ButtonDelete.Enabled = False
 
@@ -293,7 +295,7 @@ Partial Public Class ScheduleCal
         dap1.Fill(das1, "Schedule")
         If das1.Tables("Schedule").Rows.Count > 0 Then
             Label6.Visible = False
-            ButtonDelete.Enabled = True
+            ButtonDelete.Enabled = (accesstype <> 2)
             ButtonEdit.Enabled = True
             DataGrid1.DataSource = das1.Tables("Schedule")
             ' Selecting the first row gives Delete a row to act on.
