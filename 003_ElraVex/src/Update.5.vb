@@ -29,6 +29,7 @@ Partial Public Class Update
         parameter.SourceColumn = "ExpenseID"
 
         Try
+            If das2.Tables.Contains("Expenses") Then das2.Tables("Expenses").Clear()
             dap2.Fill(das2, "Expenses")
             Dim dct As DataTable = das2.Tables(0)
             Dim keys(0) As DataColumn
@@ -36,12 +37,20 @@ Partial Public Class Update
             dct.PrimaryKey = keys
         Catch excpt As Exception
             MsgBox(excpt.ToString)
+            Exit Sub
         End Try
         Dim value As DialogResult = MessageBox.Show("Delete This Vehicle?", _
                                                       "Please Confirm Delete", MessageBoxButtons.YesNo)
         If (value = DialogResult.Yes) Then
             Try
-                'Delete Photos first
+                Dim foundRow As DataRow
+                ' Find needs a primary key on the Cars table; with no match foundRow is Nothing
+                ' and Delete throws into the outer Catch.
+                Dim carVIN As String = VIN.Text 'the bound box moves to another car with the delete
+                foundRow = das1.Tables(0).Rows.Find(currCarID)
+                foundRow.Delete()
+                dap1.Update(das1, "Cars")
+                'Delete Photos once the car record is gone
                 Dim strImage As String
                 ' The trailing backslash lets the photo file names be joined straight onto the
                 ' folder.
@@ -51,17 +60,11 @@ Partial Public Class Update
                 Dim I As Integer
                 ' Photos are named VIN_1.jpg through VIN_10.jpg; missing numbers are skipped.
                 For I = 1 To 10
-                    strImage = imageDirectory & VIN.Text & "_" & I & ".jpg"
+                    strImage = imageDirectory & carVIN & "_" & I & ".jpg"
                     If System.IO.File.Exists(strImage) Then
                         System.IO.File.Delete(strImage)
                     End If
                 Next I
-                Dim foundRow As DataRow
-                ' Find needs a primary key on the Cars table; with no match foundRow is Nothing
-                ' and Delete throws into the outer Catch.
-                foundRow = das1.Tables(0).Rows.Find(currCarID)
-                foundRow.Delete()
-                dap1.Update(das1, "Cars")
                 ' Delete only marks filled rows, so the count and indexes stay valid during the
                 ' loop.
                 For I = 0 To das2.Tables(0).Rows.Count - 1
