@@ -288,12 +288,12 @@ Partial Public Class Update
         aMonth = Month.SelectedIndex + 1
         ' Month and day come from the list position, so item 0 becomes 1. A SelectedIndex of -1
         ' becomes 0, which makes New Date throw, and that is reported below.
-        aYear = Int(Yr.Text)
         aDay = Day.SelectedIndex + 1
 
         Try
             ' New Date rejects impossible dates. For example, month index 3 (April) with day index
             ' 30 gives April 31 and the "Invalid DATE ADDED TO INVENTORY" line.
+            aYear = Int(Yr.Text)
             InvDate = New Date(aYear, aMonth, aDay)
         Catch
             ErrMessage = ErrMessage & Environment.NewLine & "Invalid DATE ADDED TO INVENTORY"
@@ -307,11 +307,11 @@ Partial Public Class Update
             ' The sold date, Sold By and Sold To are read and checked only when Sold is checked.
             ' Otherwise SoldDate is set to #1/1/0001#.
             aMonth = MonthSold.SelectedIndex + 1
-            aYear = Int(YearSold.Text)
             aDay = DaySold.SelectedIndex + 1
 
             Try
                 ' Impossible sold dates are caught the same way as the inventory date.
+                aYear = Int(YearSold.Text)
                 SoldDate = New Date(aYear, aMonth, aDay)
             Catch
                 ErrMessage = ErrMessage & Environment.NewLine & "Invalid DATE SOLD"
@@ -354,11 +354,11 @@ Partial Public Class Update
             ' DelDate is recalculated only when Delivered is checked. Otherwise whatever value
             ' DelDate already holds is what gets saved below.
             aMonth = MonthDel.SelectedIndex + 1
-            aYear = Int(YearDel.Text)
             aDay = DayDel.SelectedIndex + 1
 
             Try
                 ' Impossible delivery dates are caught the same way as the inventory date.
+                aYear = Int(YearDel.Text)
                 DelDate = New Date(aYear, aMonth, aDay)
             Catch
                 ErrMessage = ErrMessage & Environment.NewLine & "Invalid DATE DELIVERED"
@@ -817,13 +817,14 @@ Partial Public Class Update
 
                     ' The connection is opened only for this statement and closed in Finally
                     ' whether it succeeds or fails. A failed update shows a message, and the steps
-                    ' below still run.
+                    ' below are skipped.
                     Try
                         cnn1.Open()
                         cmd.ExecuteNonQuery()
                         MsgBox("Updated vehicle data", vbInformation, "Success")
                     Catch ex As Exception
                         MsgBox("Error.. Updation failed", vbExclamation, "Error")
+                        Exit Sub
                     Finally
                         cnn1.Close()
                     End Try
