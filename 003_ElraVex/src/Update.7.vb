@@ -230,6 +230,7 @@ Partial Public Class Update
 
         Catch
             MsgBox("Error")
+            Exit Sub
         End Try
 
         ' The identity is read right after the insert, on the same open connection, to get the ID
@@ -344,6 +345,7 @@ Partial Public Class Update
 
 
                 'Add vehicle to wholesale bill of sale
+                Try
                 With cmd2
                     .Connection = cnn1
                     .CommandText = "INSERT INTO Wholesale(ID, aYear, Make, Model, TrimLevel, " & _
@@ -363,7 +365,7 @@ Partial Public Class Update
                     .Parameters.Add("@GasDieselHybrid", OleDbType.LongVarWChar)
                     .Parameters.Add("@Price", OleDbType.Currency)
                     ' Year and Mileage must hold whole numbers for these CInt conversions. They
-                    ' run outside any Try, so bad text raises an exception from the handler.
+                    ' run inside a Try, so bad text is reported and the vehicle is not added.
                     .Parameters("@ID").Value = CInt(CarID.Text)
                     .Parameters("@aYear").Value = CInt(Year.Text)
                     .Parameters("@Make").Value = Make.Text
@@ -381,6 +383,11 @@ Partial Public Class Update
                     .Parameters("@GasDieselHybrid").Value = GasDieselHybrid.Text
                     .Parameters("@Price").Value = Val(Selling.Text)
                 End With
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                    das3.Clear()
+                    Exit Sub
+                End Try
 
                 Try
                     cnn1.Open()
@@ -403,12 +410,16 @@ Partial Public Class Update
             MonthDel.Enabled = True
             DayDel.Enabled = True
             YearDel.Enabled = True
-            ' When DelFlag is True, checking Delivered keeps the delivery date already loaded.
+            ' When DelFlag is True, checking Delivered puts back the delivery date already loaded.
             ' Unlike the Sold handler, unchecking here does not reset DelFlag.
             If DelFlag = False Then
                 MonthDel.SelectedIndex = Str.Month - 1
                 DayDel.SelectedIndex = Str.Day - 1
                 YearDel.SelectedItem = Str.Year.ToString
+            Else
+                MonthDel.SelectedIndex = DelDate.Month - 1
+                DayDel.SelectedIndex = DelDate.Day - 1
+                YearDel.SelectedItem = DelDate.Year.ToString
             End If
         ElseIf Delivered.Checked = False Then
             MonthDel.Enabled = False
