@@ -192,7 +192,7 @@ Public Class Warranty
                     .Parameters("@Coverage").Value = ListView1.Items(x).Text
                     ' The cost cell already includes any zero-deductible surcharge and is
                     ' formatted to two decimals, for example "650.00".
-                    .Parameters("@Cost").Value = Val(ListView1.Items(x).SubItems(1).Text)
+                    .Parameters("@Cost").Value = CDec(ListView1.Items(x).SubItems(1).Text)
                 End With
                 cnn1.Open()
                 dcm3.ExecuteNonQuery()
@@ -276,9 +276,9 @@ Public Class Warranty
         text = ComboBoxCoverageMonths.Text & " / " & ComboBoxCoveragekms.Text
         If CheckBoxZero.Checked = True Then
             text = text & "  (Zero Deductible)"
-            total = Val(TextBoxCost.Text) + Val(TextBoxamt.Text)
+            total = CDbl(TextBoxCost.Text) + CDbl(TextBoxamt.Text)
         Else
-            total = Val(TextBoxCost.Text)
+            total = CDbl(TextBoxCost.Text)
         End If
         ListView1.Items.Add(text)
         ' This is the index of the row just added, and its second column holds the cost that is

@@ -105,7 +105,7 @@ Public Class WarrantyEdit
         End If
         Try
             ' This parse only checks the input, and its value is discarded. The cost is read again
-            ' with Val further down.
+            ' with CDbl further down.
             Dim tempdecimal As Decimal = Decimal.Parse(TextBoxCost.Text)
         Catch ex As Exception
             MsgBox("Invalid Warranty Cost", MsgBoxStyle.Information, "Input error")
@@ -134,9 +134,9 @@ Public Class WarrantyEdit
             coveragestring = coveragestring & "  (Zero Deductible)"
             ' Worked example: a cost of 1000 with a zero deductible amount of 150 is listed as
             ' "1150.00", so only the combined figure is stored.
-            totalcost = Val(TextBoxCost.Text) + Val(TextBoxamt.Text)
+            totalcost = CDbl(TextBoxCost.Text) + CDbl(TextBoxamt.Text)
         Else
-            totalcost = Val(TextBoxCost.Text)
+            totalcost = CDbl(TextBoxCost.Text)
         End If
         ListView1.Items.Add(coveragestring)
         i = ListView1.Items.Count - 1
@@ -350,8 +350,8 @@ Public Class WarrantyEdit
                     .Parameters("@WarrantyID").Value = WarrantyID
                     .Parameters("@Coverage").Value = ListView1.Items.Item(i).Text
                     ' The cost column holds text written with the "0.00" format, for example
-                    ' "1150.00". Val turns it back into 1150 for the Currency parameter.
-                    .Parameters("@Cost").Value = Val(ListView1.Items.Item(i).SubItems(1).Text)
+                    ' "1150.00". CDec turns it back into 1150 for the Currency parameter.
+                    .Parameters("@Cost").Value = CDec(ListView1.Items.Item(i).SubItems(1).Text)
                 End With
                 cnn1.Open()
                 sqlins.ExecuteNonQuery()
