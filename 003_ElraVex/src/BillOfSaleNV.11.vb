@@ -417,6 +417,7 @@ Partial Public Class BillOfSaleNV
         appraisal.KM.Checked = tKM.Checked
 
         appraisal.ShowDialog()
+        appraisal.Dispose()
         
     End Sub
 

@@ -156,6 +156,7 @@ Partial Public Class BillOfSaleX
         frmAppraisal.TextBoxOdometer.Text = Me.tOdometer.Text
         frmAppraisal.KM.Checked = Me.tKM.Checked
         frmAppraisal.ShowDialog()
+        frmAppraisal.Dispose()
     End Sub
 
     Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -180,6 +180,7 @@ Partial Public Class WarrantyOptions
 
         WarrEditDlg.WarrantyID = WarrantyID
         WarrEditDlg.ShowDialog()
+        WarrEditDlg.Dispose()
 
         ' Going to -1 first makes setting the same index raise SelectedIndexChanged, which reloads
         ' the plans after the edit. The plan index is then restored by position, which assumes the

@@ -185,12 +185,12 @@ Partial Public Class main_window
         Try
             cnn1.Open()
             For Each car As DataRow In ds.Tables("Cars").Rows
-                For I As Integer = 1 To 10
-                    If File.Exists(imageDirectory & "\" & car("VinNumber") & "_" & I & ".jpg") Then File.Delete(imageDirectory & "\" & car("VinNumber") & "_" & I & ".jpg")
-                Next
                 Dim command As New OleDbCommand("DELETE FROM Cars WHERE ID = ?", cnn1)
                 command.Parameters.Add("@ID", OleDbType.Integer).Value = car("ID")
                 command.ExecuteNonQuery()
+                For I As Integer = 1 To 10
+                    If File.Exists(imageDirectory & "\" & car("VinNumber") & "_" & I & ".jpg") Then File.Delete(imageDirectory & "\" & car("VinNumber") & "_" & I & ".jpg")
+                Next
                 command.CommandText = "DELETE FROM Expenses WHERE CarID = ?"
                 command.ExecuteNonQuery()
                 command.CommandText = "DELETE FROM Garage WHERE CarID = ?"
@@ -366,6 +366,8 @@ Partial Public Class main_window
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
+            StatusBar1.Panels(0).Text = mymessage
+            Exit Sub
         End Try
 
         For Each dr In ds.Tables("Reminders").Rows
@@ -408,11 +410,13 @@ Partial Public Class main_window
 
         Dim myform As New Warranty
         myform.ShowDialog()
+        myform.Dispose()
     End Sub
 
     Private Sub MenuItemwarrantyOptions_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles MenuItemwarrantyOptions.Click
         Dim myform As New WarrantyOptions
         myform.ShowDialog()
+        myform.Dispose()
 
     End Sub
 
@@ -424,6 +428,7 @@ Partial Public Class main_window
         adp.SelectCommand = New OleDbCommand("SELECT * FROM Cars WHERE ID = ?", cnn1)
         adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer).Value = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
         adp.Fill(ds, "Cars")
+        If ds.Tables("Cars").Rows.Count < 1 Then Exit Sub
         Dim car As DataRow = ds.Tables("Cars").Rows(0)
         Dim i As Integer = NewBillOfSale(car)
         QBoS.OpenQuote(cnn1, path, i, car("ID"), car("NewUsed") & "" = "New", False, car("Sold"))
@@ -514,9 +519,17 @@ Partial Public Class main_window
         adp.SelectCommand = New oleDbCommand("SELECT * FROM Cars WHERE ID LIKE ?", cnn1)
 
         adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer)
-        adp.SelectCommand.Parameters("@ID").Value = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
-        ds.Clear()
-        adp.Fill(ds, "Cars")
+        Try
+            adp.SelectCommand.Parameters("@ID").Value = Val(DataGrid.Item(DataGrid.CurrentCell.RowNumber, 0).ToString)
+            ds.Clear()
+            adp.Fill(ds, "Cars")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        If ds.Tables("Cars").Rows.Count < 1 Then
+            Exit Sub
+        End If
 
         Try
             With command200
@@ -527,6 +540,8 @@ Partial Public Class main_window
             command200.ExecuteNonQuery()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         Finally
             cnn1.Close()
         End Try
@@ -622,6 +637,7 @@ Partial Public Class main_window
         adp.SelectCommand = New OleDbCommand("SELECT * FROM Cars WHERE ID = ?", cnn1)
         adp.SelectCommand.Parameters.Add("@ID", OleDbType.Integer).Value = carID
         adp.Fill(ds, "Cars")
+        If ds.Tables("Cars").Rows.Count < 1 Then Exit Sub
         Dim car As DataRow = ds.Tables("Cars").Rows(0)
         Dim billID As Integer
         Dim newbill As Boolean = True
@@ -657,6 +673,7 @@ Partial Public Class main_window
     Private Sub MenuItemAppraisal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemAppraisal.Click
         Dim myform As New TradeinAppraisal
         myform.ShowDialog()
+        myform.Dispose()
     End Sub
 
     Private Function DecryptText(ByVal strText As String, ByVal strKey As String) As String
