@@ -235,7 +235,7 @@ Public Class BillTests
     <Fact>
     Public Sub CreditInsuranceCertificate()
         Ui.Run(Sub()
-                   Ui.Rows("vehicles.mdb", "INSERT INTO Creditors (Name, Street, City) VALUES ('Insurance Test Bank', '9 King St', 'Toronto')")
+                   Ui.Rows("vehicles.mdb", "INSERT INTO Creditors (Name, SuiteNo, Street, City, Province, Postalcode) VALUES ('Insurance Test Bank', '200', '9 King St', 'Toronto', 'ON', 'M5H 1A1')")
                    Dim id As Integer = NewCar("S-BILL7", "Used")
                    Dim bill As Integer = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, BillOfSale) VALUES (?, '2026-03-01 00:00:00', 1); SELECT last_insert_rowid()", id).Rows(0)(0)
                    Dim x As New BillOfSaleX
@@ -295,6 +295,9 @@ Public Class BillTests
                    Assert.Equal(1500.5D, CDec(row("residualvalue")))
                    Assert.Contains("Mr. Insured, Ian", psg)
                    Assert.Contains("$345.67", psg)
+                   Assert.Contains("200 9 King St", psg)
+                   Assert.Contains("Toronto ON M5H 1A1", psg)
+                   Assert.Contains("200 9 King St", ace)
                    Assert.Contains("355.25", ace)
                    Assert.Contains("Insurance Test Bank", ace)
                End Sub)

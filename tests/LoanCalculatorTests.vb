@@ -16,6 +16,11 @@ Public Class LoanCalculatorTests
                    f.ButtonCalculate.PerformClick()
                    Assert.Equal("888.49", f.Payment.Text)
                    Assert.Equal("661.85", f.BorrowCost.Text)
+                   ' interest-free: the amount over the months, at no cost
+                   f.Rate.Text = "0"
+                   f.ButtonCalculate.PerformClick()
+                   Assert.Equal("833.33", f.Payment.Text)
+                   Assert.Equal("0.00", f.BorrowCost.Text)
                End Sub)
     End Sub
 

@@ -293,16 +293,19 @@ Public Class MainWindowTests
     Public Sub DealerInfoSavesToTheDataFolder()
         RunKeeping("dealerInfo.txt", Sub(w, file)
                                          Dim name As String = IO.File.ReadAllLines(file)(0)
+                                         IO.File.AppendAllText(file, vbCrLf & "Second paragraph." & vbCrLf)
                                          Dim loaded As String = Nothing
                                          Ui.OnDialog(Sub(f)
                                                          Dim d As Form11 = f
                                                          loaded = d.dealerName.Text
+                                                         Assert.EndsWith(vbCrLf & vbCrLf & "Second paragraph.", d.terms.Text)
                                                          d.dealerName.Text = "Test Motors"
                                                          d.ButtonSave.PerformClick()
                                                      End Sub)
                                          w.MenuItem3.PerformClick()
                                          Assert.Equal(name, loaded)
                                          Assert.Equal("Test Motors", IO.File.ReadAllLines(file)(0))
+                                         Assert.Contains("Second paragraph.", IO.File.ReadAllText(file))
                                      End Sub)
     End Sub
 

@@ -247,7 +247,6 @@ Public Class PartsTests
                                          Dim p As PriceList = g
                                          OnForm(Sub(h)
                                                     Dim a As AddEditPriceList = h
-                                                    a.PartNumber.Text = "PL-NEW"
                                                     a.Description.Text = "New wiper"
                                                     a.Category.Text = "Wipers"
                                                     a.Vendor.SelectedItem = "Price List Vendor"
@@ -255,6 +254,13 @@ Public Class PartsTests
                                                     a.ListPrice.Text = "5"
                                                     ' Save takes the focus, as a click gives it.
                                                     a.ButtonSave.Focus()
+                                                    ' a part number already listed and a cost of 0 are refused
+                                                    a.PartNumber.Text = "PL-KEEP"
+                                                    a.ButtonSave.PerformClick()
+                                                    a.PartNumber.Text = "PL-NEW"
+                                                    a.UnitCost.Text = "0"
+                                                    a.ButtonSave.PerformClick()
+                                                    a.UnitCost.Text = "3"
                                                     a.ButtonSave.PerformClick()
                                                     a.Close()
                                                 End Sub)
@@ -277,7 +283,8 @@ Public Class PartsTests
                           End Sub)
                    Start().ButtonInventory.PerformClick()
                    Assert.Equal("PL-NEW", loaded)
-                   Assert.Equal(9D, CDec(Ui.Rows("Autoparts.mdb", "SELECT ListPrice FROM PriceList WHERE PartNumber = 'PL-NEW'").Rows(0)(0)))
+                   Dim added As DataTable = Ui.Rows("Autoparts.mdb", "SELECT UnitCost, ListPrice FROM PriceList WHERE PartNumber = 'PL-NEW'")
+                   Assert.Equal({3D, 9D}, {CDec(added.Rows.Cast(Of DataRow).Single()(0)), CDec(added.Rows(0)(1))})
                    Assert.Equal(0, Ui.Rows("Autoparts.mdb", "SELECT * FROM PriceList WHERE PartNumber = 'PL-GONE'").Rows.Count)
                    Assert.Equal(1, Ui.Rows("Autoparts.mdb", "SELECT * FROM PriceList WHERE PartNumber = 'PL-KEEP'").Rows.Count)
                End Sub)

@@ -227,19 +227,39 @@ Public Class VehicleTests
                    Assert.Equal(CStr(id), u.CarID.Text)
                    Assert.Equal("2", u.DaySold.Text)
                    Assert.Equal("9", u.DayDel.Text)
+                   ' Unchecked and checked again, Delivered shows the same date; unchecked and saved,
+                   ' the sale is no longer delivered.
+                   u.Delivered.Checked = False
+                   u.Delivered.Checked = True
+                   Assert.Equal("9", u.DayDel.Text)
+                   Ui.Rows("vehicles.mdb", "UPDATE Sales SET Delivered = 1 WHERE ID = ?", id)
+                   u.Delivered.Checked = False
+                   u.ButtonUpdate.PerformClick()
+                   Assert.False(CBool(Ui.Rows("vehicles.mdb", "SELECT Delivered FROM Sales WHERE ID = ?", id).Rows(0)(0)))
                End Sub)
     End Sub
 
     <Fact>
     Public Sub DeleteAVehicleWithItsPhotosExpensesAndGarageRow()
         Ui.Run(Sub()
+                   Dim kept As Integer = AddCar("S-KEEP", "2HGFC2F59KH000021", True)
                    Dim id As Integer = AddCar("S-DEL", "2HGFC2F59KH000005", True)
                    Dim photo As String = Path.Combine(Ui.DataDir, "2HGFC2F59KH000005_1.jpg")
                    File.Copy(PictureFile("del", Color.Green), photo)
-                   Dim u As Update = NewUpdate(id)
+                   Dim keptPhoto As String = Path.Combine(Ui.DataDir, "2HGFC2F59KH000021_1.jpg")
+                   File.Copy(PictureFile("keep", Color.Red), keptPhoto)
+                   Dim keptExpenses As Integer = Ui.Rows("vehicles.mdb", "SELECT * FROM Expenses WHERE CarID = ?", kept).Rows.Count
+                   ' No on one car, then Yes on the next: only the second car and its photos go.
+                   Dim u As Update = NewUpdate(kept)
+                   Ui.Answer("No")
+                   u.ButtonDelete.PerformClick()
+                   u.ButtonNext.PerformClick()
+                   Assert.Equal(CStr(id), u.CarID.Text)
                    Ui.Answer("Yes")
                    u.ButtonDelete.PerformClick()
-                   Assert.Equal({"Delete This Vehicle?"}, Ui.Messages)
+                   Assert.Equal({"Delete This Vehicle?", "Delete This Vehicle?"}, Ui.Messages)
+                   Assert.Equal(keptExpenses, Ui.Rows("vehicles.mdb", "SELECT * FROM Expenses WHERE CarID = ?", kept).Rows.Count)
+                   Assert.True(File.Exists(keptPhoto))
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Cars WHERE ID = ?", id).Rows.Count)
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Expenses WHERE CarID = ?", id).Rows.Count)
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Garage WHERE CarID = ?", id).Rows.Count)
@@ -539,6 +559,17 @@ Public Class VehicleTests
                    Assert.Equal({1}, calendar)
                    Assert.Equal(0, Ui.Rows("vehicles.mdb", "SELECT * FROM Schedule WHERE LastName = 'Schedtest'").Rows.Count)
                    Assert.Equal(1, Ui.Rows("vehicles.mdb", "SELECT * FROM Schedule WHERE LastName = 'Schedkeep' AND Status IS NULL").Rows.Count)
+                   ' a view-only user (access type 2) can search the schedule but not delete from it
+                   Module1.accesstype = 2
+                   Dim deletable As Boolean = True
+                   Ui.OnDialog(Sub(d)
+                                   Dim sc As ScheduleCal = d
+                                   sc.ButtonSearch.PerformClick()
+                                   deletable = sc.ButtonDelete.Enabled
+                                   sc.ButtonClose.PerformClick()
+                               End Sub)
+                   w.ButtonSchedule.PerformClick()
+                   Assert.False(deletable)
                End Sub)
     End Sub
 

@@ -36,7 +36,7 @@ Public Class WarrantyTests
                                    x.CheckBoxZero.Checked = True
                                    x.TextBoxamt.Text = "150"
                                    AddCoverage(x, 3, 4, "500")
-                                   AddCoverage(x, 5, 0, "900")
+                                   AddCoverage(x, 5, 0, "1,900")
                                    x.ButtonSave.PerformClick()
                                    x.Close()
                                End Sub)
@@ -46,7 +46,7 @@ Public Class WarrantyTests
                    Assert.Equal({"AWD", "engine", "tvvideo"}, plan.Table.Columns.Cast(Of DataColumn).Where(Function(c) TypeOf plan(c) Is Boolean AndAlso CBool(plan(c))).Select(Function(c) c.ColumnName))
                    Assert.Equal("Rust proofing", plan("additional1"))
                    Dim lines = Ui.Rows("vehicles.mdb", "SELECT Coverage, Cost FROM WarrantyCoverages WHERE WarrantyID = ? ORDER BY Cost", plan("ID")).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " = " & CDec(r(1))).ToList()
-                   Assert.Equal({"12 months / 20,000 kms  (Zero Deductible) = 650", "24 months / Unlimited kms = 900"}, lines)
+                   Assert.Equal({"12 months / 20,000 kms  (Zero Deductible) = 650", "24 months / Unlimited kms = 1900"}, lines)
                End Sub)
     End Sub
 
@@ -100,7 +100,7 @@ Public Class WarrantyTests
                                                    e.ButtonRemove.PerformClick()
                                                    e.ComboBoxCoverageMonths.SelectedIndex = 9
                                                    e.ComboBoxCoveragekms.SelectedIndex = 20
-                                                   e.TextBoxCost.Text = "1200"
+                                                   e.TextBoxCost.Text = "1,200"
                                                    e.ButtonAddCoverage.PerformClick()
                                                    e.ButtonUpdate.PerformClick()
                                                    e.Close()

@@ -222,6 +222,11 @@ Public Class WorkOrderTests
                    Assert.Equal(0, o.ListView2.Items.Count)
                    QueueLabour("1.5")
                    o.ButtonAddLabour.PerformClick()
+                   ' a line of 1.25 h, shown as 1.3, added and deleted again leaves the totals as they were
+                   QueueLabour("1.25")
+                   o.ButtonAddLabour.PerformClick()
+                   Ui.Answer("Yes")
+                   o.ButtonDeleteLabour.PerformClick()
                    QueueMisc("10")
                    o.ButtonAddMisc.PerformClick()
                    ' parts 2 x 12.00 + 5.00, labour 1.5 h x 75.00, misc 10.00 = 151.50; GST 5 % = 7.58
