@@ -406,4 +406,117 @@ Public Class PartsTests
                    Assert.Equal(1, Ui.Rows("Autoparts.mdb", "SELECT * FROM PartsIn WHERE PartNumber = 'P-RCV-1'").Rows.Count)
                End Sub)
     End Sub
+
+    ' Parts in at a unit cost other than the part's: the total adds the units at the cost entered.
+    <Fact>
+    Public Sub CheckInAtANewUnitCostTotalsAtThatCost()
+        Ui.Run(Sub()
+                   NewPart("P-IO-2", 5, 2.5D)
+                   OnForm(Sub(f)
+                              Dim inv As Inventoryform = f
+                              inv.TabControl1.SelectedIndex = 2
+                              inv.ListBox1.SelectedIndex = inv.ListBox1.Items.IndexOf("P-IO-2")
+                              inv.UnitCostIn.Text = "3.00"
+                              inv.UnitsUpDown.Value = 2
+                              inv.ButtonAddIn.PerformClick()
+                              inv.Close()
+                          End Sub)
+                   Start().ButtonInventory.PerformClick()
+                   Dim part As DataRow = Ui.Rows("Autoparts.mdb", "SELECT * FROM parts WHERE PartNumber = 'P-IO-2'").Rows(0)
+                   Assert.Equal(3D, CDec(part("UnitCost")))
+                   Assert.Equal(18.5D, CDec(part("TotalCost")))
+               End Sub)
+    End Sub
+
+    ' Listed by category, deleting the one part of a category takes the category off the list.
+    <Fact>
+    Public Sub DeletingTheOnlyPartOfACategoryRebuildsTheList()
+        Ui.Run(Sub()
+                   NewPart("P-CAT-1", 1, 1D)
+                   Ui.Rows("Autoparts.mdb", "UPDATE parts SET Category = 'Solo' WHERE PartNumber = 'P-CAT-1'")
+                   Dim listed As Boolean = True
+                   OnForm(Sub(f)
+                              Dim inv As Inventoryform = f
+                              inv.ButtonCategory.PerformClick()
+                              inv.ListBox1.SelectedIndex = inv.ListBox1.Items.IndexOf("Solo")
+                              inv.ButtonDelete.PerformClick()
+                              listed = inv.ListBox1.Items.Contains("Solo")
+                              inv.Close()
+                          End Sub)
+                   Start().ButtonInventory.PerformClick()
+                   Assert.Equal(0, Ui.Rows("Autoparts.mdb", "SELECT * FROM parts WHERE PartNumber = 'P-CAT-1'").Rows.Count)
+                   Assert.False(listed)
+               End Sub)
+    End Sub
+
+    ' An order that names a part since deleted: its other parts are still received.
+    <Fact>
+    Public Sub ReceivingAnOrderWithAPartNoLongerInStockReceivesTheOthers()
+        Ui.Run(Sub()
+                   NewPart("P-RCV-2", 2, 4D)
+                   Ui.Rows("Autoparts.mdb", "INSERT INTO PurchaseOrder (PONumber, PODate, Vendor, Received) VALUES ('R-0002', '2024-05-01 00:00:00', 'Acme Parts', 0)")
+                   Ui.Rows("Autoparts.mdb", "INSERT INTO POItems (PONumber, PartNumber, Description, Quantity, UnitPrice, TotalPrice) VALUES ('R-0002', 'P-GONE-2', 'Gone', 1, 1, 1), ('R-0002', 'P-RCV-2', 'Part P-RCV-2', 6, 4, 24)")
+                   OnForm(Sub(f)
+                              Dim list As ReceiveOrder = f
+                              list.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "R-0002").Selected = True
+                              OnForm(Sub(g)
+                                         Dim r As OrderToReceive = g
+                                         r.ButtonReceive.PerformClick()
+                                         r.Close()
+                                     End Sub)
+                              list.ButtonReceive.PerformClick()
+                              list.Close()
+                          End Sub)
+                   Start().ButtonReceive.PerformClick()
+                   Assert.Equal(8L, Ui.Rows("Autoparts.mdb", "SELECT Quantity FROM parts WHERE PartNumber = 'P-RCV-2'").Rows(0)(0))
+                   Assert.Equal(1, Ui.Rows("Autoparts.mdb", "SELECT * FROM PartsIn WHERE PartNumber = 'P-RCV-2'").Rows.Count)
+               End Sub)
+    End Sub
+
+    ' An inventory adjustment, processed: the part picked again shows its new quantity.
+    <Fact>
+    Public Sub AdjustedQuantityShowsWhenThePartIsPickedAgain()
+        Ui.Run(Sub()
+                   NewPart("P-ADJ-1", 5, 2D)
+                   Dim shown As String = ""
+                   OnForm(Sub(f)
+                              Dim inv As Inventoryform = f
+                              OnForm(Sub(g)
+                                         Dim a As InvAdjust = g
+                                         a.ComboPartNo.SelectedIndex = a.ComboPartNo.FindStringExact("P-ADJ-1")
+                                         a.NewQty.Text = "9"
+                                         a.ButtonAdd.PerformClick()
+                                         a.ButtonProcess.PerformClick()
+                                         a.ComboPartNo.SelectedIndex = -1
+                                         a.ComboPartNo.SelectedIndex = a.ComboPartNo.FindStringExact("P-ADJ-1")
+                                         shown = a.OnHand.Text
+                                         a.Close()
+                                     End Sub)
+                              inv.MenuAdjust.PerformClick()
+                              inv.Close()
+                          End Sub)
+                   Start().ButtonInventory.PerformClick()
+                   Assert.Equal(9L, Ui.Rows("Autoparts.mdb", "SELECT Quantity FROM parts WHERE PartNumber = 'P-ADJ-1'").Rows(0)(0))
+                   Assert.Equal("9", shown)
+               End Sub)
+    End Sub
+
+    ' A part whose ID is above 32767 is deleted like any other.
+    <Fact>
+    Public Sub DeleteAPartWithALargeID()
+        Ui.Run(Sub()
+                   NewPart("P-BIG-1", 1, 1D)
+                   Ui.Rows("Autoparts.mdb", "UPDATE parts SET ID = 40000 WHERE PartNumber = 'P-BIG-1'")
+                   OnForm(Sub(f)
+                              Dim inv As Inventoryform = f
+                              inv.TabControl1.SelectedIndex = 1
+                              Ui.Pump(300)
+                              Ui.PickRow(inv.DataGrid1, "PartNumber = 'P-BIG-1'")
+                              inv.ButtonDelete.PerformClick()
+                              inv.Close()
+                          End Sub)
+                   Start().ButtonInventory.PerformClick()
+                   Assert.Equal(0, Ui.Rows("Autoparts.mdb", "SELECT * FROM parts WHERE PartNumber = 'P-BIG-1'").Rows.Count)
+               End Sub)
+    End Sub
 End Class
