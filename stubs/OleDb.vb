@@ -7,6 +7,7 @@
 '  - values are converted by the parameter's OleDbType; booleans are stored as 1/0, dates as
 '    'yyyy-MM-dd HH:mm:ss' text, money as numbers.
 '  - names that begin with a digit (14Rims) are put in brackets.
+'  - SELECT @@IDENTITY gives the ID that the connection's last insert generated.
 ' SQLite errors come back as OleDbException.
 Imports System.Collections.Generic
 Imports System.Data
@@ -78,6 +79,10 @@ Namespace Global.System.Data.OleDb
                 current = found
             Next
             If File.Exists(current) Then Return current Else Return Nothing
+        End Function
+
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Me)
         End Function
 
         Public Sub Close()
@@ -190,6 +195,7 @@ Namespace Global.System.Data.OleDb
         Public Property Connection As OleDbConnection
         Public Property CommandType As CommandType = CommandType.Text
         Public ReadOnly Property Parameters As New OleDbParameterCollection
+        Public Property Transaction As OleDbTransaction
 
         Public Sub New()
         End Sub
@@ -205,7 +211,7 @@ Namespace Global.System.Data.OleDb
             If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then
                 Throw New InvalidOperationException(caller & " requires an open and available Connection. The connection's current state is closed.")
             End If
-            Dim sql As String = CommandText & ""
+            Dim sql As String = (CommandText & "").Replace("@@IDENTITY", "last_insert_rowid()")
             Dim sb As New StringBuilder
             Dim values As New List(Of Object)
             Dim i As Integer = 0
@@ -349,6 +355,31 @@ Namespace Global.System.Data.OleDb
             End Try
             Return rows.Length
         End Function
+    End Class
+
+    ' A transaction holds the whole connection, as in SQLite; closing the connection before
+    ' Commit rolls it back.
+    Public Class OleDbTransaction
+        Private ReadOnly connection As OleDbConnection
+
+        Friend Sub New(ByVal connection As OleDbConnection)
+            Me.connection = connection
+            Run("BEGIN")
+        End Sub
+
+        Public Sub Commit()
+            Run("COMMIT")
+        End Sub
+
+        Public Sub Rollback()
+            Run("ROLLBACK")
+        End Sub
+
+        Private Sub Run(ByVal sql As String)
+            Using cmd As New SqliteCommand(sql, connection.Lite)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Sub
     End Class
 
     ' Jet reports each failure as one error in the exception's Errors list.

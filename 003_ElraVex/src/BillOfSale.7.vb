@@ -178,10 +178,9 @@ Partial Public Class BillOfSale
             dterms = sr.ReadLine
 
             tempStr = sr.ReadLine
-            ' ReadLine returns Nothing at end of file, and in VB Nothing = "" is True. The terms
-            ' block therefore ends at the first blank line or at end of file, whichever comes
-            ' first.
-            Do Until tempStr = ""
+            ' ReadLine returns Nothing at end of file, where the terms block ends; blank lines
+            ' inside it are kept.
+            Do Until tempStr Is Nothing
                 dterms &= vbCrLf & tempStr
                 tempStr = sr.ReadLine
             Loop
@@ -190,7 +189,7 @@ Partial Public Class BillOfSale
             MsgBox("Error cannot read from dealerinfo.txt", MsgBoxStyle.Exclamation, "Error")
         End Try
 
-        Dim options As System.IO.StreamReader
+        Dim options As System.IO.StreamReader = Nothing
         Dim s As String, pos As Integer
         Try
             ' options.txt is positional too: GST number display flag, GST number, dealer
@@ -225,6 +224,7 @@ Partial Public Class BillOfSale
             options.Close()
 
         Catch
+            If options IsNot Nothing Then options.Close()
             MsgBox("Error cannot read  options", MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
         If tempStr IsNot Nothing AndAlso tempStr.Equals("Yes") Then DisplayGSTNo = True

@@ -190,9 +190,9 @@ Partial Public Class BillOfSaleNV
             Dim tmp As String = sr.ReadLine()
             dterms = sr.ReadLine()
             tempStr = sr.ReadLine()
-            ' ReadLine returns Nothing at end of file, and VB compares Nothing as equal to "", so
-            ' the terms end at the first blank line or at end of file.
-            While tempStr <> ""
+            ' ReadLine returns Nothing at end of file, where the terms end; blank lines inside them
+            ' are kept.
+            While tempStr IsNot Nothing
                 dterms += vbNewLine + tempStr
                 tempStr = sr.ReadLine()
             End While
@@ -201,9 +201,10 @@ Partial Public Class BillOfSaleNV
             MsgBox("Error... cannot read  dealer information", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
 
+        Dim sr3 As System.IO.StreamReader = Nothing
         Try
             ' read the options
-            Dim sr3 As New System.IO.StreamReader(path + "\options.txt")
+            sr3 = New System.IO.StreamReader(path + "\options.txt")
             Dim tmp As String
             tempStr = sr3.ReadLine()
             GSTNo = sr3.ReadLine()
@@ -233,6 +234,8 @@ Partial Public Class BillOfSaleNV
             sr3.Close()
         Catch
             MsgBox("Error cannot read options", MsgBoxStyle.OKOnly + MsgBoxStyle.Exclamation, "Runtime Error")
+        Finally
+            If sr3 IsNot Nothing Then sr3.Close()
         End Try
         ' tempStr is also the dealer-terms loop variable, so if options.txt cannot be opened it
         ' still holds "" or Nothing from that loop. The IsNot Nothing test guards the Equals call.

@@ -64,7 +64,7 @@ Public Class Ftp
             SettingsOK = False
 		End Try
         If SettingsOK = True Then MsgBox("FTP and MySQL Settings Saved." & Chr(13) & Chr(10) & "You must restart the program for changes to take affect.", MsgBoxStyle.Information, "Settings Saved")
-		Me.Close()
+		If SettingsOK = True Then Me.Close()
 	End Sub
 	
 	Private Sub Ftp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -82,7 +82,7 @@ Public Class Ftp
             MsgBox("Error cannot read FTP settings", MsgBoxStyle.Exclamation, "Error")
         End Try
 		Try
-			Dim inFile As New StreamReader(path & "\" & "acc2sqlp.a2s")
+			Using inFile As New StreamReader(path & "\" & "acc2sqlp.a2s")
             tamp = inFile.ReadLine 'section 1
 			tamp = inFile.ReadLine 'host
 			indexofTamp = tamp.IndexOf("=")
@@ -113,6 +113,7 @@ Public Class Ftp
 			tamp = tamp.Remove(0, indexofTamp + 1)
 			MySQLDest.Text = tamp
 			inFile.Close()
+			End Using
 		Catch
             MsgBox("Error.. cannot read from MySQL settings", MsgBoxStyle.Exclamation, "Error")
 		End Try

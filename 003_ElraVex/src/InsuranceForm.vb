@@ -15,13 +15,14 @@ Partial Public Class Insurance
         Try
 
             ' The first line of path.txt names the folder that holds both vehicles.mdb and
-            ' dealerInfo.txt. If the read fails, a message is shown but loading carries on with
-            ' whatever path already holds.
+            ' dealerInfo.txt. If the read fails, a message is shown and the form closes.
             Dim sr As New System.IO.StreamReader(Application.StartupPath & "\path.txt")
             path = sr.ReadLine()
             sr.Close()
         Catch
             MsgBox("Error: Cannot Read From path.txt", MsgBoxStyle.Exclamation, "Error")
+            Me.Close()
+            Exit Sub
         End Try
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         Dim databseName As String
@@ -545,13 +546,13 @@ Partial Public Class Insurance
 
         PointY = PointY + CInt(1.1 * FPen.Height)
         rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
-        sentence = Textcreditorsuiteno.Text & Textcreditorstreet.Text
+        sentence = Textcreditorsuiteno.Text & " " & Textcreditorstreet.Text
         e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
 
 
         PointY = PointY + CInt(1.1 * FPen.Height)
         rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
-        sentence = Textcreditorcity.Text & " " & Textcreditorprovince.Text & Textcreditorpostalcode.Text
+        sentence = Textcreditorcity.Text & " " & Textcreditorprovince.Text & " " & Textcreditorpostalcode.Text
         e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
 
         PointY = PointY + CInt(1.2 * FPen.Height)
@@ -584,6 +585,11 @@ Partial Public Class Insurance
         rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, FPen.Height)
         sentence = dphone
         e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+
+        pnPen.Dispose()
+        FPen.Dispose()
+        sfL.Dispose()
+        sfR.Dispose()
 
     End Sub
 

@@ -200,9 +200,9 @@ Partial Public Class QuoteNV
             tempStreamReader.ReadLine()
             dterms = tempStreamReader.ReadLine
             tempStr = tempStreamReader.ReadLine
-            ' ReadLine returns Nothing at end of file, and Nothing = "" is True in VB, so the
-            ' terms block ends at the first blank line or at end of file.
-            While Not tempStr = ""
+            ' ReadLine returns Nothing at end of file, where the terms block ends; blank lines
+            ' inside it are kept.
+            While tempStr IsNot Nothing
                 dterms = dterms & vbCrLf & tempStr
                 tempStr = tempStreamReader.ReadLine
             End While
@@ -215,7 +215,7 @@ Partial Public Class QuoteNV
         Try
             Dim workingDirectoryOptions As String
             workingDirectoryOptions = path & "\options.txt"
-            Dim tempStreamReader As New IO.StreamReader(workingDirectoryOptions)
+            Using tempStreamReader As New IO.StreamReader(workingDirectoryOptions)
             ' The first line of options.txt is kept in tempStr and later decides whether the GST
             ' number is displayed. If this file fails to open, tempStr still holds whatever the
             ' dealer file left in it.
@@ -244,6 +244,7 @@ Partial Public Class QuoteNV
             h = h.Remove(0, g + 1)
             pstRate = CType(h.Trim, Decimal)
             tempStreamReader.Close()
+            End Using
         Catch
             MsgBox("Error cannot read options", MsgBoxStyle.Exclamation, "Runtime Error")
         End Try

@@ -230,11 +230,12 @@ Partial Public Class Update
 
         Catch
             MsgBox("Error")
+            Exit Sub
         End Try
 
-        ' MAX(ID) is read right after the insert, on the same open connection, to get the ID of
-        ' the new bill for the form opened below. If the insert or this read fails, i stays 0.
-        Dim cmd As New OleDbCommand("SELECT MAX(ID) from BillOfSale", cnn1)
+        ' The identity is read right after the insert, on the same open connection, to get the ID
+        ' of the new bill for the form opened below. If the insert or this read fails, i stays 0.
+        Dim cmd As New OleDbCommand("SELECT @@IDENTITY", cnn1)
         Dim i As Integer
         Try
             ' cnn1 is shared with the other forms and is opened and closed around each use here,
@@ -331,18 +332,20 @@ Partial Public Class Update
                         .CommandText = "DELETE FROM Wholesale"
                     End With
                     ' The delete and the insert run on separate opens of the connection, with no
-                    ' transaction. A failed delete is swallowed and the insert still runs.
+                    ' transaction. A failed delete is reported and the insert does not run.
                     cnn1.Open()
                     cmd1.ExecuteNonQuery()
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
+                    Exit Sub
                 Finally
                     cnn1.Close()
                 End Try
 
 
                 'Add vehicle to wholesale bill of sale
+                Try
                 With cmd2
                     .Connection = cnn1
                     .CommandText = "INSERT INTO Wholesale(ID, aYear, Make, Model, TrimLevel, " & _
@@ -362,7 +365,7 @@ Partial Public Class Update
                     .Parameters.Add("@GasDieselHybrid", OleDbType.LongVarWChar)
                     .Parameters.Add("@Price", OleDbType.Currency)
                     ' Year and Mileage must hold whole numbers for these CInt conversions. They
-                    ' run outside any Try, so bad text raises an exception from the handler.
+                    ' run inside a Try, so bad text is reported and the vehicle is not added.
                     .Parameters("@ID").Value = CInt(CarID.Text)
                     .Parameters("@aYear").Value = CInt(Year.Text)
                     .Parameters("@Make").Value = Make.Text
@@ -380,6 +383,11 @@ Partial Public Class Update
                     .Parameters("@GasDieselHybrid").Value = GasDieselHybrid.Text
                     .Parameters("@Price").Value = Val(Selling.Text)
                 End With
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                    das3.Clear()
+                    Exit Sub
+                End Try
 
                 Try
                     cnn1.Open()
@@ -402,12 +410,16 @@ Partial Public Class Update
             MonthDel.Enabled = True
             DayDel.Enabled = True
             YearDel.Enabled = True
-            ' When DelFlag is True, checking Delivered keeps the delivery date already loaded.
+            ' When DelFlag is True, checking Delivered puts back the delivery date already loaded.
             ' Unlike the Sold handler, unchecking here does not reset DelFlag.
             If DelFlag = False Then
                 MonthDel.SelectedIndex = Str.Month - 1
                 DayDel.SelectedIndex = Str.Day - 1
                 YearDel.SelectedItem = Str.Year.ToString
+            Else
+                MonthDel.SelectedIndex = DelDate.Month - 1
+                DayDel.SelectedIndex = DelDate.Day - 1
+                YearDel.SelectedItem = DelDate.Year.ToString
             End If
         ElseIf Delivered.Checked = False Then
             MonthDel.Enabled = False
