@@ -2,6 +2,9 @@ Imports System.Data.OleDb
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
+#Region " REGION 0 - DESWIZ CODE" 'DESWIZ CODE 
+
+#End Region 'DESWIZ CODE
 
     ' ----------------------------------------------------------------------------------------------------
     ' Page Initialization - Here we declare variables and flags on the vehicle info

@@ -1,5 +1,8 @@
 Partial Public Class Insurance
     Inherits System.Windows.Forms.Form
+#Region "Variables"
+
+#End Region
 
     ''' <summary>
     ''' WithEvents lets Handles clauses bind to this document's events. Assigning a new object to

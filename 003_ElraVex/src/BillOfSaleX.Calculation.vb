@@ -3,9 +3,9 @@ Imports System.Data.OleDb
 Partial Public Class BillOfSaleX
     Inherits System.Windows.Forms.Form
 
-    ' The members below are those of BillOfSaleNV (BillOfSaleNV.7.vb, .8.vb, .10.vb) for the
-    ' used-vehicle bill, which has no Freight, Rebate or options; printing goes the quotes' way
-    ' (BillOfSale.9.vb).
+    ' The members below are those of BillOfSaleNV (BillOfSaleNV.Loading.vb, .Calculation.vb,
+    ' .Options.vb) for the used-vehicle bill, which has no Freight, Rebate or options; printing
+    ' goes the quotes' way (BillOfSale.Actions.vb).
 
     Private Sub populateDatasets()
         ' fill datasets with information for current car

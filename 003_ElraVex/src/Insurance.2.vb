@@ -1,7 +1,0 @@
-Partial Public Class Insurance
-    Inherits System.Windows.Forms.Form
-#Region "Variables"
-
-#End Region
-
-End Class

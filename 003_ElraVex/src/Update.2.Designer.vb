@@ -1,4 +1,0 @@
-Partial Class Update
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class Wholesale
-    Inherits System.Windows.Forms.Form
-
-End Class
