@@ -21,7 +21,7 @@ Public Class BillTests
         Return id
     End Function
 
-    ' Job 2, used car: Make a Sale opens the used bill of sale; it is filled, saved (bill, sale
+    ' Used car: Make a Sale opens the used bill of sale; it is filled, saved (bill, sale
     ' figures, car sold, garage register, new customer), previewed, and printed on two pages with
     ' the thank-you letter.
     <Fact>
@@ -98,7 +98,7 @@ Public Class BillTests
                End Sub)
     End Sub
 
-    ' Job 2, new car, and a quote becoming a bill: Make a Sale takes over the car's saved quote
+    ' New car, and a quote becoming a bill: Make a Sale takes over the car's saved quote
     ' (same row, its options kept) and saving turns it into a bill dated today.
     <Fact>
     Public Sub MakeASaleOfANewCarTakesOverItsQuote()
@@ -159,7 +159,7 @@ Public Class BillTests
                End Sub)
     End Sub
 
-    ' Job 3: the list shows the quotes and bills, newest first, and opens the chosen one in its
+    ' The list shows the quotes and bills, newest first, and opens the chosen one in its
     ' form: a bill in the used bill of sale, a quote in the used quote.
     <Fact>
     Public Sub QuotesAndBillsListReopensTheChosenOne()
@@ -194,7 +194,7 @@ Public Class BillTests
                End Sub)
     End Sub
 
-    ' Job 5: the appraisal sheet blank from the main menu, printed; filled from a bill's trade-in.
+    ' The appraisal sheet blank from the main menu, printed; filled from a bill's trade-in.
     <Fact>
     Public Sub TradeInAppraisal()
         Ui.Run(Sub()
@@ -229,7 +229,7 @@ Public Class BillTests
                End Sub)
     End Sub
 
-    ' Job 6: the credit-insurance certificate of the bill's car: saved with the creditor chosen
+    ' The credit-insurance certificate of the bill's car: saved with the creditor chosen
     ' from Creditors and the payments to the cent, printed on the PSG layout; opened again with
     ' the saved row, updated and printed on the ACE INA layout.
     <Fact>

@@ -161,9 +161,9 @@ Partial Public Class Insurance
                 RadioButton6.Checked = True
             End If
         Else
-            'Insurance: Bug#519;assign todays date for the begin and end date''''''''''''''
+            'Insurance: assign todays date for the begin and end date''''''''''''''
             ' Begin date: Month, day, year
-            ' Insurance: Bug#519;assign todays date for the begin and end date''''''''''''''
+            ' Insurance: assign todays date for the begin and end date''''''''''''''
             Try
                 ' With no saved record, the begin and end dates both default to today. An
                 ' out-of-range index throws into the empty Catch and skips every later assignment,
