@@ -20,7 +20,7 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Public Property ConnectionString As String
-        Friend Lite As SqliteConnection
+        Friend Sqlite As SqliteConnection
 
         Public Sub New()
         End Sub
@@ -31,8 +31,8 @@ Namespace Global.System.Data.OleDb
 
         Public ReadOnly Property State As ConnectionState
             Get
-                If Lite Is Nothing Then Return ConnectionState.Closed
-                Return Lite.State
+                If Sqlite Is Nothing Then Return ConnectionState.Closed
+                Return Sqlite.State
             End Get
         End Property
 
@@ -49,8 +49,8 @@ Namespace Global.System.Data.OleDb
             Next
             Dim file As String = FindFile(source)
             If file Is Nothing Then Throw New OleDbException("Could not find file '" & source & "'.", 0)
-            Lite = New SqliteConnection("Data Source=" & file)
-            Lite.Open()
+            Sqlite = New SqliteConnection("Data Source=" & file)
+            Sqlite.Open()
         End Sub
 
         ' The existing file whose path matches, ignoring the case of each folder and file name.
@@ -86,9 +86,9 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Sub Close()
-            If Lite IsNot Nothing Then
-                Lite.Dispose()
-                Lite = Nothing
+            If Sqlite IsNot Nothing Then
+                Sqlite.Dispose()
+                Sqlite = Nothing
             End If
         End Sub
     End Class
@@ -101,7 +101,7 @@ Namespace Global.System.Data.OleDb
 
         ' The value as SQLite stores it: converted to the parameter's type as the OLE DB layer
         ' does, then booleans as 1/0 and dates as text.
-        Friend Function LiteValue() As Object
+        Friend Function SqliteValue() As Object
             Dim v As Object = Value
             If v Is Nothing OrElse TypeOf v Is DBNull Then Return v
             Dim target As Type = Nothing
@@ -207,7 +207,7 @@ Namespace Global.System.Data.OleDb
 
         ' The SQLite command for this text and these parameters. Markers become @p0, @p1, ... in
         ' order; names beginning with a digit go in brackets; quoted text is left alone.
-        Friend Function ToLite(ByVal caller As String) As SqliteCommand
+        Friend Function ToSqlite(ByVal caller As String) As SqliteCommand
             If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then
                 Throw New InvalidOperationException(caller & " requires an open and available Connection. The connection's current state is closed.")
             End If
@@ -236,7 +236,7 @@ Namespace Global.System.Data.OleDb
                     If n >= Parameters.Count Then
                         Throw New OleDbException("No value given for one or more required parameters.", 0)
                     End If
-                    values.Add(Parameters(n).LiteValue())
+                    values.Add(Parameters(n).SqliteValue())
                     If values(n) Is Nothing Then
                         Throw New OleDbException("Parameter ?_" & (n + 1) & " has no default value.", 0)
                     End If
@@ -259,7 +259,7 @@ Namespace Global.System.Data.OleDb
                 End If
                 i = j
             End While
-            Dim cmd As New SqliteCommand(sb.ToString(), Connection.Lite)
+            Dim cmd As New SqliteCommand(sb.ToString(), Connection.Sqlite)
             For n As Integer = 0 To values.Count - 1
                 cmd.Parameters.Add(New SqliteParameter("@p" & n, values(n)))
             Next
@@ -271,7 +271,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Function ExecuteNonQuery() As Integer
-            Using cmd As SqliteCommand = ToLite("ExecuteNonQuery")
+            Using cmd As SqliteCommand = ToSqlite("ExecuteNonQuery")
                 Try
                     Return cmd.ExecuteNonQuery()
                 Catch ex As SqliteException
@@ -281,7 +281,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Function ExecuteScalar() As Object
-            Using cmd As SqliteCommand = ToLite("ExecuteScalar")
+            Using cmd As SqliteCommand = ToSqlite("ExecuteScalar")
                 Try
                     Return cmd.ExecuteScalar()
                 Catch ex As SqliteException
@@ -302,7 +302,7 @@ Namespace Global.System.Data.OleDb
             Dim opened As Boolean = con IsNot Nothing AndAlso con.State = ConnectionState.Closed
             If opened Then con.Open()
             Try
-                Using cmd As SqliteCommand = SelectCommand.ToLite("Fill"), da As New SqliteDataAdapter(cmd)
+                Using cmd As SqliteCommand = SelectCommand.ToSqlite("Fill"), da As New SqliteDataAdapter(cmd)
                     Return da.Fill(dataSet, srcTable)
                 End Using
             Catch ex As SqliteException
@@ -376,7 +376,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Private Sub Run(ByVal sql As String)
-            Using cmd As New SqliteCommand(sql, connection.Lite)
+            Using cmd As New SqliteCommand(sql, connection.Sqlite)
                 cmd.ExecuteNonQuery()
             End Using
         End Sub
