@@ -210,22 +210,20 @@ Partial Class MassMail
                 ' the catch below reports it.
                 Dim letterRow As DataRow = dasPrint.Tables("Customer").Rows(0)
                 Using printFont As Font = New Font("Arial", 11), printFontbig As Font = New Font("Arial", 14), printFontsmall As Font = New Font("Arial", 12), printFontbold As Font = New Font("Arial", 14, FontStyle.Bold)
-                Using drawFormat As StringFormat = New StringFormat(), drawFormatcenter As StringFormat = New StringFormat(), drawFormatleft As StringFormat = New StringFormat()
+                Using drawFormat As StringFormat = New StringFormat(), drawFormatright As StringFormat = New StringFormat(), drawFormatcenter As StringFormat = New StringFormat()
                 drawFormat.Alignment = StringAlignment.Near
-                drawFormatcenter.Alignment = StringAlignment.Far
-                ' The names do not match the alignments. drawFormatleft centres text and is used
-                ' for the letterhead; drawFormatcenter aligns to the far side.
-                drawFormatleft.Alignment = StringAlignment.Center
+                drawFormatright.Alignment = StringAlignment.Far
+                drawFormatcenter.Alignment = StringAlignment.Center
                 ' Each one-line area is as high as Font.Height, a little less than the line on a
                 ' printer. Windows draws such a line clipped; Mono's GDI+ leaves it out unless
                 ' NoClip is set.
                 drawFormat.FormatFlags = StringFormatFlags.NoClip
-                drawFormatleft.FormatFlags = StringFormatFlags.NoClip
+                drawFormatcenter.FormatFlags = StringFormatFlags.NoClip
                 Dim newStr As String
                 ' print dealer name and address
                 x = leftMargin
                 area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFontbold.Height, Single))
-                e.Graphics.DrawString(dealerName.ToUpper(), printFontbold, Brushes.Black, area, drawFormatleft)
+                e.Graphics.DrawString(dealerName.ToUpper(), printFontbold, Brushes.Black, area, drawFormatcenter)
                 y = y + printFontsmall.Height ' add single space to avoid header on address
                 Dim totalLines As Integer
                 Dim charactersonPage As Integer
@@ -234,17 +232,17 @@ Partial Class MassMail
                 ' line starts below a wrapped address.
                 e.Graphics.MeasureString(daddress.ToUpper, printFontsmall, New SizeF(area.Width, area.Height), drawFormat, charactersonPage, totalLines)
                 area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType((totalLines) * printFontsmall.Height, Single))
-                e.Graphics.DrawString(daddress, printFontsmall, Brushes.Black, area, drawFormatleft)
+                e.Graphics.DrawString(daddress, printFontsmall, Brushes.Black, area, drawFormatcenter)
                 y = y + totalLines * printFontsmall.Height
                 '  phone and fax
                 newStr = "Tel: " + dphone + "  Fax: " + dfax.Trim 'add trim to remove extra space before vbNewLine
                 area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFontsmall.Height, Single))
-                e.Graphics.DrawString(newStr, printFontsmall, Brushes.Black, area, drawFormatleft)
+                e.Graphics.DrawString(newStr, printFontsmall, Brushes.Black, area, drawFormatcenter)
                 y = y + printFontsmall.Height
                 ' email
                 newStr = ("E-Mail: " + demail)
                 area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFontsmall.Height, Single))
-                e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormatleft)
+                e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormatcenter)
                 y = y + 3 * printFont.Height
                 ' date
                 x = leftMargin

@@ -12,7 +12,7 @@ Public Class ServiceAndParts
 
     End Sub
 
-    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ServiceAndParts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Panel1 As StatusBarPanel = New StatusBarPanel
         Dim Panel2 As StatusBarPanel = New StatusBarPanel
         Dim Panel3 As StatusBarPanel = New StatusBarPanel

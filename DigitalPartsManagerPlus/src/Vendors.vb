@@ -32,87 +32,87 @@ Public Class Vendors
         tableStyleVendor.MappingName = "vendor"
         tableStyleVendor.AllowSorting = True
 
-        Dim Cid_tcs As New DataGridTextBoxColumn
-        Dim Cname_tcs As New DataGridTextBoxColumn
-        Dim Caddress_tcs As New DataGridTextBoxColumn
-        Dim Ccity_tcs As New DataGridTextBoxColumn
-        Dim Cprovince_tcs As New DataGridTextBoxColumn
-        Dim Careacode_tcs As New DataGridTextBoxColumn
-        Dim Ccontact_tcs As New DataGridTextBoxColumn
-        Dim Cphone_tcs As New DataGridTextBoxColumn
-        Dim Cfax_tcs As New DataGridTextBoxColumn
-        Dim Cemail_tcs As New DataGridTextBoxColumn
-        Dim Ccclimit_tcs As New DataGridTextBoxColumn
-        Dim Ccclavl_tcs As New DataGridTextBoxColumn
+        Dim idColumn As New DataGridTextBoxColumn
+        Dim nameColumn As New DataGridTextBoxColumn
+        Dim addressColumn As New DataGridTextBoxColumn
+        Dim cityColumn As New DataGridTextBoxColumn
+        Dim provinceColumn As New DataGridTextBoxColumn
+        Dim areaCodeColumn As New DataGridTextBoxColumn
+        Dim contactColumn As New DataGridTextBoxColumn
+        Dim phoneColumn As New DataGridTextBoxColumn
+        Dim faxColumn As New DataGridTextBoxColumn
+        Dim emailColumn As New DataGridTextBoxColumn
+        Dim creditLimitColumn As New DataGridTextBoxColumn
+        Dim creditAvailableColumn As New DataGridTextBoxColumn
 
-        With Cid_tcs
+        With idColumn
             .MappingName = "ID"
             ' Width 0 hides the ID while keeping it as grid column 0, which Edit and Delete read
             ' to find the record. Keep it added first.
             .Width = 0
         End With
 
-        With Cname_tcs
+        With nameColumn
             .MappingName = "Name"
             .HeaderText = "Company"
             .Width = 100
         End With
 
-        With Caddress_tcs
+        With addressColumn
             .MappingName = "Address"
             .HeaderText = "Address"
             .Width = 120
         End With
 
-        With Ccity_tcs
+        With cityColumn
             .MappingName = "City"
             .HeaderText = "City"
             .Width = 90
         End With
 
-        With Cprovince_tcs
+        With provinceColumn
             .MappingName = "Province"
             .HeaderText = "Province"
             .Width = 60
             .NullText = String.Empty
         End With
 
-        With Careacode_tcs
+        With areaCodeColumn
             .MappingName = "AreaCode"
             .HeaderText = "Area Code"
             .Width = 80
             .NullText = String.Empty
         End With
 
-        With Ccontact_tcs
+        With contactColumn
             .MappingName = "Contact"
             .HeaderText = "Contact"
             .Width = 100
             .NullText = String.Empty
         End With
 
-        With Cphone_tcs
+        With phoneColumn
             .MappingName = "Phone"
             .HeaderText = "Phone"
             .Width = 90
             .NullText = String.Empty
         End With
 
-        With Cfax_tcs
+        With faxColumn
             .MappingName = "Fax"
             .HeaderText = "Fax"
             .Width = 90
             .NullText = String.Empty
         End With
 
-        With Cemail_tcs
+        With emailColumn
             .MappingName = "email"
             .HeaderText = "E-Mail"
             .Width = 120
             .NullText = String.Empty
         End With
 
-        With Ccclimit_tcs
+        With creditLimitColumn
             .MappingName = "CreditLimit"
             .HeaderText = "Credit Limit"
             ' A negative amount shows in parentheses, so -1234.5 displays as ($1,234.50).
@@ -120,7 +120,7 @@ Public Class Vendors
             .Width = 75
         End With
 
-        With Ccclavl_tcs
+        With creditAvailableColumn
             .MappingName = "AvlCredit"
             .HeaderText = "Cr. Available"
             .Width = 75
@@ -129,18 +129,18 @@ Public Class Vendors
 
 
         With tableStyleVendor.GridColumnStyles
-            .Add(Cid_tcs)
-            .Add(Cname_tcs)
-            .Add(Caddress_tcs)
-            .Add(Ccity_tcs)
-            .Add(Cprovince_tcs)
-            .Add(Careacode_tcs)
-            .Add(Ccontact_tcs)
-            .Add(Cphone_tcs)
-            .Add(Cfax_tcs)
-            .Add(Cemail_tcs)
-            .Add(Ccclimit_tcs)
-            .Add(Ccclavl_tcs)
+            .Add(idColumn)
+            .Add(nameColumn)
+            .Add(addressColumn)
+            .Add(cityColumn)
+            .Add(provinceColumn)
+            .Add(areaCodeColumn)
+            .Add(contactColumn)
+            .Add(phoneColumn)
+            .Add(faxColumn)
+            .Add(emailColumn)
+            .Add(creditLimitColumn)
+            .Add(creditAvailableColumn)
         End With
 
         DataGrid1.TableStyles.Add(tableStyleVendor)

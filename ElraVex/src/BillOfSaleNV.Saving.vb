@@ -489,20 +489,19 @@ Partial Public Class BillOfSaleNV
                 isSaved = True
             Catch ex As OleDbException
                 If trans IsNot Nothing Then trans.Rollback()
-                Dim Exceptionx As OleDbException = CType(ex, OleDbException)
                 ' Shows the list of errors returned by the database.
-                For i = 0 To Exceptionx.Errors.Count - 1
+                For i = 0 To ex.Errors.Count - 1
                     tempStr = _
                       tempStr & _
                       "Index #" & i.ToString() & vbCr & _
-                      "Message: " & Exceptionx.Errors(i).Message & vbCr & _
-                      "NativeError: " & CStr(Exceptionx.Errors(i).NativeError) & vbCr & _
-                      "Source: " & Exceptionx.Errors(i).Source & vbCr & _
-                      "SQLState: " & Exceptionx.Errors(i).SQLState & vbCr
+                      "Message: " & ex.Errors(i).Message & vbCr & _
+                      "NativeError: " & CStr(ex.Errors(i).NativeError) & vbCr & _
+                      "Source: " & ex.Errors(i).Source & vbCr & _
+                      "SQLState: " & ex.Errors(i).SQLState & vbCr
                 Next
                 ' Style 16 shows the critical icon. The message lists each provider error before
                 ' the full exception text.
-                MsgBox(tempStr & vbCrLf & Exceptionx.ToString, 16, "Error")
+                MsgBox(tempStr & vbCrLf & ex.ToString, 16, "Error")
             Finally
                 cnn1.Close()
             End Try

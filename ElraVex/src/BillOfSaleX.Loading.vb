@@ -2,7 +2,7 @@ Imports System.data.oledb ' imports the type OleDbConnection to open, close our 
 Partial Public Class BillOfSaleX
     Inherits System.Windows.Forms.Form
 
-    Private Sub BillOfSale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BillOfSaleX_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim DBFilename As String  '  file name of access database
         Try
             ' If path.txt cannot be read, path keeps its previous value and the database file

@@ -492,17 +492,17 @@ Partial Public Class BillOfSaleX
                 ' These flags are set only after all three updates ran without an exception.
                 newbill = False
                 isSaved = True
-            Catch wrongDateFormat As OleDbException
+            Catch ex As OleDbException
                 ' Lists each provider error with its index, message, native error code, source and
                 ' SQLState, followed by the full exception text.
-                For i = 0 To wrongDateFormat.Errors.Count - 1
+                For i = 0 To ex.Errors.Count - 1
                     tempStr &= "Index #" & i.ToString() & ControlChars.Cr & _
-                    "Message: " & wrongDateFormat.Errors(i).Message & ControlChars.Cr & _
-                    "NativeError: " & CStr(wrongDateFormat.Errors(i).NativeError) & ControlChars.Cr & _
-                    "Source: " & wrongDateFormat.Errors(i).Source & ControlChars.Cr & _
-                    "SQLState: " & wrongDateFormat.Errors(i).SQLState & ControlChars.Cr
+                    "Message: " & ex.Errors(i).Message & ControlChars.Cr & _
+                    "NativeError: " & CStr(ex.Errors(i).NativeError) & ControlChars.Cr & _
+                    "Source: " & ex.Errors(i).Source & ControlChars.Cr & _
+                    "SQLState: " & ex.Errors(i).SQLState & ControlChars.Cr
                 Next i
-                MsgBox(tempStr & ControlChars.CrLf & wrongDateFormat.ToString(), MsgBoxStyle.Critical, "Error")
+                MsgBox(tempStr & ControlChars.CrLf & ex.ToString(), MsgBoxStyle.Critical, "Error")
             Finally
                 ' Closes the connection whether the updates succeeded or not.
                 cnn1.Close()

@@ -46,7 +46,7 @@ Partial Public Class Form1
     ''' and one row to Sales, opens the garage and photo dialogs, then resets the form for the next
     ''' vehicle. Nothing is saved unless every check passes.
     ''' </summary>
-    Private Sub AddRecordClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddRecord.Click
+    Private Sub AddRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddRecord.Click
         ' Set only when the inventory date below builds without error. It is used for the Cars row
         ' and the garage dialog.
         Dim addRecDate As DateTime

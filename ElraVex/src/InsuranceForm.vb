@@ -252,7 +252,7 @@ Partial Public Class Insurance
         Dim MarginLeft, MarginRight, MarginTop, MarginBottom As Integer
         Dim PrintAreaWidth, PrintAreaheight, MarginMiddle As Integer
         Dim pnPen As Pen
-        Dim FPen As Font
+        Dim printFont As Font
         Dim sfL, sfR As StringFormat
         Dim rcSentence As New RectangleF
         Dim rcSentence1 As New Rectangle
@@ -353,7 +353,7 @@ Partial Public Class Insurance
         pnPen = New System.Drawing.Pen(Color.Black, 1)
 
         'Set up font
-        FPen = New Font("Arial", 9, FontStyle.Regular)
+        printFont = New Font("Arial", 9, FontStyle.Regular)
 
         'Set up Left Alignment
         sfL = New StringFormat
@@ -364,73 +364,73 @@ Partial Public Class Insurance
         sfR.Alignment = StringAlignment.Far 'Right to right
         ' Date
 
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, printFont.Height)
 
         sentence = Format(table.Item(0).Item("begindate"), "MMM/dd/yyyy")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
         ' RateYears
         PointX = PointX + 220
 
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
 
         sentence = table.Item(0).Item("insuranceterm")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
         'Net amount Due
         PointX = MarginMiddle + 60
 
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
         ' Example: 1234.5 prints as "$1,234.50". The negative section drops the "$" and the
         ' grouping, so -1234.5 prints as "(1234.50)".
         sentence = Format(table.Item(0).Item("netamount"), "$###,##0.00;(#####0.00)")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         'Interest Rate
         PointX = PointX + 245
 
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
         sentence = table.Item(0).Item("interestrate")
         ' Assigning to the String converts the rate to text, so "+" here joins strings rather than
         ' adding.
-        e.Graphics.DrawString(sentence + "%", FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence + "%", printFont, Brushes.Black, rcSentence, sfL)
 
         'First Row
         '  field :1
 
         PointX = MarginLeft + 100
         PointY = PointY + 45
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, printFont.Height)
 
         sentence = Format(table.Item(0).Item("enddate"), "MMM/dd/yyyy")
 
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         'field 2
         PointX = PointX + 220
 
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
         sentence = " "
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
         ' Residual value
         PointX = MarginMiddle + 60
 
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
         ' With a single format section, a negative value gets a leading minus, e.g. -12 prints as
         ' "-$12.00".
         sentence = Format(table.Item(0).Item("residualvalue"), "$#####0.00")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
         PointX = PointX + 245
 
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
         sentence = Format(table.Item(0).Item("monthlypayment"), "$###,##0.00")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         '                              ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
@@ -438,7 +438,7 @@ Partial Public Class Insurance
         PointX = MarginLeft + 30
         PointY = PointY + 70
 
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
         ' Any value other than "Male", including "Female" or empty, prints "Ms ".
         If table.Item(0).Item("apsex") = "Male" Then
             sentence = "Mr. "
@@ -448,39 +448,39 @@ Partial Public Class Insurance
         sentence = sentence & table.Item(0).Item("aplname") & ", "
 
         sentence = sentence & table.Item(0).Item("apfname") & " " & table.Item(0).Item("apmname")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         ' Each following line sits 1.1 font heights lower. CInt rounds that to a whole unit.
-        PointY = PointY + CInt(1.1 * FPen.Height)
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+        PointY = PointY + CInt(1.1 * printFont.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
 
         sentence = table.Item(0).Item("apaptno") & " " & table.Item(0).Item("apstreet")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
-        PointY = PointY + CInt(1.1 * FPen.Height)
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+        PointY = PointY + CInt(1.1 * printFont.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
         sentence = table.Item(0).Item("apcity") & " " & table.Item(0).Item("approvince") & " " & table.Item(0).Item("appostalcode")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         PointX = PointX + 300
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
         ' DateDiff by year counts calendar-year boundaries, not completed years. Someone born in
         ' December and printed in January 30 calendar years later shows 30 while still 29.
         sentence = DateDiff(DateInterval.Year, table.Item(0).Item("apdob"), Date.Today) ' subtract date from today
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         PointX = MarginLeft + 50
         PointY = PointY + 50
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, printFont.Height)
         sentence = table.Item(0).Item("aptelephone")
-        e.Graphics.DrawString("(H)  " & sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString("(H)  " & sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         PointX = PointX + 160
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
         ' The spaces in the pattern are printed as they stand between month, day and year.
         sentence = Format(table.Item(0).Item("apdob"), "MM    dd    yyyy")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
         If table.Item(0).Item("coappresent") = True Then
@@ -496,37 +496,37 @@ Partial Public Class Insurance
             Else
                 sentence = "Ms "
             End If
-            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
             sentence = sentence & table.Item(0).Item("coaplname") & ", "
             sentence = sentence & table.Item(0).Item("coapfname") & " " & table.Item(0).Item("coapmname")
-            e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+            e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
-            PointY = PointY + CInt(1.1 * FPen.Height)
-            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+            PointY = PointY + CInt(1.1 * printFont.Height)
+            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
             sentence = table.Item(0).Item("coapaptno") & ", " & table.Item(0).Item("coapstreet")
-            e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+            e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
-            PointY = PointY + CInt(1.1 * FPen.Height)
-            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+            PointY = PointY + CInt(1.1 * printFont.Height)
+            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
             sentence = table.Item(0).Item("coapcity") & ", " & table.Item(0).Item("coapprovince") & " " & table.Item(0).Item("coappostalcode")
-            e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+            e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
             PointX = PointX + 275
-            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
             sentence = DateDiff(DateInterval.Year, table.Item(0).Item("coapdob"), Date.Today)
-            e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+            e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
             PointX = MarginMiddle + 80
             PointY = PointY + 50
-            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, FPen.Height)
+            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, printFont.Height)
             sentence = table.Item(0).Item("coaptelephone")
-            e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+            e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
             PointX = PointX + 110
-            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, FPen.Height)
+            rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 8, printFont.Height)
             sentence = Format(table.Item(0).Item("coapdob"), "MM    dd    yyyy")
-            e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+            e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         End If
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -538,56 +538,56 @@ Partial Public Class Insurance
         ' Absolute position, not offset from MarginTop, so the margin settings do not move the
         ' creditor and dealer blocks.
         PointY = 490
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
         ' The name comes from the saved record. The address lines come from the text boxes filled
         ' by ComboBox2's current selection.
         sentence = table.Item(0).Item("creditorname")
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
-        PointY = PointY + CInt(1.1 * FPen.Height)
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+        PointY = PointY + CInt(1.1 * printFont.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
         sentence = Textcreditorsuiteno.Text & " " & Textcreditorstreet.Text
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
-        PointY = PointY + CInt(1.1 * FPen.Height)
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+        PointY = PointY + CInt(1.1 * printFont.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
         sentence = Textcreditorcity.Text & " " & Textcreditorprovince.Text & " " & Textcreditorpostalcode.Text
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
-        PointY = PointY + CInt(1.2 * FPen.Height)
+        PointY = PointY + CInt(1.2 * printFont.Height)
         PointX = PointX + 70
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, printFont.Height)
         sentence = Textcreditorphone.Text
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
 
         'dealer name
 
         PointX = MarginMiddle + 30
         PointY = 490
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height)
 
         sentence = dealerName
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         'dealer suite and address
 
-        PointY = PointY + CInt(1.1 * FPen.Height)
+        PointY = PointY + CInt(1.1 * printFont.Height)
         ' Two lines tall because daddress contains a line break.
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, FPen.Height * 2)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 2, printFont.Height * 2)
         sentence = daddress
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         PointX = PointX + 70
         ' Skips the two address lines drawn above.
-        PointY = PointY + CInt(2.1 * FPen.Height)
-        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, FPen.Height)
+        PointY = PointY + CInt(2.1 * printFont.Height)
+        rcSentence = New RectangleF(PointX, PointY, PrintAreaWidth / 4, printFont.Height)
         sentence = dphone
-        e.Graphics.DrawString(sentence, FPen, Brushes.Black, rcSentence, sfL)
+        e.Graphics.DrawString(sentence, printFont, Brushes.Black, rcSentence, sfL)
 
         pnPen.Dispose()
-        FPen.Dispose()
+        printFont.Dispose()
         sfL.Dispose()
         sfR.Dispose()
 

@@ -18,7 +18,7 @@ Partial Public Class ScheduleCal
     Private das1 As New DataSet
     Private das2 As New DataSet
     Dim path As String
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
+    Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
         Me.Close()
     End Sub
 
