@@ -83,7 +83,6 @@ Partial Public Class BillOfSale
 
             Dim GBox1 As New RectangleF()
             Dim RBox1 As New Rectangle()
-            Dim RecentGBox2 As RectangleF
 
             Dim k As Integer = BindingContext(das1).Position
             ' These set the three lower columns. With the Letter example, linex_start = 310 and
@@ -148,16 +147,14 @@ Partial Public Class BillOfSale
                     Header = Header.FromFile(Application.StartupPath + "/companylogo.gif")
                     Dim imageheight As Integer = 100
                     Dim imagewidth As Integer = 150
-                    RecentGBox2 = New RectangleF(fourth_page, TopMargin, imagewidth, imageheight)
-                    GBox1 = RecentGBox2
+                    GBox1 = New RectangleF(fourth_page, TopMargin, imagewidth, imageheight)
                     e.Graphics.DrawImage(Header, GBox1)
                     ' Disposing right after drawing releases the file, which FromFile keeps open
                     ' for as long as the image lives.
                     Header.Dispose()
                 End If
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, font8billb.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, font8billb.Height)
                 e.Graphics.DrawString(dealerName.ToUpper(), font8billb, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + font8billb.Height
@@ -166,13 +163,11 @@ Partial Public Class BillOfSale
 
                 ' The box reaches down to BottomMargin so that MeasureString can count every
                 ' wrapped line of the address within half the frame width.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, BottomMargin - TopMargin)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, BottomMargin - TopMargin)
                 ' lines receives how many lines the address wraps to. The box drawn next is
                 ' exactly that many font8grey lines tall.
                 e.Graphics.MeasureString(daddress.ToUpper(), font8grey, New SizeF(GBox1.Width, GBox1.Height), myStringFormat, numchars, lines)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, lines * font8grey.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, lines * font8grey.Height)
                 e.Graphics.DrawString(daddress, font8grey, Brushes.Black, GBox1, myStringFormat)
 
                 ' The cursor moves by the measured line count, so a longer address pushes the
@@ -180,8 +175,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + lines * font8grey.Height
 
                 str1 = "Tel: " & dphone & "  Fax: " & dfax
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, font8grey.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, font8grey.Height)
                 e.Graphics.DrawString(str1, font8grey, Brushes.Black, GBox1, myStringFormat)
                 TopMargin = TopMargin + CInt(1.3 * font8grey.Height)
 
@@ -189,8 +183,7 @@ Partial Public Class BillOfSale
                 ' same y, at second_middle (565 in the Letter example).
                 If DisplayGSTNo = True Then
                     str1 = "GST/HST #: " & GSTNo
-                    RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, font8grey.Height)
-                    GBox1 = RecentGBox2
+                    GBox1 = New RectangleF(second_vertical_start, TopMargin, RightColumn / 2, font8grey.Height)
                     e.Graphics.DrawString(str1, font8grey, Brushes.Black, GBox1, myStringFormat)
                 End If
 
@@ -198,16 +191,14 @@ Partial Public Class BillOfSale
                 ' column read this way stops the page at that point. The same holds for the
                 ' Boolean conversions further down.
                 str1 = "Contract #: " & CType(myview.Item(0)("ID"), String)
-                RecentGBox2 = New RectangleF(second_middle, TopMargin, RightColumn / 2, font8grey.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_middle, TopMargin, RightColumn / 2, font8grey.Height)
                 e.Graphics.DrawString(str1, font8grey, Brushes.Black, GBox1, myStringFormat)
 
                 ' top2 keeps the y reached on the left. TopMargin then goes back to PageTop so the
                 ' title and date start at the top of the right half.
                 top2 = TopMargin
                 TopMargin = PageTop
-                RecentGBox2 = New RectangleF(third_vertical_start, TopMargin, RightColumn / 2, font8billbgrey.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(third_vertical_start, TopMargin, RightColumn / 2, font8billbgrey.Height)
                 str1 = "USED VEHICLE QUOTE"
                 ' The title is right-aligned in a box from 407 that is half the frame wide, so it
                 ' ends near the right edge.
@@ -219,8 +210,7 @@ Partial Public Class BillOfSale
 
                 TopMargin = TopMargin + font8billbgrey.Height
 
-                RecentGBox2 = New RectangleF(third_vertical_start, TopMargin, RightColumn / 2, font8billbgrey.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(third_vertical_start, TopMargin, RightColumn / 2, font8billbgrey.Height)
                 ' This is today's date at print time, not a date stored with the deal, so printing
                 ' the same deal later shows a different date.
                 e.Graphics.DrawString(System.DateTime.Today.ToLongDateString, font8grey, Brushes.Black, GBox1, myStringFormat2)
@@ -248,8 +238,7 @@ Partial Public Class BillOfSale
                 liney_start = TopMargin
 
                 TopMargin = CInt(TopMargin + 0.2 * font8billtext10b.Height)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 2), font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 2), font8billtext10b.Height)
                 e.Graphics.DrawString("PURCHASER'S INFORMATION", font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10b.Height)
 
@@ -260,11 +249,9 @@ Partial Public Class BillOfSale
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
                 ' The label box is exactly as wide as the measured label text. The value box
                 ' starts right after it and takes the rest of the half width.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start + GBox1.Width, TopMargin, CInt(RightColumn / 2) - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + GBox1.Width, TopMargin, CInt(RightColumn / 2) - GBox1.Width, font8billtext10.Height)
                 ' The three parts are joined with single spaces, so an empty middle initial leaves
                 ' two spaces in the printed name.
                 str1 = CType(myview.Item(0)("FirstName") & " " & myview.Item(0)("MiddleInitial") & " " & myview.Item(0)("LastName"), String)
@@ -276,11 +263,9 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext10.Height)
                 str1 = " Purchaser's Address:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start + GBox1.Width, TopMargin, CInt(RightColumn / 2) - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + GBox1.Width, TopMargin, CInt(RightColumn / 2) - GBox1.Width, font8billtext10.Height)
                 str1 = CType(myview.Item(0)("Address"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
 
@@ -291,15 +276,13 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext10.Height)
                 str1 = " City/Town:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 ' Each cell is a measured label plus a value box that fills the rest of a fixed
                 ' width. If "City/Town:" measures 50, the value box is 181 - 50 = 131 wide. The
                 ' next cell then starts at 40 + 181 = 221, and the separator is drawn at 219.
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("CityTown"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -311,12 +294,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Province:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Province"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -331,12 +312,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Postal Code:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("PostalCode"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -344,12 +323,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Home Tel No:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("HomeTel"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -362,12 +339,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Business Tel No:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("BusTel"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -375,12 +350,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Email:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 4) - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Email"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -393,14 +366,12 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Driver's License No:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' Here the licence cell is one third of the frame minus 15, and the expiry cell is
                 ' one sixth plus 20, in place of the quarter widths used above.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 3) - (GBox1.Width + 15), font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 3) - (GBox1.Width + 15), font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("DriversLicNo"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -408,12 +379,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Expiry Date:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 6) + 20 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, CInt(RightColumn / 6) + 20 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("DriversLicExp"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -442,8 +411,7 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawLine(p2, third_vertical_start - 1, TopMargin, RightMargin + 1, TopMargin)
 
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10b.Height)
-                RecentGBox2 = New RectangleF(third_vertical_start, TopMargin, RightColumn / 2, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(third_vertical_start, TopMargin, RightColumn / 2, font8billtext10b.Height)
                 e.Graphics.DrawString("VEHICLE INFORMATION", font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10b.Height)
 
@@ -459,14 +427,12 @@ Partial Public Class BillOfSale
 
                 str1 = "Year:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' Cell widths in the vehicle box are fixed numbers (95, 150, 150) rather than
                 ' fractions of RightColumn, so they do not scale with page size.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 95 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 95 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Yearx"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -476,12 +442,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Make:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Make"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -489,12 +453,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Model:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Model"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -508,12 +470,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = third_vertical_start + 2
                 str1 = "Trim Level:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 95 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 95 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("TrimLevel"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -521,12 +481,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Colour:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Colour"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -534,12 +492,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Stock #:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Stock"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -555,16 +511,14 @@ Partial Public Class BillOfSale
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
                 ' The VIN label sits 3 lower than the row top, to line up with the characters
                 ' drawn 5 lower.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin + 3, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin + 3, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + (GBox1.Width + 5)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 str1 = CType(myview.Item(0)("VIN"), String)
                 ' Each VIN character gets its own 19-wide cell. An empty VIN makes the loop run
                 ' zero times and leaves the grid empty.
                 For k5 = 0 To Len(str1) - 1
-                    RecentGBox2 = New RectangleF(second_vertical_start + 3, TopMargin + 5, 19, font8billtext.Height)
-                    GBox1 = RecentGBox2
+                    GBox1 = New RectangleF(second_vertical_start + 3, TopMargin + 5, 19, font8billtext.Height)
                     e.Graphics.DrawString(str1.Substring(k5, 1), font8billtext10, Brushes.Black, GBox1, myStringFormat)
                     second_vertical_start = second_vertical_start + 19
                 Next
@@ -587,12 +541,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = third_vertical_start + 2
                 str1 = "Distance Travelled:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin + 3, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin + 3, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin + 3, 325 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin + 3, 325 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Odometer"), String)
                 ' The unit comes from the KM control on the form, not from the row.
@@ -670,13 +622,11 @@ Partial Public Class BillOfSale
 
                 str1 = "Manufacturer's Warranty In-Service Date:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext8b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext8b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
                 ' The in-service date cell is a fixed 240 wide, including its label.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 240 - GBox1.Width, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 240 - GBox1.Width, font8billtext8.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("ManuWarr"), String)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
@@ -684,12 +634,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Delivery Date:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext8b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext8b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext8b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext8b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("DelDate"), String)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
@@ -703,12 +651,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Details of Delivery:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext8b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext8b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 450 - GBox1.Width, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 450 - GBox1.Width, font8billtext8.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("DelDetails"), String)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
@@ -722,8 +668,7 @@ Partial Public Class BillOfSale
 
                 ' The label is two lines, split by vbCrLf, so its box is two lines of the bold 6
                 ' pt font tall.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 150, 2 * font8billtext8b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 150, 2 * font8billtext8b.Height)
                 str1 = "The Vehicle Will Be Delivered" & vbCrLf & "With A Safety Standards Certificate:"
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
                 second_vertical_start = second_vertical_start + 145
@@ -742,13 +687,11 @@ Partial Public Class BillOfSale
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 20)
                 str1 = "Certificate No:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' The certificate number is printed under its label, not beside it.
                 TopMargin = TopMargin + font8billtext10.Height
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 125 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 125 - GBox1.Width, font8billtext10.Height)
                 str1 = CType(myview.Item(0)("CertNum"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
 
@@ -774,8 +717,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.1 * font8billtext10.Height)
                 second_vertical_start = second_vertical_start + 110
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' This box always prints unchecked, and the MTO brand line below is always blank,
                 ' so both are left to be filled in by hand.
@@ -785,8 +727,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(1.5 * font8billtext10.Height)
                 str1 = "MTO Brand: _______"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + 2 * font8billtext10.Height
@@ -815,8 +756,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "INSURANCE INFORMATION"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height)
                 e.Graphics.DrawLine(p2, LeftMargin, TopMargin, linex_start, TopMargin)
@@ -826,14 +766,12 @@ Partial Public Class BillOfSale
 
                 str1 = " Name of Insurance Company:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' Value boxes in the left column fill the rest of second_page (270 in the Letter
                 ' example), so they stop at linex_start.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("InsName"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -846,12 +784,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Policy No.:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 150 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("PolicyNo"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -860,12 +796,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Expiry Date:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Expiry"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -878,14 +812,12 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Insurance Agent:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' The agent cell is half of second_page plus 30, which is 165 in the Letter
                 ' example.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page / 2 + 30 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page / 2 + 30 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("InsAgent"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -898,12 +830,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Phone No.:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("InsTel"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -924,8 +854,7 @@ Partial Public Class BillOfSale
 
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10b.Height)
                 str1 = "VEHICLE TO BE TRADED IN"
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10b.Height)
                 e.Graphics.DrawLine(p2, LeftMargin, TopMargin, linex_start, TopMargin)
@@ -935,12 +864,10 @@ Partial Public Class BillOfSale
 
                 str1 = " Year:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 65 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 65 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("tYear"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -948,12 +875,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Make:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 95 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 95 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("tMake"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -961,12 +886,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Model:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 120 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 120 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("tModel"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -980,12 +903,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Trim Level:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 120 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 120 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("tTrimLevel"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -993,12 +914,10 @@ Partial Public Class BillOfSale
 
                 str1 = " Colour:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 181 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 181 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("tColour"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1013,8 +932,7 @@ Partial Public Class BillOfSale
                 ' the left edge.
                 str1 = "(Details of Trade-in see attached Appraisal Form)"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext7)
-                RecentGBox2 = New RectangleF(second_vertical_start + 15, TopMargin, BrushSize.Width, font8billtext7.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 15, TopMargin, BrushSize.Width, font8billtext7.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext7, Brushes.Black, GBox1, myStringFormat3)
                 top2 = TopMargin
@@ -1023,12 +941,10 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(1.1 * font8billtext10.Height) + 2
                 str1 = "VIN #:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 182 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 182 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("tVIN"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1039,15 +955,13 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin + 2
                 str1 = "Exact Distance The Vehicle Has Travelled:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
 
                 second_vertical_start = LeftMargin + 2
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height) + 1
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 350 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 350 - GBox1.Width, font8billtext10.Height)
                 str1 = CType(myview.Item(0)("tOdometer"), String)
                 ' The trade-in unit comes from the tKM control, separately from the main vehicle's
                 ' unit.
@@ -1069,15 +983,13 @@ Partial Public Class BillOfSale
 
                 str1 = "Is there a lien against this vehicle?"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
 
                 second_vertical_start = LeftMargin + 4
                 TopMargin = TopMargin + CInt(1.1 * font8billtext10.Height) + 1
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, 350 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, 350 - GBox1.Width, font8billtext10.Height)
                 ' The lien Yes/No pair follows the tLienYes control, with No drawn as its inverse.
                 If tLienYes.Checked = True Then
                     CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
@@ -1112,8 +1024,7 @@ Partial Public Class BillOfSale
                 str1 = "GST/HST Non-Registrant"
 
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 second_vertical_start = second_vertical_start + (GBox1.Width + 20)
 
@@ -1134,13 +1045,11 @@ Partial Public Class BillOfSale
 
                 str1 = "GST/HST Registrant/GST/HST Reg. No:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("GSTRegNo"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1156,12 +1065,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin + 2
                 str1 = "GST/HST Payable On Trade-In:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = " $" & myview.Item(0)("GSTPayable")
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1182,8 +1089,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "COMMENTS"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height)
                 e.Graphics.DrawLine(p2, LeftMargin, TopMargin, linex_start, TopMargin)
@@ -1193,8 +1099,7 @@ Partial Public Class BillOfSale
 
                 ' The instruction text is centred in a box two 7 pt lines tall. Any text beyond
                 ' that is clipped.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height * 2)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height * 2)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(2.2 * font8billtext10.Height)
 
@@ -1203,8 +1108,7 @@ Partial Public Class BillOfSale
                 ' Comments get a fixed box of six 7 pt lines plus 15. Longer text is clipped by
                 ' the layout rectangle, and the cursor moves a fixed 8.5 small-font heights
                 ' whatever the length.
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, second_page, 6 * font8billtext10.Height + 15)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, second_page, 6 * font8billtext10.Height + 15)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
                 TopMargin = TopMargin + CInt(8.5 * font8billtext8.Height)
 
@@ -1212,8 +1116,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + font8billtext8.Height
                 str1 = "CUSTOMER HAS RECEIVED A DISCLOSURE STATEMENT (If Applicable)__________________."
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page, 2 * font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page, 2 * font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + 2 * font8billtext10.Height
@@ -1221,15 +1124,13 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.1 * font8billtext10.Height) + 2
 
                 str1 = "Manufacturer participates in Canadian Motor Vehicle Arbitration Plan (CAMVAP)"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, second_page, font8billtext10.Height * 2)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, second_page, font8billtext10.Height * 2)
 
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
                 TopMargin = TopMargin + CInt(2.1 * font8billtext10.Height)
                 str1 = "(See applicable statement on page 2)"
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, second_page, font8billtext10.Height * 2)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, second_page, font8billtext10.Height * 2)
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
@@ -1265,8 +1166,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "PRIVACY STATEMENT"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height)
                 e.Graphics.DrawLine(p2, LeftMargin, TopMargin, linex_start, TopMargin)
@@ -1281,8 +1181,7 @@ Partial Public Class BillOfSale
                 str1 = str1 & " with associated businesses so that they may provide you with timely"
                 str1 = str1 & " information about their services.  You may withdraw your consent in writing at any time."
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, second_page, font8billtext10.Height * 5)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, second_page, font8billtext10.Height * 5)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(5.1 * font8billtext10.Height) + 1
@@ -1298,8 +1197,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "SALESPERSON SIGNATURE"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height)
                 e.Graphics.DrawLine(p2, LeftMargin, TopMargin, linex_start, TopMargin)
@@ -1309,14 +1207,12 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = "Salesperson's Name:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' The name's width comes from third_page2 (200 in the Letter example), the
                 ' settlement column's width, minus the label.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, third_page2 - GBox1.Width - 2, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, third_page2 - GBox1.Width - 2, font8billtext8.Height)
                 str1 = CType(myview.Item(0)("SalespersonName"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
 
@@ -1329,12 +1225,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = "Registration No:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, third_page2 - GBox1.Width - 2, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, third_page2 - GBox1.Width - 2, font8billtext10.Height)
                 str1 = CType(myview.Item(0)("RegNo"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
 
@@ -1363,8 +1257,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "VENDOR'S ACCEPTANCE"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height)
                 e.Graphics.DrawLine(p2, LeftMargin, TopMargin, linex_start, TopMargin)
@@ -1374,13 +1267,11 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Dealer Registration No:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("DealerRegNo"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1393,12 +1284,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Name of Official:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("NameOfficial"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1411,12 +1300,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Acceptor's Registration No:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("AcceptorRegNo"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1430,12 +1317,10 @@ Partial Public Class BillOfSale
                 second_vertical_start = LeftMargin
                 str1 = " Title:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page / 2 - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page / 2 - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("Title"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1443,12 +1328,10 @@ Partial Public Class BillOfSale
 
                 str1 = "Date:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("AcceptDate"), String)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1487,8 +1370,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "DEALER GUARANTY"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height)
                 e.Graphics.DrawLine(p2, linex_start2, TopMargin, linex_end, TopMargin)
@@ -1499,8 +1381,7 @@ Partial Public Class BillOfSale
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
                 ' BrushSize already covers both lines of the label, and the box is made twice that
                 ' height.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, 2 * BrushSize.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, 2 * BrushSize.Height)
 
                 second_vertical_start = second_vertical_start + (GBox1.Width + 2)
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
@@ -1537,8 +1418,7 @@ Partial Public Class BillOfSale
                     ' the rows below stay in place.
                     str1 = ""
                 End If
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10b.Height)
 
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.0 * font8billtext10.Height)
@@ -1549,8 +1429,7 @@ Partial Public Class BillOfSale
                     str1 = ""
                 End If
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext8.Height)
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat3)
 
@@ -1566,8 +1445,7 @@ Partial Public Class BillOfSale
                 str1 = CType(myview.Item(0)("GuarDescr"), String)
 
                 ' The description gets four 7 pt lines. Any text beyond that is clipped.
-                RecentGBox2 = New RectangleF(second_vertical_start + 3, TopMargin, second_page2 - 3, 4 * font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 3, TopMargin, second_page2 - 3, 4 * font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(4.1 * font8billtext10.Height)
@@ -1586,8 +1464,7 @@ Partial Public Class BillOfSale
 
                 str1 = "THIRD-PARTY WARRANTY"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
 
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height)
@@ -1597,8 +1474,7 @@ Partial Public Class BillOfSale
                 str1 = "  Is there a third-party warranty on this" & vbCrLf & "  vehicle? If Yes, complete this section."
 
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, 2 * BrushSize.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, 2 * BrushSize.Height)
 
                 second_vertical_start = second_vertical_start + (GBox1.Width + 2)
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
@@ -1629,9 +1505,8 @@ Partial Public Class BillOfSale
 
                 str1 = "  Retail value if included in " & vbCrLf & "  vehicle selling price:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, 2 * BrushSize.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, 2 * BrushSize.Height)
 
-                GBox1 = RecentGBox2
 
                 second_vertical_start = second_vertical_start + (GBox1.Width + 2)
 
@@ -1652,8 +1527,7 @@ Partial Public Class BillOfSale
                 Else
                     str1 = ""
                 End If
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.0 * font8billtext10.Height)
 
@@ -1663,8 +1537,7 @@ Partial Public Class BillOfSale
                     str1 = ""
                 End If
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat3)
                 TopMargin = TopMargin + CInt(1.1 * font8billtext8.Height)
                 second_vertical_start = linex_start2
@@ -1672,13 +1545,11 @@ Partial Public Class BillOfSale
                 str1 = " Company:"
 
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext10b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page - GBox1.Width, font8billtext10.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + GBox1.Width
                 str1 = CType(myview.Item(0)("WarrCompany"), String)
 
@@ -1693,8 +1564,7 @@ Partial Public Class BillOfSale
 
                 str1 = CType(myview.Item(0)("WarrDescr"), String)
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 3, TopMargin, second_page2 - 3, 4 * font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 3, TopMargin, second_page2 - 3, 4 * font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(3.1 * font8billtext10.Height)
@@ -1712,8 +1582,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "TERMS OF FINANCING"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
 
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10b.Height)
@@ -1724,9 +1593,8 @@ Partial Public Class BillOfSale
 
                 str1 = " Amount of Payments:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, BrushSize.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, BrushSize.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + GBox1.Width
 
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
@@ -1734,9 +1602,8 @@ Partial Public Class BillOfSale
                 ' Positive amounts print as "$1,234.50" and negative ones in parentheses, such as
                 ' "($250.00)".
                 str1 = Format(myview.Item(0)("AmountPayments"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 / 2 - BrushSize.Width + 10, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 / 2 - BrushSize.Width + 10, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + (GBox1.Width + 10)
 
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1747,16 +1614,14 @@ Partial Public Class BillOfSale
 
                 str1 = " No.of Payments:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, BrushSize.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, BrushSize.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + GBox1.Width
 
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = CType(myview.Item(0)("NoPayments"), String)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 - GBox1.Width, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 - GBox1.Width, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
 
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1771,14 +1636,12 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height) + 1
                 str1 = " Payments Start On:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, BrushSize.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, BrushSize.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = CType(myview.Item(0)("PaymentsStart"), String)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 / 2 - BrushSize.Width + 20, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 / 2 - BrushSize.Width + 20, font8billtext10b.Height)
                 second_vertical_start = second_vertical_start + GBox1.Width
 
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1786,17 +1649,15 @@ Partial Public Class BillOfSale
 
                 str1 = " Credit Approval:"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, BrushSize.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, BrushSize.Width, BrushSize.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + GBox1.Width
 
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = CType(myview.Item(0)("CreditApproval"), String)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 - GBox1.Width, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 - GBox1.Width, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + GBox1.Width
 
                 e.Graphics.DrawString(str1, font8billtext10, Brushes.Black, GBox1, myStringFormat)
@@ -1811,8 +1672,7 @@ Partial Public Class BillOfSale
 
                 str1 = "Customer has received the financing disclosure statement from the lending institution"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 - 5, BrushSize.Height * 2)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 - 5, BrushSize.Height * 2)
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
@@ -1823,9 +1683,8 @@ Partial Public Class BillOfSale
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8)
                 ' The question takes two thirds of the column. The checkboxes are placed after its
                 ' measured width, not after the box width.
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 * 2 / 3, BrushSize.Height * 2)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 * 2 / 3, BrushSize.Height * 2)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + (BrushSize.Width + 2)
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
@@ -1853,17 +1712,15 @@ Partial Public Class BillOfSale
 
                 str1 = "Purchaser's Initials"
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 / 2, BrushSize.Height)
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 / 2, BrushSize.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + (BrushSize.Width + 2)
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
                 str1 = "______________"
 
                 BrushSize = e.Graphics.MeasureString(str1, font8billtext8b)
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 / 2, BrushSize.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 / 2, BrushSize.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(2.2 * font8billtext10.Height)
@@ -1883,8 +1740,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "TERMS OF THE CONTRACT"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
 
                 TopMargin = TopMargin + CInt(1.1 * font8billtext10.Height)
@@ -1894,8 +1750,7 @@ Partial Public Class BillOfSale
                 ' The doubled quotes print as a single pair of quote marks.
                 str1 = "VEHICLE SOLD ""AS IS"":"
                 BrushSize = e.Graphics.MeasureString(str1, font8billbgrey)
-                RecentGBox2 = New RectangleF(second_vertical_start + 1, TopMargin, BrushSize.Width, font8billbgrey.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 1, TopMargin, BrushSize.Width, font8billbgrey.Height)
                 ' The -2 makes "The motor" follow the bold heading closely. The clause continues
                 ' on the next line with "vehicle sold…", so the heading and both text pieces form
                 ' one sentence and must be edited together.
@@ -1903,8 +1758,7 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString(str1, font8billbgrey, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = "The motor "
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, second_page2 - GBox1.Width, font8billtext.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, second_page2 - GBox1.Width, font8billtext.Height)
                 e.Graphics.DrawString(str1, font8billtext, Brushes.Black, GBox1, myStringFormat)
 
                 second_vertical_start = linex_start2
@@ -1913,8 +1767,7 @@ Partial Public Class BillOfSale
                 ' This clause gets a nine-line box, and the initials line is placed 9.6 lines
                 ' below its top.
                 str1 = "vehicle sold under this contract is being sold ""as is"" and is not represented as being in a road-worthy condition, mechanically sound or maintained at any guaranteed level of quality.  The vehicle may not be fit for use as a means of transportation and may require substantial repairs at the purchaser's expense.  It may not be possible to register the vehicle to be driven in its current condition."
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, second_page2 - 2, 9 * font8billtext.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, second_page2 - 2, 9 * font8billtext.Height)
                 e.Graphics.DrawString(str1, font8billtext, Brushes.Black, GBox1, myStringFormat)
 
                 ' liney_end keeps the clause's top. Both the initials line and the sentence beside
@@ -1934,17 +1787,15 @@ Partial Public Class BillOfSale
                 TopMargin = CInt(liney_end + 8.6 * font8billtext.Height + CInt(1.2 * font8billtext7.Height))
                 str1 = "If this space is not initialled, this clause does not form part of this agreement."
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 65, TopMargin, second_page2 - 65, 2 * font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 65, TopMargin, second_page2 - 65, 2 * font8billtext8.Height)
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
                 TopMargin = TopMargin + (font8billtext.Height + font8grey.Height)
 
                 str1 = "SALES FINAL "
                 BrushSize = e.Graphics.MeasureString(str1, font8total10b)
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, BrushSize.Width, font8total10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, BrushSize.Width, font8total10b.Height)
 
-                GBox1 = RecentGBox2
                 second_vertical_start = second_vertical_start + (GBox1.Width + 2)
 
                 e.Graphics.DrawString(str1, font8total10b, Brushes.Black, GBox1, myStringFormat)
@@ -1952,8 +1803,7 @@ Partial Public Class BillOfSale
                 str1 = "Please review the entire contract, including all "
                 ' The box spans the middle and right column widths together, second_page2 +
                 ' third_page2 (455 in the Letter example).
-                RecentGBox2 = New RectangleF(second_vertical_start + 5, TopMargin, second_page2 + third_page2 - GBox1.Width, font8grey.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 5, TopMargin, second_page2 + third_page2 - GBox1.Width, font8grey.Height)
 
                 e.Graphics.DrawString(str1, font8grey, Brushes.Black, GBox1, myStringFormat)
 
@@ -1961,9 +1811,8 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + (font8grey.Height + 1)
 
                 str1 = "attached statements, before signing.  This contract is final and binding once you have signed it, unless the motor vehicle dealer has failed to comply with certain legal obligations."
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, second_page2 + third_page2 - 2, 4 * font8grey.Height)
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, second_page2 + third_page2 - 2, 4 * font8grey.Height)
 
-                GBox1 = RecentGBox2
 
                 e.Graphics.DrawString(str1, font8grey, Brushes.Black, GBox1, myStringFormat)
 
@@ -1974,9 +1823,8 @@ Partial Public Class BillOfSale
                 second_vertical_start = linex_start2
 
                 str1 = "You acknowledge having read all the terms of the contract, including those on page 2. You understand these terms make up the entire contract."
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, (second_page2 + third_page2) / 2, 5 * font8billtext8.Height)
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, (second_page2 + third_page2) / 2, 5 * font8billtext8.Height)
 
-                GBox1 = RecentGBox2
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
@@ -2014,8 +1862,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.2 * font8billtext10.Height)
                 str1 = "TERMS OF SETTLEMENT"
 
-                RecentGBox2 = New RectangleF(second_vertical_start, TopMargin, third_page2, font8billtext10.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start, TopMargin, third_page2, font8billtext10.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat3)
 
                 TopMargin = TopMargin + CInt(1.2 * font8billtext10.Height)
@@ -2029,15 +1876,13 @@ Partial Public Class BillOfSale
                 str1 = "1. SELLING PRICE"
                 ' Labels get 138 from +2, and amounts get 60 from +140 with right alignment. Both
                 ' end by +200, which is RightMargin when third_page2 is 200.
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 ' Like the other settlement amounts, 1234.5 prints as "$1,234.50", -250 as
                 ' "($250.00)" and zero as "$0.00".
                 str1 = Format(myview.Item(0)("SellingPrice"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2046,13 +1891,11 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "2. THIRD PARTY WARRANTY"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("WarrPrice"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2060,9 +1903,8 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "3. " & myview.Item(0)("ExtraDescr1")
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
 
-                GBox1 = RecentGBox2
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 ' When the description is empty, the amount is left blank, but the "3. " number
@@ -2073,8 +1915,7 @@ Partial Public Class BillOfSale
                     str1 = Format(myview.Item(0)("Extra1"), "$###,##0.00;($###,##0.00)")
                 End If
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
@@ -2084,15 +1925,13 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "4. ADMINISTRATION FEE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("AdminFee"), "$###,##0.00;($###,##0.00)")
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
 
@@ -2100,8 +1939,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "5. " & myview.Item(0)("ExtraDescr2")
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 If myview.Item(0)("ExtraDescr2") = "" Then
@@ -2109,8 +1947,7 @@ Partial Public Class BillOfSale
                 Else
                     str1 = Format(myview.Item(0)("Extra2"), "$###,##0.00;($###,##0.00)")
                 End If
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2120,8 +1957,7 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + (font8billtext8.Height - font8billtext7b.Height)
 
                 str1 = " GST/HST REGISTRANTS ONLY"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext7b, Brushes.Black, GBox1, myStringFormat)
 
                 ' This cancels that push. The amount lands at the row top plus half a 6 pt height,
@@ -2130,17 +1966,15 @@ Partial Public Class BillOfSale
 
                 str1 = Format(myview.Item(0)("Subtotal"), "$###,##0.00;($###,##0.00)")
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
 
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "6.SUB-TOTAL GST/HST TAXABLE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 142, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 142, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + 1 * font8billtext8b.Height
@@ -2149,16 +1983,14 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "7. TRADE-IN ALLOWANCE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
 
-                GBox1 = RecentGBox2
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("TradeIn"), "$###,##0.00;($###,##0.00)")
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
 
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
@@ -2169,15 +2001,13 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "8. NET DIFFERENCE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("NetDiff"), "$###,##0.00;($###,##0.00)")
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2185,13 +2015,11 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "9. PST ON NET DIFFERENCE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("PSTNetDiff"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2199,24 +2027,21 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + (font8billtext8.Height - font8billtext7b.Height)
 
                 str1 = "     GST/HST REGISTRANTS ONLY"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext7b, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + (CInt(0.5 * font8billtext8.Height) - (font8billtext8.Height - font8billtext7b.Height))
 
                 str1 = Format(myview.Item(0)("GSTSubtotal"), "$###,##0.00;($###,##0.00)")
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
 
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "10. GST/HST ON SUB-TOTAL (6)"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + 1 * font8billtext8b.Height
@@ -2225,25 +2050,22 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + (font8billtext8.Height - font8billtext7b.Height)
 
                 str1 = "     GST/HST NON-REGISTRANTS ONLY"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext7b, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + (CInt(0.5 * font8billtext8.Height) - (font8billtext8.Height - font8billtext7b.Height))
 
                 str1 = Format(myview.Item(0)("GSTNetDiff"), "$###,##0.00;($###,##0.00)")
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
 
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
                 str1 = "11.GST/HST ON NET DIFFERENCE(8)"
 
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 150, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 150, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + 1 * font8billtext8b.Height
@@ -2252,13 +2074,11 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "12. LICENCE FEE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("LicenceFee"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
 
@@ -2267,13 +2087,11 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "13. GASOLINE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("Gas"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2282,13 +2100,11 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "14. PAYOUT LIEN ON TRADE-IN"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("PayoutLien"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2296,21 +2112,18 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + (font8billtext8.Height - font8billtext7b.Height)
 
                 str1 = "     GST/HST REGISTRANTS ONLY"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext7b, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + (CInt(0.5 * font8billtext8.Height) - (font8billtext8.Height - font8billtext7b.Height))
 
                 str1 = Format(myview.Item(0)("GSTPayable"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
                 str1 = "15. GST/HST PAYABLE ON TRADE-IN"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 150, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 150, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + 1 * font8billtext8b.Height
@@ -2319,13 +2132,11 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "16. BALANCE DUE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("BalanceDue"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2334,17 +2145,15 @@ Partial Public Class BillOfSale
                 ' Rows 17, 18, 19 and 22–24 start right on the line above, with no half-height top
                 ' padding.
                 str1 = "17. DEPOSIT:"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
                 ' The cursor goes down half a height for the amount and comes back up by the same
                 ' CInt value, so the checkboxes start exactly at the row top.
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8b.Height)
 
                 str1 = Format(myview.Item(0)("Deposit"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
                 TopMargin = TopMargin - CInt(0.5 * font8billtext8b.Height)
 
@@ -2380,37 +2189,32 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
                 e.Graphics.DrawLine(p1, linex_end2, TopMargin, RightMargin, TopMargin)
                 str1 = "18. PAYABLE ON DELIVERY"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = Format(myview.Item(0)("PayableDel"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "      (CERTIFIED FUNDS ONLY)"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
                 e.Graphics.DrawLine(p1, linex_end2, TopMargin, RightMargin, TopMargin)
 
                 str1 = "19. INSURANCE:"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8b.Height)
 
                 str1 = Format(myview.Item(0)("Insurance"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
@@ -2448,14 +2252,12 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "20. PST ON INSURANCE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
 
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("PSTInsur"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
@@ -2465,35 +2267,30 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "21. LIEN REGISTRATION FEE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 str1 = Format(myview.Item(0)("LienRegFee"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext8b.Height)
                 e.Graphics.DrawLine(p1, linex_end2, TopMargin, RightMargin, TopMargin)
 
                 str1 = "22. BALANCE FINANCED"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = Format(myview.Item(0)("BalanceFinanced"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "      SUBJECT TO APPROVAL"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
@@ -2501,38 +2298,33 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawLine(p1, linex_end2, TopMargin, RightMargin, TopMargin)
 
                 str1 = "23. NET AMOUNT TO"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = Format(myview.Item(0)("NetAmount"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = "      BE FINANCED"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
                 e.Graphics.DrawLine(p1, linex_end2, TopMargin, RightMargin, TopMargin)
 
                 str1 = "24. COST OF"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
                 str1 = Format(myview.Item(0)("BorrowCost"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
+                GBox1 = New RectangleF(second_vertical_start + 140, TopMargin, 60, font8billtext10b.Height)
 
-                GBox1 = RecentGBox2
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat2)
                 TopMargin = TopMargin + CInt(0.5 * font8billtext8.Height)
 
@@ -2543,8 +2335,7 @@ Partial Public Class BillOfSale
                     str1 = str1 & myview.Item(0)("BorrowRate")
                 End If
                 str1 = str1 & "%"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 138, font8billtext8.Height)
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
@@ -2557,8 +2348,7 @@ Partial Public Class BillOfSale
 
                 TopMargin = TopMargin + CInt(0.4 * font8billtext10b.Height) + 4
                 str1 = "TOTAL"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 98, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 98, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(0.5 * font8billtext10b.Height)
@@ -2566,14 +2356,12 @@ Partial Public Class BillOfSale
                 ' One total amount is drawn half a line below "TOTAL", between that label and
                 ' "BALANCE DUE".
                 str1 = Format(myview.Item(0)("Total"), "$###,##0.00;($###,##0.00)")
-                RecentGBox2 = New RectangleF(second_vertical_start + 100, TopMargin, 100, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 100, TopMargin, 100, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtextb, Brushes.Black, GBox1, myStringFormat2)
                 TopMargin = TopMargin + CInt(0.5 * font8billtext10b.Height)
 
                 str1 = "BALANCE DUE"
-                RecentGBox2 = New RectangleF(second_vertical_start + 2, TopMargin, 98, font8billtext10b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(second_vertical_start + 2, TopMargin, 98, font8billtext10b.Height)
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
 
                 TopMargin = TopMargin + CInt(1.4 * font8billtext10b.Height) + 5
@@ -2601,8 +2389,7 @@ Partial Public Class BillOfSale
                 str1 = "Used Car Dealers Association Of Ontario "
                 ' The footer is right-aligned across the middle and right column widths, 2 units
                 ' below the signature block.
-                RecentGBox2 = New RectangleF(linex_start2, Toptoptop + 2, second_page2 + third_page2, font8billtext8b.Height)
-                GBox1 = RecentGBox2
+                GBox1 = New RectangleF(linex_start2, Toptoptop + 2, second_page2 + third_page2, font8billtext8b.Height)
 
                 str1 = "Printed by ElraVex - www.dealerforms.example"
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat2)
