@@ -151,12 +151,11 @@ Public Class EMail
                 olMsg.BodyFormat = Outlook.OlBodyFormat.olFormatPlain
             End If
             If TextBoxAttach.Text <> "" Then
-                Dim c As Char = ","
                 Dim s As String
                 Dim attachFile As String
                 ' The comma is the separator written by ButtonAttach_Click, so a path cannot
                 ' contain one. Paths that do not exist are skipped without notice.
-                For Each s In TextBoxAttach.Text.Split(c)
+                For Each s In TextBoxAttach.Text.Split(","c)
                     attachFile = s
                     If System.IO.File.Exists(attachFile) Then
                         Dim attachments As Outlook.Attachments
@@ -207,10 +206,9 @@ Public Class EMail
             ' Attachments from the previous send are removed before this send's list is added.
             Message.Attachments.Clear()
             If TextBoxAttach.Text <> "" Then
-                Dim c As Char = ","
                 Dim s As String
                 Dim attachFile As String
-                For Each s In TextBoxAttach.Text.Split(c)
+                For Each s In TextBoxAttach.Text.Split(","c)
                     attachFile = s
                     If System.IO.File.Exists(attachFile) Then
                         Dim attach As New System.Web.Mail.MailAttachment(attachFile)
@@ -277,12 +275,11 @@ Public Class EMail
         Dim attachDlg As New MailAttach
         If Me.TextBoxAttach.Text <> "" Then
             attachDlg.ListBoxAttachments.Items.Clear()
-            Dim c As Char = ","
             Dim s As String
             Dim attachFile As String
             ' The current attachments are loaded into the dialog so the user edits the list rather
             ' than replacing it.
-            For Each s In Me.TextBoxAttach.Text.Split(c)
+            For Each s In Me.TextBoxAttach.Text.Split(","c)
                 attachFile = s
                 attachDlg.ListBoxAttachments.Items.Add(attachFile)
             Next s

@@ -222,53 +222,53 @@ Partial Class MassMail
                 Dim newStr As String
                 ' print dealer name and address
                 x = leftMargin
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFontbold.Height, Single))
+                area = New RectangleF(x, y, printWidth, printFontbold.Height)
                 e.Graphics.DrawString(dealerName.ToUpper(), printFontbold, Brushes.Black, area, drawFormatcenter)
                 y = y + printFontsmall.Height ' add single space to avoid header on address
                 Dim totalLines As Integer
                 Dim charactersonPage As Integer
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(bottomMargin - y, Single))
+                area = New RectangleF(x, y, printWidth, bottomMargin - y)
                 ' The wrapped line count for the address sets how far y moves down, so the phone
                 ' line starts below a wrapped address.
                 e.Graphics.MeasureString(daddress.ToUpper, printFontsmall, New SizeF(area.Width, area.Height), drawFormat, charactersonPage, totalLines)
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType((totalLines) * printFontsmall.Height, Single))
+                area = New RectangleF(x, y, printWidth, (totalLines) * printFontsmall.Height)
                 e.Graphics.DrawString(daddress, printFontsmall, Brushes.Black, area, drawFormatcenter)
                 y = y + totalLines * printFontsmall.Height
                 '  phone and fax
                 newStr = "Tel: " + dphone + "  Fax: " + dfax.Trim 'add trim to remove extra space before vbNewLine
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFontsmall.Height, Single))
+                area = New RectangleF(x, y, printWidth, printFontsmall.Height)
                 e.Graphics.DrawString(newStr, printFontsmall, Brushes.Black, area, drawFormatcenter)
                 y = y + printFontsmall.Height
                 ' email
                 newStr = ("E-Mail: " + demail)
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFontsmall.Height, Single))
+                area = New RectangleF(x, y, printWidth, printFontsmall.Height)
                 e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormatcenter)
                 y = y + 3 * printFont.Height
                 ' date
                 x = leftMargin
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFont.Height, Single))
+                area = New RectangleF(x, y, printWidth, printFont.Height)
                 e.Graphics.DrawString(Format(Date.Today, "MMMM dd, yyyy"), printFont, Brushes.Black, area, drawFormat)
                 y = y + 4 * printFont.Height
                 ' salutation   
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFont.Height, Single))
+                area = New RectangleF(x, y, printWidth, printFont.Height)
                 newStr = (letterRow.Item("FirstName") & " " & letterRow.Item("LastName"))
                 e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormat)
                 y = y + printFont.Height
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFont.Height, Single))
+                area = New RectangleF(x, y, printWidth, printFont.Height)
                 newStr = (letterRow.Item("StreetAddress"))
                 e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormat)
                 y = y + printFont.Height
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFont.Height, Single))
+                area = New RectangleF(x, y, printWidth, printFont.Height)
                 newStr = (letterRow.Item("City") & ", " & letterRow.Item("Province") & "  " & letterRow.Item("AreaCode"))
                 e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormat)
                 y = y + 4 * printFont.Height
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(printFont.Height, Single))
+                area = New RectangleF(x, y, printWidth, printFont.Height)
                 newStr = "Dear " & letterRow.Item("FirstName") & " " & letterRow.Item("LastName") & ","
                 e.Graphics.DrawString(newStr, printFont, Brushes.Black, area, drawFormat)
                 y = y + 2 * printFont.Height
                 ' The body gets all the remaining height down to bottomMargin. Any text beyond
                 ' that is not carried to a second page.
-                area = New RectangleF(CType(x, Single), CType(y, Single), CType(printWidth, Single), CType(bottomMargin - y, Single))
+                area = New RectangleF(x, y, printWidth, bottomMargin - y)
                 'print letterbody
                 If RadioButtonGeneral.Checked = True Then
 

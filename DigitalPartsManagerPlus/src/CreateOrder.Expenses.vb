@@ -57,14 +57,14 @@ Partial Public Class CreateOrder
                 .Parameters("@CarID").Value = internalID
                 .Parameters("@Invoice").Value = WorkOrderNo.Text
                 .Parameters("@PO").Value = String.Empty
-                partProf = CType(partTot - partCost, Double)
+                partProf = partTot - partCost
                 .Parameters("@Parts").Value = partTot
                 .Parameters("@PartsCost").Value = partCost
                 .Parameters("@PartsProfit").Value = partProf
                 ' Marks the parts and labour as not previously recorded, and PostedFromWO below
                 ' marks this row as posted from a work order.
                 .Parameters("@PartsPrevRecorded").Value = False
-                labProf = CType(labTot - labCost, Double)
+                labProf = labTot - labCost
                 .Parameters("@Labour").Value = labTot
                 .Parameters("@LabourCost").Value = labCost
                 .Parameters("@LabourProfit").Value = labProf

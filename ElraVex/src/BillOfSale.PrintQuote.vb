@@ -142,9 +142,7 @@ Partial Public Class BillOfSale
                 ' The logo is optional. Without the file the header still prints, with a blank
                 ' area where the logo would go.
                 If File.Exists(Application.StartupPath + "\companylogo.gif") Then
-                    ' FromFile is Shared, so calling it through the unassigned variable needs no
-                    ' instance. The same holds for every CheckmarkImage.FromFile below.
-                    Header = Header.FromFile(Application.StartupPath + "/companylogo.gif")
+                    Header = Image.FromFile(Application.StartupPath + "/companylogo.gif")
                     Dim imageheight As Integer = 100
                     Dim imagewidth As Integer = 150
                     GBox1 = New RectangleF(fourth_page, TopMargin, imagewidth, imageheight)
@@ -558,13 +556,13 @@ Partial Public Class BillOfSale
                 second_vertical_start = third_vertical_start + 2
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext10.Height)
-                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 ' Each "distance unknown" box follows its own Boolean column. These boxes use the
                 ' checked2/unchecked2 bitmaps, not checked/unchecked.
                 If CType(myview.Item(0)("DistUnknown1"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 2, TopMargin)
                 ' The text starts right after the bitmap's own width, so a differently sized
@@ -572,11 +570,11 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString("Distance Unknown (if unknown check one of the following)", font8billtext8b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin)
 
                 TopMargin = TopMargin + CInt(1.1 * font8billtext10.Height)
-                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 If CType(myview.Item(0)("DistUnknown2"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 2, TopMargin)
                 str1 = "Vehicle had travelled "
@@ -602,9 +600,9 @@ Partial Public Class BillOfSale
 
                 TopMargin = TopMargin + CInt(1.1 * font8billtext10.Height)
                 If CType(myview.Item(0)("DistUnknown3"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 2, TopMargin)
                 str1 = "Actual distance travelled may be  substantially higher than odometer reading"
@@ -677,9 +675,9 @@ Partial Public Class BillOfSale
                 ' The Yes/No pair follows the Yes1 control. No is drawn as its inverse, so exactly
                 ' one of the two always appears checked.
                 If Yes1.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin)
                 e.Graphics.DrawString("Yes", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin)
@@ -697,9 +695,9 @@ Partial Public Class BillOfSale
 
                 second_vertical_start = third_vertical_start + 2
                 If Not (Yes1.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 second_vertical_start = second_vertical_start + 145
                 TopMargin = TopMargin + 5
@@ -721,7 +719,7 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString(str1, font8billtext10b, Brushes.Black, GBox1, myStringFormat)
                 ' This box always prints unchecked, and the MTO brand line below is always blank,
                 ' so both are left to be filled in by hand.
-                CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + BrushSize.Width, TopMargin)
 
                 TopMargin = TopMargin + CInt(1.5 * font8billtext10.Height)
@@ -992,17 +990,17 @@ Partial Public Class BillOfSale
                 GBox1 = New RectangleF(second_vertical_start, TopMargin, 350 - GBox1.Width, font8billtext10.Height)
                 ' The lien Yes/No pair follows the tLienYes control, with No drawn as its inverse.
                 If tLienYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin)
                 e.Graphics.DrawString("Yes", font8billtext10, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin)
 
                 If Not (tLienYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 50, TopMargin)
                 e.Graphics.DrawString("No", font8billtext10, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 52, TopMargin)
@@ -1014,9 +1012,9 @@ Partial Public Class BillOfSale
                 ' GSTNonReg from the row drives this box. The registrant box below uses Not on the
                 ' same column, so exactly one of the two appears checked.
                 If CType(myview.Item(0)("GSTNonReg"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin)
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 2)
@@ -1036,9 +1034,9 @@ Partial Public Class BillOfSale
 
                 second_vertical_start = LeftMargin + 4
                 If Not myview.Item(0)("GSTNonReg") Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin)
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 2)
@@ -1138,17 +1136,17 @@ Partial Public Class BillOfSale
 
                 ' The CAMVAP pair follows the CAMVAPYes control, with No drawn as its inverse.
                 If CAMVAPYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 4, TopMargin)
                 e.Graphics.DrawString("Yes", font8billtext10, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 5, TopMargin)
 
                 If Not (CAMVAPYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 70, TopMargin)
                 e.Graphics.DrawString("No", font8billtext10, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 72, TopMargin)
@@ -1389,18 +1387,18 @@ Partial Public Class BillOfSale
                 ' The Yes/No boxes follow the GuarYes control, but the days/KM text below follows
                 ' the row's DealerGuar column. The two are read separately.
                 If GuarYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 3)
                 e.Graphics.DrawString("Yes", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 3)
 
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 30)
                 If Not (GuarYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 4)
                 e.Graphics.DrawString("No", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 4)
@@ -1480,18 +1478,18 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString(str1, font8billtext8b, Brushes.Black, GBox1, myStringFormat)
 
                 If WarrYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 3)
                 e.Graphics.DrawString("Yes", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 3)
 
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 30)
                 If Not (WarrYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 4)
                 e.Graphics.DrawString("No", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 4)
@@ -1690,9 +1688,9 @@ Partial Public Class BillOfSale
                 e.Graphics.DrawString(str1, font8billtext8, Brushes.Black, GBox1, myStringFormat)
 
                 If FinIncentiveYes.Checked = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
 
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 3)
@@ -1700,9 +1698,9 @@ Partial Public Class BillOfSale
                 second_vertical_start = second_vertical_start + (CheckmarkImage.Width + 30)
 
                 If Not (FinIncentiveYes.Checked = True) Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start, TopMargin + 4)
                 e.Graphics.DrawString("No", font8billtext10b, Brushes.Black, second_vertical_start + CheckmarkImage.Width + 2, TopMargin + 4)
@@ -2158,9 +2156,9 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin - CInt(0.5 * font8billtext8b.Height)
 
                 If CType(myview.Item(0)("Cash"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
 
                 ' The four payment boxes form a two-by-two grid. The right column is at +70 with
@@ -2171,17 +2169,17 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
 
                 If CType(myview.Item(0)("Cheque"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 18, TopMargin + 1)
                 e.Graphics.DrawString("Cheque", font8billtext8, Brushes.Black, second_vertical_start + 28, TopMargin, myStringFormat)
 
                 If CType(myview.Item(0)("CreditCard"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 70, TopMargin + 1)
                 e.Graphics.DrawString("Credit Card", font8billtext8, Brushes.Black, second_vertical_start + 80, TopMargin, myStringFormat)
@@ -2221,9 +2219,9 @@ Partial Public Class BillOfSale
                 TopMargin = TopMargin - CInt(0.5 * font8billtext8b.Height)
 
                 If CType(myview.Item(0)("Life"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
 
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 70, TopMargin + 1)
@@ -2231,17 +2229,17 @@ Partial Public Class BillOfSale
 
                 TopMargin = TopMargin + CInt(1.0 * font8billtext8b.Height)
                 If CType(myview.Item(0)("Accident"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 18, TopMargin + 1)
                 e.Graphics.DrawString("Accident", font8billtext8, Brushes.Black, second_vertical_start + 28, TopMargin, myStringFormat)
 
                 If CType(myview.Item(0)("LossInc"), Boolean) = True Then
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/checked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/checked2.bmp")
                 Else
-                    CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked2.bmp")
+                    CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked2.bmp")
                 End If
                 e.Graphics.DrawImage(CheckmarkImage, second_vertical_start + 70, TopMargin + 1)
                 e.Graphics.DrawString("Loss of Inc.", font8billtext8, Brushes.Black, second_vertical_start + 80, TopMargin, myStringFormat)
@@ -2396,7 +2394,7 @@ Partial Public Class BillOfSale
 
             End If
 
-            CheckmarkImage = CheckmarkImage.FromFile(Application.StartupPath + "/unchecked.bmp")
+            CheckmarkImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
 
             p1.Dispose()
             p2.Dispose()

@@ -9,7 +9,7 @@ Partial Public Class BillOfSaleNV
             PreviewDlg.WindowState = System.Windows.Forms.FormWindowState.Maximized
             ShowPreview(PreviewDlg)
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub Print()
@@ -123,7 +123,7 @@ Partial Public Class BillOfSaleNV
 
             ShowPreview(PreviewDlg)
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage

@@ -307,7 +307,7 @@ Partial Public Class Garage
             printPreview.WindowState = FormWindowState.Maximized
             ShowPreview(printPreview)
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub

@@ -19,7 +19,7 @@ Partial Public Class Insurance
                 PrintPreviewDialog1.WindowState = FormWindowState.Maximized
                 ShowPreview(PrintPreviewDialog1)
             Catch objex As Exception
-                MessageBox.Show(objex.Message.ToString)
+                MessageBox.Show(objex.Message)
             End Try
         ElseIf RadioButton6.Checked Then
             Try
@@ -28,7 +28,7 @@ Partial Public Class Insurance
                 PrintPreviewDialog1.WindowState = FormWindowState.Maximized
                 ShowPreview(PrintPreviewDialog1)
             Catch objex As Exception
-                MessageBox.Show(objex.Message.ToString)
+                MessageBox.Show(objex.Message)
             End Try
         End If
     End Sub

@@ -32,7 +32,7 @@ Public Class TradeinAppraisal
             ' Drawing errors never reach here, because PrintPage catches its own exceptions and
             ' shows a message box. Only failures from the dialog or from starting the print job
             ' are written to the console.
-            System.Console.WriteLine(ex.Message.ToString)
+            System.Console.WriteLine(ex.Message)
 
         End Try
 
@@ -1635,7 +1635,7 @@ Public Class TradeinAppraisal
             ShowPreview(newPPDialog)
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
 
         End Try
 
