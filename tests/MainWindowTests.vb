@@ -251,7 +251,7 @@ Public Class MainWindowTests
                    w.ButtonCustomer.PerformClick()
                    Ui.Pump(1000)
                    Dim pgrep As Process = Process.Start(New ProcessStartInfo("pgrep", "-f " & Path.Combine(Ui.DataDir, "DigitalCustomerPlus.exe")) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                   Dim started() As String = pgrep.StandardOutput.ReadToEnd().Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+                   Dim started() As String = pgrep.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
                    For Each id As String In started
                        Process.GetProcessById(CInt(id)).Kill()
                    Next

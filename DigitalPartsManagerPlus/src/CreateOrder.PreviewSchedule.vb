@@ -79,7 +79,7 @@ Partial Public Class CreateOrder
 
         Catch
 
-            MsgBox("Error", 0, Nothing)
+            MsgBox("Error", MsgBoxStyle.OkOnly, Nothing)
 
         End Try
 

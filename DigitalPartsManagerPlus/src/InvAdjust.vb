@@ -108,12 +108,12 @@ Public Class InvAdjust
 
         ' Add clears Description, so another part must be selected before the next Add.
         If ComboPartNo.Text = String.Empty Or Description.Text = String.Empty Then
-            MsgBox("Select item to adjust quantity", 64, "Select")
+            MsgBox("Select item to adjust quantity", MsgBoxStyle.Information, "Select")
             : Return
         End If
 
         If NewQty.Text = String.Empty Then
-            MsgBox("Enter new quantity (to adjust qty on hand)", 64, "Required Field")
+            MsgBox("Enter new quantity (to adjust qty on hand)", MsgBoxStyle.Information, "Required Field")
             : Return
         End If
 
@@ -121,7 +121,7 @@ Public Class InvAdjust
             ' Val compares the values as numbers, so "05" equals "5". An unchanged count is
             ' refused.
             If Val(OnHand.Text) = Val(NewQty.Text) Then
-                MsgBox("Enter new quantity (to adjust qty on hand) of the item selected in the New Qty Box", 64, "New Qty")
+                MsgBox("Enter new quantity (to adjust qty on hand) of the item selected in the New Qty Box", MsgBoxStyle.Information, "New Qty")
                 NewQty.Focus()
                 NewQty.SelectAll()
                 : Return
@@ -153,7 +153,7 @@ Public Class InvAdjust
 
     Private Sub ButtonRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemove.Click
         If ListView1.SelectedIndices.Count < 1 Then
-            MsgBox("Select an item to remove from the list", 64, "Select")
+            MsgBox("Select an item to remove from the list", MsgBoxStyle.Information, "Select")
             : Return
         End If
 
@@ -163,7 +163,7 @@ Public Class InvAdjust
 
     Private Sub ButtonProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonProcess.Click
         If ListView1.Items.Count < 1 Then
-            MsgBox("No items added to adjust quantity", 64, "Add items")
+            MsgBox("No items added to adjust quantity", MsgBoxStyle.Information, "Add items")
             : Return
         End If
 
@@ -235,13 +235,13 @@ Public Class InvAdjust
         End Try
 
         If bSuccess = True Then
-            MsgBox("Updated database", 64, "Success")
+            MsgBox("Updated database", MsgBoxStyle.Information, "Success")
             ' The list is cleared only when every row succeeded. Quantities are written as
             ' absolute values, so processing the same rows again gives the same result.
             ListView1.Items.Clear()
             ProgressBar1.Visible = False
         Else
-            MsgBox("Error...   Updation failed for one or more records", 16, "Error")
+            MsgBox("Error...   Updation failed for one or more records", MsgBoxStyle.Critical, "Error")
             ProgressBar1.Visible = False
         End If
 
@@ -250,7 +250,7 @@ Public Class InvAdjust
     Private Sub NewQty_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NewQty.KeyPress
         ' Only digits, backspace and delete are let through. Signs and decimal points cannot be
         ' typed.
-        If CStr(e.KeyChar) Like "[0-9]" Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(127) Then
+        If CStr(e.KeyChar) Like "[0-9]" Or e.KeyChar = ControlChars.Back Or e.KeyChar = Chr(127) Then
             e.Handled = False
         Else
             e.Handled = True

@@ -404,7 +404,7 @@ Partial Public Class Inventoryform
             'Third line, the labels for the text
             'Computes the vertcal offset
 
-            headerStr = "Part Number" & Chr(9) & "Description" & Chr(9) & "Vendor" & Chr(9) & "Qty" & Chr(9) & "List Price" & Chr(9) & "Unit Cost" & Chr(9) & "Tot.Cost"
+            headerStr = "Part Number" & vbTab & "Description" & vbTab & "Vendor" & vbTab & "Qty" & vbTab & "List Price" & vbTab & "Unit Cost" & vbTab & "Tot.Cost"
 
             yF_Coord = yF_Coord + CInt(1.25 * fntBold.Height)
             xF_Coord = leftMargin

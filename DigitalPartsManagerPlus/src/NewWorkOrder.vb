@@ -478,11 +478,11 @@ Public Class NewWorkOrder
     Private Sub LName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LName.KeyPress
         ' Enter in either customer field runs the customer search. The VIN and Stock boxes have no
         ' such handler.
-        If e.KeyChar = Chr(13) Then ButtonSearch.PerformClick()
+        If e.KeyChar = ControlChars.Cr Then ButtonSearch.PerformClick()
     End Sub
 
     Private Sub HPhone_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HPhone.KeyPress
-        If e.KeyChar = Chr(13) Then ButtonSearch.PerformClick()
+        If e.KeyChar = ControlChars.Cr Then ButtonSearch.PerformClick()
     End Sub
 
 End Class

@@ -42,7 +42,7 @@ Public Class AddCreditor
 
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
         If Boxes(0).Text = "" Then
-            MsgBox("Enter the creditor's name", 64, "Add Creditors")
+            MsgBox("Enter the creditor's name", MsgBoxStyle.Information, "Add Creditors")
             Return
         End If
         Dim cmd As New OleDbCommand("INSERT INTO Creditors (" + String.Join(", ", Columns) + ") VALUES (?, ?, ?, ?, ?, ?, ?)", cnn1)
@@ -52,10 +52,10 @@ Public Class AddCreditor
         Try
             cnn1.Open()
             cmd.ExecuteNonQuery()
-            MsgBox("Creditor " + Boxes(0).Text + " added", 64, "Add Creditors")
+            MsgBox("Creditor " + Boxes(0).Text + " added", MsgBoxStyle.Information, "Add Creditors")
             Me.Close()
         Catch ex As Exception
-            MsgBox("Error adding creditor " + ex.Message, 48, "Error")
+            MsgBox("Error adding creditor " + ex.Message, MsgBoxStyle.Exclamation, "Error")
         Finally
             cnn1.Close()
         End Try

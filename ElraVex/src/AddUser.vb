@@ -64,7 +64,7 @@ Public Class AddUser
 
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
         If TextName.Text = "" Or TextPassword.Text = "" Then
-            MsgBox("User name and password cannot be empty", 64, "Add user")
+            MsgBox("User name and password cannot be empty", MsgBoxStyle.Information, "Add user")
             Return
         End If
         Dim cmd As New OleDbCommand("INSERT INTO Users (Name, Pasword, Access) VALUES (?, ?, ?)", cnn1)
@@ -74,10 +74,10 @@ Public Class AddUser
         Try
             cnn1.Open()
             cmd.ExecuteNonQuery()
-            MsgBox("User " + TextName.Text + " added", 64, "Add user")
+            MsgBox("User " + TextName.Text + " added", MsgBoxStyle.Information, "Add user")
             Me.Close()
         Catch ex As Exception
-            MsgBox("Error adding user " + ex.Message, 48, "Error")
+            MsgBox("Error adding user " + ex.Message, MsgBoxStyle.Exclamation, "Error")
         Finally
             cnn1.Close()
         End Try

@@ -53,7 +53,7 @@ Partial Public Class BillOfSale
             Total.Text = tempresult
             FormatData()
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Error")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -189,7 +189,7 @@ Partial Public Class BillOfSale
             cnn1.Open()
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-            MsgBox("Error... " + ex.Message, 16, "Error")
+            MsgBox("Error... " + ex.Message, MsgBoxStyle.Critical, "Error")
         Finally
             cnn1.Close()
         End Try

@@ -375,7 +375,7 @@ Partial Public Class BillOfSaleNV
                     ' Errors from the delete are reported, and the form still closes.
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
-                    MsgBox("Error... " + ex.Message, 16, "Error")
+                    MsgBox("Error... " + ex.Message, MsgBoxStyle.Critical, "Error")
                 Finally
                     cnn1.Close()
                 End Try

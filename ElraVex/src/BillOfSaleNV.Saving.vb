@@ -499,9 +499,8 @@ Partial Public Class BillOfSaleNV
                       "Source: " & ex.Errors(i).Source & vbCr & _
                       "SQLState: " & ex.Errors(i).SQLState & vbCr
                 Next
-                ' Style 16 shows the critical icon. The message lists each provider error before
-                ' the full exception text.
-                MsgBox(tempStr & vbCrLf & ex.ToString, 16, "Error")
+                ' The message lists each provider error before the full exception text.
+                MsgBox(tempStr & vbCrLf & ex.ToString, MsgBoxStyle.Critical, "Error")
             Finally
                 cnn1.Close()
             End Try

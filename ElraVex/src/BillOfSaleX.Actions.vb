@@ -45,7 +45,7 @@ Partial Public Class BillOfSaleX
             dsMechU.Clear()
             daMechU.Fill(dsMechU, "Garage")
         Catch ex As Exception
-            MsgBox("Error... " + ex.Message, 16, "Error")
+            MsgBox("Error... " + ex.Message, MsgBoxStyle.Critical, "Error")
             Exit Sub
         End Try
 
@@ -83,7 +83,7 @@ Partial Public Class BillOfSaleX
                     cnn1.Open()
                     cmdU1.ExecuteNonQuery()
                 Catch ex As Exception
-                    MsgBox("Error... " + ex.Message, 16, "Error")
+                    MsgBox("Error... " + ex.Message, MsgBoxStyle.Critical, "Error")
                 Finally
                     cnn1.Close()
                 End Try
@@ -109,7 +109,7 @@ Partial Public Class BillOfSaleX
 
         If isSaved = False Then
 
-            If MsgBox("This Bill of Sale is not saved.  Close without saving?", 36, "Save") = MsgBoxResult.Yes Then
+            If MsgBox("This Bill of Sale is not saved.  Close without saving?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Save") = MsgBoxResult.Yes Then
                 Dim cmdD As OleDb.OleDbCommand = New OleDb.OleDbCommand()
 
                 Try
@@ -124,7 +124,7 @@ Partial Public Class BillOfSaleX
                     cnn1.Open()
                     cmdD.ExecuteNonQuery()
                 Catch ex As Exception
-                    MsgBox("Error... " + ex.Message, 16, "Error")
+                    MsgBox("Error... " + ex.Message, MsgBoxStyle.Critical, "Error")
                 Finally
                     cnn1.Close()
                 End Try

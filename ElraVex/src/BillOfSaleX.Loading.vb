@@ -11,7 +11,7 @@ Partial Public Class BillOfSaleX
             path = sr.ReadLine()
             sr.Close()
         Catch
-            MsgBox("Error: Cannot Read From path.txt", 48, "Error")
+            MsgBox("Error: Cannot Read From path.txt", MsgBoxStyle.Exclamation, "Error")
         End Try
         ' Read path to database to be used by all forms
         DBFilename = path & "\vehicles.mdb"  ' name of database
@@ -142,7 +142,7 @@ Partial Public Class BillOfSaleX
             CheckBoxNoPST.DataBindings.Add("Checked", das1, "BillOfSale.NoPST")
             CheckBoxNoGST.DataBindings.Add("Checked", das1, "BillOfSale.NoGST")
         Catch ex As Exception
-            MsgBox("Error... " & ex.Message, 48, "error")
+            MsgBox("Error... " & ex.Message, MsgBoxStyle.Exclamation, "error")
 
         End Try
         Try
@@ -156,7 +156,7 @@ Partial Public Class BillOfSaleX
             Day.Text = billdate.Day
             Yr.Text = billdate.Year
         Catch ex As Exception
-            MsgBox("Error in loading Bill of Sale", 16, "Runtime Error")
+            MsgBox("Error in loading Bill of Sale", MsgBoxStyle.Critical, "Runtime Error")
         End Try
 
         ' A new bill replaces the stored date with today's. This runs even when the stored
@@ -192,7 +192,7 @@ Partial Public Class BillOfSaleX
             Loop
             sr.Close()
         Catch
-            MsgBox("Error... cannot read  dealer information", 48, "Runtime Error")
+            MsgBox("Error... cannot read  dealer information", MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
         Try
             Using sr As New System.IO.StreamReader(path & "\options.txt")
@@ -222,7 +222,7 @@ Partial Public Class BillOfSaleX
             pstRate = CDec(hold.Trim)
             End Using
         Catch
-            MsgBox("Error cannot read options", 48, "Runtime Error")
+            MsgBox("Error cannot read options", MsgBoxStyle.Exclamation, "Runtime Error")
         End Try
 
 
@@ -236,7 +236,7 @@ Partial Public Class BillOfSaleX
             thankyou = sr.ReadToEnd()
             sr.Close()
         Catch
-            MsgBox("Error cannot read thank you letter", 48, "Error")
+            MsgBox("Error cannot read thank you letter", MsgBoxStyle.Exclamation, "Error")
         End Try
 
         ' This is called only after the bindings, the date, the option buttons and all text
@@ -318,7 +318,7 @@ Partial Public Class BillOfSaleX
                 FinIncentiveNo.Checked() = True
             End If
         Catch EX As Exception
-            MsgBox(EX.Message, 16, "Error")
+            MsgBox(EX.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 

@@ -21,7 +21,7 @@ Public Class ChangePassword
             path = reader.ReadLine
             reader.Close()
         Catch
-            MsgBox("Error: Cannot Read From path.txt", 48, "Error")
+            MsgBox("Error: Cannot Read From path.txt", MsgBoxStyle.Exclamation, "Error")
             Me.Close()
             Exit Sub
         End Try
@@ -32,7 +32,7 @@ Public Class ChangePassword
     Private Sub ButtonChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonChange.Click
 
         If TextNewPassword.Text = "" Or TextOldPassword.Text = "" Then
-            MsgBox("Password fields cannot be empty", 64, "Change password")
+            MsgBox("Password fields cannot be empty", MsgBoxStyle.Information, "Change password")
             Return
         End If
 
@@ -75,25 +75,25 @@ Public Class ChangePassword
                     cnn1.Open()
                     cmdU.ExecuteNonQuery()
 
-                    MsgBox("Password Changed and New Password Saved", 64, "New Password")
+                    MsgBox("Password Changed and New Password Saved", MsgBoxStyle.Information, "New Password")
                     Me.TextOldPassword.Text = ""
                     Me.TextNewPassword.Text = ""
                     Me.TextConfirm.Text = ""
                 Catch ex As Exception
-                    MsgBox("Error Changing Password " + ex.Message, 48, "Error")
+                    MsgBox("Error Changing Password " + ex.Message, MsgBoxStyle.Exclamation, "Error")
                 Finally
                     cnn1.Close()
                 End Try
 
             Else
-                MsgBox("New Passwords entered are not same", 48, "Error")
+                MsgBox("New Passwords entered are not same", MsgBoxStyle.Exclamation, "Error")
                 Me.TextNewPassword.Focus()
                 Me.TextNewPassword.SelectAll()
                 Me.TextConfirm.Text = ""
             End If
 
         Else
-            MsgBox("Old Password entered is invalid or username and password does not match", 48, "Error")
+            MsgBox("Old Password entered is invalid or username and password does not match", MsgBoxStyle.Exclamation, "Error")
             Me.TextOldPassword.Focus()
             Me.TextOldPassword.SelectAll()
         End If

@@ -26,7 +26,7 @@ Partial Public Class CustomerUpdate
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
         Dim Result As System.Windows.Forms.DialogResult
         ' 36 is vbYesNo (4) plus vbQuestion (32), so only a Yes answer closes the form unsaved.
-        Result = MsgBox("Customer record is not saved.  Are you sure to exit without saving? ", 36, "Customer not saved")
+        Result = MsgBox("Customer record is not saved.  Are you sure to exit without saving? ", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Customer not saved")
         If Result = DialogResult.Yes Then
             Me.Close()
         End If

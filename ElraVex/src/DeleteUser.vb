@@ -95,7 +95,7 @@ Public Class DeleteUser
             MsgBox("No more users to delete!", vbExclamation, "Delete User")
         Else
             If ListView1.SelectedIndices.Count < 1 Then 'ie no item selected
-                MsgBox("Please select a user to delete", 64, "Select user")
+                MsgBox("Please select a user to delete", MsgBoxStyle.Information, "Select user")
                 cnn1.Close()
                 Exit Sub
             End If

@@ -147,7 +147,7 @@ Public Class ExpenseEdit
 
         Try
             ' The placeholder prompt text counts as no description.
-            If String.Equals(expDesc.Text, "") Or String.Equals(expDesc.Text, "Enter description...") Then
+            If String.Equals(expDesc.Text, "") Or String.Equals(expDesc.Text, Form10.newDescription) Then
                 Throw New Exception("Please Enter Item DESCRIPTION")
             End If
         Catch ex As Exception

@@ -27,7 +27,7 @@ Public Class Form10
     Private car As DataRow
     Private partsMarkup, labourMarkup, gstRate, pstRate As Double
     ' ExpenseEdit refuses this description, so an added line keeps it until it is saved there.
-    Private Const newDescription As String = "Enter description..."
+    Friend Const newDescription As String = "Enter description..."
 
     Public Sub New()
         MyBase.New()

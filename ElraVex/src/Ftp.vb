@@ -63,7 +63,7 @@ Public Class Ftp
             MsgBox("Error cannot save MySQL settings", MsgBoxStyle.Exclamation, "Error")
             SettingsOK = False
 		End Try
-        If SettingsOK = True Then MsgBox("FTP and MySQL Settings Saved." & Chr(13) & Chr(10) & "You must restart the program for changes to take affect.", MsgBoxStyle.Information, "Settings Saved")
+        If SettingsOK = True Then MsgBox("FTP and MySQL Settings Saved." & vbCrLf & "You must restart the program for changes to take affect.", MsgBoxStyle.Information, "Settings Saved")
 		If SettingsOK = True Then Me.Close()
 	End Sub
 	

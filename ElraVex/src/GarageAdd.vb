@@ -103,7 +103,7 @@ Partial Public Class GarageAdd
             sqlCmd.ExecuteNonQuery()
         Catch objException As Exception
             ' Style 48 shows an exclamation icon.
-            MsgBox("Error Saving To Garage Database", 48, "Error")
+            MsgBox("Error Saving To Garage Database", MsgBoxStyle.Exclamation, "Error")
             Return
         Finally
             cnn1.Close()
@@ -112,15 +112,15 @@ Partial Public Class GarageAdd
             ' typed data after the message box.
             Me.Close()
         Else
-            MsgBox(strInputErrMessage, 48, "Input Errors")
+            MsgBox(strInputErrMessage, MsgBoxStyle.Exclamation, "Input Errors")
         End If
     End Sub
 
     Private Sub buttonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonCancel.Click
         Dim intMsgBoxResult As Integer
         ' Style 4 shows Yes and No buttons, and result 6 means Yes.
-        intMsgBoxResult = MsgBox("Are you sure you don't want to enter the used car information?", 4, "Error")
-        If intMsgBoxResult = 6 Then
+        intMsgBoxResult = MsgBox("Are you sure you don't want to enter the used car information?", MsgBoxStyle.YesNo, "Error")
+        If intMsgBoxResult = MsgBoxResult.Yes Then
             'if performing car sale, save used car info in garage table adn close this form
             Dim sqlCmd As New OleDbCommand
             Try
@@ -177,7 +177,7 @@ Partial Public Class GarageAdd
                 cnn1.Open()
                 sqlCmd.ExecuteNonQuery()
             Catch objException As Exception
-                MsgBox("Error Saving To Garage Database", 48, "Error")
+                MsgBox("Error Saving To Garage Database", MsgBoxStyle.Exclamation, "Error")
             Finally
                 cnn1.Close()
             End Try

@@ -72,7 +72,7 @@ Public Class GarageEdit
         Try
             dap1.Fill(das1, "Garage")
         Catch ex As Exception
-            MsgBox(ex.Message, 48, "Error")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
             Return
         End Try
         If das1.Tables("Garage").Rows.Count = 0 Then Return
@@ -96,7 +96,7 @@ Public Class GarageEdit
 
     Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click
         If PName.Text = "" OrElse PAddress.Text = "" OrElse Not IsNumeric(OdometerSold.Text) Then
-            MsgBox("Please enter the name and address purchased from, and the odometer at the sale (0 if not sold)", 48, "Input Errors")
+            MsgBox("Please enter the name and address purchased from, and the odometer at the sale (0 if not sold)", MsgBoxStyle.Exclamation, "Input Errors")
             Return
         End If
         Dim sqlCmd As New OleDbCommand("UPDATE Garage SET PName = ?, PAddress = ?, Resale = ?, DateIntoStock = ?, DateOutOfStock = ?, OdometerSold = ?, SName = ?, SAddress = ?, Notes = ? WHERE CarID = ?", cnn1)
@@ -118,7 +118,7 @@ Public Class GarageEdit
             cnn1.Open()
             sqlCmd.ExecuteNonQuery()
         Catch ex As Exception
-            MsgBox("Error Saving To Garage Database", 48, "Error")
+            MsgBox("Error Saving To Garage Database", MsgBoxStyle.Exclamation, "Error")
             Return
         Finally
             cnn1.Close()

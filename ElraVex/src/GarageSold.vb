@@ -70,7 +70,7 @@ Public Class GarageSold
 
     Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click
         If PurName.Text = "" OrElse PurAddress.Text = "" OrElse Not IsNumeric(OdomSold.Text) Then
-            MsgBox("Please enter the purchaser's name and address and the odometer at the sale", 48, "Input Errors")
+            MsgBox("Please enter the purchaser's name and address and the odometer at the sale", MsgBoxStyle.Exclamation, "Input Errors")
             Return
         End If
         Dim sqlCmd As New OleDbCommand("UPDATE Garage SET DateOutOfStock = ?, SName = ?, SAddress = ?, OdometerSold = ? WHERE CarID = ?", cnn1)
@@ -83,7 +83,7 @@ Public Class GarageSold
             cnn1.Open()
             sqlCmd.ExecuteNonQuery()
         Catch ex As Exception
-            MsgBox("Error Saving To Garage Database", 48, "Error")
+            MsgBox("Error Saving To Garage Database", MsgBoxStyle.Exclamation, "Error")
             Return
         Finally
             cnn1.Close()

@@ -23,7 +23,7 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
             dfax = dreader.ReadLine
             dreader.Close()
         Catch
-            MsgBox("Error cannot read from dealerinfo.txt", 48, "Error")
+            MsgBox("Error cannot read from dealerinfo.txt", MsgBoxStyle.Exclamation, "Error")
         End Try
 
         'Create a DataView with the Table "Insurance"
@@ -433,11 +433,11 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
             Try
                 ' Style 36 shows Yes and No buttons with a question icon. The connection is opened
                 ' only after the user answers Yes.
-                If MsgBox("Are you sure to save changes to the database", 36, "Confirmation required") = MsgBoxResult.Yes Then
+                If MsgBox("Are you sure to save changes to the database", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmation required") = MsgBoxResult.Yes Then
 
                     cnn1.Open()
                     iCmdComm.ExecuteNonQuery()
-                    MsgBox("Saved details of Insurance to Database", 64, "Success")
+                    MsgBox("Saved details of Insurance to Database", MsgBoxStyle.Information, "Success")
                     ' Preview and print read das2, so it is read again as after a first save.
                     das2.Clear()
                     dap2.Fill(das2, "Insurance")
@@ -449,7 +449,7 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
                     Buttonupdate.Enabled = True
                 End If
             Catch ex As Exception
-                MsgBox("Error Saving insurance details to Database" & ex.Message, 48, "Error")
+                MsgBox("Error Saving insurance details to Database" & ex.Message, MsgBoxStyle.Exclamation, "Error")
             Finally
                 ' This runs after No as well, when cnn1 was never opened. Closing an
                 ' OleDbConnection that is already closed does nothing.
@@ -458,7 +458,7 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
             End Try
 
         Else
-            MsgBox(errormessage, 48, "Input Errors")
+            MsgBox(errormessage, MsgBoxStyle.Exclamation, "Input Errors")
         End If
 
     End Sub
@@ -471,7 +471,7 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
         Try
             startdate = New DateTime(iyear, imonth, idate)
         Catch ex As Exception
-            MsgBox("Error in start date" & ex.Message, 48, "Error")
+            MsgBox("Error in start date" & ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
 
 
@@ -484,7 +484,7 @@ Partial Public Class Insurance : Inherits System.Windows.Forms.Form
             Try
                 enddate = New DateTime(iyear, imonth, idate)
             Catch ex As Exception
-                MsgBox("Error in end date" & ex.Message, 48, "Error")
+                MsgBox("Error in end date" & ex.Message, MsgBoxStyle.Exclamation, "Error")
             End Try
             ' DateDiff by month counts calendar month boundaries crossed and ignores the day. For
             ' example, Jan 31 to Feb 1 gives 1, Jan 1 to Jan 31 gives 0, and Mar 15 to Mar 14 of

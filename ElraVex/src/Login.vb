@@ -58,7 +58,7 @@ Public Class Login
             path = reader.ReadLine
             reader.Close()
         Catch
-            MsgBox("Error: Cannot Read From path.txt", 48, "Error")
+            MsgBox("Error: Cannot Read From path.txt", MsgBoxStyle.Exclamation, "Error")
         End Try
         Dim cnn1 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + path + "\vehicles.mdb")
         Dim dap1 As New OleDbDataAdapter
@@ -69,11 +69,11 @@ Public Class Login
             dap1.SelectCommand.Parameters.Add("@Pasword", OleDbType.LongVarWChar).Value = TextPassword.Text
             dap1.Fill(das1, "Users")
         Catch ex As Exception
-            MsgBox("Error reading users " + ex.Message, 48, "Error")
+            MsgBox("Error reading users " + ex.Message, MsgBoxStyle.Exclamation, "Error")
             Return
         End Try
         If das1.Tables("Users").Rows.Count = 0 Then
-            MsgBox("User name or password is invalid", 48, "Log In")
+            MsgBox("User name or password is invalid", MsgBoxStyle.Exclamation, "Log In")
             TextPassword.Focus()
             TextPassword.SelectAll()
             Return

@@ -178,9 +178,8 @@ Partial Public Class QuoteNV
             FormatData()
 
         Catch ex As Exception
-            ' Style 16 shows the critical icon. Any exception leaves fields updated up to that
-            ' step and unformatted.
-            MsgBox(ex.Message, 16, "Error")
+            ' Any exception leaves fields updated up to that step and unformatted.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub

@@ -57,7 +57,7 @@ Public Class Reminder
 
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
         If rMessage.Text = "" Then
-            MsgBox("Please enter a reminder message", 48, "Reminder")
+            MsgBox("Please enter a reminder message", MsgBoxStyle.Exclamation, "Reminder")
             Return
         End If
         Dim cnn1 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\appointment.mdb")
@@ -69,10 +69,10 @@ Public Class Reminder
         Try
             cnn1.Open()
             cmd.ExecuteNonQuery()
-            MsgBox("Reminder saved", 64, "Reminder")
+            MsgBox("Reminder saved", MsgBoxStyle.Information, "Reminder")
             rMessage.Text = ""
         Catch ex As Exception
-            MsgBox("Error saving reminder " & ex.Message, 48, "Error")
+            MsgBox("Error saving reminder " & ex.Message, MsgBoxStyle.Exclamation, "Error")
         Finally
             cnn1.Close()
         End Try

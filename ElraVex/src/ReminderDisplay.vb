@@ -48,7 +48,7 @@ Public Class ReminderDisplay
             cnn1.Open()
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-            MsgBox("Error updating reminder " & ex.Message, 48, "Error")
+            MsgBox("Error updating reminder " & ex.Message, MsgBoxStyle.Exclamation, "Error")
         Finally
             cnn1.Close()
         End Try

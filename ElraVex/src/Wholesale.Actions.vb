@@ -154,9 +154,9 @@ Partial Public Class Wholesale
         TextBoxTotal.Text = Format(vehicleprice + Val(TextBoxGST.Text) + Val(TextBoxLicense.Text), "0.00")
     End Sub
     Private Sub TextBoxLicense_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxLicense.KeyPress
-        ' Only digits, backspace (Chr(8)) and "." get through; pasted text skips this check.
+        ' Only digits, backspace (ControlChars.Back) and "." get through; pasted text skips this check.
         If eventArgs.KeyChar < "0" OrElse eventArgs.KeyChar > "9" Then
-            If eventArgs.KeyChar <> Chr(8) AndAlso eventArgs.KeyChar <> "." Then
+            If eventArgs.KeyChar <> ControlChars.Back AndAlso eventArgs.KeyChar <> "." Then
                 eventArgs.Handled = True
             End If
         End If

@@ -213,7 +213,7 @@ Partial Public Class main_window
         prodVal = subkey.GetValue("ProductCode")
         product = DecryptText(prodVal, "YOUR_KEY")
         If product = "DV Plus Std" Then
-            MsgBox("Service/Parts Management module is not available in the Standard Edition of ElraVex." + ControlChars.CrLf + "Upgrade to Premium Edition to activate Service/Parts Management Module" + vbCrLf + "Call 800-555-0199 To Upgrade", 64, "Service/Parts Manager")
+            MsgBox("Service/Parts Management module is not available in the Standard Edition of ElraVex." + ControlChars.CrLf + "Upgrade to Premium Edition to activate Service/Parts Management Module" + vbCrLf + "Call 800-555-0199 To Upgrade", MsgBoxStyle.Information, "Service/Parts Manager")
         ElseIf product = "DV Plus Premium" Then
             Cursor = Cursors.WaitCursor
             Try
@@ -236,7 +236,7 @@ Partial Public Class main_window
             End Try
             Cursor = Cursors.Default
         Else
-            MsgBox("Error... Unable to load parts manager module", 64, "Error")
+            MsgBox("Error... Unable to load parts manager module", MsgBoxStyle.Information, "Error")
         End If
         
     End Sub
