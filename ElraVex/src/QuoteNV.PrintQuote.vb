@@ -81,20 +81,17 @@ Partial Public Class QuoteNV
                 ' at least one row. With an empty table the first Item(0) throws, and the Catch
                 ' reports it.
                 Dim MyView As New DataView(das1.Tables("BillOfSale"))
-                Dim f1 As Font = New Font("Arial", 12, FontStyle.Bold)
-                Dim f2 As Font = New Font("Arial", 10)
-                Dim f2b As Font = New Font("Arial", 10, FontStyle.Bold)
-                ' The number in each font name is not its point size. font8 is 7 pt, font7 is 6
-                ' pt, font6 is 5 pt and font5 is 8 pt. Check the constructor, not the name, before
-                ' swapping fonts.
-                Dim font8 As Font = New Font("Arial", 7)
-                Dim font8b As Font = New Font("Arial", 7, FontStyle.Bold)
-                Dim font7 As Font = New Font("Arial", 6)
-                Dim font7b As Font = New Font("Arial", 6, FontStyle.Bold)
-                Dim font6 As Font = New Font("Arial", 5)
-                Dim font6b As Font = New Font("Arial", 5, FontStyle.Bold)
-                Dim font5 As Font = New Font("Arial", 8)
-                Dim font5b As Font = New Font("Arial", 8, FontStyle.Bold)
+                Dim font12b As Font = New Font("Arial", 12, FontStyle.Bold)
+                Dim font10 As Font = New Font("Arial", 10)
+                Dim font10b As Font = New Font("Arial", 10, FontStyle.Bold)
+                Dim font7 As Font = New Font("Arial", 7)
+                Dim font7b As Font = New Font("Arial", 7, FontStyle.Bold)
+                Dim font6 As Font = New Font("Arial", 6)
+                Dim font6b As Font = New Font("Arial", 6, FontStyle.Bold)
+                Dim font5 As Font = New Font("Arial", 5)
+                Dim font5b As Font = New Font("Arial", 5, FontStyle.Bold)
+                Dim font8 As Font = New Font("Arial", 8)
+                Dim font8b As Font = New Font("Arial", 8, FontStyle.Bold)
 
                 ' strformat1 is used for labels and values, strformat11 right-aligns amounts, and
                 ' strformat12 centres section titles.
@@ -108,27 +105,27 @@ Partial Public Class QuoteNV
                 ' Only page 1 is drawn. For any other value of page the handler draws nothing and
                 ' returns.
                 If page = 1 Then
-                    RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, f1.Height)
-                    e.Graphics.DrawString(dealerName.ToUpper, f1, Brushes.Black, RectLayout, strformat1)
-                    tmTop += f1.Height
+                    RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, font12b.Height)
+                    e.Graphics.DrawString(dealerName.ToUpper, font12b, Brushes.Black, RectLayout, strformat1)
+                    tmTop += font12b.Height
                     RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, tmBottom - tmTop)
                     ' The address is measured first so that its rectangle is exactly as tall as
                     ' the lines it wraps to. Example: an address that wraps to 3 lines moves tmTop
-                    ' down by 3 × f2.Height.
-                    e.Graphics.MeasureString(daddress.ToUpper, f2, New SizeF(RectLayout.Width, RectLayout.Height), strformat1, charsFitted, linesFilled)
-                    RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, linesFilled * f2.Height)
-                    e.Graphics.DrawString(daddress, f2, Brushes.Black, RectLayout, strformat1)
-                    tmTop += linesFilled * f2.Height
+                    ' down by 3 × font10.Height.
+                    e.Graphics.MeasureString(daddress.ToUpper, font10, New SizeF(RectLayout.Width, RectLayout.Height), strformat1, charsFitted, linesFilled)
+                    RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, linesFilled * font10.Height)
+                    e.Graphics.DrawString(daddress, font10, Brushes.Black, RectLayout, strformat1)
+                    tmTop += linesFilled * font10.Height
                     Dim textCont As String = "Tel: " + dphone + "  Fax: " + dfax
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, f2.Height)
-                    e.Graphics.DrawString(textCont, f2, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(1.5 * f2.Height, Integer)
+                    RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, font10.Height)
+                    e.Graphics.DrawString(textCont, font10, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(1.5 * font10.Height, Integer)
                     If DisplayGSTNo = True Then
                         textCont = "GST #: " + GSTNo
 
-                        RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, f2.Height)
-                        e.Graphics.DrawString(textCont, f2, Brushes.Black, RectLayout, strformat1)
+                        RectLayout = New RectangleF(tmLeft, tmTop, tmPageWidth / 2, font10.Height)
+                        e.Graphics.DrawString(textCont, font10, Brushes.Black, RectLayout, strformat1)
                     End If
 
                     ' The right-hand title block starts back at the page top plus 21, independent
@@ -137,17 +134,17 @@ Partial Public Class QuoteNV
                     tmTop = startTop
                     tmTop += 21
 
-                    RectLayout = New RectangleF(tmLineRight, tmTop, tmPageWidth / 2, f2b.Height)
+                    RectLayout = New RectangleF(tmLineRight, tmTop, tmPageWidth / 2, font10b.Height)
                     textCont = "NEW VEHICLE QUOTE"
-                    e.Graphics.DrawString(textCont, f2b, Brushes.Black, RectLayout, strformat11)
-                    sizel = e.Graphics.MeasureString(textCont, f2b)
+                    e.Graphics.DrawString(textCont, font10b, Brushes.Black, RectLayout, strformat11)
+                    sizel = e.Graphics.MeasureString(textCont, font10b)
                     ' The page count is fixed text placed 75 to the right of the midline on the
                     ' title's line. The page only ever prints one page.
-                    e.Graphics.DrawString("Page 1" + " of " + "1", font5b, Brushes.Black, CType(tmLineRight + 75, Single), CType(tmTop + 3, Single), strformat1)
-                    tmTop += f2b.Height
-                    RectLayout = New RectangleF(tmLineRight, tmTop, tmPageWidth / 2, f2b.Height)
-                    e.Graphics.DrawString(Date.Today.ToLongDateString, f2, Brushes.Black, RectLayout, strformat11)
-                    tmTop += (f2.Height + 5)
+                    e.Graphics.DrawString("Page 1" + " of " + "1", font8b, Brushes.Black, CType(tmLineRight + 75, Single), CType(tmTop + 3, Single), strformat1)
+                    tmTop += font10b.Height
+                    RectLayout = New RectangleF(tmLineRight, tmTop, tmPageWidth / 2, font10b.Height)
+                    e.Graphics.DrawString(Date.Today.ToLongDateString, font10, Brushes.Black, RectLayout, strformat11)
+                    tmTop += (font10.Height + 5)
 
                     tmLeft = tmLineRight
                     Dim pos2 As Integer = tmTop
@@ -164,316 +161,316 @@ Partial Public Class QuoteNV
                     ' With Option Strict Off, adding a Double to this Integer rounds to the
                     ' nearest whole number with ties to even. Example: a step of 0.2 × 11 = 2.2
                     ' adds 2. Every fractional step in this method rounds this way.
-                    tmTop += 0.2 * font8b.Height
+                    tmTop += 0.2 * font7b.Height
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 2), Integer), font8b.Height)
-                    e.Graphics.DrawString("PURCHASER'S INFORMATION", font8b, Brushes.Black, RectLayout, strformat12)
-                    tmTop += CType(1.2 * font8b.Height, Integer)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 2), Integer), font7b.Height)
+                    e.Graphics.DrawString("PURCHASER'S INFORMATION", font7b, Brushes.Black, RectLayout, strformat12)
+                    tmTop += CType(1.2 * font7b.Height, Integer)
 
                     e.Graphics.DrawLine(BoldPen, startLeft, tmTop, tmLineLeft, tmTop)
 
-                    tmTop += CType(0.5 * font8b.Height, Integer)
+                    tmTop += CType(0.5 * font7b.Height, Integer)
                     textCont = " Purchaser's Name:"
 
                     ' Each cell follows one pattern. The bold label is measured and drawn at its
                     ' exact width. The value then takes the rest of the cell's width. tmLeft
                     ' advances by both widths so the next cell starts flush.
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
                     ' The value rectangle is one line high. Text too long for the remaining width
                     ' wraps inside it, and anything past the rectangle is clipped.
-                    RectLayout = New RectangleF(tmLeft + RectLayout.Width, tmTop, CType((tmPageWidth / 2), Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft + RectLayout.Width, tmTop, CType((tmPageWidth / 2), Integer) - RectLayout.Width, font7.Height)
                     ' The three name parts are joined with single spaces. An empty middle initial
                     ' leaves two spaces between first and last name.
                     textCont = MyView.Item(0).Item("FirstName") & " " & MyView.Item(0).Item("MiddleInitial") & " " & MyView.Item(0).Item("LastName")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(1.5 * font8.Height, Integer)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(1.5 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, tmLineLeft, tmTop)
 
                     ''''second line'''''' Address
-                    tmTop += CType(0.5 * font8.Height, Integer)
+                    tmTop += CType(0.5 * font7.Height, Integer)
                     textCont = " Purchaser's Address:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft + RectLayout.Width, tmTop, CType((tmPageWidth / 2), Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft + RectLayout.Width, tmTop, CType((tmPageWidth / 2), Integer) - RectLayout.Width, font7.Height)
                     ' A DBNull in any field assigned straight to textCont fails the conversion to
                     ' String under Option Strict Off. The exception ends drawing at this point,
                     ' and the Catch shows it. Boolean fields tested with If, such as NewVehicle or
                     ' GSTNonReg, fail the same way on DBNull.
                     textCont = MyView.Item(0).Item("Address")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(1.5 * font8.Height, Integer)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(1.5 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, tmLineLeft, tmTop)
 
-                    tmTop += CType(0.5 * font8.Height, Integer)
+                    tmTop += CType(0.5 * font7.Height, Integer)
                     textCont = " City/Town:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     ' From here tmLeft is the running x of the row. It must be reset to startLeft
                     ' or a column edge at the start of every new row.
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     ' Cells in these rows are a quarter of the page width minus the label.
                     ' Example: 725 / 4 = 181.25 converts to 181, so a label 60 wide leaves 121 for
                     ' the value.
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("CityTown")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
                     ' Each vertical divider runs from StoreTop, the rule above the row, down to
                     ' the row's bottom. StoreTop must be refreshed at every new row for the
                     ' dividers to start at the right line.
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.5 * font8.Height, Integer))
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.5 * font7.Height, Integer))
 
                     textCont = "Province:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Province")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.5 * font8.Height, Integer)
+                    tmTop += CType(1.5 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, tmLineLeft, tmTop)
 
-                    tmTop += CType(0.5 * font8.Height, Integer)
+                    tmTop += CType(0.5 * font7.Height, Integer)
                     tmLeft = startLeft
                     textCont = " Postal Code:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font8.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("PostalCode")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.5 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.5 * font7.Height, Integer))
 
                     textCont = "Home Tel No:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("HomeTel")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.5 * font8.Height, Integer)
+                    tmTop += CType(1.5 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, tmLineLeft, tmTop)
 
-                    tmTop += CType(0.5 * font8.Height, Integer)
+                    tmTop += CType(0.5 * font7.Height, Integer)
                     tmLeft = startLeft
                     textCont = " Business Tel No:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font8.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("BusTel")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.5 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.5 * font7.Height, Integer))
 
                     textCont = "Email:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 4), Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Email")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.5 * font8.Height, Integer)
+                    tmTop += CType(1.5 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, tmLineLeft, tmTop)
 
-                    tmTop += CType(0.5 * font8.Height, Integer)
+                    tmTop += CType(0.5 * font7.Height, Integer)
                     tmLeft = startLeft
                     textCont = " Driver's License No:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     ' The licence number gets a third of the width less 15 (242 - label - 15 at
                     ' width 725), and the expiry a sixth plus 20 (121 + 20 - label).
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 3), Integer) - (RectLayout.Width + 15), font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 3), Integer) - (RectLayout.Width + 15), font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("DriversLicNo")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.5 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.5 * font7.Height, Integer))
 
                     textCont = "Expiry Date:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 6), Integer) + 20 - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((tmPageWidth / 6), Integer) + 20 - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("DriversLicExp")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.5 * font8.Height, Integer)
+                    tmTop += CType(1.5 * font7.Height, Integer)
                     ' This closes the purchaser box: a bold bottom line, then both sides from pos1
                     ' to here. Its height is not carried forward; only the vehicle box's bottom
                     ' sets where the lower columns start.
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, tmLineLeft + 1, tmTop)
                     e.Graphics.DrawLine(BoldPen, startLeft, pos1, startLeft, tmTop)
                     e.Graphics.DrawLine(BoldPen, tmLineLeft, pos1, tmLineLeft, tmTop)
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     tmLeft = tmLineRight + 10
 
                     ' The vehicle box starts back at the same top as the purchaser box so the two
                     ' sit side by side.
                     tmTop = pos2
                     e.Graphics.DrawLine(BoldPen, tmLineRight - 1, tmTop, tmRight + 1, tmTop)
-                    tmTop += CType(0.2 * font8b.Height, Integer)
+                    tmTop += CType(0.2 * font7b.Height, Integer)
 
-                    RectLayout = New RectangleF(tmLineRight, tmTop, tmPageWidth / 2, font8b.Height)
-                    e.Graphics.DrawString("VEHICLE INFORMATION", font8b, Brushes.Black, RectLayout, strformat12)
-                    tmTop += CType(1.2 * font8b.Height, Integer)
+                    RectLayout = New RectangleF(tmLineRight, tmTop, tmPageWidth / 2, font7b.Height)
+                    e.Graphics.DrawString("VEHICLE INFORMATION", font7b, Brushes.Black, RectLayout, strformat12)
+                    tmTop += CType(1.2 * font7b.Height, Integer)
 
                     e.Graphics.DrawLine(BoldPen, tmLineRight - 1, tmTop, tmRight + 1, tmTop)
                     StoreTop = tmTop
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     tmLeft = tmLineRight + 2
                     textCont = "Year:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     ' Vehicle cells use fixed widths (95, 150, 150) rather than fractions of the
                     ' page, so they do not scale with the page size.
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(95, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(95, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Yearx")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font7.Height, Integer))
 
                     textCont = "Make:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Make")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font7.Height, Integer))
 
                     textCont = "Model:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Model")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, tmLineRight, tmTop, tmRight, tmTop)
 
                     StoreTop = tmTop
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     tmLeft = tmLineRight + 2
                     textCont = "Trim Level:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(95, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(95, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("TrimLevel")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font7.Height, Integer))
 
                     textCont = "Colour:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Colour")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font7.Height, Integer))
 
                     textCont = "Stock #:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
                     textCont = MyView.Item(0).Item("Stock")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, tmLineRight, tmTop, tmRight, tmTop)
 
                     StoreTop = tmTop
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     tmLeft = tmLineRight + 2
                     textCont = "VIN #:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop + 3, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop + 3, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop + 3, CType(350, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop + 3, CType(350, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("VIN")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.5 * font8.Height + 0.1 * font8.Height, Integer) - 1
+                    tmTop += CType(1.5 * font7.Height + 0.1 * font7.Height, Integer) - 1
                     e.Graphics.DrawLine(ThinPen, tmLineRight, tmTop, tmRight, tmTop)
                     StoreTop = tmTop
-                    tmTop += CType(0.3 * font8.Height, Integer)
+                    tmTop += CType(0.3 * font7.Height, Integer)
                     tmLeft = tmLineRight + 2
 
                     ' The tick images are loaded from the application's startup folder. If
@@ -488,7 +485,7 @@ Partial Public Class QuoteNV
                         CheckImage = Image.FromFile(Application.StartupPath & "/unchecked.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 2, tmTop)
-                    e.Graphics.DrawString("New Vehicle", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 6, Single), CType(tmTop, Single))
+                    e.Graphics.DrawString("New Vehicle", font7, Brushes.Black, CType(tmLeft + CheckImage.Width + 6, Single), CType(tmTop, Single))
 
                     If MyView.Item(0).Item("Demo") Then
                         CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
@@ -498,24 +495,24 @@ Partial Public Class QuoteNV
                     tmLeft = tmLeft + 100
 
                     e.Graphics.DrawImage(CheckImage, tmLeft + 2, tmTop)
-                    e.Graphics.DrawString("Used (Demo)", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 6, Single), CType(tmTop, Single))
+                    e.Graphics.DrawString("Used (Demo)", font7, Brushes.Black, CType(tmLeft + CheckImage.Width + 6, Single), CType(tmTop, Single))
 
-                    tmTop += CType(1.3 * font8.Height + 0.1 * font8.Height, Integer) - 1
+                    tmTop += CType(1.3 * font7.Height + 0.1 * font7.Height, Integer) - 1
                     e.Graphics.DrawLine(ThinPen, tmLineRight, tmTop, tmRight, tmTop)
                     StoreTop = tmTop
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     tmLeft = tmLineRight + 2
                     ' This label has a line break, so its rectangle is two lines high and the row
                     ' below is spaced for two lines.
                     textCont = "Maximum Distance Travelled" + vbNewLine + "on Delivery (if known):"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop + 3, sizel.Width, 2 * font8b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop + 3, sizel.Width, 2 * font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop + 3, CType(200, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop + 3, CType(200, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Odometer")
                     ' The unit comes from the KM option on the form, not from the record. Any
@@ -526,74 +523,74 @@ Partial Public Class QuoteNV
                         textCont = textCont + " Miles"
                     End If
 
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
                     ' This divider is longer than the others because the row holds the two-line
-                    ' label. It runs 2.5 font7 heights plus 0.2 font8 height below StoreTop.
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(2.5 * font7.Height + 0.2 * font8.Height, Integer) - 1)
+                    ' label. It runs 2.5 font6 heights plus 0.2 font7 height below StoreTop.
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(2.5 * font6.Height + 0.2 * font7.Height, Integer) - 1)
 
                     tmLeft = tmLeft + 2
                     ' The initials cell is 105 wide, and its text is right-aligned within it.
-                    RectLayout = New RectangleF(tmLeft, tmTop, 105, 2 * font7b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, 105, 2 * font6b.Height)
                     textCont = "Purchaser's Initials" + vbNewLine + "(If distance unspecified)"
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat11)
 
-                    ' The row step covers the two-line label: 2.4 font8 heights less 1.
-                    tmTop += (CType(2.3 * font8.Height + 0.1 * font8.Height, Integer) - 1)
+                    ' The row step covers the two-line label: 2.4 font7 heights less 1.
+                    tmTop += (CType(2.3 * font7.Height + 0.1 * font7.Height, Integer) - 1)
                     e.Graphics.DrawLine(ThinPen, tmLineRight, tmTop, tmRight, tmTop)
                     StoreTop = tmTop
-                    tmTop += CType(0.8 * font7b.Height, Integer)
+                    tmTop += CType(0.8 * font6b.Height, Integer)
                     tmLeft = tmLineRight + 2
                     textCont = "Manufacturer's Warranty In-Service Date:"
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font6b.Height)
                     tmLeft = RectLayout.Width + tmLeft
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(240, Integer) - RectLayout.Width, font7.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(240, Integer) - RectLayout.Width, font6.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
                     textCont = MyView.Item(0).Item("ManuWarr")
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.2 * font7b.Height, Integer))
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.2 * font6b.Height, Integer))
 
                     textCont = "Delivery Date:"
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font6b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font7b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font6b.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("DelDate")
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.3 * font7b.Height + 0.1 * font7b.Height, Integer) - 1
+                    tmTop += CType(1.3 * font6b.Height + 0.1 * font6b.Height, Integer) - 1
                     e.Graphics.DrawLine(ThinPen, tmLineRight, tmTop, tmRight, tmTop)
 
                     StoreTop = tmTop
-                    tmTop += CType(0.8 * font7b.Height, Integer)
+                    tmTop += CType(0.8 * font6b.Height, Integer)
                     tmLeft = tmLineRight + 2
                     textCont = "Details of Delivery:"
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font6b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(450, Integer) - RectLayout.Width, font7.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(450, Integer) - RectLayout.Width, font6.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("DelDetails")
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.5 * font7.Height + 0.1 * font7.Height, Integer) - 1
+                    tmTop += CType(1.5 * font6.Height + 0.1 * font6.Height, Integer) - 1
                     ' This closes the vehicle box. The bottom line is at the vehicle box's own
                     ' height, and the sides run from pos1.
                     e.Graphics.DrawLine(BoldPen, tmLineRight - 1, tmTop, tmRight + 1, tmTop)
                     e.Graphics.DrawLine(BoldPen, tmLineRight, pos1, tmLineRight, tmTop)
                     e.Graphics.DrawLine(BoldPen, tmRight, pos1, tmRight, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     pos2 = tmTop
                     tmLeft = startLeft
                     ' The lower three columns start 10 below the vehicle box's bottom.
@@ -607,105 +604,105 @@ Partial Public Class QuoteNV
                     ' Left-column rules run from startLeft to ExtraSpots. The extra 1 at each end
                     ' of the bold lines meets the 2-wide side lines.
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
                     textCont = "INSURANCE INFORMATION"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos, font7.Height)
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 2
+                    tmTop += CType(0.1 * font7.Height, Integer) + 2
                     tmLeft = startLeft
                     textCont = " Name of Insurance Company:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("InsName")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
                     tmLeft = startLeft
                     textCont = " Policy No.:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(150, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("PolicyNo")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(1.4 * font8.Height, Integer))
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(1.4 * font7.Height, Integer))
 
                     textCont = "Expiry Date:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Expiry")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 3
+                    tmTop += CType(0.1 * font7.Height, Integer) + 3
                     tmLeft = startLeft
                     textCont = " Insurance Agent:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     ' The agent cell is half the column plus 30; the rest of the row has no second
                     ' cell.
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos / 2 + 30 - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos / 2 + 30 - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("InsAgent")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 3
+                    tmTop += CType(0.1 * font7.Height, Integer) + 3
                     tmLeft = startLeft
                     textCont = " Phone No.:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType((ExtraLeftpos), Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType((ExtraLeftpos), Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("InsTel")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
                     tmLeft = startLeft
-                    tmTop += CType(1.5 * font8.Height, Integer)
+                    tmTop += CType(1.5 * font7.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
                     ' This closes the insurance box's sides. The trade-in box below shares its top
@@ -720,135 +717,135 @@ Partial Public Class QuoteNV
                     ' The left side is drawn from pos2, so it covers both insurance and trade-in.
                     pos1 = tmTop
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
-                    tmTop += CType(0.2 * font8b.Height, Integer)
+                    tmTop += CType(0.2 * font7b.Height, Integer)
 
                     textCont = "VEHICLE TO BE TRADED IN"
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos, font8.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos, font7.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8b.Height, Integer)
+                    tmTop += CType(1.2 * font7b.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft, tmTop, ExtraSpots, tmTop)
                     StoreTop = tmTop
-                    tmTop += CType(0.2 * font8b.Height, Integer)
+                    tmTop += CType(0.2 * font7b.Height, Integer)
                     textCont = " Year:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(65, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(65, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("tYear")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font7.Height, Integer))
 
                     textCont = "Make:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(95, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(95, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("tMake")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font7.Height, Integer))
 
                     textCont = "Model:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(120, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(120, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("tModel")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
                     StoreTop = tmTop
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
                     tmLeft = startLeft
                     textCont = " Trim Level:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(120, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(120, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("tTrimLevel")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font8.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, tmTop + CType(1.1 * font7.Height, Integer))
 
                     textCont = " Colour:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(181, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(181, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("tColour")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     tmLeft = startLeft
                     ' The note's rectangle is the text's own measured width, shifted 15 right.
                     textCont = "(Details of Trade-in see attached Appraisal Form)"
 
-                    sizel = e.Graphics.MeasureString(textCont, font6)
-                    RectLayout = New RectangleF(tmLeft + 15, tmTop, sizel.Width, font6.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font5)
+                    RectLayout = New RectangleF(tmLeft + 15, tmTop, sizel.Width, font5.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font5, Brushes.Black, RectLayout, strformat12)
                     StoreTop = tmTop
                     tmLeft = startLeft + 2
-                    tmTop += CType(1.1 * font8.Height, Integer) + 2
+                    tmTop += CType(1.1 * font7.Height, Integer) + 2
 
                     textCont = "VIN #:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(182, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(182, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("tVIN")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer) + 1
+                    tmTop += CType(0.2 * font7.Height, Integer) + 1
                     tmLeft = startLeft + 2
 
                     textCont = "Exact Distance The Vehicle Has Travelled:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     ' The distance value goes on its own line under the label. The width at 748
                     ' subtracts the label rectangle's width from 350.
                     tmLeft = startLeft + 2
 
-                    tmTop += CType(1.2 * font8.Height, Integer) + 1
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(350, Integer) - RectLayout.Width, font8.Height)
+                    tmTop += CType(1.2 * font7.Height, Integer) + 1
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(350, Integer) - RectLayout.Width, font7.Height)
                     textCont = MyView.Item(0).Item("tOdometer")
                     ' The trade-in unit comes from tKM on the form, independent of the unit chosen
                     ' for the new vehicle.
@@ -858,26 +855,26 @@ Partial Public Class QuoteNV
                         textCont = textCont + " Miles"
                     End If
 
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
                     StoreTop = tmTop
                     tmLeft = startLeft + 2
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     StoreTop = tmTop
                     tmLeft = startLeft + 2
                     textCont = "Is there a lien against this vehicle?"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
                     tmLeft = startLeft + 4
-                    tmTop += CType(1.1 * font8.Height, Integer) + 1
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(350, Integer) - RectLayout.Width, font8.Height)
+                    tmTop += CType(1.1 * font7.Height, Integer) + 1
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(350, Integer) - RectLayout.Width, font7.Height)
 
                     ' Both lien boxes come from the single tLienYes control. "No" is ticked
                     ' exactly when "Yes" is not, so one of the two is always ticked.
@@ -888,7 +885,7 @@ Partial Public Class QuoteNV
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop)
-                    e.Graphics.DrawString("Yes", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop, Single))
+                    e.Graphics.DrawString("Yes", font7, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop, Single))
 
                     If tLienYes.Checked = False Then
                         CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
@@ -897,12 +894,12 @@ Partial Public Class QuoteNV
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft + 50, tmTop)
-                    e.Graphics.DrawString("No", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 52, Single), CType(tmTop, Single))
+                    e.Graphics.DrawString("No", font7, Brushes.Black, CType(tmLeft + CheckImage.Width + 52, Single), CType(tmTop, Single))
 
-                    tmTop += CType(1.5 * font8.Height, Integer) + 1
+                    tmTop += CType(1.5 * font7.Height, Integer) + 1
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
                     StoreTop = tmTop
-                    tmTop += CType(0.1 * font8.Height, Integer) + 1
+                    tmTop += CType(0.1 * font7.Height, Integer) + 1
 
                     ' GST Non-Registrant comes from the record, not the form.
                     If MyView.Item(0).Item("GSTNonReg") Then
@@ -915,16 +912,16 @@ Partial Public Class QuoteNV
                     tmLeft += CheckImage.Width + 2
 
                     textCont = "GST Non-Registrant"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     tmLeft += RectLayout.Width + 20
-                    tmTop += (CType(1.1 * font8.Height, Integer) + 1)
+                    tmTop += (CType(1.1 * font7.Height, Integer) + 1)
 
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
                     StoreTop = tmTop
-                    tmTop += CType(0.1 * font8.Height, Integer) + 1
+                    tmTop += CType(0.1 * font7.Height, Integer) + 1
 
                     tmLeft = startLeft + 4
 
@@ -940,41 +937,41 @@ Partial Public Class QuoteNV
                     tmLeft += CheckImage.Width + 2
                     textCont = "GST Registrant/GST Reg. No:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("GSTRegNo")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
                     tmLeft = tmLineLeft - CType(tmPageWidth / 4, Integer)
 
-                    tmTop += (CType(1.1 * font8.Height, Integer) + 1)
+                    tmTop += (CType(1.1 * font7.Height, Integer) + 1)
 
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
                     StoreTop = tmTop
-                    tmTop += (CType(0.1 * font8.Height, Integer) + 1)
+                    tmTop += (CType(0.1 * font7.Height, Integer) + 1)
 
                     tmLeft = startLeft + 2
                     textCont = "GST Payable On Trade-In:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     ' This amount is appended as stored, after " $", without the currency format
                     ' that settlement row 16 applies to the same column.
                     textCont = " $" & MyView.Item(0).Item("GSTPayable")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer) + 1
+                    tmTop += CType(1.1 * font7.Height, Integer) + 1
 
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
                     ' This closes the trade-in box. The right side starts at its own top, pos1;
@@ -989,53 +986,53 @@ Partial Public Class QuoteNV
 
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     textCont = "COMMENTS"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), font7.Height)
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 2
+                    tmTop += CType(0.1 * font7.Height, Integer) + 2
                     ' The instruction text is centred in a two-line rectangle in the 6 pt font;
                     ' longer text is clipped.
                     textCont = "Identify any items, inducements or specific repairs included in the sale price and indicate retail value of items or inducements."
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), CType(font8.Height * 2, Integer))
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), CType(font7.Height * 2, Integer))
 
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(2.2 * font8.Height, Integer)
+                    tmTop += CType(2.2 * font7.Height, Integer)
                     textCont = MyView.Item(0).Item("Comments")
 
                     ' The comments field gets six 7 pt lines plus 15. Longer comments are cut off
                     ' at the rectangle's bottom.
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), tmTop, CType(ExtraLeftpos, Integer), CType(6 * font8.Height + 15, Integer))
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), tmTop, CType(ExtraLeftpos, Integer), CType(6 * font7.Height + 15, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    ' The step past the comments is 12.5 font8 heights less 3, measured from the
+                    ' The step past the comments is 12.5 font7 heights less 3, measured from the
                     ' top of the comments text. pos7 records this line for the middle column's
                     ' totals.
-                    tmTop += CType(12.5 * font8.Height, Integer) - 3
+                    tmTop += CType(12.5 * font7.Height, Integer) - 3
                     Dim pos7 As Integer = tmTop
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
-                    tmTop += CType(0.1 * font8.Height, Integer) + 2
+                    tmTop += CType(0.1 * font7.Height, Integer) + 2
                     textCont = "Manufacturer participates in Canadian Motor Vehicle Arbitration Plan (CAMVAP)"
 
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), tmTop, CType(ExtraLeftpos, Integer), CType(font8.Height * 2, Integer))
-
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(2.1 * font8.Height, Integer)
-                    textCont = "(See applicable statement on reverse)"
-
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), tmTop, CType(ExtraLeftpos, Integer), CType(font8.Height * 2, Integer))
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), tmTop, CType(ExtraLeftpos, Integer), CType(font7.Height * 2, Integer))
 
                     e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(1.1 * font8.Height, Integer) + 2
+                    tmTop += CType(2.1 * font7.Height, Integer)
+                    textCont = "(See applicable statement on reverse)"
+
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), tmTop, CType(ExtraLeftpos, Integer), CType(font7.Height * 2, Integer))
+
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(1.1 * font7.Height, Integer) + 2
                     ' The Yes and No boxes come from two separate controls. Unlike the lien and
                     ' warranty pairs, both or neither can print as ticked.
                     If CAMVAPYes.Checked Then
@@ -1045,7 +1042,7 @@ Partial Public Class QuoteNV
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft + 4, tmTop)
-                    e.Graphics.DrawString("Yes", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 5, Single), CType(tmTop, Single))
+                    e.Graphics.DrawString("Yes", font7, Brushes.Black, CType(tmLeft + CheckImage.Width + 5, Single), CType(tmTop, Single))
 
                     If CAMVAPNo.Checked Then
                         CheckImage = Image.FromFile(Application.StartupPath & "/checked.bmp")
@@ -1054,9 +1051,9 @@ Partial Public Class QuoteNV
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop)
-                    e.Graphics.DrawString("No", font8, Brushes.Black, CType(tmLeft + CheckImage.Width + 72, Single), CType(tmTop, Single))
+                    e.Graphics.DrawString("No", font7, Brushes.Black, CType(tmLeft + CheckImage.Width + 72, Single), CType(tmTop, Single))
 
-                    tmTop += CType(1.2 * font8.Height, Integer) + 1
+                    tmTop += CType(1.2 * font7.Height, Integer) + 1
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
                     e.Graphics.DrawLine(BoldPen, startLeft, pos2, startLeft, tmTop)
@@ -1066,18 +1063,18 @@ Partial Public Class QuoteNV
                     tmLeft = startLeft
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     textCont = "PRIVACY STATEMENT"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), CType(font8.Height, Integer))
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), CType(font7.Height, Integer))
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 2
+                    tmTop += CType(0.1 * font7.Height, Integer) + 2
                     tmLeft = startLeft
 
                     textCont = "By signing this contract you consent to the dealer contacting"
@@ -1087,11 +1084,11 @@ Partial Public Class QuoteNV
 
                     ' The privacy text has five 7 pt lines' worth of height. The step below
                     ' matches that with 5.1 lines plus 1.
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, ExtraLeftpos, font8.Height * 5)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, ExtraLeftpos, font7.Height * 5)
 
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += (CType(5.1 * font8.Height, Integer) + 1)
+                    tmTop += (CType(5.1 * font7.Height, Integer) + 1)
 
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
@@ -1103,64 +1100,64 @@ Partial Public Class QuoteNV
 
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     textCont = "SALESPERSON SIGNATURE"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), CType(font8.Height, Integer))
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), CType(font7.Height, Integer))
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 2
+                    tmTop += CType(0.1 * font7.Height, Integer) + 2
                     tmLeft = startLeft
 
                     textCont = "Salesperson's Name:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRight2pos - RectLayout.Width - 2, font7.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRight2pos - RectLayout.Width - 2, font6.Height)
                     textCont = MyView.Item(0).Item("SalespersonName")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 1
+                    tmTop += CType(0.1 * font7.Height, Integer) + 1
                     tmLeft = startLeft
 
                     textCont = "Registration No:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRight2pos - RectLayout.Width - 2, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRight2pos - RectLayout.Width - 2, font7.Height)
                     textCont = MyView.Item(0).Item("RegNo")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
                     ' The 15 extra leaves room above the signature rule for a handwritten
                     ' signature.
-                    tmTop += CType(0.1 * font8.Height, Integer) + 15
+                    tmTop += CType(0.1 * font7.Height, Integer) + 15
                     tmLeft = startLeft
                     e.Graphics.DrawLine(ThinPen, startLeft + 2, tmTop, ExtraSpots - 2, tmTop)
                     tmTop += 3
                     textCont = "Salesperson's Signature"
-                    e.Graphics.DrawString(textCont, font6, Brushes.Black, CType(startLeft + 2, Single), CType(tmTop, Single), strformat1)
+                    e.Graphics.DrawString(textCont, font5, Brushes.Black, CType(startLeft + 2, Single), CType(tmTop, Single), strformat1)
 
-                    tmTop += CType(1.6 * font6.Height, Integer)
+                    tmTop += CType(1.6 * font5.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
                     e.Graphics.DrawLine(BoldPen, startLeft, pos2, startLeft, tmTop)
@@ -1170,114 +1167,114 @@ Partial Public Class QuoteNV
 
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     textCont = "VENDOR'S ACCEPTANCE"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), CType(font8.Height, Integer))
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer), CType(font7.Height, Integer))
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 2
+                    tmTop += CType(0.1 * font7.Height, Integer) + 2
                     tmLeft = startLeft
                     textCont = " Dealer Registration No:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("DealerRegNo")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     tmLeft = startLeft
                     textCont = " Name of Official:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("NameOfficial")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     tmLeft = startLeft
                     textCont = " Acceptor's Registration No:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("AcceptorRegNo")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     tmLeft = startLeft
                     textCont = " Title:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos / 2 - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraLeftpos / 2 - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("Title")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(1.2 * font8.Height, Integer))
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(1.2 * font7.Height, Integer))
 
                     textCont = "Date:"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font8.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraLeftpos, Integer) - RectLayout.Width, font7.Height)
                     tmLeft = RectLayout.Width + tmLeft
                     textCont = MyView.Item(0).Item("AcceptDate")
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.1 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, startLeft, tmTop, ExtraSpots, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer) + 15
+                    tmTop += CType(0.1 * font7.Height, Integer) + 15
                     tmLeft = startLeft
                     e.Graphics.DrawLine(ThinPen, startLeft + 2, tmTop, ExtraSpots - 2, tmTop)
                     tmTop += 3
                     textCont = "This offer is not binding unless accepted by vendor"
                     ' Drawing at a point with centred alignment centres the text on that x. Here x
                     ' is startLeft + 135, the middle of the 270-wide left column.
-                    e.Graphics.DrawString(textCont, font6, Brushes.Black, CType(startLeft + ExtraLeftpos / 2, Single), CType(tmTop, Single), strformat12)
+                    e.Graphics.DrawString(textCont, font5, Brushes.Black, CType(startLeft + ExtraLeftpos / 2, Single), CType(tmTop, Single), strformat12)
 
-                    tmTop += CType(1.6 * font6.Height, Integer)
+                    tmTop += CType(1.6 * font5.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, startLeft - 1, tmTop, ExtraSpots + 1, tmTop)
 
                     e.Graphics.DrawLine(BoldPen, startLeft, pos2, startLeft, tmTop)
@@ -1293,167 +1290,167 @@ Partial Public Class QuoteNV
                     tmLeft = ExtraSpotx
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx - 1, tmTop, ExtraSpoty + 1, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     textCont = "BASIC VEHICLE AND OPTIONS"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font8.Height, Integer))
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font7.Height, Integer))
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
                     StoreTop = tmTop
-                    tmTop += CType(0.2 * font8.Height, Integer) + 2
+                    tmTop += CType(0.2 * font7.Height, Integer) + 2
                     tmLeft = ExtraSpotx + 5
 
                     ' Amounts in this column start at x + 185 and are 60 wide, right-aligned.
                     ' Example: with ExtraSpotx = 310 they span 495–555, just inside the 565 edge.
                     ' The divider drawn later at ExtraSpotx + 185 lines up with their left edge.
                     textCont = "Basic Vehicle (MSRP)"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
                     tmLeft += 180
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     ' Positive amounts get a dollar sign and thousands separators, and negatives
                     ' are shown in parentheses. Examples: 1234.5 gives "$1,234.50", -250 gives
                     ' "($250.00)", 0 gives "$0.00".
                     textCont = Format(MyView.Item(0).Item("BasicVehiclePrice"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font7b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font6b.Height)
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-                    tmTop += CType(0.2 * font7b.Height, Integer) + 2
+                    tmTop += CType(0.2 * font6b.Height, Integer) + 2
                     tmLeft = ExtraSpotx + 5
                     textCont = "Options(MSRP)"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-                    tmTop += CType(0.2 * font7b.Height, Integer) + 2
+                    tmTop += CType(0.2 * font6b.Height, Integer) + 2
                     ' Each option row takes its name from the item's Text and its price from
                     ' SubItems(1). Every item must have that subitem, or the index throws.
                     For i = 0 To ListViewOptions.Items.Count - 1
                         tmLeft = ExtraSpotx + 5
                         textCont = ListViewOptions.Items(i).Text
 
-                        sizel = e.Graphics.MeasureString(textCont, font8b)
+                        sizel = e.Graphics.MeasureString(textCont, font7b)
                         RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
                         tmLeft += 180
 
-                        e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                        e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
                         ' Val reads only the leading number in the text. Examples: "499.99" gives
                         ' 499.99, "1,200" gives 1 because it stops at the comma, and "$500" gives
                         ' 0.
                         textCont = Format(Val(ListViewOptions.Items(i).SubItems(1).Text), "$###,##0.00;($###,##0.00)")
 
-                        RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font7b.Height)
+                        RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font6b.Height)
 
-                        e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat11)
+                        e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat11)
 
-                        tmTop += CType(1.2 * font7b.Height, Integer)
+                        tmTop += CType(1.2 * font6b.Height, Integer)
                         e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-                        tmTop += CType(0.2 * font7b.Height, Integer) + 2
+                        tmTop += CType(0.2 * font6b.Height, Integer) + 2
                     Next
                     ' The totals block is pinned to pos7, the bottom of the comments area in the
                     ' left column. It is not placed after the options list. The loop above has no
-                    ' row limit, and each option row takes 1.2 font7b heights plus 0.2 more plus
+                    ' row limit, and each option row takes 1.2 font6b heights plus 0.2 more plus
                     ' 2. With enough options the list runs down into this block and the two
                     ' overlap.
-                    tmTop = CType(pos7 - 12.4 * font7b.Height, Integer)
+                    tmTop = CType(pos7 - 12.4 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-                    tmTop += CType(0.2 * font7b.Height, Integer) + 2
+                    tmTop += CType(0.2 * font6b.Height, Integer) + 2
                     tmLeft = ExtraSpotx + 5
 
                     textCont = "Total Basic Vehicle (MSRP)"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, 2 * sizel.Height)
-                    tmLeft += 180
-
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
-
-                    ' Every money value on this page, including this total, comes precomputed from
-                    ' the record. Nothing here adds up the option prices or checks that the totals
-                    ' agree.
-                    textCont = Format(MyView.Item(0).Item("TotalBasicOptions"), "$###,##0.00;($###,##0.00)")
-
-                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font7b.Height)
-
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-
-                    tmTop += CType(1 * font7b.Height + 2, Integer)
-                    tmLeft = ExtraSpotx + 5
-                    textCont = "and optional extras price"
                     sizel = e.Graphics.MeasureString(textCont, font7b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, 2 * sizel.Height)
                     tmLeft += 180
 
                     e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
-                    e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
+                    ' Every money value on this page, including this total, comes precomputed from
+                    ' the record. Nothing here adds up the option prices or checks that the totals
+                    ' agree.
+                    textCont = Format(MyView.Item(0).Item("TotalBasicOptions"), "$###,##0.00;($###,##0.00)")
 
-                    tmTop += CType(0.2 * font7b.Height, Integer) + 2
+                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font6b.Height)
+
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+
+                    tmTop += CType(1 * font6b.Height + 2, Integer)
                     tmLeft = ExtraSpotx + 5
-                    textCont = "Pre-Delivery Expense"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
-                    tmLeft += 180
-
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-
-                    textCont = Format(MyView.Item(0).Item("PreDelExp"), "$###,##0.00;($###,##0.00)")
-
-                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font7b.Height)
-
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat11)
-
-                    tmTop += CType(1.2 * font7b.Height, Integer)
-                    e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-                    tmTop += CType(0.2 * font7b.Height, Integer) + 2
-                    tmLeft = ExtraSpotx + 5
-                    textCont = "Discount"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
+                    textCont = "and optional extras price"
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, 2 * sizel.Height)
                     tmLeft += 180
 
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
+
+                    tmTop += CType(1.2 * font6b.Height, Integer)
+                    e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
+
+                    tmTop += CType(0.2 * font6b.Height, Integer) + 2
+                    tmLeft = ExtraSpotx + 5
+                    textCont = "Pre-Delivery Expense"
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
+                    tmLeft += 180
+
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+
+                    textCont = Format(MyView.Item(0).Item("PreDelExp"), "$###,##0.00;($###,##0.00)")
+
+                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font6b.Height)
+
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat11)
+
+                    tmTop += CType(1.2 * font6b.Height, Integer)
+                    e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
+                    tmTop += CType(0.2 * font6b.Height, Integer) + 2
+                    tmLeft = ExtraSpotx + 5
+                    textCont = "Discount"
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, 2 * sizel.Height)
+                    tmLeft += 180
+
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
                     ' Discount is printed as stored. A negative value shows in parentheses, a
                     ' positive one with a dollar sign.
                     textCont = Format(MyView.Item(0).Item("Discount"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font7b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font6b.Height)
 
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat11)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-                    tmTop += CType(0.2 * font7b.Height, Integer) + 2
+                    tmTop += CType(0.2 * font6b.Height, Integer) + 2
                     tmLeft = ExtraSpotx + 5
                     textCont = "TOTAL SALE PRICE"
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, 2 * sizel.Height)
                     tmLeft += 180
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("TotalSalePrice"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font7b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, 60, 1.1 * font6b.Height)
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
-                    tmTop += CType(0.2 * font7b.Height, Integer) + 2
+                    tmTop += CType(1.2 * font6b.Height, Integer)
+                    tmTop += CType(0.2 * font6b.Height, Integer) + 2
                     ' The amount-column divider runs from below the title to the end of the price
                     ' rows.
                     e.Graphics.DrawLine(ThinPen, ExtraSpotx + 185, StoreTop, ExtraSpotx + 185, tmTop)
@@ -1461,96 +1458,96 @@ Partial Public Class QuoteNV
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx, pos2, ExtraSpotx, tmTop)
 
                     e.Graphics.DrawLine(BoldPen, ExtraSpoty, pos2, ExtraSpoty, tmTop)
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     pos2 = tmTop
                     tmLeft = ExtraSpotx
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx - 1, tmTop, ExtraSpoty + 1, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     textCont = "TERMS OF FINANCING"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font8b.Height, Integer))
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font7b.Height, Integer))
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8b.Height, Integer)
+                    tmTop += CType(1.2 * font7b.Height, Integer)
                     StoreTop = tmTop
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-                    tmTop += CType(0.2 * font8.Height, Integer) + 2
+                    tmTop += CType(0.2 * font7.Height, Integer) + 2
                     textCont = " Amount of Payments:"
 
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("AmountPayments"), "$###,##0.00;($###,##0.00)")
                     ' The payment amount takes half the column less the label plus 10. tmLeft then
                     ' moves 10 past it, which sets where the divider falls.
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos / 2 - sizel.Width + 10, font8b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos / 2 - sizel.Width + 10, font7b.Height)
                     tmLeft += RectLayout.Width + 10
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(1.5 * font8.Height, Integer) + 2)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(1.5 * font7.Height, Integer) + 2)
 
                     textCont = " No.of Payments:"
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
 
                     textCont = MyView.Item(0).Item("NoPayments")
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos - RectLayout.Width, font8b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos - RectLayout.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font8.Height, Integer) + 1
+                    tmTop += CType(1.2 * font7.Height, Integer) + 1
                     StoreTop = tmTop
                     e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
                     tmLeft = ExtraSpotx
-                    tmTop += CType(0.2 * font8.Height, Integer) + 1
+                    tmTop += CType(0.2 * font7.Height, Integer) + 1
 
                     textCont = " Payments Start On:"
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
 
                     textCont = MyView.Item(0).Item("PaymentsStart")
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos / 2 - sizel.Width + 20, font8b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos / 2 - sizel.Width + 20, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(1.3 * font8.Height, Integer) + 1)
+                    e.Graphics.DrawLine(ThinPen, tmLeft - 2, StoreTop, tmLeft - 2, StoreTop + CType(1.3 * font7.Height, Integer) + 1)
 
                     textCont = " Credit Approval:"
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, sizel.Height)
                     tmLeft = RectLayout.Width + tmLeft
 
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
 
                     textCont = MyView.Item(0).Item("CreditApproval")
-                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos - RectLayout.Width, font8b.Height)
+                    RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos - RectLayout.Width, font7b.Height)
                     tmLeft = RectLayout.Width + tmLeft
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
-
-                    tmTop += CType(1.1 * font8.Height, Integer)
-                    e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-
-                    tmTop += CType(1.1 * font8.Height, Integer)
-                    tmLeft = ExtraSpotx + 2
-                    textCont = "Customer has received the financing disclosure statement from the lending institution"
-                    sizel = e.Graphics.MeasureString(textCont, font7)
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos - 5, Integer), sizel.Height * 2)
-
                     e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(2.2 * font8.Height, Integer)
+                    tmTop += CType(1.1 * font7.Height, Integer)
+                    e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
+
+                    tmTop += CType(1.1 * font7.Height, Integer)
+                    tmLeft = ExtraSpotx + 2
+                    textCont = "Customer has received the financing disclosure statement from the lending institution"
+                    sizel = e.Graphics.MeasureString(textCont, font6)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos - 5, Integer), sizel.Height * 2)
+
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
+
+                    tmTop += CType(2.2 * font7.Height, Integer)
 
                     tmLeft = ExtraSpotx + 2
 
@@ -1558,11 +1555,11 @@ Partial Public Class QuoteNV
                     ' tick boxes sit to its right. The rectangle itself is two-thirds of the
                     ' column wide.
                     textCont = "Will the dealer or salesperson receive any" + vbNewLine + "incentive for the financing of this vehicle?"
-                    sizel = e.Graphics.MeasureString(textCont, font7)
+                    sizel = e.Graphics.MeasureString(textCont, font6)
                     RectLayout = New RectangleF(tmLeft, tmTop, (ExtraRightpos * 2) / 3, sizel.Height * 2)
                     tmLeft += sizel.Width + 2
 
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     ' Both incentive boxes come from FinIncentiveYes alone. "No" is ticked
                     ' whenever "Yes" is not.
@@ -1573,7 +1570,7 @@ Partial Public Class QuoteNV
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop + 3)
-                    e.Graphics.DrawString("Yes", font8b, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop + 3, Single))
+                    e.Graphics.DrawString("Yes", font7b, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop + 3, Single))
 
                     tmLeft = tmLeft + CheckImage.Width + 30
                     If FinIncentiveYes.Checked = False Then
@@ -1583,53 +1580,53 @@ Partial Public Class QuoteNV
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop + 4)
-                    e.Graphics.DrawString("No", font8b, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop + 4, Single))
-                    tmTop += CType(2.2 * font8.Height, Integer)
+                    e.Graphics.DrawString("No", font7b, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop + 4, Single))
+                    tmTop += CType(2.2 * font7.Height, Integer)
 
                     tmLeft = ExtraSpotx + 2
 
                     textCont = "Purchaser's Initials"
 
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
                     RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos / 2, sizel.Height)
                     tmLeft += sizel.Width + 2
 
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
                     textCont = "______________"
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
                     RectLayout = New RectangleF(tmLeft, tmTop, ExtraRightpos / 2, sizel.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(2.1 * font7b.Height, Integer)
+                    tmTop += CType(2.1 * font6b.Height, Integer)
                     ' Only the sides are drawn here. The bold top rule of the warranty box just
                     ' below closes this box.
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx, pos2, ExtraSpotx, tmTop)
                     e.Graphics.DrawLine(BoldPen, ExtraSpoty, pos2, ExtraSpoty, tmTop)
-                    tmTop += CType(0.1 * font8.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
                     pos2 = tmTop
                     tmLeft = ExtraSpotx
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx - 1, tmTop, ExtraSpoty + 1, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     textCont = "EXTENDED WARRANTY"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font8.Height, Integer))
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font7.Height, Integer))
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer) + 2
+                    tmTop += CType(0.2 * font7.Height, Integer) + 2
 
                     textCont = "  Is there an extended warranty on this" + vbNewLine + "  vehicle? If Yes, complete this section."
 
-                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    sizel = e.Graphics.MeasureString(textCont, font6b)
                     RectLayout = New RectangleF(tmLeft, tmTop, sizel.Width, 2 * sizel.Height)
                     tmLeft += RectLayout.Width + 2
 
-                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
 
                     ' The Yes/No ticks come from the WarrYes control, while the terms text below
                     ' comes from the record's ExtWarr column. The two are not tied together here.
@@ -1640,7 +1637,7 @@ Partial Public Class QuoteNV
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop + 3)
-                    e.Graphics.DrawString("Yes", font8b, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop + 3, Single))
+                    e.Graphics.DrawString("Yes", font7b, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop + 3, Single))
 
                     tmLeft = tmLeft + CheckImage.Width + 30
                     If WarrYes.Checked = False Then
@@ -1650,11 +1647,11 @@ Partial Public Class QuoteNV
                     End If
 
                     e.Graphics.DrawImage(CheckImage, tmLeft, tmTop + 4)
-                    e.Graphics.DrawString("No", font8b, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop + 4, Single))
+                    e.Graphics.DrawString("No", font7b, Brushes.Black, CType(tmLeft + CheckImage.Width + 2, Single), CType(tmTop + 4, Single))
 
-                    tmTop += CType(2.3 * font7b.Height, Integer)
+                    tmTop += CType(2.3 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
-                    tmTop += CType(0.3 * font7b.Height, Integer)
+                    tmTop += CType(0.3 * font6b.Height, Integer)
 
                     tmLeft = ExtraSpotx
                     ' The terms are joined as stored, with no number formatting. Example: 36 and
@@ -1665,75 +1662,75 @@ Partial Public Class QuoteNV
                     Else
                         textCont = ""
                     End If
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font8b.Height, Integer))
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
-                    tmTop += CType(1 * font8.Height, Integer)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font7b.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
+                    tmTop += CType(1 * font7.Height, Integer)
                     If MyView.Item(0).Item("ExtWarr") Then
                         textCont = "(whichever comes first)"
                     Else
                         textCont = ""
                     End If
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font7.Height, Integer))
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat12)
-                    tmTop += CType(1.1 * font7.Height, Integer)
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRightpos, Integer), CType(font6.Height, Integer))
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat12)
+                    tmTop += CType(1.1 * font6.Height, Integer)
                     tmLeft = ExtraSpotx
                     textCont = "Details"
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, CType(tmLeft + 3, Single), CType(tmTop, Single), strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, CType(tmLeft + 3, Single), CType(tmTop, Single), strformat1)
 
-                    tmTop += CType(font8.Height, Integer)
+                    tmTop += CType(font7.Height, Integer)
                     textCont = MyView.Item(0).Item("ExtWarrDetails")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 3, Integer), CType(tmTop, Integer), CType(ExtraRightpos - 3, Integer), CType(2 * font8.Height, Integer))
-                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 3, Integer), CType(tmTop, Integer), CType(ExtraRightpos - 3, Integer), CType(2 * font7.Height, Integer))
+                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(2.2 * font8.Height, Integer)
+                    tmTop += CType(2.2 * font7.Height, Integer)
 
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx - 1, tmTop, ExtraSpoty + 1, tmTop)
 
                     e.Graphics.DrawLine(BoldPen, ExtraSpotx, pos2, ExtraSpotx, tmTop)
                     e.Graphics.DrawLine(BoldPen, ExtraSpoty, pos2, ExtraSpoty, tmTop)
-                    tmTop += CType(1.5 * font8.Height, Integer)
+                    tmTop += CType(1.5 * font7.Height, Integer)
 
                     textCont = "SALES FINAL "
-                    sizel = e.Graphics.MeasureString(textCont, font8b)
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, sizel.Width, font8b.Height)
+                    sizel = e.Graphics.MeasureString(textCont, font7b)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, sizel.Width, font7b.Height)
                     tmLeft += RectLayout.Width + 5
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
                     textCont = "Please review the entire contract, including all attached statements,"
 
                     ' The closing text spans the middle and right columns together.
-                    RectLayout = New RectangleF(tmLeft + 5, tmTop, ExtraRightpos + ExtraRight2pos - RectLayout.Width, font5.Height)
+                    RectLayout = New RectangleF(tmLeft + 5, tmTop, ExtraRightpos + ExtraRight2pos - RectLayout.Width, font8.Height)
 
-                    e.Graphics.DrawString(textCont, font5, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
                     tmLeft = ExtraSpotx
-                    tmTop += CType(font8.Height, Integer)
+                    tmTop += CType(font7.Height, Integer)
 
                     textCont = "before signing.  This contract is final and binding once you have signed it, unless the motor vehicle dealer has failed to comply with certain legal obligations."
 
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(ExtraRightpos + ExtraRight2pos - 2, Integer), CType(3 * font5.Height, Integer))
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(ExtraRightpos + ExtraRight2pos - 2, Integer), CType(3 * font8.Height, Integer))
 
-                    e.Graphics.DrawString(textCont, font5, Brushes.Black, RectLayout, strformat1)
+                    e.Graphics.DrawString(textCont, font8, Brushes.Black, RectLayout, strformat1)
 
                     ' From here to PosStore nothing is drawn. The steps only walk tmTop past the
                     ' closing paragraph, so that PosStore, where the footer line goes, sits at a
-                    ' fixed distance below it. That distance is 2 font7 + font6 + font7 + 1.5
-                    ' font7 + 2 × 1.6 font6 + 1.1 font7b heights, each step rounded to a whole
+                    ' fixed distance below it. That distance is 2 font6 + font5 + font6 + 1.5
+                    ' font6 + 2 × 1.6 font5 + 1.1 font6b heights, each step rounded to a whole
                     ' number as it is added.
                     pos1 = tmTop
 
-                    tmTop += CType(2 * font7.Height + font6.Height, Integer)
+                    tmTop += CType(2 * font6.Height + font5.Height, Integer)
                     tmLeft = ExtraSpotx
-                    tmTop += font7.Height
+                    tmTop += font6.Height
                     pos1 = tmTop
 
                     tmLeft += (ExtraRightpos + ExtraRight2pos) / 2 + 10
-                    tmTop += 1.5 * font7.Height
-                    tmTop += CType(1.6 * font6.Height, Integer)
-                    tmTop += CType(1.6 * font6.Height, Integer)
-                    tmTop += CType(1.1 * font7b.Height, Integer)
+                    tmTop += 1.5 * font6.Height
+                    tmTop += CType(1.6 * font5.Height, Integer)
+                    tmTop += CType(1.6 * font5.Height, Integer)
+                    tmTop += CType(1.1 * font6b.Height, Integer)
                     Dim PosStore As Integer = tmTop
 
                     ' The settlement column also starts at the shared top pos21.
@@ -1742,22 +1739,22 @@ Partial Public Class QuoteNV
                     tmLeft = ExtraSpoty
                     e.Graphics.DrawLine(BoldPen, ExtraSpoty - 1, tmTop, tmRight + 1, tmTop)
 
-                    tmTop += CType(0.2 * font8.Height, Integer)
+                    tmTop += CType(0.2 * font7.Height, Integer)
 
                     textCont = "TERMS OF SETTLEMENT"
 
-                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRight2pos, Integer), CType(font8.Height, Integer))
+                    RectLayout = New RectangleF(tmLeft, tmTop, CType(ExtraRight2pos, Integer), CType(font7.Height, Integer))
 
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat12)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat12)
 
-                    tmTop += CType(1.2 * font8.Height, Integer)
+                    tmTop += CType(1.2 * font7.Height, Integer)
                     ' pos1 marks the top of the numbered rows. The label/amount divider at
                     ' ExtraSpoty + 140 is drawn down from here after row 26.
                     pos1 = tmTop
                     e.Graphics.DrawLine(BoldPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.1 * font8.Height, Integer)
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.1 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
 
                     textCont = "1. TOTAL SALE PRICE"
 
@@ -1766,47 +1763,47 @@ Partial Public Class QuoteNV
                     ' these span 200, which equals ExtraRight2pos only when the drawing area is
                     ' 725 wide, as on an 850 × 1100 page. On other page sizes the amounts do not
                     ' line up with the right edge of the box.
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("SellingPrice"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "2. EXTENDED WARRANTY"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("WarrPrice"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
 
                     textCont = "3. FREIGHT"
 
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("Freight"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "4. " & MyView.Item(0).Item("ExtraDescr1")
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     ' A row with an empty description prints only its number and leaves the amount
                     ' blank.
@@ -1815,235 +1812,235 @@ Partial Public Class QuoteNV
                     Else
                         textCont = Format(MyView.Item(0).Item("Extra1"), "$###,##0.00;($###,##0.00)")
                     End If
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "5. ADMINISTRATION FEE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("AdminFee"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "6. " & MyView.Item(0).Item("ExtraDescr2")
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
                     If MyView.Item(0).Item("ExtraDescr2") = "" Then
                         textCont = ""
                     Else
                         textCont = Format(MyView.Item(0).Item("Extra2"), "$###,##0.00;($###,##0.00)")
                     End If
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
                     ' Caption rows carry a small bold caption above the numbered label. Example:
-                    ' with font7.Height 10 and font6b.Height 8, the caption is drawn at row top +
+                    ' with font6.Height 10 and font5b.Height 8, the caption is drawn at row top +
                     ' 2. The next step adds CType(5) - 2 = 3, so the amount lands at top + 5, the
-                    ' same offset plain rows use. The label then goes at top + 10, a full font7
+                    ' same offset plain rows use. The label then goes at top + 10, a full font6
                     ' line below the row top.
-                    tmTop += font7.Height - font6b.Height
+                    tmTop += font6.Height - font5b.Height
                     textCont = "     GST REGISTRANTS ONLY"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font5b, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(0.5 * font7.Height, Integer) - (font7.Height - font6b.Height)
+                    tmTop += CType(0.5 * font6.Height, Integer) - (font6.Height - font5b.Height)
                     textCont = Format(MyView.Item(0).Item("Subtotal"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "7. SUB-TOTAL GST TAXABLE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     ' The label on this row already sits half a line lower, so the row closes
-                    ' after one font7b height instead of the 1.5 used by plain rows.
-                    tmTop += 1 * font7b.Height
+                    ' after one font6b height instead of the 1.5 used by plain rows.
+                    tmTop += 1 * font6b.Height
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "8. TRADE-IN ALLOWANCE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("TradeIn"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "9. NET DIFFERENCE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("NetDiff"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "10. PST ON NET DIFFERENCE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("PSTNetDiff"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += 1.2 * font7.Height - font6b.Height
+                    tmTop += 1.2 * font6.Height - font5b.Height
                     textCont = "        GST REGISTRANTS ONLY"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(0.5 * font7.Height, Integer) - (font7.Height - font6b.Height)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font5b, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(0.5 * font6.Height, Integer) - (font6.Height - font5b.Height)
                     ' Both GST rows print whatever the record holds. Nothing here blanks the one
                     ' that does not match the GSTNonReg choice; the small captions tell the reader
                     ' which applies.
                     textCont = Format(MyView.Item(0).Item("GSTSubtotal"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "11. GST ON SUB-TOTAL (7)"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += font7.Height - font6b.Height
+                    tmTop += font6.Height - font5b.Height
                     textCont = "        GST NON-REGISTRANTS ONLY"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(0.5 * font7.Height, Integer) - (font7.Height - font6b.Height)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font5b, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(0.5 * font6.Height, Integer) - (font6.Height - font5b.Height)
                     textCont = Format(MyView.Item(0).Item("GSTNetDiff"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "12. GST ON NET DIFFERENCE (9)"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(140, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(140, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "13. LICENCE FEE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("LicenceFee"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "14. GASOLINE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("Gas"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "15. PAYOUT LIEN ON TRADE-IN"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("PayoutLien"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += font7.Height - font6b.Height
+                    tmTop += font6.Height - font5b.Height
                     textCont = "        GST REGISTRANTS ONLY"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font6b, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(0.5 * font7.Height, Integer) - (font7.Height - font6b.Height)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font5b, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(0.5 * font6.Height, Integer) - (font6.Height - font5b.Height)
                     textCont = Format(MyView.Item(0).Item("GSTPayable"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "16. GST PAYABLE ON TRADE-IN"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "17. REBATE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("Rebate"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "18. BALANCE DUE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("BalanceDue"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7b.Height, Integer)
+                    tmTop += CType(0.5 * font6b.Height, Integer)
                     textCont = "19. DEPOSIT:"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
                     ' The amount is dropped half a line and tmTop is then raised back, so the Cash
                     ' box sits on the label's line. Cheque and Credit Card go on the line below.
-                    tmTop += CType(0.5 * font7b.Height, Integer)
+                    tmTop += CType(0.5 * font6b.Height, Integer)
 
                     textCont = Format(MyView.Item(0).Item("Deposit"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop -= CType(0.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop -= CType(0.5 * font6b.Height, Integer)
 
                     ' Cash, Cheque and CreditCard are separate flags, so any combination can show
                     ' as ticked. These rows use the smaller checked2 and unchecked2 images.
@@ -2053,9 +2050,9 @@ Partial Public Class QuoteNV
                         CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop + 1)
-                    e.Graphics.DrawString("Cash", font7, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
+                    e.Graphics.DrawString("Cash", font6, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
 
-                    tmTop += CType(1 * font7b.Height, Integer)
+                    tmTop += CType(1 * font6b.Height, Integer)
 
                     If MyView.Item(0).Item("Cheque") Then
                         CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
@@ -2063,7 +2060,7 @@ Partial Public Class QuoteNV
                         CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 18, tmTop + 1)
-                    e.Graphics.DrawString("Cheque", font7, Brushes.Black, CType(tmLeft + 28, Single), CType(tmTop, Single), strformat1)
+                    e.Graphics.DrawString("Cheque", font6, Brushes.Black, CType(tmLeft + 28, Single), CType(tmTop, Single), strformat1)
 
                     If MyView.Item(0).Item("CreditCard") Then
                         CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
@@ -2071,40 +2068,40 @@ Partial Public Class QuoteNV
                         CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop + 1)
-                    e.Graphics.DrawString("Credit Card", font7, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
+                    e.Graphics.DrawString("Credit Card", font6, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7b.Height, Integer)
+                    tmTop += CType(0.5 * font6b.Height, Integer)
                     textCont = "20. PAYABLE ON DELIVERY"
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
 
                     textCont = Format(MyView.Item(0).Item("PayableDel"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "      (CERTIFIED FUNDS ONLY)"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
-                    tmTop += CType(0.5 * font7b.Height, Integer)
+                    tmTop += CType(0.5 * font6b.Height, Integer)
                     textCont = "21. INSURANCE:"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(0.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(0.5 * font6b.Height, Integer)
 
                     textCont = Format(MyView.Item(0).Item("Insurance"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop -= CType(0.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop -= CType(0.5 * font6b.Height, Integer)
 
                     If MyView.Item(0).Item("Life") Then
                         CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
@@ -2112,9 +2109,9 @@ Partial Public Class QuoteNV
                         CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop + 1)
-                    e.Graphics.DrawString("Life", font7, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
+                    e.Graphics.DrawString("Life", font6, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
 
-                    tmTop += CType(1 * font7b.Height, Integer)
+                    tmTop += CType(1 * font6b.Height, Integer)
 
                     If MyView.Item(0).Item("Accident") Then
                         CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
@@ -2122,7 +2119,7 @@ Partial Public Class QuoteNV
                         CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 18, tmTop + 1)
-                    e.Graphics.DrawString("Accident", font7, Brushes.Black, CType(tmLeft + 28, Single), CType(tmTop, Single), strformat1)
+                    e.Graphics.DrawString("Accident", font6, Brushes.Black, CType(tmLeft + 28, Single), CType(tmTop, Single), strformat1)
 
                     If MyView.Item(0).Item("LossInc") Then
                         CheckImage = Image.FromFile(Application.StartupPath & "/checked2.bmp")
@@ -2130,90 +2127,90 @@ Partial Public Class QuoteNV
                         CheckImage = Image.FromFile(Application.StartupPath & "/unchecked2.bmp")
                     End If
                     e.Graphics.DrawImage(CheckImage, tmLeft + 70, tmTop + 1)
-                    e.Graphics.DrawString("Loss of Inc.", font7, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
+                    e.Graphics.DrawString("Loss of Inc.", font6, Brushes.Black, CType(tmLeft + 80, Single), CType(tmTop, Single), strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "22. PST ON INSURANCE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("PSTInsur"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = "23. LIEN REGISTRATION FEE"
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
                     textCont = Format(MyView.Item(0).Item("LienRegFee"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(1.5 * font7b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(1.5 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
                     textCont = "24. BALANCE FINANCED"
-                    tmTop += CType(0.5 * font7b.Height, Integer)
-                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(0.5 * font6b.Height, Integer)
+                    RectLayout = New RectangleF(tmLeft + 2, tmTop, CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = Format(MyView.Item(0).Item("BalanceFinanced"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(0.5 * font6.Height, Integer)
 
                     textCont = "      SUBJECT TO APPROVAL"
 
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
                     textCont = "25. NET AMOUNT TO"
 
-                    tmTop += CType(0.5 * font7b.Height, Integer)
+                    tmTop += CType(0.5 * font6b.Height, Integer)
 
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = Format(MyView.Item(0).Item("NetAmount"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
 
                     textCont = "      BE FINANCED"
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1 * font7b.Height, Integer)
+                    tmTop += CType(1 * font6b.Height, Integer)
 
                     e.Graphics.DrawLine(ThinPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
                     textCont = "26. COST OF"
-                    tmTop += CType(0.5 * font7b.Height, Integer)
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(0.5 * font6b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
                     textCont = Format(MyView.Item(0).Item("BorrowCost"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    RectLayout = New RectangleF(CType(tmLeft + 140, Integer), CType(tmTop, Integer), CType(60, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat11)
 
-                    tmTop += CType(0.5 * font7.Height, Integer)
+                    tmTop += CType(0.5 * font6.Height, Integer)
 
                     textCont = "      BORROWING        "
                     ' The rate is added only when Val reads it as non-zero, but "%" is always
@@ -2223,10 +2220,10 @@ Partial Public Class QuoteNV
                         textCont = textCont & MyView.Item(0).Item("BorrowRate")
                     End If
                     textCont += "%"
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font7.Height)
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(138, Integer), font6.Height)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(1.2 * font7b.Height, Integer)
+                    tmTop += CType(1.2 * font6b.Height, Integer)
                     e.Graphics.DrawLine(BoldPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
                     ' This divider separates labels from amounts for rows 1–26. It stops here
@@ -2235,22 +2232,22 @@ Partial Public Class QuoteNV
                     pos1 = tmTop
                     ' The total block's label is 98 wide and its amount is 100 wide at +100. The
                     ' amount uses the 8 pt bold font, larger than the row amounts.
-                    tmTop += CType(0.4 * font8b.Height, Integer) + 4
+                    tmTop += CType(0.4 * font7b.Height, Integer) + 4
                     textCont = "TOTAL"
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(98, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(98, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
 
-                    tmTop += CType(0.5 * font8b.Height, Integer)
+                    tmTop += CType(0.5 * font7b.Height, Integer)
                     textCont = Format(MyView.Item(0).Item("Total"), "$###,##0.00;($###,##0.00)")
 
-                    RectLayout = New RectangleF(CType(tmLeft + 100, Integer), CType(tmTop, Integer), CType(100, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font5b, Brushes.Black, RectLayout, strformat11)
-                    tmTop += CType(0.5 * font8b.Height, Integer)
+                    RectLayout = New RectangleF(CType(tmLeft + 100, Integer), CType(tmTop, Integer), CType(100, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat11)
+                    tmTop += CType(0.5 * font7b.Height, Integer)
                     textCont = "BALANCE DUE"
 
-                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(98, Integer), font8b.Height)
-                    e.Graphics.DrawString(textCont, font8b, Brushes.Black, RectLayout, strformat1)
-                    tmTop += CType(1.5 * font8b.Height, Integer) + 5
+                    RectLayout = New RectangleF(CType(tmLeft + 2, Integer), CType(tmTop, Integer), CType(98, Integer), font7b.Height)
+                    e.Graphics.DrawString(textCont, font7b, Brushes.Black, RectLayout, strformat1)
+                    tmTop += CType(1.5 * font7b.Height, Integer) + 5
                     e.Graphics.DrawLine(BoldPen, ExtraSpoty, tmTop, tmRight, tmTop)
 
                     e.Graphics.DrawLine(BoldPen, ExtraSpoty + 100, pos1, ExtraSpoty + 100, tmTop)
@@ -2273,23 +2270,23 @@ Partial Public Class QuoteNV
                     ' The footer is right-aligned across the middle and right columns at PosStore
                     ' + 3. PosStore depends on the closing text's position, not on the settlement
                     ' column.
-                    RectLayout = New RectangleF(ExtraSpotx, PosStore + 3, ExtraRightpos + ExtraRight2pos, font7b.Height)
+                    RectLayout = New RectangleF(ExtraSpotx, PosStore + 3, ExtraRightpos + ExtraRight2pos, font6b.Height)
                     textCont = "Printed by ElraVex - www.elravex.example"
-                    e.Graphics.DrawString(textCont, font7, Brushes.Black, RectLayout, strformat11)
+                    e.Graphics.DrawString(textCont, font6, Brushes.Black, RectLayout, strformat11)
 
                 End If
 
-                f1.Dispose()
-                f2.Dispose()
-                f2b.Dispose()
-                font8.Dispose()
-                font8b.Dispose()
+                font12b.Dispose()
+                font10.Dispose()
+                font10b.Dispose()
                 font7.Dispose()
                 font7b.Dispose()
                 font6.Dispose()
                 font6b.Dispose()
                 font5.Dispose()
                 font5b.Dispose()
+                font8.Dispose()
+                font8b.Dispose()
                 strformat1.Dispose()
                 strformat11.Dispose()
                 strformat12.Dispose()

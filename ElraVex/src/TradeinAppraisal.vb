@@ -56,12 +56,12 @@ Public Class TradeinAppraisal
         Dim sf_Center_Middle As StringFormat
         Dim image_H As Integer
         Dim image_W As Integer
-        Dim FontSize5 As Font
-        Dim FontSize5_Bold As Font
         Dim FontSize6 As Font
         Dim FontSize6_Bold As Font
         Dim FontSize7 As Font
         Dim FontSize7_Bold As Font
+        Dim FontSize8 As Font
+        Dim FontSize8_Bold As Font
         Dim FontSize10 As Font
         Dim FontSize10_Bold As Font
         Dim FontSize11 As Font
@@ -158,12 +158,12 @@ Public Class TradeinAppraisal
 
             'Set fonts
 
-            FontSize5 = New Font("Arial", 6)
-            FontSize5_Bold = New Font("Arial", 6, FontStyle.Bold)
-            FontSize6 = New Font("Arial", 7)
-            FontSize6_Bold = New Font("Arial", 7, FontStyle.Bold)
-            FontSize7 = New Font("Arial", 8)
-            FontSize7_Bold = New Font("Arial", 8, FontStyle.Bold)
+            FontSize6 = New Font("Arial", 6)
+            FontSize6_Bold = New Font("Arial", 6, FontStyle.Bold)
+            FontSize7 = New Font("Arial", 7)
+            FontSize7_Bold = New Font("Arial", 7, FontStyle.Bold)
+            FontSize8 = New Font("Arial", 8)
+            FontSize8_Bold = New Font("Arial", 8, FontStyle.Bold)
             FontSize10 = New Font("Arial", 10)
             FontSize10_Bold = New Font("Arial", 10, FontStyle.Bold)
             FontSize11 = New Font("Arial", 11)
@@ -232,7 +232,7 @@ Public Class TradeinAppraisal
             ' In a custom format string "/" is the culture's date separator. The printed date
             ' therefore follows the current culture's separator with the month/day/year order
             ' fixed.
-            e.Graphics.DrawString("APPRAISAL DATE: " + Format(DateTimePicker1.Value, "MM/dd/yyyy"), FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("APPRAISAL DATE: " + Format(DateTimePicker1.Value, "MM/dd/yyyy"), FontSize8, Brushes.Black, x, y, sf)
 
             x = x + 200
 
@@ -248,11 +248,11 @@ Public Class TradeinAppraisal
 
             End If
 
-            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(MyText, FontSize8, Brushes.Black, x, y, sf)
 
             'Row 2
 
-            y = y + 2.2 * FontSize7.Height
+            y = y + 2.2 * FontSize8.Height
             x = LeftMargin
 
             If TextBoxAppraisedby.Text = String.Empty Then
@@ -265,7 +265,7 @@ Public Class TradeinAppraisal
 
             End If
 
-            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(MyText, FontSize8, Brushes.Black, x, y, sf)
 
             ' The right-hand block of lookup checkboxes starts at Column2 + 110, which is 380 on
             ' Letter. It is drawn back up at RestoreY, beside the date and appraiser rows.
@@ -280,41 +280,41 @@ Public Class TradeinAppraisal
             ' FromFile throws, and the catch shows the error box with the page cut off here.
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
-            e.Graphics.DrawString("UCDA Lien Search & Kwik Check", FontSize7, Brushes.Black, x + 20, y, sf)
+            e.Graphics.DrawString("UCDA Lien Search & Kwik Check", FontSize8, Brushes.Black, x + 20, y, sf)
             ' The "TM" marks sit at fixed offsets tuned to the width of the preceding caption in
-            ' FontSize7. Changing a caption or its font means moving the offset by hand.
+            ' FontSize8. Changing a caption or its font means moving the offset by hand.
             x = x + 185
-            e.Graphics.DrawString("TM", FontSize5, Brushes.Black, x, y - 2, sf)
+            e.Graphics.DrawString("TM", FontSize6, Brushes.Black, x, y - 2, sf)
             x = x + 55
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
-            e.Graphics.DrawString("CAN CHECK", FontSize7, Brushes.Black, x + 20, y, sf)
+            e.Graphics.DrawString("CAN CHECK", FontSize8, Brushes.Black, x + 20, y, sf)
             x = x + 85
-            e.Graphics.DrawString("TM", FontSize5, Brushes.Black, x, y - 2, sf)
+            e.Graphics.DrawString("TM", FontSize6, Brushes.Black, x, y - 2, sf)
 
-            y = y + 1.2 * FontSize7.Height
+            y = y + 1.2 * FontSize8.Height
             x = Column2 + 110
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
-            e.Graphics.DrawString("Auto Check", FontSize7, Brushes.Black, x + 20, y, sf)
+            e.Graphics.DrawString("Auto Check", FontSize8, Brushes.Black, x + 20, y, sf)
             x = x + 75
-            e.Graphics.DrawString("TM", FontSize5, Brushes.Black, x, y - 2, sf)
+            e.Graphics.DrawString("TM", FontSize6, Brushes.Black, x, y - 2, sf)
             x = x + 165
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
-            e.Graphics.DrawString("Ontario History Search", FontSize7, Brushes.Black, x + 20, y, sf)
+            e.Graphics.DrawString("Ontario History Search", FontSize8, Brushes.Black, x + 20, y, sf)
 
-            y = y + 1.2 * FontSize7.Height
+            y = y + 1.2 * FontSize8.Height
             x = Column2 + 110
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y + 2)
-            e.Graphics.DrawString("Out-of-Province Lien Search", FontSize7, Brushes.Black, x + 20, y, sf)
+            e.Graphics.DrawString("Out-of-Province Lien Search", FontSize8, Brushes.Black, x + 20, y, sf)
             x = x + 240
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("CARFAX", FontSize7, Brushes.Black, x + 20, y, sf)
+            e.Graphics.DrawString("CARFAX", FontSize8, Brushes.Black, x + 20, y, sf)
             x = x + 65
-            e.Graphics.DrawString("TM", FontSize5, Brushes.Black, x, y - 2, sf)
+            e.Graphics.DrawString("TM", FontSize6, Brushes.Black, x, y - 2, sf)
 
             'Row 3
 
@@ -325,81 +325,81 @@ Public Class TradeinAppraisal
 
             'Row 4
 
-            y = y + 1.1 * FontSize7.Height
+            y = y + 1.1 * FontSize8.Height
             x = LeftMargin
 
             ' Customer values are drawn at a point, with no layout rectangle and so no clipping. A
             ' long entry runs into the next field's area.
-            e.Graphics.DrawString(TextBoxLastName.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxLastName.Text, FontSize8, Brushes.Black, x, y, sf)
 
             x = MiddleMargin
 
-            e.Graphics.DrawString(TextBoxFirstName.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxFirstName.Text, FontSize8, Brushes.Black, x, y, sf)
 
             'Row 5
 
-            y = y + 1.1 * FontSize7.Height
+            y = y + 1.1 * FontSize8.Height
             e.Graphics.DrawLine(Pen4, LeftMargin, y, RightMargin, y)
 
             x = LeftMargin
 
-            e.Graphics.DrawString("Last Name", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("Last Name", FontSize6, Brushes.Black, x, y, sf)
             x = MiddleMargin
-            e.Graphics.DrawString("First Name", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("First Name", FontSize6, Brushes.Black, x, y, sf)
 
             y = y + 1.2 * FontSize10.Height
             x = LeftMargin
-            e.Graphics.DrawString(TextBoxAddress.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxAddress.Text, FontSize8, Brushes.Black, x, y, sf)
             x = MiddleMargin
-            e.Graphics.DrawString(TextBoxCity.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxCity.Text, FontSize8, Brushes.Black, x, y, sf)
             x = x + 150
-            e.Graphics.DrawString(TextBoxProvince.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxProvince.Text, FontSize8, Brushes.Black, x, y, sf)
             x = x + 150
-            e.Graphics.DrawString(TextBoxPostalCode.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxPostalCode.Text, FontSize8, Brushes.Black, x, y, sf)
 
-            y = y + 1.1 * FontSize7.Height
+            y = y + 1.1 * FontSize8.Height
             e.Graphics.DrawLine(Pen4, LeftMargin, y, RightMargin, y)
 
             x = LeftMargin
 
-            e.Graphics.DrawString("Address", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("Address", FontSize6, Brushes.Black, x, y, sf)
             x = MiddleMargin
-            e.Graphics.DrawString("City", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("City", FontSize6, Brushes.Black, x, y, sf)
             x = x + 150
-            e.Graphics.DrawString("Province", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("Province", FontSize6, Brushes.Black, x, y, sf)
             x = x + 150
-            e.Graphics.DrawString("Postal Code", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("Postal Code", FontSize6, Brushes.Black, x, y, sf)
 
             y = y + 1.2 * FontSize10.Height
             x = LeftMargin
-            e.Graphics.DrawString(TextBoxHPhone.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxHPhone.Text, FontSize8, Brushes.Black, x, y, sf)
             ' Bus. Phone starts halfway between LeftMargin and MiddleMargin: 20 + 382 / 2 = 211 on
             ' Letter.
             x = x + (MiddleMargin - LeftMargin) / 2
-            e.Graphics.DrawString(TextBoxBPhone.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxBPhone.Text, FontSize8, Brushes.Black, x, y, sf)
             x = MiddleMargin
-            e.Graphics.DrawString(TextBoxCPhone.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxCPhone.Text, FontSize8, Brushes.Black, x, y, sf)
             x = x + (RightMargin - MiddleMargin) / 2
-            e.Graphics.DrawString(TextBoxEmail.Text, FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString(TextBoxEmail.Text, FontSize8, Brushes.Black, x, y, sf)
 
-            y = y + 1.1 * FontSize7.Height
+            y = y + 1.1 * FontSize8.Height
             e.Graphics.DrawLine(Pen4, LeftMargin, y, RightMargin, y)
 
             x = LeftMargin
-            e.Graphics.DrawString("Home Phone", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("Home Phone", FontSize6, Brushes.Black, x, y, sf)
             x = x + (MiddleMargin - LeftMargin) / 2
-            e.Graphics.DrawString("Bus. Phone", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("Bus. Phone", FontSize6, Brushes.Black, x, y, sf)
             x = MiddleMargin
-            e.Graphics.DrawString("Cell Phone", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("Cell Phone", FontSize6, Brushes.Black, x, y, sf)
             x = x + (MiddleMargin - LeftMargin) / 2
-            e.Graphics.DrawString("E-mail", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("E-mail", FontSize6, Brushes.Black, x, y, sf)
 
-            y = y + 1.3 * FontSize5.Height
+            y = y + 1.3 * FontSize6.Height
             e.Graphics.DrawLine(Pen3, LeftMargin, y, RightMargin, y)
 
             ' ************** Add Box *****************
 
-            y = y + 1.4 * FontSize5.Height
+            y = y + 1.4 * FontSize6.Height
             x = LeftMargin
             Dim V_IN As String = TextBoxVin.Text
             Dim xx As Integer
@@ -421,167 +421,167 @@ Public Class TradeinAppraisal
             ' box.
             For xx = 0 To Len(V_IN) - 1
                 MyRectangleF = New RectangleF(x + 5, y + 2, 15, FontSize10.Height)
-                e.Graphics.DrawString(V_IN.Substring(xx, 1), FontSize7, Brushes.Black, MyRectangleF, sf)
+                e.Graphics.DrawString(V_IN.Substring(xx, 1), FontSize8, Brushes.Black, MyRectangleF, sf)
                 x = x + 20
             Next
 
             ' Vehicle details are drawn into rectangles one line high. A value wider than its slot
             ' wraps, and the wrapped part is clipped, so only the first line shows.
             x = LeftMargin + 350
-            MyRectangleF = New RectangleF(x, y, 40, FontSize7.Height)
-            e.Graphics.DrawString(TextBoxYear.Text, FontSize7, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, 40, FontSize8.Height)
+            e.Graphics.DrawString(TextBoxYear.Text, FontSize8, Brushes.Black, MyRectangleF, sf)
             x = x + 40
-            MyRectangleF = New RectangleF(x, y, 90, FontSize7.Height)
-            e.Graphics.DrawString(TextBoxMake.Text, FontSize7, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, 90, FontSize8.Height)
+            e.Graphics.DrawString(TextBoxMake.Text, FontSize8, Brushes.Black, MyRectangleF, sf)
             x = x + 90
-            MyRectangleF = New RectangleF(x, y, 110, FontSize7.Height)
-            e.Graphics.DrawString(TextBoxModel.Text, FontSize7, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, 110, FontSize8.Height)
+            e.Graphics.DrawString(TextBoxModel.Text, FontSize8, Brushes.Black, MyRectangleF, sf)
             x = x + 110
-            MyRectangleF = New RectangleF(x, y, 60, FontSize7.Height)
-            e.Graphics.DrawString(TextBoxtrim.Text, FontSize7, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, 60, FontSize8.Height)
+            e.Graphics.DrawString(TextBoxtrim.Text, FontSize8, Brushes.Black, MyRectangleF, sf)
             x = x + 60
-            MyRectangleF = New RectangleF(x, y, 70, FontSize7.Height)
-            e.Graphics.DrawString(TextBoxColour.Text, FontSize7, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, 70, FontSize8.Height)
+            e.Graphics.DrawString(TextBoxColour.Text, FontSize8, Brushes.Black, MyRectangleF, sf)
             x = x + 80
-            MyRectangleF = New RectangleF(x, y, 60, FontSize7.Height)
-            e.Graphics.DrawString(TextBoxCyl.Text, FontSize7, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, 60, FontSize8.Height)
+            e.Graphics.DrawString(TextBoxCyl.Text, FontSize8, Brushes.Black, MyRectangleF, sf)
 
             x = LeftMargin + 350
             y = y + FontSize11.Height
             e.Graphics.DrawLine(Pen4, x, y, RightMargin, y)
 
             x = LeftMargin
-            e.Graphics.DrawString("VIN #", FontSize7, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("VIN #", FontSize8, Brushes.Black, x, y, sf)
             x = LeftMargin + 170
-            e.Graphics.DrawString("YEAR DIGIT", FontSize5, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("YEAR DIGIT", FontSize6, Brushes.Black, x, y, sf)
             x = LeftMargin + 350
-            e.Graphics.DrawString("YEAR", FontSize6_Bold, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("YEAR", FontSize7_Bold, Brushes.Black, x, y, sf)
             x = x + 40
-            e.Graphics.DrawString("MAKE", FontSize6_Bold, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("MAKE", FontSize7_Bold, Brushes.Black, x, y, sf)
             x = x + 90
-            e.Graphics.DrawString("MODEL", FontSize6_Bold, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("MODEL", FontSize7_Bold, Brushes.Black, x, y, sf)
             x = x + 110
-            e.Graphics.DrawString("TRIM LEVEL", FontSize6_Bold, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("TRIM LEVEL", FontSize7_Bold, Brushes.Black, x, y, sf)
             x = x + 60
-            e.Graphics.DrawString("COLOUR", FontSize6_Bold, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("COLOUR", FontSize7_Bold, Brushes.Black, x, y, sf)
             x = x + 70
-            e.Graphics.DrawString("# OF CYL", FontSize6_Bold, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("# OF CYL", FontSize7_Bold, Brushes.Black, x, y, sf)
 
             x = LeftMargin
-            y = y + 1.5 * FontSize7.Height
+            y = y + 1.5 * FontSize8.Height
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("GAS", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("GAS", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 60
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("DIESEL", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("DIESEL", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 90
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("HYBRID", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("HYBRID", FontSize7, Brushes.Black, x + 15, y, sf)
             x = Column2
-            e.Graphics.DrawString("REGISTRATION VIEWED", FontSize6, Brushes.Black, x, y, sf)
+            e.Graphics.DrawString("REGISTRATION VIEWED", FontSize7, Brushes.Black, x, y, sf)
             x = x + 140
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 50
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, x + 15, y, sf)
             x = Column4
-            MyRectangleF = New RectangleF(x, y, 110, FontSize7.Height)
-            e.Graphics.DrawString("ACCIDENT BRAND", FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, 110, FontSize8.Height)
+            e.Graphics.DrawString("ACCIDENT BRAND", FontSize8_Bold, Brushes.Black, MyRectangleF, sf)
             e.Graphics.DrawRectangle(Pen1, x + 110, y, 120, FontSize12_Bold.Height)
 
             x = LeftMargin
-            y = y + 1.6 * FontSize7_Bold.Height
-            e.Graphics.DrawString("ORIGINAL OWNER", FontSize6, Brushes.Black, x, y, sf)
+            y = y + 1.6 * FontSize8_Bold.Height
+            e.Graphics.DrawString("ORIGINAL OWNER", FontSize7, Brushes.Black, x, y, sf)
             x = x + 150
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 50
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, x + 15, y, sf)
             x = Column2
-            sizF = e.Graphics.MeasureString("PURCHASED FROM", FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString("PURCHASED FROM", FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString("PURCHASED FROM", FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString("PURCHASED FROM", FontSize7, Brushes.Black, MyRectangleF, sf)
             ' The fill-in line starts where the measured caption ends and runs to RightMargin.
             ' Changing the caption text or font moves the line with it.
-            e.Graphics.DrawLine(Pen4, x + sizF.Width, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            e.Graphics.DrawLine(Pen4, x + sizF.Width, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             x = LeftMargin
-            y = y + 1.1 * FontSize6.Height
+            y = y + 1.1 * FontSize7.Height
             Dim RestoreY2 As Integer = y
-            y = y + 1.1 * FontSize6.Height
-            e.Graphics.DrawString("VIN CHECKED (Dash & Door)", FontSize6, Brushes.Black, x, y, sf)
+            y = y + 1.1 * FontSize7.Height
+            e.Graphics.DrawString("VIN CHECKED (Dash & Door)", FontSize7, Brushes.Black, x, y, sf)
             x = x + 150
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 50
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, x + 15, y, sf)
 
             x = Column2
             MyText = "HAS VEHICLE EVER BEEN DECLARED A"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6_Bold)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7_Bold)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
 
             x = LeftMargin
-            y = y + 1.4 * FontSize6.Height
-            e.Graphics.DrawString("ORIGINAL MFR. VIN PLATE", FontSize6, Brushes.Black, x, y, sf)
+            y = y + 1.4 * FontSize7.Height
+            e.Graphics.DrawString("ORIGINAL MFR. VIN PLATE", FontSize7, Brushes.Black, x, y, sf)
             x = x + 150
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 50
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, x + 15, y, sf)
 
             x = Column2
             MyText = "TOTAL LOSS BY AN INSURER"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 210
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, x + 15, y, sf)
 
             x = LeftMargin
-            y = y + 1.4 * FontSize6.Height
-            e.Graphics.DrawString("REGISTERED LIEN", FontSize6, Brushes.Black, x, y, sf)
+            y = y + 1.4 * FontSize7.Height
+            e.Graphics.DrawString("REGISTERED LIEN", FontSize7, Brushes.Black, x, y, sf)
             x = x + 150
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 50
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, x + 15, y, sf)
 
             x = Column2
             MyText = "THEFT RECOVERY"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 210
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, x + 15, y, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = Column2
             MyText = "MANUFACTURER'S WARRANTY CANCELLED"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 210
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, x + 15, y, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, x + 15, y, sf)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, x + 15, y, sf)
 
             'Add box
 
@@ -591,76 +591,76 @@ Public Class TradeinAppraisal
             ' line are spaced in font heights, so larger fonts would push them past the bottom
             ' edge.
             e.Graphics.DrawRectangle(Pen1, x, y, RightMargin - x, 70)
-            y = y + 0.2 * FontSize6.Height
-            MyRectangleF = New RectangleF(x, y, RightMargin - x, FontSize6.Height)
+            y = y + 0.2 * FontSize7.Height
+            MyRectangleF = New RectangleF(x, y, RightMargin - x, FontSize7.Height)
             ' The heading is centred across the full box width from Column4 to RightMargin.
-            e.Graphics.DrawString("WITHIN THE LAST SEVEN YEARS WAS THIS AN:", FontSize6_Bold, Brushes.Black, MyRectangleF, sf_Center_Middle)
-            y = y + 1.2 * FontSize6_Bold.Height
+            e.Graphics.DrawString("WITHIN THE LAST SEVEN YEARS WAS THIS AN:", FontSize7_Bold, Brushes.Black, MyRectangleF, sf_Center_Middle)
+            y = y + 1.2 * FontSize7_Bold.Height
 
-            x = Column4 + 2
-            MyRectangleF = New RectangleF(x, y, 150, FontSize6.Height)
-            e.Graphics.DrawString("OUT-OF-PROVINCE VEHICLE", FontSize6, Brushes.Black, MyRectangleF, sf)
-
-            x = x + 150
-            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
-            e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
-            x = x + 40
-            e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
-
-            y = y + 1.2 * FontSize6.Height
             x = Column4 + 2
             MyRectangleF = New RectangleF(x, y, 150, FontSize7.Height)
-            e.Graphics.DrawString("U.S. VEHICLE", FontSize6, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawString("OUT-OF-PROVINCE VEHICLE", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = x + 150
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
+
+            y = y + 1.2 * FontSize7.Height
+            x = Column4 + 2
+            MyRectangleF = New RectangleF(x, y, 150, FontSize8.Height)
+            e.Graphics.DrawString("U.S. VEHICLE", FontSize7, Brushes.Black, MyRectangleF, sf)
+
+            x = x + 150
+            MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
+            e.Graphics.DrawImage(MyImage, x, y)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
+            x = x + 40
+            e.Graphics.DrawImage(MyImage, x, y)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = Column4 + 2
-            y = y + 1.2 * FontSize6.Height
-            MyRectangleF = New RectangleF(x, y, RightMargin - x, FontSize7.Height)
-            e.Graphics.DrawString("IF YES IDENTIFY PROVINCE(S) AND/OR STATE(S):", FontSize5, Brushes.Black, MyRectangleF, sf_Center_Middle)
+            y = y + 1.2 * FontSize7.Height
+            MyRectangleF = New RectangleF(x, y, RightMargin - x, FontSize8.Height)
+            e.Graphics.DrawString("IF YES IDENTIFY PROVINCE(S) AND/OR STATE(S):", FontSize6, Brushes.Black, MyRectangleF, sf_Center_Middle)
             x = Column4 + 2
-            y = y + 2 * FontSize6.Height
+            y = y + 2 * FontSize7.Height
             e.Graphics.DrawLine(Pen4, x, y, RightMargin - 10, y)
 
             Dim KMX As Integer
 
             'Row 6
 
-            y = y + 1.2 * FontSize6.Height
+            y = y + 1.2 * FontSize7.Height
             e.Graphics.DrawLine(Pen3, LeftMargin, y, RightMargin, y)
 
-            y = y + 1.2 * FontSize6.Height
+            y = y + 1.2 * FontSize7.Height
             x = LeftMargin
             ' KMX is the top of the odometer row. The digit boxes and the faulty-odometer question
             ' on the right are both placed from it, so they line up with the two-line caption.
             KMX = y
             MyText = "ODOMETER"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6_Bold)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6_Bold.Height)
-            e.Graphics.DrawString(MyText, FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7_Bold)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7_Bold.Height)
+            e.Graphics.DrawString(MyText, FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
             x = CInt(x + sizF.Width + 5)
             MyText = "(Exact # at time of"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
-            y = y + 1.2 * FontSize6.Height
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
+            y = y + 1.2 * FontSize7.Height
             x = LeftMargin + 10
             MyText = "Appraisal)"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 50
 
             ' Km is ticked only when the KM radio button is selected and an odometer value is
@@ -674,8 +674,8 @@ Public Class TradeinAppraisal
 
 
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Km  or ", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Km  or ", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 50
 
             If Miles.Checked = True And TextBoxOdometer.Text <> "0" And TextBoxOdometer.Text <> "" Then
@@ -685,17 +685,17 @@ Public Class TradeinAppraisal
             End If
 
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Miles", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Miles", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             ' ************** Add Box *****************
 
             x = LeftMargin + 160
-            ' Six boxes (offsets 0 to 100 in steps of 20), each two FontSize6 lines tall, so they
+            ' Six boxes (offsets 0 to 100 in steps of 20), each two FontSize7 lines tall, so they
             ' span both lines of the ODOMETER caption.
             For x = LeftMargin + 160 To (LeftMargin + 260) Step 20
                 MyRectangleF = New RectangleF(x, KMX, 20, FontSize10.Height * 2)
-                e.Graphics.DrawRectangle(Pen1, x, KMX, 20, FontSize6.Height * 2)
+                e.Graphics.DrawRectangle(Pen1, x, KMX, 20, FontSize7.Height * 2)
             Next
 
             ' A zero or empty reading prints no digits. Both unit boxes are then unticked as well,
@@ -718,552 +718,552 @@ Public Class TradeinAppraisal
             x = Column2 + 50
             y = KMX
             MyText = "IS ODOMETER FAULTY, BROKEN, REPLACED OR ROLLED BACK?"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             ' The first checkbox starts right after the measured question text, so its position
-            ' depends on the caption width in FontSize6.
+            ' depends on the caption width in FontSize7.
             x = CInt(x + sizF.Width)
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 60
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.2 * FontSize6.Height
+            y = y + 1.2 * FontSize7.Height
             x = Column2 + 50
             MyText = "IF YES, EXPLAIN:"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = CInt(x + sizF.Width)
-            e.Graphics.DrawLine(Pen4, x + 5, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            e.Graphics.DrawLine(Pen4, x + 5, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
-            y = y + 1.8 * FontSize6.Height
+            y = y + 1.8 * FontSize7.Height
             x = LeftMargin
             MyText = "IF DISTANCE TRAVELLED UNKNOWN, EXPLAIN:"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = CInt(x + sizF.Width)
-            e.Graphics.DrawLine(Pen4, x + 5, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            e.Graphics.DrawLine(Pen4, x + 5, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 7
 
-            y = y + 2 * FontSize6.Height
+            y = y + 2 * FontSize7.Height
             x = LeftMargin
             MyText = "DAILY RENTAL"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = Column2 - 10
             MyText = "POLICE CRUISER"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 140
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = Column4 - 50
             MyText = "ANTI-LOCK BRAKES INOPERABLE"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 170
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("N/A", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("N/A", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             'Row 8
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "FIRE DAMAGED"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = Column2 - 10
             MyText = "EMERG. SERVICES VEHICLE"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = x + 140
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
 
             x = Column4 - 50
             MyText = "AIR BAGS MISSING/INOPERABLE"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 170
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("N/A", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("N/A", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             'Row 9
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "IMMERSED IN WATER"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = Column2 - 10
             MyText = "TAXI OR LIMO"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 140
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = Column4 - 50
             MyText = "POLLUTION CONTROL INOPERABLE"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 170
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("N/A", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("N/A", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             'Row 10
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "ANY BODY PANELS PAINTED OR REPLACED"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = CInt(x + sizF.Width)
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = MiddleMargin
             MyText = "IF YES TO ANY, EXPLAIN"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = CInt(x + sizF.Width)
-            e.Graphics.DrawLine(Pen4, x, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            e.Graphics.DrawLine(Pen4, x, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
-            y = y + 1.2 * FontSize6.Height
+            y = y + 1.2 * FontSize7.Height
             ' A plain rule one line under the explanation row closes the history and condition
             ' section before EQUIPMENT.
-            e.Graphics.DrawLine(Pen1, LeftMargin, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            e.Graphics.DrawLine(Pen1, LeftMargin, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 11
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "EQUIPMENT"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6_Bold)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6_Bold.Height)
-            e.Graphics.DrawString(MyText, FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7_Bold)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7_Bold.Height)
+            e.Graphics.DrawString(MyText, FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "POWER WINDOWS"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "AIR BAGS"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 60
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "AIR CONDITIONING"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 80
             MyText = "CD/CASSETTE/ENTERTAINMENT CENTRE"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 200
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "POWER LOCKS"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "ABS"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 60
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "WHEELS (ALLOY)"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 80
             MyText = "AUTO TRANSMISSION"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 25
             MyText = "MANUAL TRANSMISSION"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 125
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "CRUISE CONTROL"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "SUNROOF"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 60
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 50
             MyText = "KEYLESS ENTRY)"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
             x = x + 80
             MyText = "LEATHER INTERIOR"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 120
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             e.Graphics.DrawLine(Pen1, LeftMargin, y, RightMargin, y)
 
             Dim RestoreY3 As Integer
 
-            y = y + 0.5 * FontSize6.Height
+            y = y + 0.5 * FontSize7.Height
             x = LeftMargin
             ' RestoreY3 is the top of the repairs section. After the left column is finished, y
             ' returns here to draw the right-hand explanation lines and the declaration box.
             RestoreY3 = y
             MyText = "DOES VEHICLE REQUIRE REPAIRS TO"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6_Bold)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6_Bold.Height)
-            e.Graphics.DrawString(MyText, FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7_Bold)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7_Bold.Height)
+            e.Graphics.DrawString(MyText, FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "ENGINE"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 130
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2 - 10
             MyText = "COMPUTER"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 150
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "SUSPENSION/SUBFRAME"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 130
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2 - 10
             MyText = "ELECTRICAL SYSTEM"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 150
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "TRANSMISSION"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 130
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2 - 10
             MyText = "AIR CONDITIONING"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 150
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "FUEL SYSTEM"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 130
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2 - 10
             MyText = "STRUCTURAL PARTS DAMAGED"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "POWER TRAIN"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 130
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
             x = Column2 - 10
             MyText = "ALTERED OR REPAIRED"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 150
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "ANY PREVIOUS DAMAGE REPAIRED EXCEEDING $3,000?"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2 + 140
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "HAVE THE MANUFACTURER'S BADGES OR DECALS BEEN CHANGED OR HAVE"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
-            y = y + 1.1 * FontSize6.Height
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
+            y = y + 1.1 * FontSize7.Height
             x = LeftMargin
             MyText = "THE ORIGINAL PRODUCTION SPECIFICATIONS BEEN CHANGED?"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2 + 140
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("Yes", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("Yes", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = x + 40
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize6.Height)
-            e.Graphics.DrawString("No", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, 40, FontSize7.Height)
+            e.Graphics.DrawString("No", FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 1.4 * FontSize6.Height
+            y = y + 1.4 * FontSize7.Height
             x = LeftMargin
             MyText = "ANY OTHER DISCLOSURES?:"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
             x = CInt(x + sizF.Width)
             ' The line stops at Column4 - 80. That is 30 units before the right-hand column, which
             ' starts at Column4 - 50, so it does not run under the declaration box.
-            e.Graphics.DrawLine(Pen4, x, y + FontSize6.Height, Column4 - 80, y + FontSize6.Height)
+            e.Graphics.DrawLine(Pen4, x, y + FontSize7.Height, Column4 - 80, y + FontSize7.Height)
 
             ' The left column's final y is dropped here. Row 12 is placed under the declaration
             ' box, so the left column must stay shorter than the right one or the Row 12 rule will
@@ -1272,259 +1272,259 @@ Public Class TradeinAppraisal
 
             x = Column4 - 50
             MyText = "IF YES TO ANY EXPLAIN:"
-            sizF = e.Graphics.MeasureString(MyText, FontSize6)
-            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize6.Height)
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
+            sizF = e.Graphics.MeasureString(MyText, FontSize7)
+            MyRectangleF = New RectangleF(x, y, sizF.Width, FontSize7.Height)
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, MyRectangleF, sf)
 
-            y = y + 2.2 * FontSize6.Height
+            y = y + 2.2 * FontSize7.Height
             e.Graphics.DrawLine(Pen4, x, y, RightMargin, y)
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             e.Graphics.DrawLine(Pen4, x, y, RightMargin, y)
-            y = y + 0.8 * FontSize6.Height
+            y = y + 0.8 * FontSize7.Height
             ' x is Column4 - 50, and the width is RightMargin - Column4 + 50, so the box ends
             ' exactly at RightMargin. On Letter that is x = 500 and width 285. The height is fixed
             ' at 90, and the declaration lines below must fit inside it.
             e.Graphics.DrawRectangle(Pen1, x, y, RightMargin - Column4 + 50, 90)
 
-            y = y + 0.2 * FontSize6.Height
+            y = y + 0.2 * FontSize7.Height
             MyText = "Other than disclosed herein:"
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, x + 5, y, sf)
-            y = y + 1.2 * FontSize6.Height
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, x + 5, y, sf)
+            y = y + 1.2 * FontSize7.Height
             MyText = "1.I declare that my trade-in has not been accident damaged,"
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, x + 5, y, sf)
-            y = y + 1.1 * FontSize6.Height
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, x + 5, y, sf)
+            y = y + 1.1 * FontSize7.Height
             MyText = "   nor was such information disclosed when purchased or leased."
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, x + 5, y, sf)
-            y = y + 1.2 * FontSize6.Height
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, x + 5, y, sf)
+            y = y + 1.2 * FontSize7.Height
             MyText = "2.My trade-in does not have any mechanical defects."
-            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, x + 5, y, sf)
-            y = y + 1.4 * FontSize5.Height
+            e.Graphics.DrawString(MyText, FontSize7, Brushes.Black, x + 5, y, sf)
+            y = y + 1.4 * FontSize6.Height
             ' The signature box starts 6 units inside the declaration box and ends at RightMargin
             ' - 9: (Column4 - 50 + 6) + (RightMargin - Column4 + 35).
             e.Graphics.DrawRectangle(Pen1, x + 6, y, RightMargin - Column4 + 35, 20)
             ' 20 for the signature box height plus a 3-unit gap before its caption.
             y = y + 23
             MyText = "Signature of registered owner, lessee or bonafide driver"
-            MyRectangleF = New RectangleF(x + 5, y, 260, FontSize5.Height)
-            e.Graphics.DrawString(MyText, FontSize5, Brushes.Black, MyRectangleF, sf_Center_Middle)
+            MyRectangleF = New RectangleF(x + 5, y, 260, FontSize6.Height)
+            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf_Center_Middle)
 
             'Row 12
 
-            y = y + 2.6 * FontSize5.Height
+            y = y + 2.6 * FontSize6.Height
             e.Graphics.DrawLine(Pen3, LeftMargin, y, RightMargin, y)
 
             ' RestoreY3 now marks the top of the inspection section. The vertical divider drawn
             ' after Row 22 runs down from this rule.
             RestoreY3 = y
 
-            y = y + 1.2 * FontSize5.Height
+            y = y + 1.2 * FontSize6.Height
             x = LeftMargin
             ' Each heading is laid out in its column's width. A longer heading wraps, and the
             ' wrapped part is clipped by the one-line rectangle.
-            MyRectangleF = New RectangleF(x, y, C1Width, FontSize6_Bold.Height)
-            e.Graphics.DrawString("INSPECTION AT APPRAISAL:", FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, C1Width, FontSize7_Bold.Height)
+            e.Graphics.DrawString("INSPECTION AT APPRAISAL:", FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyRectangleF = New RectangleF(x, y, C2Width, FontSize6_Bold.Height)
-            e.Graphics.DrawString("INSPECTION AT DELIVERY:", FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, C2Width, FontSize7_Bold.Height)
+            e.Graphics.DrawString("INSPECTION AT DELIVERY:", FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyRectangleF = New RectangleF(x, y, C3Width, FontSize6_Bold.Height)
-            e.Graphics.DrawString("REPAIRS REQUIRED:", FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, C3Width, FontSize7_Bold.Height)
+            e.Graphics.DrawString("REPAIRS REQUIRED:", FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
 
             'Row 13
 
-            y = y + 2 * FontSize5.Height
+            y = y + 2 * FontSize6.Height
             x = LeftMargin
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
-            e.Graphics.DrawString("ENGINE STARTS & RUNS", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize7.Height)
+            e.Graphics.DrawString("ENGINE STARTS & RUNS", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
-            e.Graphics.DrawString("ENGINE STARTS & RUNS", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize7.Height)
+            e.Graphics.DrawString("ENGINE STARTS & RUNS", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column3
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("PAINT", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 50, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("PAINT", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 50, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 14
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             x = LeftMargin
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
-            e.Graphics.DrawString("TRANSMISSION FORWARD & REVERSE", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize7.Height)
+            e.Graphics.DrawString("TRANSMISSION FORWARD & REVERSE", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
-            e.Graphics.DrawString("TRANSMISSION FORWARD & REVERSE", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize7.Height)
+            e.Graphics.DrawString("TRANSMISSION FORWARD & REVERSE", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column3
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("BRAKES", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 60, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("BRAKES", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 60, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 15
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             x = LeftMargin
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
-            e.Graphics.DrawString("ENGINE LIGHT ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize7.Height)
+            e.Graphics.DrawString("ENGINE LIGHT ON & OFF", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
-            e.Graphics.DrawString("ENGINE LIGHT ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize7.Height)
+            e.Graphics.DrawString("ENGINE LIGHT ON & OFF", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column3
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("TIRES", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 50, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("TIRES", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 50, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 16
 
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             x = LeftMargin
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
-            e.Graphics.DrawString("ANTI-LOCK BRAKES ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize7.Height)
+            e.Graphics.DrawString("ANTI-LOCK BRAKES ON & OFF", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
-            e.Graphics.DrawString("ANTI-LOCK BRAKES ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize7.Height)
+            e.Graphics.DrawString("ANTI-LOCK BRAKES ON & OFF", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column3
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("ENGINE", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 60, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("ENGINE", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 60, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 17
 
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             x = LeftMargin
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
-            e.Graphics.DrawString("AIRBAGS ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize7.Height)
+            e.Graphics.DrawString("AIRBAGS ON & OFF", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
-            e.Graphics.DrawString("AIR BAGS ON & OFF", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize7.Height)
+            e.Graphics.DrawString("AIR BAGS ON & OFF", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column3
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("TRANSMISSION", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 100, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("TRANSMISSION", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 100, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 18
 
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             x = LeftMargin
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
-            e.Graphics.DrawString("AIR CONDITIONING OPERATING", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize7.Height)
+            e.Graphics.DrawString("AIR CONDITIONING OPERATING", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
-            e.Graphics.DrawString("AIR CONDITIONING OPERATING", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize7.Height)
+            e.Graphics.DrawString("AIR CONDITIONING OPERATING", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column3
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("BODY WORK / DENTS", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 120, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("BODY WORK / DENTS", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 120, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 19
 
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             x = LeftMargin
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
-            e.Graphics.DrawString("WINDSHIELD - NO CRACKS", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize7.Height)
+            e.Graphics.DrawString("WINDSHIELD - NO CRACKS", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
-            e.Graphics.DrawString("WINDSHIELD - NO CRACKS", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize7.Height)
+            e.Graphics.DrawString("WINDSHIELD - NO CRACKS", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column3
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("GLASS", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 50, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("GLASS", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 50, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 20
 
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             x = LeftMargin
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize6.Height)
-            e.Graphics.DrawString("CD, CASSETTE, ENTERTAINMENT CENTRE", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C1Width, FontSize7.Height)
+            e.Graphics.DrawString("CD, CASSETTE, ENTERTAINMENT CENTRE", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column2
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize6.Height)
-            e.Graphics.DrawString("CD, CASSETTE, ENTERTAINMENT CENTRE", FontSize6, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x + 15, y, C2Width, FontSize7.Height)
+            e.Graphics.DrawString("CD, CASSETTE, ENTERTAINMENT CENTRE", FontSize7, Brushes.Black, MyRectangleF, sf)
             x = Column3
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("OTHER", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 50, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("OTHER", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 50, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 21
 
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             x = LeftMargin
-            MyRectangleF = New RectangleF(x, y, C1Width, FontSize6_Bold.Height)
-            e.Graphics.DrawString("DISTANCE TRAVELLED AT APPRAISAL:", FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, C1Width, FontSize7_Bold.Height)
+            e.Graphics.DrawString("DISTANCE TRAVELLED AT APPRAISAL:", FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
             x = Column2
-            MyRectangleF = New RectangleF(x, y, C2Width, FontSize6_Bold.Height)
-            e.Graphics.DrawString("DISTANCE TRAVELLED AT DELIVERY:", FontSize6_Bold, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, C2Width, FontSize7_Bold.Height)
+            e.Graphics.DrawString("DISTANCE TRAVELLED AT DELIVERY:", FontSize7_Bold, Brushes.Black, MyRectangleF, sf)
             x = Column3
-            MyRectangleF = New RectangleF(x, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawLine(Pen4, x + 15, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawLine(Pen4, x + 15, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
-            y = y + 1.1 * FontSize6.Height
+            y = y + 1.1 * FontSize7.Height
             x = LeftMargin
             ' Six 30-unit boxes (offsets 0 to 150 in steps of 30) for a handwritten distance. The
             ' same row is repeated at Column2 for delivery.
             For x = LeftMargin To (LeftMargin + 150) Step 30
-                e.Graphics.DrawRectangle(Pen1, x, y, 30, FontSize6.Height * 2)
+                e.Graphics.DrawRectangle(Pen1, x, y, 30, FontSize7.Height * 2)
             Next
             x = Column2
             For x = Column2 To (Column2 + 150) Step 30
-                e.Graphics.DrawRectangle(Pen1, x, y, 30, FontSize6.Height * 2)
+                e.Graphics.DrawRectangle(Pen1, x, y, 30, FontSize7.Height * 2)
             Next
 
             x = Column3
             ' The trade-in value line sits 1.2 lines lower than the distance boxes. This keeps it
             ' level with their lower half on the right-hand side.
-            y = y + 1.2 * FontSize6.Height
+            y = y + 1.2 * FontSize7.Height
             MyImage = Image.FromFile(Application.StartupPath + "/unchecked.bmp")
             e.Graphics.DrawImage(MyImage, x, y)
-            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize6.Height)
-            e.Graphics.DrawString("VALUE OF TRADE-IN: $", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawLine(Pen4, x + 125, y + FontSize6.Height, RightMargin, y + FontSize6.Height)
+            MyRectangleF = New RectangleF(x + 15, y, C3Width, FontSize7.Height)
+            e.Graphics.DrawString("VALUE OF TRADE-IN: $", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawLine(Pen4, x + 125, y + FontSize7.Height, RightMargin, y + FontSize7.Height)
 
             'Row 22
-            y = y + 1.5 * FontSize6.Height
+            y = y + 1.5 * FontSize7.Height
             ' Closes the inspection section. The vertical rule after it, at Column3 - 20, runs
             ' from RestoreY3 down to this line and separates the delivery column from the repairs
             ' column.
@@ -1534,26 +1534,26 @@ Public Class TradeinAppraisal
 
             e.Graphics.DrawLine(Pen3, Column3 - 20, RestoreY3, Column3 - 20, y)
 
-            y = y + 1.3 * FontSize6.Height
+            y = y + 1.3 * FontSize7.Height
             x = LeftMargin
 
             ' The notice gets the full text width less the 100 units kept for the initials box.
             ' Its rectangle is one line high, so text that wraps loses the second line.
-            MyRectangleF = New RectangleF(x, y, TextWidth - 100, FontSize7.Height)
-            e.Graphics.DrawString("Please be advised that the trade-in value may be adjusted if the vehicle is not in the same condition at time of delivery.", FontSize7, Brushes.Black, MyRectangleF, sf)
+            MyRectangleF = New RectangleF(x, y, TextWidth - 100, FontSize8.Height)
+            e.Graphics.DrawString("Please be advised that the trade-in value may be adjusted if the vehicle is not in the same condition at time of delivery.", FontSize8, Brushes.Black, MyRectangleF, sf)
             x = RightMargin - 100
             ' The rectangle is only 50 wide but two lines high, so "Customer Initials" wraps onto
             ' two lines beside the box.
-            MyRectangleF = New RectangleF(x, y - 5, 50, FontSize6.Height * 2)
-            e.Graphics.DrawString("Customer Initials", FontSize6, Brushes.Black, MyRectangleF, sf)
-            e.Graphics.DrawRectangle(Pen1, x + 50, y - 5, 45, FontSize5.Height * 2)
+            MyRectangleF = New RectangleF(x, y - 5, 50, FontSize7.Height * 2)
+            e.Graphics.DrawString("Customer Initials", FontSize7, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawRectangle(Pen1, x + 50, y - 5, 45, FontSize6.Height * 2)
 
-            y = y + 1.8 * FontSize6.Height
+            y = y + 1.8 * FontSize7.Height
             e.Graphics.DrawLine(Pen3, LeftMargin, y, RightMargin, y)
 
             '******************************************** Box 1 *********************************
             MyText = "© 2009"
-            e.Graphics.DrawString(MyText, FontSize5, Brushes.Black, LeftMargin, BottomMargin + 2, sf)
+            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, LeftMargin, BottomMargin + 2, sf)
 
             ' *************** Graphic Images **************
 
@@ -1575,24 +1575,24 @@ Public Class TradeinAppraisal
             End If
 
             MyText = "Used Car Dealers Association Of Ontario"
-            e.Graphics.DrawString(MyText, FontSize5, Brushes.Black, LeftMargin + 75, BottomMargin + 2, sf)
+            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, LeftMargin + 75, BottomMargin + 2, sf)
 
             ' The rectangle runs from Column2 to RightMargin, because C2Width + C3Width covers
             ' both right-hand columns.
-            MyRectangleF = New RectangleF(Column2, BottomMargin + 2, C2Width + C3Width, FontSize5.Height)
+            MyRectangleF = New RectangleF(Column2, BottomMargin + 2, C2Width + C3Width, FontSize6.Height)
             MyText = "Printed by ElraVex - www.elravex.example"
-            e.Graphics.DrawString(MyText, FontSize5, Brushes.Black, MyRectangleF, sf)
+            e.Graphics.DrawString(MyText, FontSize6, Brushes.Black, MyRectangleF, sf)
 
             Pen1.Dispose()
             Pen2.Dispose()
             Pen3.Dispose()
             Pen4.Dispose()
-            FontSize5.Dispose()
-            FontSize5_Bold.Dispose()
             FontSize6.Dispose()
             FontSize6_Bold.Dispose()
             FontSize7.Dispose()
             FontSize7_Bold.Dispose()
+            FontSize8.Dispose()
+            FontSize8_Bold.Dispose()
             FontSize10.Dispose()
             FontSize10_Bold.Dispose()
             FontSize11.Dispose()

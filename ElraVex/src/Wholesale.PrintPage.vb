@@ -39,7 +39,7 @@ Partial Public Class Wholesale
         Dim Mx, Bx, My, By, Rx, Ry, Page_Width, Page_Height As Integer
         Dim Bottom_Y, MidX As Integer
         Dim DV As System.Data.DataView
-        Dim FontType1, FontType2, FontType3, FontType4, FontType5, FontType6, FontType7, FontType8, FontType9, FontType10, FontType11, FontType12, FontType13, FontType14, FontType15 As Font
+        Dim Font6, Font6Bold, Font7, Font8, Font8Bold, Font10, Font10Bold, Font11, Font11Bold, Font12, Font12Bold, Font14, Font14Bold, Font16, Font16Bold As Font
 
         Dim strF1, strF2, strF3 As StringFormat
         Dim rectS1 As SizeF
@@ -108,21 +108,21 @@ Partial Public Class Wholesale
 
         Dim totprice As Double
 
-        FontType1 = New Font("Arial", 6)
-        FontType2 = New Font("Arial", 6, FontStyle.Bold)
-        FontType3 = New Font("Arial", 7)
-        FontType4 = New Font("Arial", 8)
-        FontType5 = New Font("Arial", 8, FontStyle.Bold)
-        FontType6 = New Font("Arial", 10)
-        FontType7 = New Font("Arial", 10, FontStyle.Bold)
-        FontType8 = New Font("Arial", 11)
-        FontType9 = New Font("Arial", 11, FontStyle.Bold)
-        FontType10 = New Font("Arial", 12)
-        FontType11 = New Font("Arial", 12, FontStyle.Bold)
-        FontType12 = New Font("Arial", 14)
-        FontType13 = New Font("Arial", 14, FontStyle.Bold)
-        FontType14 = New Font("Arial", 16)
-        FontType15 = New Font("Arial", 16, FontStyle.Bold)
+        Font6 = New Font("Arial", 6)
+        Font6Bold = New Font("Arial", 6, FontStyle.Bold)
+        Font7 = New Font("Arial", 7)
+        Font8 = New Font("Arial", 8)
+        Font8Bold = New Font("Arial", 8, FontStyle.Bold)
+        Font10 = New Font("Arial", 10)
+        Font10Bold = New Font("Arial", 10, FontStyle.Bold)
+        Font11 = New Font("Arial", 11)
+        Font11Bold = New Font("Arial", 11, FontStyle.Bold)
+        Font12 = New Font("Arial", 12)
+        Font12Bold = New Font("Arial", 12, FontStyle.Bold)
+        Font14 = New Font("Arial", 14)
+        Font14Bold = New Font("Arial", 14, FontStyle.Bold)
+        Font16 = New Font("Arial", 16)
+        Font16Bold = New Font("Arial", 16, FontStyle.Bold)
 
 
         strF1 = New StringFormat
@@ -156,59 +156,59 @@ Partial Public Class Wholesale
         Page2 = "WHOLESALE BILL OF SALE"
 
         'Set some starting positions.
-        rectS1 = e.Graphics.MeasureString(Page2, FontType15)
+        rectS1 = e.Graphics.MeasureString(Page2, Font16Bold)
         'print the heading for the labels details
-        e.Graphics.DrawString(Page2, FontType15, System.Drawing.Brushes.Black, Bx, By, strF1)
+        e.Graphics.DrawString(Page2, Font16Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
 
         Bx = Bx + rectS1.Width
         Ry = By
-        By += FontType15.Height - FontType7.Height
+        By += Font16Bold.Height - Font10Bold.Height
         Page2 = "Page " & CStr(pageNum) & " of 2"
         ' Drawn before pageNum changes, so it shows the page being printed. With a Far-aligned
         ' point, the text ends at Rx.
-        e.Graphics.DrawString(Page2, FontType6, System.Drawing.Brushes.Black, Rx, Bottom_Y + 10, strF2)
+        e.Graphics.DrawString(Page2, Font10, System.Drawing.Brushes.Black, Rx, Bottom_Y + 10, strF2)
         Bx = Rx + 10
         ' Drops the 12pt date by the height difference from the 16pt title, so the two sit on
         ' roughly the same line. The date ends 10 units past Rx.
-        By = Ry + FontType15.Height - FontType11.Height
-        e.Graphics.DrawString(Format(Today, "MMM dd, yyyy"), FontType10, System.Drawing.Brushes.Black, Bx, By, strF2)
+        By = Ry + Font16Bold.Height - Font12Bold.Height
+        e.Graphics.DrawString(Format(Today, "MMM dd, yyyy"), Font12, System.Drawing.Brushes.Black, Bx, By, strF2)
         Bx = Mx
-        By += 2 * FontType10.Height
+        By += 2 * Font12.Height
 
         ' pageNum persists between calls. The page-1 branch sets it to 2 and asks for another
         ' page. Only the page-2 branch sets it back to 1 and ends the job.
         If pageNum = 1 Then
             Ry = By
-            rectF3 = New RectangleF(Bx, By, 80, FontType11.Height)
+            rectF3 = New RectangleF(Bx, By, 80, Font12Bold.Height)
             rectF1 = rectF3
             Page2 = "SELLER"
-            e.Graphics.DrawString(Page2, FontType11, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(Page2, Font12Bold, System.Drawing.Brushes.Black, rectF1, strF1)
             ' Many steps multiply a font height by a fraction and store the result in an Integer,
             ' which rounds to the nearest whole unit.
-            By += CInt(1.5 * FontType11.Height)
-            rectF3 = New RectangleF(Bx, By, iX, FontType7.Height)
+            By += CInt(1.5 * Font12Bold.Height)
+            rectF3 = New RectangleF(Bx, By, iX, Font10Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(SName.Text, FontType7, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += FontType7.Height
-            rectF3 = New RectangleF(Bx, By, iX, FontType6.Height)
+            e.Graphics.DrawString(SName.Text, Font10Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += Font10Bold.Height
+            rectF3 = New RectangleF(Bx, By, iX, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(SAddress.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += FontType6.Height
+            e.Graphics.DrawString(SAddress.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += Font10.Height
             Page2 = SCityTown.Text & ", " & SProvince.Text & "  " & SPostalCode.Text
-            rectF3 = New RectangleF(Bx, By, iX, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, iX, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += FontType6.Height
+            e.Graphics.DrawString(Page2, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += Font10.Height
             Page2 = "Tel: " & STel.Text & "  Fax: " & SFax.Text
-            rectF3 = New RectangleF(Bx, By, iX, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, iX, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 1.2 * FontType6.Height
-            rectF3 = New RectangleF(Bx, By, iX, FontType11.Height)
+            e.Graphics.DrawString(Page2, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 1.2 * Font10.Height
+            rectF3 = New RectangleF(Bx, By, iX, Font12Bold.Height)
             rectF1 = rectF3
             Page2 = "MVDA REG #: " & SRegNo.Text
-            e.Graphics.DrawString(Page2, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += CInt(1.5 * FontType6.Height)
+            e.Graphics.DrawString(Page2, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += CInt(1.5 * Font10.Height)
 
             Ry2 = By
             '-----------------Buyer Info Printing------------------
@@ -217,35 +217,35 @@ Partial Public Class Wholesale
             ' text boxes are iX wide from Mx, so they end 20 units before the purchaser column
             ' (392 vs 412 in the example).
             By = Ry
-            rectF3 = New RectangleF(Bx, By, 120, FontType11.Height)
+            rectF3 = New RectangleF(Bx, By, 120, Font12Bold.Height)
             rectF1 = rectF3
             Page2 = "PURCHASER"
-            e.Graphics.DrawString(Page2, FontType11, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += CInt(1.5 * FontType11.Height)
-            rectF3 = New RectangleF(Bx, By, iX, FontType7.Height)
+            e.Graphics.DrawString(Page2, Font12Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += CInt(1.5 * Font12Bold.Height)
+            rectF3 = New RectangleF(Bx, By, iX, Font10Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(PName.Text, FontType7, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += FontType7.Height
-            rectF3 = New RectangleF(Bx, By, iX, FontType6.Height)
+            e.Graphics.DrawString(PName.Text, Font10Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += Font10Bold.Height
+            rectF3 = New RectangleF(Bx, By, iX, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(PAddress.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += FontType6.Height
+            e.Graphics.DrawString(PAddress.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += Font10.Height
             Page2 = PCityTown.Text & ", " & PProvince.Text & "  " & PPostalCode.Text
-            rectF3 = New RectangleF(Bx, By, iX, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, iX, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += FontType6.Height
+            e.Graphics.DrawString(Page2, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += Font10.Height
             Page2 = "Tel: " & PTel.Text & "  Fax: " & PFax.Text
-            rectF3 = New RectangleF(Bx, By, iX, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, iX, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 1.2 * FontType6.Height
-            rectF3 = New RectangleF(Bx, By, iX, FontType11.Height)
+            e.Graphics.DrawString(Page2, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 1.2 * Font10.Height
+            rectF3 = New RectangleF(Bx, By, iX, Font12Bold.Height)
             rectF1 = rectF3
             Page2 = "MVDA REG #: " & PRegNo.Text
-            e.Graphics.DrawString(Page2, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += FontType6.Height
-            By = By + CInt(1.9 * FontType6.Height)
+            e.Graphics.DrawString(Page2, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += Font10.Height
+            By = By + CInt(1.9 * Font10.Height)
             e.Graphics.DrawLine(P2, Mx, By, Rx, By)
             ' BoxTop is the top of the vehicle box. The column separators and both outer sides are
             ' drawn down from it.
@@ -257,62 +257,62 @@ Partial Public Class Wholesale
             'put info into a box
             Bx = Mx + 2
             ' Captions sit 0.3 of a line below the rule so they are not cut by it.
-            By = Ry2 + CInt(0.3 * FontType6.Height)
-            e.Graphics.DrawString("STOCK #", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By = Ry2 + CInt(0.3 * Font10.Height)
+            e.Graphics.DrawString("STOCK #", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             Bx = Bx + 70
-            e.Graphics.DrawString("YEAR", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("YEAR", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             Bx = Bx + 50
-            e.Graphics.DrawString("MAKE", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("MAKE", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             Bx = Bx + 100
-            e.Graphics.DrawString("MODEL", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("MODEL", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             Bx = Bx + 130
-            e.Graphics.DrawString("COLOUR", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("COLOUR", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             Bx = Bx + 90
-            e.Graphics.DrawString("TRIM LEVEL", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("TRIM LEVEL", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             Bx = Bx + 80
-            e.Graphics.DrawString("GAS/DIESEL/HYBRID", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("GAS/DIESEL/HYBRID", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
 
-            By = By + 1.1 * FontType2.Height
+            By = By + 1.1 * Font6Bold.Height
             Bx = Mx + 2
 
 
-            rectF3 = New RectangleF(Bx, By, 50, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, 50, Font10.Height)
             rectF1 = rectF3
             ' Vehicle fields come from row 0 of the table view. No RowFilter or Sort is set on it,
             ' so this is the table's first row. An empty table throws here, and a DBNull field
             ' fails the implicit conversion to String.
-            e.Graphics.DrawString(DV.Item(0).Item("Stock"), FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(DV.Item(0).Item("Stock"), Font10, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
             Bx = Bx + 70
-            rectF3 = New RectangleF(Bx, By, 50, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, 50, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(DV.Item(0).Item("aYear"), FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(DV.Item(0).Item("aYear"), Font10, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 50
 
 
-            rectF3 = New RectangleF(Bx, By, 90, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, 90, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(DV.Item(0).Item("Make"), FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(DV.Item(0).Item("Make"), Font10, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 100
-            rectF3 = New RectangleF(Bx, By, 130, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, 130, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(DV.Item(0).Item("Model"), FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(DV.Item(0).Item("Model"), Font10, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 130
-            rectF3 = New RectangleF(Bx, By, 90, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, 90, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(DV.Item(0).Item("Colour"), FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(DV.Item(0).Item("Colour"), Font10, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 90
-            rectF3 = New RectangleF(Bx, By, 65, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, 65, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(DV.Item(0).Item("TrimLevel"), FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(DV.Item(0).Item("TrimLevel"), Font10, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 80
-            rectF3 = New RectangleF(Bx, By, 90, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, 90, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(TextBoxGas.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(TextBoxGas.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Ry = By
-            By = By + 1.5 * FontType6.Height
+            By = By + 1.5 * Font10.Height
 
 
             'print the box for data
@@ -329,15 +329,15 @@ Partial Public Class Wholesale
             e.Graphics.DrawLine(P1, Mx + 440, BoxTop, Mx + 440, By)
             e.Graphics.DrawLine(P1, Mx + 520, BoxTop, Mx + 520, By)
 
-            By = By + FontType1.Height
+            By = By + Font6.Height
             Bx = Mx + 2
-            By = Ry2 + CInt(0.3 * FontType6.Height)
-            e.Graphics.DrawString("SERIAL OR VIN #", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By = Ry2 + CInt(0.3 * Font10.Height)
+            e.Graphics.DrawString("SERIAL OR VIN #", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             Bx = Bx + 450
-            e.Graphics.DrawString("DISTANCE TRAVELLED", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("DISTANCE TRAVELLED", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             Bx = Bx + 150
 
-            By = By + FontType2.Height
+            By = By + Font6Bold.Height
             Bx = Mx + 10
             Dim i0 As Integer
             Dim strg As String
@@ -345,9 +345,9 @@ Partial Public Class Wholesale
             ' One character per 25-unit cell starting at Mx + 10. A 17-character VIN ends at Mx +
             ' 435.
             For i0 = 0 To Len(strg) - 1
-                rectF3 = New RectangleF(Bx, By + 5, 20, FontType6.Height)
+                rectF3 = New RectangleF(Bx, By + 5, 20, Font10.Height)
                 rectF1 = rectF3
-                e.Graphics.DrawString(strg.Substring(i0, 1), FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+                e.Graphics.DrawString(strg.Substring(i0, 1), Font10, System.Drawing.Brushes.Black, rectF1, strF1)
 
                 Bx = Bx + 25
             Next
@@ -357,7 +357,7 @@ Partial Public Class Wholesale
             ' 465, just under the "DISTANCE TRAVELLED" caption at Mx + 452. A shorter VIN moves it
             ' left, a longer one moves it right.
             Bx = Bx + 30
-            rectF3 = New RectangleF(Bx, By, 150, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, 150, Font10.Height)
             rectF1 = rectF3
             strg = DV.Item(0).Item("Odometer")
             ' A true KM field prints KMS; false prints MILES. A DBNull value fails the CBool
@@ -367,14 +367,14 @@ Partial Public Class Wholesale
             Else
                 strg = strg & " MILES"
             End If
-            e.Graphics.DrawString(strg, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(strg, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 150
 
-            By = By + CInt(0.5 * FontType6.Height)
+            By = By + CInt(0.5 * Font10.Height)
 
 
-            By = By + CInt(1.1 * FontType6.Height)
+            By = By + CInt(1.1 * Font10.Height)
             e.Graphics.DrawLine(P2, Mx, By, Rx, By)
 
             'print the line for data (odometer readings)
@@ -397,18 +397,18 @@ Partial Public Class Wholesale
             Ry2 = By
             ' The price caption is placed from the vehicle value row (Ry, saved above), not from
             ' the header row. It is centred in the iY-wide column that starts at Rx - iY.
-            By = Ry + CInt(0.5 * FontType6.Height)
+            By = Ry + CInt(0.5 * Font10.Height)
             Bx = Rx - iY
-            rectF3 = New RectangleF(Bx, By, iY, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, iY, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("PRICE", FontType5, System.Drawing.Brushes.Black, rectF1, strF3)
-            By = By + 1.8 * FontType6.Height
-            rectF3 = New RectangleF(Bx, By, iY, FontType7.Height)
+            e.Graphics.DrawString("PRICE", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF3)
+            By = By + 1.8 * Font10.Height
+            rectF3 = New RectangleF(Bx, By, iY, Font10Bold.Height)
             rectF1 = rectF3
             ' A positive amount prints like $12,345.50. A negative one prints in parentheses, like
             ' ($200.00). Zero uses the first section: $0.00.
             Page2 = Format((DV.Item(0).Item("Price")), "$###,##0.00;($###,##0.00)")
-            e.Graphics.DrawString(Page2, FontType7, System.Drawing.Brushes.Black, rectF1, strF3)
+            e.Graphics.DrawString(Page2, Font10Bold, System.Drawing.Brushes.Black, rectF1, strF3)
 
 
             ' This same row value is the base for the tax and total below.
@@ -424,36 +424,36 @@ Partial Public Class Wholesale
 
             e.Graphics.DrawLine(P2, Rx, BoxTop - 1, Rx, By + 1)
             Bx = Mx
-            By = By + FontType6.Height
+            By = By + Font10.Height
 
             Ry = By
-            e.Graphics.DrawString("SELLING DEALER'S INFORMATION", FontType5, System.Drawing.Brushes.Black, Bx, By, strF1)
-            By += CInt(1.5 * FontType5.Height)
+            e.Graphics.DrawString("SELLING DEALER'S INFORMATION", Font8Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By += CInt(1.5 * Font8Bold.Height)
 
-            e.Graphics.DrawString("SALESPERSON'S REGISTRATION #", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
-            By += FontType2.Height
+            e.Graphics.DrawString("SALESPERSON'S REGISTRATION #", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By += Font6Bold.Height
 
-            rectF3 = New RectangleF(Bx, By, iX4, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, iX4, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(SSalesRegNo.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += CInt(1.25 * FontType6.Height)
+            e.Graphics.DrawString(SSalesRegNo.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += CInt(1.25 * Font10.Height)
 
-            e.Graphics.DrawString("SALESPERSON'S NAME", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
-            By += FontType2.Height
-            rectF3 = New RectangleF(Bx, By, iX4, FontType6.Height)
+            e.Graphics.DrawString("SALESPERSON'S NAME", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By += Font6Bold.Height
+            rectF3 = New RectangleF(Bx, By, iX4, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(SSalesName.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += CInt(2.25 * FontType6.Height)
+            e.Graphics.DrawString(SSalesName.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += CInt(2.25 * Font10.Height)
             e.Graphics.DrawLine(P1, Bx, By, NewY, By)
-            By += CInt(0.1 * FontType6.Height)
-            e.Graphics.DrawString("SIGNATURE", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
-            By = By + (FontType2.Height + CInt(0.25 * FontType6.Height))
-            e.Graphics.DrawString("GST/HST REGISTRATION #", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By += CInt(0.1 * Font10.Height)
+            e.Graphics.DrawString("SIGNATURE", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By = By + (Font6Bold.Height + CInt(0.25 * Font10.Height))
+            e.Graphics.DrawString("GST/HST REGISTRATION #", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
 
-            By += FontType2.Height
-            rectF3 = New RectangleF(Bx, By, iX4 / 2, FontType6.Height)
+            By += Font6Bold.Height
+            rectF3 = New RectangleF(Bx, By, iX4 / 2, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(SGSTRegNo.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(SGSTRegNo.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
 
             ' Dealer columns side by side (example numbers): seller from Mx to NewY (40 to 292),
             ' purchaser from NewXR to NewRX1 (312 to 564), totals box from GSTXL to Rx (600 to
@@ -464,33 +464,33 @@ Partial Public Class Wholesale
             By = Ry
 
             '-----------------Buyer Info Printing------------------
-            e.Graphics.DrawString("PURCHASING DEALER'S INFORMATION", FontType5, System.Drawing.Brushes.Black, Bx, By, strF1)
-            By += CInt(1.5 * FontType5.Height)
+            e.Graphics.DrawString("PURCHASING DEALER'S INFORMATION", Font8Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By += CInt(1.5 * Font8Bold.Height)
 
-            e.Graphics.DrawString("SALESPERSON'S REGISTRATION #", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
-            By += FontType2.Height
+            e.Graphics.DrawString("SALESPERSON'S REGISTRATION #", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By += Font6Bold.Height
 
-            rectF3 = New RectangleF(Bx, By, iX4, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, iX4, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(PSalesRegNo.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += CInt(1.25 * FontType6.Height)
+            e.Graphics.DrawString(PSalesRegNo.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += CInt(1.25 * Font10.Height)
 
-            e.Graphics.DrawString("SALESPERSON'S NAME", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
-            By += FontType2.Height
-            rectF3 = New RectangleF(Bx, By, iX4, FontType6.Height)
+            e.Graphics.DrawString("SALESPERSON'S NAME", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By += Font6Bold.Height
+            rectF3 = New RectangleF(Bx, By, iX4, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(PSalesName.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += CInt(2.25 * FontType6.Height)
+            e.Graphics.DrawString(PSalesName.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += CInt(2.25 * Font10.Height)
             e.Graphics.DrawLine(P1, Bx, By, NewRX1, By)
-            By += CInt(0.1 * FontType6.Height)
-            e.Graphics.DrawString("SIGNATURE", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
-            By = By + (FontType2.Height + CInt(0.25 * FontType6.Height))
-            e.Graphics.DrawString("PST REGISTRATION #", FontType2, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By += CInt(0.1 * Font10.Height)
+            e.Graphics.DrawString("SIGNATURE", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
+            By = By + (Font6Bold.Height + CInt(0.25 * Font10.Height))
+            e.Graphics.DrawString("PST REGISTRATION #", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
 
-            By += FontType2.Height
-            rectF3 = New RectangleF(Bx, By, iX4 / 2, FontType6.Height)
+            By += Font6Bold.Height
+            rectF3 = New RectangleF(Bx, By, iX4 / 2, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(PPSTRegNo.Text, FontType6, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(PPSTRegNo.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
             'calculate the costs:
             If CheckBoxGST.Checked Then
                 ' GSTRate is a percentage. Example: a price of 10,000.00 at 13 gives 1,300.00.
@@ -509,46 +509,46 @@ Partial Public Class Wholesale
             Bx = GSTXL
             ' Ry2 is the bottom of the vehicle box. GSTXR equals Rx - iY, so the totals box hangs
             ' under the price column and its divider continues that column's left line.
-            By = Ry2 + CInt(0.3 * FontType7.Height)
-            rectF3 = New RectangleF(Bx - 2, By + 3, GSTXR - GSTXL, FontType5.Height)
+            By = Ry2 + CInt(0.3 * Font10Bold.Height)
+            rectF3 = New RectangleF(Bx - 2, By + 3, GSTXR - GSTXL, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("GST/HST", FontType5, System.Drawing.Brushes.Black, rectF1, strF2)
+            e.Graphics.DrawString("GST/HST", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF2)
 
 
             ' Amounts are right-aligned in a cell from GSTXR that is iY - 2 wide, so they end 2
             ' units short of the right border.
             Page2 = Format(gstAmount, "$###,##0.00;($###,##0.00)")
-            rectF3 = New RectangleF(GSTXR, By, iY - 2, FontType7.Height)
+            rectF3 = New RectangleF(GSTXR, By, iY - 2, Font10Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType7, System.Drawing.Brushes.Black, rectF1, strF2)
+            e.Graphics.DrawString(Page2, Font10Bold, System.Drawing.Brushes.Black, rectF1, strF2)
             ' Each totals row is 1.3 of a bold line high, with a rule under it.
-            By = By + CInt(1.3 * FontType7.Height)  'now represents bottom of box (on 2 lines)
+            By = By + CInt(1.3 * Font10Bold.Height)  'now represents bottom of box (on 2 lines)
             e.Graphics.DrawLine(P1, GSTXL, By, Rx, By)
 
 
-            By = By + CInt(0.3 * FontType7.Height)
-            rectF3 = New RectangleF(Bx - 2, By + 3, GSTXR - GSTXL, FontType5.Height)
+            By = By + CInt(0.3 * Font10Bold.Height)
+            rectF3 = New RectangleF(Bx - 2, By + 3, GSTXR - GSTXL, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("LICENSING", FontType5, System.Drawing.Brushes.Black, rectF1, strF2)
+            e.Graphics.DrawString("LICENSING", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF2)
 
 
             Page2 = Format(license, "$###,##0.00;($###,##0.00)")
-            rectF3 = New RectangleF(GSTXR, By, iY - 2, FontType7.Height)
+            rectF3 = New RectangleF(GSTXR, By, iY - 2, Font10Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType7, System.Drawing.Brushes.Black, rectF1, strF2)
-            By = By + CInt(1.3 * FontType7.Height)  'now represents bottom of box (on 2 lines)
+            e.Graphics.DrawString(Page2, Font10Bold, System.Drawing.Brushes.Black, rectF1, strF2)
+            By = By + CInt(1.3 * Font10Bold.Height)  'now represents bottom of box (on 2 lines)
             e.Graphics.DrawLine(P2, GSTXL, By, Rx, By)
 
-            By = By + CInt(0.3 * FontType7.Height)
-            rectF3 = New RectangleF(Bx - 2, By + 3, GSTXR - GSTXL, FontType5.Height)
+            By = By + CInt(0.3 * Font10Bold.Height)
+            rectF3 = New RectangleF(Bx - 2, By + 3, GSTXR - GSTXL, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("TOTAL", FontType5, System.Drawing.Brushes.Black, rectF1, strF2)
+            e.Graphics.DrawString("TOTAL", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF2)
 
             Page2 = Format(sellprice, "$###,##0.00;($###,##0.00)")
-            rectF3 = New RectangleF(GSTXR, By, iY - 2, FontType7.Height)
+            rectF3 = New RectangleF(GSTXR, By, iY - 2, Font10Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType7, System.Drawing.Brushes.Black, rectF1, strF2)
-            By = By + CInt(1.3 * FontType7.Height)
+            e.Graphics.DrawString(Page2, Font10Bold, System.Drawing.Brushes.Black, rectF1, strF2)
+            By = By + CInt(1.3 * Font10Bold.Height)
             ' The box sides and divider are drawn last, so they span from Ry2 to the bottom of all
             ' three rows.
             e.Graphics.DrawLine(P2, GSTXL, Ry2, GSTXL, By)
@@ -558,180 +558,180 @@ Partial Public Class Wholesale
             e.Graphics.DrawLine(P1, GSTXR, Ry2, GSTXR, By)
 
             Bx = GSTXL
-            By = By + FontType1.Height
+            By = By + Font6.Height
 
             'FOR PAGE 1 ONLY-TERMS AND CONDITIONS
-            rectF3 = New RectangleF(Bx, By, iy4, FontType2.Height)
+            rectF3 = New RectangleF(Bx, By, iy4, Font6Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("1. TERMS OF THE AGREEMENT", FontType2, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += FontType2.Height
+            e.Graphics.DrawString("1. TERMS OF THE AGREEMENT", Font6Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += Font6Bold.Height
 
             Page2 = "The buyer and seller acknowledge having read the terms of the contract, including those on Page 2, and understand and agree that the written terms on this contract form the entire agreement."
             ' iy4 equals Rx - GSTXL, so this box exactly spans the totals column. DrawString clips
             ' to the rectangle, so text longer than five small lines is cut off.
-            rectF3 = New RectangleF(Bx, By, iy4, 5 * FontType1.Height)
+            rectF3 = New RectangleF(Bx, By, iy4, 5 * Font6.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType1, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(Page2, Font6, System.Drawing.Brushes.Black, rectF1, strF1)
             ' Advancing 6.2 lines leaves a gap below the 5-line text box before the full-width
             ' rule.
-            By = By + 6.2 * FontType1.Height
+            By = By + 6.2 * Font6.Height
 
             e.Graphics.DrawLine(P2, Mx, By, Rx, By)
 
             'More text for Page 1 below Terms and Conditions
             Bx = Mx
-            By = By + 0.6 * FontType6.Height
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType11.Height)
+            By = By + 0.6 * Font10.Height
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font12Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("SEARCHES PROVIDED", FontType9, System.Drawing.Brushes.Black, rectF1, strF3)
-            By = By + 1.5 * FontType11.Height
+            e.Graphics.DrawString("SEARCHES PROVIDED", Font11Bold, System.Drawing.Brushes.Black, rectF1, strF3)
+            By = By + 1.5 * Font12Bold.Height
 
             'Line below "searches provided" (for other info)
             e.Graphics.DrawLine(P2, Mx, By, Rx, By)
-            By = By + 0.6 * FontType6.Height
+            By = By + 0.6 * Font10.Height
             Bx = Mx
             ' Unlike the logo, the checkbox bitmap is loaded with no existence check. A missing
             ' unchecked.bmp throws and stops the page.
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("UCDA Lien Search & Kwik Check", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
+            e.Graphics.DrawString("UCDA Lien Search & Kwik Check", Font10, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
 
             Bx = Mx + 225
-            e.Graphics.DrawString("TM", FontType1, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
+            e.Graphics.DrawString("TM", Font6, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
 
             Bx = Mx + 350
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("Auto Check", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
+            e.Graphics.DrawString("Auto Check", Font10, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
             Bx = Bx + 90
-            e.Graphics.DrawString("TM", FontType1, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
+            e.Graphics.DrawString("TM", Font6, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
 
             Bx = Mx + 600
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("CARFAX", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
+            e.Graphics.DrawString("CARFAX", Font10, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
             Bx = Bx + 75
-            e.Graphics.DrawString("TM", FontType1, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
+            e.Graphics.DrawString("TM", Font6, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
 
-            By = By + 1.5 * FontType6.Height
+            By = By + 1.5 * Font10.Height
             Bx = Mx
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("Out-of-Province Lien Search", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
+            e.Graphics.DrawString("Out-of-Province Lien Search", Font10, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
 
             Bx = Mx + 350
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("Ontario History Search", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
+            e.Graphics.DrawString("Ontario History Search", Font10, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
 
             Bx = Mx + 600
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("CAN CHECK", FontType6, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
+            e.Graphics.DrawString("CAN CHECK", Font10, System.Drawing.Brushes.Black, Bx + 20, By, strF1)
             Bx = Bx + 100
-            e.Graphics.DrawString("TM", FontType1, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
-            By = By + 1.6 * FontType6.Height
+            e.Graphics.DrawString("TM", Font6, System.Drawing.Brushes.Black, Bx, By - 2, strF1)
+            By = By + 1.6 * Font10.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType6.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font10.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("www.ucdasearches.com or call: 416-599-7412 or 1-800-668-8265", FontType7, System.Drawing.Brushes.Black, rectF1, strF3)
-            By = By + 1.6 * FontType7.Height
+            e.Graphics.DrawString("www.ucdasearches.com or call: 416-599-7412 or 1-800-668-8265", Font10Bold, System.Drawing.Brushes.Black, rectF1, strF3)
+            By = By + 1.6 * Font10Bold.Height
             Bx = Mx
             e.Graphics.DrawLine(P2, Mx, By, Rx, By)
-            By = By + 0.5 * FontType11.Height
+            By = By + 0.5 * Font12Bold.Height
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType11.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font12Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("MANDATORY DISCLOSURE STATEMENT AS REQUIRED BY MVDA, 2002", FontType9, System.Drawing.Brushes.Black, rectF1, strF3)
-            By = By + 1.3 * FontType11.Height
+            e.Graphics.DrawString("MANDATORY DISCLOSURE STATEMENT AS REQUIRED BY MVDA, 2002", Font11Bold, System.Drawing.Brushes.Black, rectF1, strF3)
+            By = By + 1.3 * Font12Bold.Height
             e.Graphics.DrawLine(P2, Mx, By, Rx, By)
 
-            By = By + 0.5 * FontType6.Height
+            By = By + 0.5 * Font10.Height
             DisclosureTop = By
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 180, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, 180, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("MTO REGISTRATION BRAND: ", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("MTO REGISTRATION BRAND: ", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Mx + 180
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("IRREPARABLE", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
+            e.Graphics.DrawString("IRREPARABLE", Font8, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
             Bx = Mx + 290
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("REBUILT", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
+            e.Graphics.DrawString("REBUILT", Font8, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
 
             Bx = Mx + 180
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("SALVAGE", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
+            e.Graphics.DrawString("SALVAGE", Font8, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
             Bx = Bx + 110
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("NONE", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
+            e.Graphics.DrawString("NONE", Font8, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
 
-            By = By + 1.2 * FontType6.Height
+            By = By + 1.2 * Font10.Height
             Bx = Mx
             ' The width NewX + 25 already includes Mx, so the right edge is 2*Mx + iX + 45. It
             ' stays left of the right-hand box at NewX + 70 only while Mx is below 45; with Mx 40
             ' the gap is 5 units.
             e.Graphics.DrawRectangle(P1, Bx, By, NewX + 25, 105)
-            By = By + 0.5 * FontType6.Height
+            By = By + 0.5 * Font10.Height
 
-            e.Graphics.DrawString("DISTANCE TRAVELLED", FontType5, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("DISTANCE TRAVELLED", Font8Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
 
 
-            By = By + 1.1 * FontType6.Height
-            rectF3 = New RectangleF(Bx + 2, By, 2 * Page_Width / 3, FontType4.Height)
+            By = By + 1.1 * Font10.Height
+            rectF3 = New RectangleF(Bx + 2, By, 2 * Page_Width / 3, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("IS ODOMETER FAULTY, BROKEN, REPLACED OR ROLLED BACK", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("IS ODOMETER FAULTY, BROKEN, REPLACED OR ROLLED BACK", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 350
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
 
-            By += 1.1 * FontType4.Height
+            By += 1.1 * Font8.Height
             Bx = Mx
-            By = By + 0.2 * FontType6.Height
-            rectF3 = New RectangleF(Bx + 2, By, 2 * Page_Width / 3, FontType4.Height)
+            By = By + 0.2 * Font10.Height
+            rectF3 = New RectangleF(Bx + 2, By, 2 * Page_Width / 3, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("IF YES, SEE SECTION 1 ON PAGE 2 AND CHECK APPROPRIATE BOX HERE", FontType1, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("IF YES, SEE SECTION 1 ON PAGE 2 AND CHECK APPROPRIATE BOX HERE", Font6, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
             Bx = Bx + 350
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("1A", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
+            e.Graphics.DrawString("1A", Font8, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx + 45, By)
-            e.Graphics.DrawString("1B", FontType4, System.Drawing.Brushes.Black, Bx + 60, By, strF1)
+            e.Graphics.DrawString("1B", Font8, System.Drawing.Brushes.Black, Bx + 60, By, strF1)
 
 
-            By += 1.1 * FontType6.Height
+            By += 1.1 * Font10.Height
             BoxTop = By
             Bx = Mx
-            rectF3 = New RectangleF(Bx + 2, By, 2 * Page_Width / 3, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 2, By, 2 * Page_Width / 3, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("IF 1A IS CHECKED SHOW PREVIOUS ODOMETER READING", FontType1, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("IF 1A IS CHECKED SHOW PREVIOUS ODOMETER READING", Font6, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 260
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("Km", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
+            e.Graphics.DrawString("Km", Font8, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
 
-            By += 1.2 * FontType4.Height
+            By += 1.2 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx + 2, By, 2 * Page_Width / 3, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 2, By, 2 * Page_Width / 3, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("AND DATE OF PREVIOUS READING ________________", FontType1, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("AND DATE OF PREVIOUS READING ________________", Font6, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 260
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            e.Graphics.DrawString("Miles", FontType4, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
-            By = By + 1.1 * FontType4.Height
+            e.Graphics.DrawString("Miles", Font8, System.Drawing.Brushes.Black, Bx + 15, By, strF1)
+            By = By + 1.1 * Font8.Height
             Bx = Bx + 50
             ' Six 20-unit cells for the previous odometer reading. The dividers run to By, which
             ' has already moved below the Miles row.
@@ -742,153 +742,153 @@ Partial Public Class Wholesale
             e.Graphics.DrawLine(P1, Bx + 80, BoxTop, Bx + 80, By)
             e.Graphics.DrawLine(P1, Bx + 100, BoxTop, Bx + 100, By)
 
-            By = By + 1.8 * FontType4.Height
+            By = By + 1.8 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 120, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 120, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("DAILY RENTAL", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("DAILY RENTAL", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 130
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 80
-            rectF3 = New RectangleF(Bx, By, 150, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 150, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("POLICE CRUISER", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("POLICE CRUISER", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 160
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 120, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 120, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("FIRE DAMAGED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("FIRE DAMAGED", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 130
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 80
-            rectF3 = New RectangleF(Bx, By, 150, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 150, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("EMERG. SERVICES VEHICLE", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("EMERG. SERVICES VEHICLE", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 160
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 120, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 120, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("WATER DAMAGED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("WATER DAMAGED", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 130
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 80
-            rectF3 = New RectangleF(Bx, By, 150, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 150, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("TAXI OR LIMO", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("TAXI OR LIMO", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 160
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 370, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 370, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("DOES VEHICLE REQUIRE REPAIRS TO SUSPENSION/SUBFRAME", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("DOES VEHICLE REQUIRE REPAIRS TO SUSPENSION/SUBFRAME", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 370
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 370, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 370, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("STRUCTURAL PARTS DAMAGED, ALTERED OR REPAIRED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("STRUCTURAL PARTS DAMAGED, ALTERED OR REPAIRED", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 370
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 370, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 370, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("ANY PREVIOUS DAMAGE REPAIRED EXCEEDING $3,000", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("ANY PREVIOUS DAMAGE REPAIRED EXCEEDING $3,000", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 370
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 370, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 370, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("HAVE THE MANUFACTURER'S BADGES OR DECALS BEEN CHANGED OR", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 1 * FontType4.Height
+            e.Graphics.DrawString("HAVE THE MANUFACTURER'S BADGES OR DECALS BEEN CHANGED OR", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 1 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 370, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 370, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("HAVE THE ORIGINAL PRODUCTION SPECIFICATIONS BEEN CHANGED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("HAVE THE ORIGINAL PRODUCTION SPECIFICATIONS BEEN CHANGED", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 370
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
 
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
-            By = By + 1.3 * FontType4.Height
+            By = By + 1.3 * Font8.Height
             Bx = Mx
-            rectF3 = New RectangleF(Bx, By, 450, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 450, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("ANY OTHER DISCLOSURES: __________________________________________", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("ANY OTHER DISCLOSURES: __________________________________________", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
 
             'Make a box for second part of searches (record check)
             By = DisclosureTop
@@ -896,190 +896,190 @@ Partial Public Class Wholesale
             ' It runs from NewX + 70 to Rx and is a fixed 150 high.
             Bx = NewX + 70
             e.Graphics.DrawRectangle(P1, Bx, By, Rx - Bx, 150)
-            By = By + 1.1 * FontType4.Height
-            rectF3 = New RectangleF(Bx, By, Rx - Bx, FontType4.Height)
+            By = By + 1.1 * Font8.Height
+            rectF3 = New RectangleF(Bx, By, Rx - Bx, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("WITHIN THE LAST SEVEN YEARS WAS THIS AN:", FontType5, System.Drawing.Brushes.Black, rectF1, strF3)
+            e.Graphics.DrawString("WITHIN THE LAST SEVEN YEARS WAS THIS AN:", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF3)
 
-            By = By + 1.5 * FontType5.Height
+            By = By + 1.5 * Font8Bold.Height
 
             Bx = NewX + 75
-            rectF3 = New RectangleF(Bx, By, 200, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 200, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("OUT-OF-PROVINCE VEHICLE", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("OUT-OF-PROVINCE VEHICLE", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 200
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
-            By = By + 1.2 * FontType5.Height
+            By = By + 1.2 * Font8Bold.Height
 
             Bx = NewX + 75
-            rectF3 = New RectangleF(Bx, By, 200, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 200, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("U.S. VEHICLE", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("U.S. VEHICLE", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 200
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 40, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 40, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = NewX + 75
-            By = By + 1.5 * FontType4.Height
-            rectF3 = New RectangleF(Bx, By, Rx - Bx, FontType4.Height)
+            By = By + 1.5 * Font8.Height
+            rectF3 = New RectangleF(Bx, By, Rx - Bx, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("IF YES IDENTIFY PROVINCE(S) AND/OR STATE(S):", FontType4, System.Drawing.Brushes.Black, rectF1, strF3)
+            e.Graphics.DrawString("IF YES IDENTIFY PROVINCE(S) AND/OR STATE(S):", Font8, System.Drawing.Brushes.Black, rectF1, strF3)
 
             Bx = NewX + 75
-            By = By + 2.2 * FontType4.Height
+            By = By + 2.2 * Font8.Height
             e.Graphics.DrawLine(P1, Bx, By, Rx - 10, By)
-            By = By + 1.8 * FontType4.Height
+            By = By + 1.8 * Font8.Height
             e.Graphics.DrawLine(P1, Bx, By, Rx - 10, By)
 
-            By = By + 1.8 * FontType4.Height
+            By = By + 1.8 * Font8.Height
             e.Graphics.DrawLine(P1, Bx, By, Rx - 10, By)
 
             'print the line for data 
-            By = By + 2.1 * FontType4.Height
+            By = By + 2.1 * Font8.Height
             Bx = NewX + 70
-            rectF3 = New RectangleF(Bx, By, 170, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 170, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("ANTI-LOCK BRAKES INOPERABLE", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("ANTI-LOCK BRAKES INOPERABLE", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 170
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 30, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 40
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 10, By, 80, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 10, By, 80, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Not Applicable", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Not Applicable", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = NewX + 70
-            rectF3 = New RectangleF(Bx, By, 170, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 170, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("AIR BAGS MISSING/INOPERABLE", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("AIR BAGS MISSING/INOPERABLE", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 170
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 30, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 40
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 10, By, 80, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 10, By, 80, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Not Applicable", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Not Applicable", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = NewX + 70
-            rectF3 = New RectangleF(Bx, By, 190, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 190, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("POLLUTION CONTROL INOPERABLE", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("POLLUTION CONTROL INOPERABLE", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
             Bx = Bx + 210
 
 
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 30, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = NewX + 70
-            rectF3 = New RectangleF(Bx, By, 250, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 250, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("HAS VEHICLE EVER BEEN DECLARED", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("HAS VEHICLE EVER BEEN DECLARED", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = NewX + 70
-            rectF3 = New RectangleF(Bx, By, 220, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 220, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("A TOTAL LOSS BY AN INSURER", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("A TOTAL LOSS BY AN INSURER", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 230
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 30, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = NewX + 70
-            rectF3 = New RectangleF(Bx, By, 220, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 220, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("THEFT RECOVERY", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("THEFT RECOVERY", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 230
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 30, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = NewX + 70
-            rectF3 = New RectangleF(Bx, By, 220, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 220, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("MANUFACTURER'S WARRANTY CANCELLED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("MANUFACTURER'S WARRANTY CANCELLED", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 230
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 30, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
             Bx = NewX + 70
-            rectF3 = New RectangleF(Bx, By, 220, FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, 220, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("ANY BODY PANELS PAINTED OR REPLACED", FontType3, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("ANY BODY PANELS PAINTED OR REPLACED", Font7, System.Drawing.Brushes.Black, rectF1, strF1)
 
             Bx = Bx + 230
             img = Bitmap.FromFile(Application.StartupPath & "/unchecked.bmp")
             e.Graphics.DrawImage(img, Bx, By)
-            rectF3 = New RectangleF(Bx + 15, By, 30, FontType4.Height)
+            rectF3 = New RectangleF(Bx + 15, By, 30, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("Yes", FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString("Yes", Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
-            By += 2 * FontType4.Height
+            By += 2 * Font8.Height
             Bx = Mx
             Page2 = "IF YES TO ANY OF THE ABOVE, GIVE DETAILS:"
-            rectS1 = e.Graphics.MeasureString(Page2, FontType4)
-            rectF3 = New RectangleF(Bx, By, rectS1.Width, FontType4.Height)
+            rectS1 = e.Graphics.MeasureString(Page2, Font8)
+            rectF3 = New RectangleF(Bx, By, rectS1.Width, Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By += 0.8 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By += 0.8 * Font8.Height
 
             ' The first detail line starts where the measured caption ends, so it continues the
             ' caption's line.
             e.Graphics.DrawLine(P1, Bx + rectS1.Width, By, Rx, By)
 
-            By = By + 1.8 * FontType4.Height
+            By = By + 1.8 * Font8.Height
             e.Graphics.DrawLine(P1, Bx, By, Rx, By)
 
-            By = By + 1.8 * FontType4.Height
+            By = By + 1.8 * Font8.Height
             e.Graphics.DrawLine(P1, Bx, By, Rx, By)
-            By = By + 1.8 * FontType4.Height
+            By = By + 1.8 * Font8.Height
 
             'START A NEW PAGE (2nd)
             pageNum = 2
@@ -1090,105 +1090,105 @@ Partial Public Class Wholesale
         Else
 
             ' Bx is still Mx and By is just below the date, both set before the page test.
-            By = By + 1.8 * FontType4.Height
+            By = By + 1.8 * Font8.Height
 
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("1. DISTANCE TRAVELLED - See distance travelled box on page 1", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + FontType5.Height
-            e.Graphics.DrawString("(a)", FontType4, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("1. DISTANCE TRAVELLED - See distance travelled box on page 1", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + Font8Bold.Height
+            e.Graphics.DrawString("(a)", Font8, System.Drawing.Brushes.Black, Bx, By, strF1)
             Page2 = "The dealer cannot determine the total distance that the vehicle has been driven but can determine the distance that the vehicle has been driven as of some past date.  The total distance that the vehicle has been driven is believed to be higher than the previously recorded distance."
             ' Each paragraph is clipped to its rectangle's height. Text that wraps to more lines
             ' than the rectangle allows is cut off, and each By step is sized to the rectangle
             ' above it.
-            rectF3 = New RectangleF(Bx + 20, By, Page_Width - 10, 3 * FontType4.Height)
+            rectF3 = New RectangleF(Bx + 20, By, Page_Width - 10, 3 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 3.2 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 3.2 * Font8.Height
 
             Page2 = "or"
-            rectF3 = New RectangleF(Bx + 20, By, Page_Width - 10, 4 * FontType4.Height)
+            rectF3 = New RectangleF(Bx + 20, By, Page_Width - 10, 4 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
-            By = By + 1.2 * FontType4.Height
+            By = By + 1.2 * Font8.Height
 
-            e.Graphics.DrawString("(b)", FontType4, System.Drawing.Brushes.Black, Bx, By, strF1)
+            e.Graphics.DrawString("(b)", Font8, System.Drawing.Brushes.Black, Bx, By, strF1)
             Page2 = "The dealer can determine neither the total distance that the vehicle has been driven, nor the distance that the vehicle has been driven as of some past date.  The total distance that this vehicle has been driven is unknown and may be substantially higher than the rading shown on the odometer."
-            rectF3 = New RectangleF(Bx + 20, By, Page_Width - 10, 3 * FontType4.Height)
+            rectF3 = New RectangleF(Bx + 20, By, Page_Width - 10, 3 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 3.5 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 3.5 * Font8.Height
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("2. WARRANTIES AND CONDITIONS", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + FontType5.Height
+            e.Graphics.DrawString("2. WARRANTIES AND CONDITIONS", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + Font8Bold.Height
             Page2 = "No implied conditions or warranties or verbal representations apply to the vehicle described in this agreement. All conditions, warranties, and representations other than those included in writing in this agreement are expressly excluded."
-            rectF3 = New RectangleF(Bx, By, Page_Width, 2 * FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, 2 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 3 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 3 * Font8.Height
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("3. LIENS", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + FontType5.Height
+            e.Graphics.DrawString("3. LIENS", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + Font8Bold.Height
             Page2 = "The seller warrants that the vehicle described in this agreement is free of any registered or unregistered liens, security interests, judgments, chattel mortgages, or encumbrances of any kind."
-            rectF3 = New RectangleF(Bx, By, Page_Width, 2 * FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, 2 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 3 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 3 * Font8.Height
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("4. SELLER WARRANTS TITLE", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + FontType5.Height
+            e.Graphics.DrawString("4. SELLER WARRANTS TITLE", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + Font8Bold.Height
             Page2 = "The seller warrants to the buyer that the seller has good title to the vehicle, is the legal owner of the vehicle and has the right to sell the vehicle."
-            rectF3 = New RectangleF(Bx, By, Page_Width, 2 * FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, 2 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 3 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 3 * Font8.Height
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("5. LEGAL OWNERSHIP", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + FontType5.Height
+            e.Graphics.DrawString("5. LEGAL OWNERSHIP", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + Font8Bold.Height
             Page2 = "Legal ownership of the vehicle shall not pass to the buyer until the entire purchase price has been paid in full."
-            rectF3 = New RectangleF(Bx, By, Page_Width, 2 * FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, 2 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 2 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 2 * Font8.Height
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("6. RIGHT TO REPOSSESS", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + FontType5.Height
+            e.Graphics.DrawString("6. RIGHT TO REPOSSESS", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + Font8Bold.Height
             Page2 = "Should the total purchase price as shown on Page 1 of this agreement not be paid in full within three days of the buyer taking delivery, then the seller shall have the right to repossess the vehicle from the buyer without notice.  The seller may sell any vehicle repossessed and maintains all legal rights to recover any resulting loss."
-            rectF3 = New RectangleF(Bx, By, Page_Width, 3 * FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, 3 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 4 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 4 * Font8.Height
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("7. RISK OF DAMAGE", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + FontType5.Height
+            e.Graphics.DrawString("7. RISK OF DAMAGE", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + Font8Bold.Height
             Page2 = "All risk of damage to the vehicle is the responsibility of the buyer once delivery has been taken."
-            rectF3 = New RectangleF(Bx, By, Page_Width, 3 * FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, 3 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + 2 * FontType4.Height
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + 2 * Font8.Height
 
-            rectF3 = New RectangleF(Bx, By, Page_Width, FontType5.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, Font8Bold.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString("8. DISCLOSURE OF STATEMENTS", FontType5, System.Drawing.Brushes.Black, rectF1, strF1)
-            By = By + FontType5.Height
+            e.Graphics.DrawString("8. DISCLOSURE OF STATEMENTS", Font8Bold, System.Drawing.Brushes.Black, rectF1, strF1)
+            By = By + Font8Bold.Height
             Page2 = "Disclosure statements contained in this agreement are in compliance with legal requirements and mandatory standards in Ontario as of April 1, 2009 and do not reflect changes made after this date."
-            rectF3 = New RectangleF(Bx, By, Page_Width, 3 * FontType4.Height)
+            rectF3 = New RectangleF(Bx, By, Page_Width, 3 * Font8.Height)
             rectF1 = rectF3
-            e.Graphics.DrawString(Page2, FontType4, System.Drawing.Brushes.Black, rectF1, strF1)
+            e.Graphics.DrawString(Page2, Font8, System.Drawing.Brushes.Black, rectF1, strF1)
 
 
             ' Resetting here makes the next print job start at page 1.
@@ -1199,7 +1199,7 @@ Partial Public Class Wholesale
 
         Page2 = "© 2009"
         'Add Copyright symbol on lower left page
-        e.Graphics.DrawString(Page2, FontType1, System.Drawing.Brushes.Black, Mx, Bottom_Y, strF1)
+        e.Graphics.DrawString(Page2, Font6, System.Drawing.Brushes.Black, Mx, Bottom_Y, strF1)
 
         If System.IO.File.Exists(Application.StartupPath & "\UCDA_Logo.gif") Then
             img = Bitmap.FromFile(Application.StartupPath & "/UCDA_Logo.gif")
@@ -1214,39 +1214,39 @@ Partial Public Class Wholesale
         End If
 
         Page2 = "Used Car Dealers Association Of Ontario"
-        e.Graphics.DrawString(Page2, FontType1, System.Drawing.Brushes.Black, Mx + 75, Bottom_Y, strF1)
+        e.Graphics.DrawString(Page2, Font6, System.Drawing.Brushes.Black, Mx + 75, Bottom_Y, strF1)
 
         ' NewY is used as an x position here. Example: from 292, 342 wide.
-        rectF3 = New RectangleF(NewY, Bottom_Y, iY + iX4, FontType1.Height)
+        rectF3 = New RectangleF(NewY, Bottom_Y, iY + iX4, Font6.Height)
         rectF1 = rectF3
         Page2 = "Printed by ElraVex - www.elravex.com"
-        e.Graphics.DrawString(Page2, FontType1, System.Drawing.Brushes.Black, rectF1, strF1)
+        e.Graphics.DrawString(Page2, Font6, System.Drawing.Brushes.Black, rectF1, strF1)
         ' pageNum was already set to 2 when page 1 reached this point, and back to 1 on page 2. So
         ' this note prints only on page 1.
         If pageNum = 2 Then
-            rectF3 = New RectangleF(NewRX1, Bottom_Y, Rx - NewRX1, FontType1.Height)
+            rectF3 = New RectangleF(NewRX1, Bottom_Y, Rx - NewRX1, Font6.Height)
             rectF1 = rectF3
             Page2 = "See Terms And Conditionss On Page 2"
-            e.Graphics.DrawString(Page2, FontType1, System.Drawing.Brushes.Black, rectF1, strF2)
+            e.Graphics.DrawString(Page2, Font6, System.Drawing.Brushes.Black, rectF1, strF2)
         End If
 
         P1.Dispose()
         P2.Dispose()
-        FontType1.Dispose()
-        FontType2.Dispose()
-        FontType3.Dispose()
-        FontType4.Dispose()
-        FontType5.Dispose()
-        FontType6.Dispose()
-        FontType7.Dispose()
-        FontType8.Dispose()
-        FontType9.Dispose()
-        FontType10.Dispose()
-        FontType11.Dispose()
-        FontType12.Dispose()
-        FontType13.Dispose()
-        FontType14.Dispose()
-        FontType15.Dispose()
+        Font6.Dispose()
+        Font6Bold.Dispose()
+        Font7.Dispose()
+        Font8.Dispose()
+        Font8Bold.Dispose()
+        Font10.Dispose()
+        Font10Bold.Dispose()
+        Font11.Dispose()
+        Font11Bold.Dispose()
+        Font12.Dispose()
+        Font12Bold.Dispose()
+        Font14.Dispose()
+        Font14Bold.Dispose()
+        Font16.Dispose()
+        Font16Bold.Dispose()
         strF1.Dispose()
         strF2.Dispose()
         strF3.Dispose()
