@@ -82,14 +82,13 @@ Partial Public Class Wholesale
         Dim iy4 As Integer = 165
 
         Dim GSTXL, GSTXR As Integer
-        Dim NewX, NewY, NewXR As Integer
+        Dim NewX, NewX2, NewXR As Integer
         Dim gstAmount As Double
         ' With Page_Width 725 and Mx 40: iX = CInt(352.5) = 352 (VB rounds halves to even), iX4 =
-        ' 252, NewX = 412, NewY = 292, NewXR = 312, NewRX1 = 564. NewY is a horizontal position
-        ' despite its name.
+        ' 252, NewX = 412, NewX2 = 292, NewXR = 312, NewRX1 = 564.
         NewX = Mx + iX + 20
-        NewY = Mx + iX4
-        NewXR = NewY + 20
+        NewX2 = Mx + iX4
+        NewXR = NewX2 + 20
         Dim NewRX1 As Integer = NewXR + iX4
 
         ' GSTXL and GSTXR are the left edge and divider of the totals box. With Rx 765 they are
@@ -444,7 +443,7 @@ Partial Public Class Wholesale
             rectF1 = rectF3
             e.Graphics.DrawString(SSalesName.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
             By += CInt(2.25 * Font10.Height)
-            e.Graphics.DrawLine(P1, Bx, By, NewY, By)
+            e.Graphics.DrawLine(P1, Bx, By, NewX2, By)
             By += CInt(0.1 * Font10.Height)
             e.Graphics.DrawString("SIGNATURE", Font6Bold, System.Drawing.Brushes.Black, Bx, By, strF1)
             By = By + (Font6Bold.Height + CInt(0.25 * Font10.Height))
@@ -455,7 +454,7 @@ Partial Public Class Wholesale
             rectF1 = rectF3
             e.Graphics.DrawString(SGSTRegNo.Text, Font10, System.Drawing.Brushes.Black, rectF1, strF1)
 
-            ' Dealer columns side by side (example numbers): seller from Mx to NewY (40 to 292),
+            ' Dealer columns side by side (example numbers): seller from Mx to NewX2 (40 to 292),
             ' purchaser from NewXR to NewRX1 (312 to 564), totals box from GSTXL to Rx (600 to
             ' 765).
             Bx = NewXR
@@ -1216,8 +1215,8 @@ Partial Public Class Wholesale
         Page2 = "Used Car Dealers Association Of Ontario"
         e.Graphics.DrawString(Page2, Font6, System.Drawing.Brushes.Black, Mx + 75, Bottom_Y, strF1)
 
-        ' NewY is used as an x position here. Example: from 292, 342 wide.
-        rectF3 = New RectangleF(NewY, Bottom_Y, iY + iX4, Font6.Height)
+        ' Example: from 292, 342 wide.
+        rectF3 = New RectangleF(NewX2, Bottom_Y, iY + iX4, Font6.Height)
         rectF1 = rectF3
         Page2 = "Printed by ElraVex - www.elravex.com"
         e.Graphics.DrawString(Page2, Font6, System.Drawing.Brushes.Black, rectF1, strF1)
