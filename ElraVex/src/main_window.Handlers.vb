@@ -409,14 +409,12 @@ Partial Public Class main_window
     Private Sub MenuItemNewWarranty_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles MenuItemNewWarranty.Click
 
         Dim myform As New Warranty
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(myform)
     End Sub
 
     Private Sub MenuItemwarrantyOptions_Click(ByVal sender As System.object, ByVal e As System.EventArgs) Handles MenuItemwarrantyOptions.Click
         Dim myform As New WarrantyOptions
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(myform)
 
     End Sub
 
@@ -672,8 +670,7 @@ Partial Public Class main_window
 
     Private Sub MenuItemAppraisal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemAppraisal.Click
         Dim myform As New TradeinAppraisal
-        myform.ShowDialog()
-        myform.Dispose()
+        ShowDialogOf(myform)
     End Sub
 
     Private Function DecryptText(ByVal strText As String, ByVal strKey As String) As String
