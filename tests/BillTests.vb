@@ -46,6 +46,9 @@ Public Class BillTests
                                                            x.Warr.Text = "1200"
                                                            x.WarrCost.Text = "700"
                                                            x.TradeIn.Text = "5000"
+                                                           ' a credit and a charge of the same amount, calculated again on saving
+                                                           x.Extra1.Text = "-200"
+                                                           x.Extra2.Text = "200"
                                                            x.ButtonCalc2.PerformClick()
                                                            seen.Add(x.BalanceDue.Text)
                                                            Ui.OnDialog(Sub(d)
@@ -77,6 +80,7 @@ Public Class BillTests
                                            Assert.True(CBool(bill("BillOfSale")))
                                            Assert.Equal(Date.Today, CDate(bill("Datex")))
                                            Assert.Equal(12906D, CDec(bill("BalanceDue")))
+                                           Assert.Equal(-200D, CDec(bill("Extra1")))
                                            Dim sale As DataRow = Ui.Rows("vehicles.mdb", "SELECT * FROM Sales WHERE ID = ?", id).Rows(0)
                                            Assert.Equal("Jane Billtest", sale("Customer"))
                                            Assert.Equal(500D, CDec(sale("Back")))
@@ -115,6 +119,10 @@ Public Class BillTests
                                                            seen.Add(x.ListViewOptions.Items(0).Text)
                                                            x.Freight.Text = "500"
                                                            x.Rebate.Text = "1500"
+                                                           ' a credit and a charge of the same amount, calculated twice, leave the totals
+                                                           x.Extra1.Text = "-200"
+                                                           x.Extra2.Text = "200"
+                                                           x.ButtonCalc.PerformClick()
                                                            Ui.OnDialog(Sub(d) d.Close())
                                                            x.buttonSave.PerformClick()
                                                            seen.Add(x.BalanceDue.Text)
@@ -131,6 +139,7 @@ Public Class BillTests
                                            Assert.Equal(quote, CLng(rows.Rows(0)("ID")))
                                            Assert.True(CBool(rows.Rows(0)("BillOfSale")))
                                            Assert.Equal(Date.Today, CDate(rows.Rows(0)("Datex")))
+                                           Assert.Equal(-200D, CDec(rows.Rows(0)("Extra1")))
                                            Assert.Equal(1, Ui.Rows("vehicles.mdb", "SELECT * FROM NewVehicleOptions WHERE BillID = ?", quote).Rows.Count)
                                        End Sub)
                End Sub)

@@ -39,6 +39,9 @@ Public Class QuoteTests
                                            q.LastName.Text = "Buyer"
                                            q.TradeIn.Text = "5000"
                                            q.Deposit.Text = "1000.25"
+                                           ' a credit and a charge of the same amount, calculated on each save and print
+                                           q.ExtraCost1.Text = "-200"
+                                           q.ExtraCost2.Text = "200"
                                            q.buttonSave.PerformClick()
                                            PrintDialogOK()
                                            q.buttonPrint.PerformClick()
@@ -63,6 +66,7 @@ Public Class QuoteTests
                            Assert.Equal(765D, row("GSTSubtotal"))
                            Assert.Equal(250D, row("GSTPayable"))
                            Assert.Equal(17386D, row("BalanceDue"))
+                           Assert.Equal(-200D, row("Extra1"))
                            Assert.Equal(16385.75D, row("BalanceFinanced"))
                            Dim printed As String = Ui.PrintedSince(t0)
                            Assert.Contains("USED VEHICLE QUOTE", printed)
@@ -94,6 +98,8 @@ Public Class QuoteTests
                                            q.ButtonAdd.PerformClick()
                                            q.PreDelExp.Text = "800"
                                            q.Discount.Text = "1000"
+                                           q.ExtraCost1.Text = "-200"
+                                           q.ExtraCost2.Text = "200"
                                            price = q.SellingPrice.Text
                                            q.CheckBoxNoPST.Checked = True
                                            Ui.OnDialog(Sub(p)
@@ -120,6 +126,7 @@ Public Class QuoteTests
                            ' No PST; GST 5 % of 30250.40 = 1512.52
                            Assert.Equal(0D, row("PSTNetDiff"))
                            Assert.Equal(31762.92D, row("BalanceDue"))
+                           Assert.Equal(-200D, row("Extra1"))
                            Dim options As DataTable = Ui.Rows("vehicles.mdb", "SELECT OptionDesc, OptionPrice FROM NewVehicleOptions WHERE BillID = ?", row("ID"))
                            Assert.Equal("Roof rack", options.Rows(0)("OptionDesc"))
                            Assert.Equal(450.4D, options.Rows(0)("OptionPrice"))

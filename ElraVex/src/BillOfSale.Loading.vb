@@ -284,13 +284,13 @@ Partial Public Class BillOfSale
     End Sub
 
     ''' <summary>
-    ''' Shows every amount with two decimals, negatives in parentheses (Total keeps its minus sign),
-    ''' then moves the focus through the boxes, which hands their text on to das1 for printing.
+    ''' Shows every amount with two decimals, negatives with a minus sign so that Val reads them
+    ''' back, then moves the focus through the boxes, which hands their text on to das1 for printing.
     ''' </summary>
     Private Sub FormatData()
         Dim amounts() As TextBox = {SellingPrice, WarrCost, ExtraCost1, AdminFee, ExtraCost2, Subtotal, TradeIn, NetDiff, PSTNetDiff, GSTSubtotal, GSTNetDiff, LicenceFee, Gas, PayoutLien, GSTPayable, GSTPayable2, BalanceDue, Deposit, PayableDel, Insurance, PSTInsur, LienRegFee, BalanceFinanced, NetAmount, BorrowCost, AmountPayments, WarrRetailValue}
         For Each box As TextBox In amounts
-            box.Text = Format(Val(box.Text), "#####0.00;(#####0.00)")
+            box.Text = Format(Val(box.Text), "#####0.00")
             box.Focus()
         Next
         Total.Text = Format(Val(Total.Text), "#####0.00")

@@ -30,13 +30,13 @@ Partial Public Class BillOfSaleX
     End Sub
 
     ''' <summary>
-    ''' Shows every amount with two decimals, negatives in parentheses (Total keeps its minus sign),
-    ''' then moves the focus through the boxes, which hands their text on to das1 for printing.
+    ''' Shows every amount with two decimals, negatives with a minus sign so that Val reads them
+    ''' back, then moves the focus through the boxes, which hands their text on to das1 for printing.
     ''' </summary>
     Private Sub FormatData()
         Dim amounts() As TextBox = {SellingPrice, WarrCost, Warr, ExtraCost1, Extra1, AdminFee, Extra2, ExtraCost2, Subtotal, TradeIn, NetDiff, PSTNetDiff, GSTSubtotal, GSTNetDiff, LicenceFee, LicCost, Gas, GasCost, PayoutLien, GSTPayable, GSTPayable2, BalanceDue, Deposit, PayableDel, Insurance, InsCost, PSTInsur, LienRegFee, BalanceFinanced, NetAmount, BorrowCost}
         For Each box As TextBox In amounts
-            box.Text = Format(Val(box.Text), "#####0.00;(#####0.00)")
+            box.Text = Format(Val(box.Text), "#####0.00")
             box.Focus()
         Next
         Total.Text = Format(Val(Total.Text), "#####0.00")
