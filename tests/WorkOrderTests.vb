@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports DigitalPartsManagerPlus
 
 Public Class WorkOrderTests
@@ -195,6 +196,42 @@ Public Class WorkOrderTests
                    Assert.Equal(157.5D, CDec(Ui.Rows("vehicles.mdb", "SELECT Total FROM Expenses WHERE Invoice = '0903003'").Rows(0)(0)))
                    Assert.Equal(1100D - 105D + 157.5D, CDec(Ui.Rows("vehicles.mdb", "SELECT Expenses FROM Cars WHERE ID = ?", carId).Rows(0)(0)))
                    Assert.Contains("Updated the Work Order", Ui.Messages)
+               End Sub)
+    End Sub
+
+    ' Prints the order and checks that its lines "Part LP01" to "Part LP30" are each printed once,
+    ' on more than one page, and that the totals come on the last page only.
+    Private Shared Sub PrintsOnPages(ByVal button As Button)
+        Dim pages() As String = Print(button).Split(ControlChars.FormFeed).Where(Function(p) p.Trim() <> "").ToArray()
+        Assert.True(pages.Length > 1)
+        Assert.DoesNotContain("GRAND TOTAL", pages(0))
+        Assert.Contains("GRAND TOTAL", pages.Last())
+        For i As Integer = 1 To 30
+            Assert.Equal(1, Text.RegularExpressions.Regex.Matches(String.Join("", pages), "Part LP" & i.ToString("00") & "\b").Count)
+        Next
+    End Sub
+
+    ' An order with more lines than fit above the totals goes on to a further page, as it is
+    ' created and again when it is opened to edit.
+    <Fact>
+    Public Sub ALongOrderGoesOnToAFurtherPage()
+        Ui.Run(Sub()
+                   SetDataPath()
+                   Dim o As New CreateOrder
+                   o.Show()
+                   o.FName.Text = "Lena" : o.LName.Text = "Long" : o.Address.Text = "3 Page St" : o.City.Text = "Banff" : o.ZIP.Text = "T1L 1A1" : o.HomePhone.Text = "403-555-0133"
+                   o.Year.Text = "2012" : o.Make.Text = "Kia" : o.Model.Text = "Rio"
+                   o.WorkOrderNo.Text = "0905005"
+                   For i As Integer = 1 To 30
+                       QueuePart("LP" & i.ToString("00"), "1", "1.00", False)
+                       o.ButtonAdd.PerformClick()
+                   Next
+                   PrintsOnPages(o.ButtonPrint)
+                   o.ButtonSave.PerformClick()
+                   Dim e As New EditWO
+                   e.WOID = Ui.Rows("Autoparts.mdb", "SELECT ID FROM ServiceWorkOrders WHERE WorkOrderNo = '0905005'").Rows(0)(0)
+                   e.Show()
+                   PrintsOnPages(e.ButtonPrint)
                End Sub)
     End Sub
 

@@ -6,14 +6,18 @@ Imports CrystalDecisions.Shared
 Partial Public Class CreateOrder
     Inherits System.Windows.Forms.Form
 
+    ' Rows of the three lists printed on the earlier pages of the job that is running.
+    Private printedRows As Integer
+
     ''' <summary>
-    ''' Draws the whole work order on one page. HasMorePages is never set, so it stays False and
-    ''' printing always ends after this page. Item rows are never split onto a second page.
+    ''' Draws the work order. Rows that do not fit above the terms and totals go on to a further
+    ''' page, which repeats the heading.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ElraVex.PrinterUnits(sender, e)
         Try
             Dim items As Integer
+            Dim row, lastRow As Integer
             Dim items_v As Single
 
 
@@ -361,6 +365,9 @@ Partial Public Class CreateOrder
             ' shorter row throws inside the Try. The catch then shows the error, and the page
             ' prints with only what was drawn before that row.
             For items = 0 To ListView2.Items.Count - 1
+                row += 1
+                If row <= printedRows Or y + 1.6 * font_main.Height > pageBottom - 130 Then Continue For
+                lastRow = row
 
                 rect1 = New RectangleF(x, y, 138, font_main.Height)
                 print_font = ListView2.Items(items).Text
@@ -400,6 +407,9 @@ Partial Public Class CreateOrder
             ' description and cost cells get text, so each row needs at least two subitems. The
             ' empty DrawString calls keep the x steps identical to the service rows.
             For items = 0 To ListView3.Items.Count - 1
+                row += 1
+                If row <= printedRows Or y + 1.6 * font_main.Height > pageBottom - 130 Then Continue For
+                lastRow = row
 
                 rect1 = New RectangleF(x, y, 138, font_main.Height)
                 print_font = String.Empty
@@ -472,6 +482,9 @@ Partial Public Class CreateOrder
             y += CInt(1.15 * font_main.Height)
 
             For items = 0 To ListView1.Items.Count - 1
+                row += 1
+                If row <= printedRows Or y + 1.6 * font_main.Height > pageBottom - 130 Then Continue For
+                lastRow = row
 
                 rect1 = New RectangleF(x + 3, y, 138, font_main.Height)
                 print_font = ListView1.Items(items).Text
@@ -516,166 +529,170 @@ Partial Public Class CreateOrder
             e.Graphics.DrawLine(black_pen, pageLeft, items_v, pageLeft, y)
             e.Graphics.DrawLine(black_pen, pageRight, items_v, pageRight, y)
 
-            '########  Terms
-            x = pageLeft
-            ' Terms and totals are anchored to the page bottom, not to where the item rows ended.
-            ' A long item list runs down into this block rather than pushing it lower.
-            y = pageBottom - 120
+            ' The terms and totals go on the last page only.
+            e.HasMorePages = lastRow < row
+            printedRows = If(e.HasMorePages, lastRow, 0)
+            If Not e.HasMorePages Then
+                '########  Terms
+                x = pageLeft
+                ' Terms and totals are anchored to the page bottom, not to where the item rows ended.
+                y = pageBottom - 120
 
 
-            Dim Terms1 As Rectangle
-            ' With pageWidth 640 the box is 400 wide. Its 161 height runs from pageBottom - 120 to
-            ' pageBottom + 41.
-            Terms1 = New Rectangle(x, y, pageWidth / 2 + 80, 161)
-            e.Graphics.DrawRectangle(black_pen, Terms1)
-            ' The comparison is exact and case-sensitive on the combo text. Any other value,
-            ' including an empty one, prints the authorization wording.
-            If ComboServiceType.Text = "Invoice" Then
-                print_font = vbCrLf & "We welcome the opportunity to discuss any question you may have regarding the servicing"
-                print_font = print_font & " of your vehicle.  If you experience any problems after service, "
-                print_font = print_font & "please contact our service manager." & vbCrLf & vbCrLf & vbCrLf
-                print_font = print_font & "__________________  _________" & vbCrLf
-                print_font = print_font & "Signature                      Date"
-            Else
-                print_font = vbCrLf & "I here by authorize the stated repair work to be done along with the necessary"
-                print_font = print_font & " material, and hereby grant permission to operate the vehicle herein described "
-                print_font = print_font & "for the purpose of testing and/or inspection." & vbCrLf & vbCrLf & vbCrLf
-                print_font = print_font & "__________________  _________" & vbCrLf
-                print_font = print_font & "Signature                      Date"
+                Dim Terms1 As Rectangle
+                ' With pageWidth 640 the box is 400 wide. Its 161 height runs from pageBottom - 120 to
+                ' pageBottom + 41.
+                Terms1 = New Rectangle(x, y, pageWidth / 2 + 80, 161)
+                e.Graphics.DrawRectangle(black_pen, Terms1)
+                ' The comparison is exact and case-sensitive on the combo text. Any other value,
+                ' including an empty one, prints the authorization wording.
+                If ComboServiceType.Text = "Invoice" Then
+                    print_font = vbCrLf & "We welcome the opportunity to discuss any question you may have regarding the servicing"
+                    print_font = print_font & " of your vehicle.  If you experience any problems after service, "
+                    print_font = print_font & "please contact our service manager." & vbCrLf & vbCrLf & vbCrLf
+                    print_font = print_font & "__________________  _________" & vbCrLf
+                    print_font = print_font & "Signature                      Date"
+                Else
+                    print_font = vbCrLf & "I here by authorize the stated repair work to be done along with the necessary"
+                    print_font = print_font & " material, and hereby grant permission to operate the vehicle herein described "
+                    print_font = print_font & "for the purpose of testing and/or inspection." & vbCrLf & vbCrLf & vbCrLf
+                    print_font = print_font & "__________________  _________" & vbCrLf
+                    print_font = print_font & "Signature                      Date"
 
+                End If
+
+                rect1 = New RectangleF(x + 2, y + 2, 340, 160)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
+
+                'LaborTotal
+                x = half_page + 80
+                y = pageBottom - 120
+
+                Dim mycell As Rectangle
+                ' The height is a Double that is converted to Integer. Each following row adds CInt of
+                ' the same value to y, so the seven total cells stack edge to edge.
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = "Labour Total "
+                rect1 = New RectangleF(x + 2, y + 2, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
+                x = x + 120
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                ' Printed as entered on the form, without reformatting.
+                print_font = LabourTotal.Text
+                rect1 = New RectangleF(x + 2, y + 2, 100, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
+
+                'PartsTotal
+                x = half_page + 80
+                ' The labels in this and the following rows sit 4 units lower than in the first row,
+                ' which uses 2.
+                y = y + CInt(1.65 * font_main.Height)
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = "Parts Total"
+                rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
+                x = x + 120
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = PartsTotal.Text
+                rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
+
+                'Misc
+                x = half_page + 80
+                y = y + CInt(1.65 * font_main.Height)
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = "Misc Charges "
+                rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
+                x = x + 120
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = Misc.Text
+                rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
+
+                'Total
+                x = half_page + 80
+                y = y + CInt(1.65 * font_main.Height)
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = "Total Charges"
+                rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
+                ' Total Charges and Grand Total use the bold font to stand out from the other total
+                ' rows.
+                e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignLeft)
+                x = x + 120
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = Total.Text
+                rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignRight)
+
+                'gst
+                x = half_page + 80
+                y = y + CInt(1.65 * font_main.Height)
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = "GST"
+                rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
+                x = x + 120
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = GST.Text
+                rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
+
+                'Tax
+                x = half_page + 80
+                y = y + CInt(1.65 * font_main.Height)
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = "PST"
+                rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
+                x = x + 120
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = PST.Text
+                rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
+
+                'Grand Total
+                x = half_page + 80
+                y = y + CInt(1.65 * font_main.Height)
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                print_font = "GRAND TOTAL"
+                rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignLeft)
+                x = x + 120
+
+                mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
+                e.Graphics.DrawRectangle(black_pen, mycell)
+                ' GrandTotal is the only total that is reparsed with Val and given a "$" prefix. The
+                ' other totals print their text exactly as shown on the form.
+                print_font = Format(Val(GrandTotal.Text), "$###,##0.00")
+                rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
+                e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignRight)
             End If
-
-            rect1 = New RectangleF(x + 2, y + 2, 340, 160)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
-
-            'LaborTotal
-            x = half_page + 80
-            y = pageBottom - 120
-
-            Dim mycell As Rectangle
-            ' The height is a Double that is converted to Integer. Each following row adds CInt of
-            ' the same value to y, so the seven total cells stack edge to edge.
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = "Labour Total "
-            rect1 = New RectangleF(x + 2, y + 2, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
-            x = x + 120
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            ' Printed as entered on the form, without reformatting.
-            print_font = LabourTotal.Text
-            rect1 = New RectangleF(x + 2, y + 2, 100, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
-
-            'PartsTotal
-            x = half_page + 80
-            ' The labels in this and the following rows sit 4 units lower than in the first row,
-            ' which uses 2.
-            y = y + CInt(1.65 * font_main.Height)
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = "Parts Total"
-            rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
-            x = x + 120
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = PartsTotal.Text
-            rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
-
-            'Misc
-            x = half_page + 80
-            y = y + CInt(1.65 * font_main.Height)
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = "Misc Charges "
-            rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
-            x = x + 120
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = Misc.Text
-            rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
-
-            'Total
-            x = half_page + 80
-            y = y + CInt(1.65 * font_main.Height)
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = "Total Charges"
-            rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
-            ' Total Charges and Grand Total use the bold font to stand out from the other total
-            ' rows.
-            e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignLeft)
-            x = x + 120
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = Total.Text
-            rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignRight)
-
-            'gst
-            x = half_page + 80
-            y = y + CInt(1.65 * font_main.Height)
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = "GST"
-            rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
-            x = x + 120
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = GST.Text
-            rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
-
-            'Tax
-            x = half_page + 80
-            y = y + CInt(1.65 * font_main.Height)
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = "PST"
-            rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignLeft)
-            x = x + 120
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = PST.Text
-            rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, font_main, Brushes.Black, rect1, alignRight)
-
-            'Grand Total
-            x = half_page + 80
-            y = y + CInt(1.65 * font_main.Height)
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            print_font = "GRAND TOTAL"
-            rect1 = New RectangleF(x + 2, y + 4, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignLeft)
-            x = x + 120
-
-            mycell = New Rectangle(x, y, 120, 1.65 * font_main.Height)
-            e.Graphics.DrawRectangle(black_pen, mycell)
-            ' GrandTotal is the only total that is reparsed with Val and given a "$" prefix. The
-            ' other totals print their text exactly as shown on the form.
-            print_font = Format(Val(GrandTotal.Text), "$###,##0.00")
-            rect1 = New RectangleF(x + 2, y + 4, 100, 1.65 * font_main.Height)
-            e.Graphics.DrawString(print_font, date_print, Brushes.Black, rect1, alignRight)
 
             underlinetitle.Dispose()
             date_print.Dispose()
@@ -690,6 +707,7 @@ Partial Public Class CreateOrder
 
         Catch t As System.Exception
             MsgBox(t.ToString(), MsgBoxStyle.Critical, "Print error")
+            printedRows = 0
 
         End Try
     End Sub

@@ -10,15 +10,19 @@ Imports CrystalDecisions
 Partial Public Class EditWO
     Inherits System.Windows.Forms.Form
 #Region "Print Work Order"
+    ' Rows of the three lists printed on the earlier pages of the job that is running.
+    Private printedRows As Integer
+
     'printing document -- GDI
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ElraVex.PrinterUnits(sender, e)
-        ' Draws the whole work order or invoice on one page. HasMorePages is never set, so the
-        ' print job always ends after this call. Any exception is caught below, and whatever was
+        ' Draws the work order or invoice. Rows that do not fit above the totals go on to a
+        ' further page, which repeats the heading. Any exception is caught below, and whatever was
         ' drawn before it is still printed.
         Try
 
             Dim k As Integer
+            Dim row, lastRow As Integer
             'drawing area
 
             Dim pgset As PageSettings
@@ -359,6 +363,9 @@ Partial Public Class EditWO
             py += CInt(1.15 * FontHead9.Height)
             'let's draw the information from listview to the printer
             For k = 0 To ListView2.Items.Count - 1
+                row += 1
+                If row <= printedRows Or py + 1.6 * FontHead9.Height > BottomMargin - 130 Then Continue For
+                lastRow = row
                 ' Each ListView2 row needs at least five subitems: code, description, tech, hours
                 ' and cost. With fewer, the exception ends the page at the catch. Cells start at
                 ' offsets 0, 140, 360, 430 and 520 from LeftMargin, and the last one ends at 620.
@@ -389,6 +396,9 @@ Partial Public Class EditWO
             Next
             'ListView3  Info
             For k = 0 To ListView3.Items.Count - 1
+                row += 1
+                If row <= printedRows Or py + 1.6 * FontHead9.Height > BottomMargin - 130 Then Continue For
+                lastRow = row
                 ' ListView3 rows follow the ListView2 rows in the same table. They fill only the
                 ' description (the item text) and the cost (subitem 1); the other cells are drawn
                 ' blank.
@@ -455,6 +465,9 @@ Partial Public Class EditWO
             'let's draw the listview items
 
             For k = 0 To ListView1.Items.Count - 1
+                row += 1
+                If row <= printedRows Or py + 1.6 * FontHead9.Height > BottomMargin - 130 Then Continue For
+                lastRow = row
                 ' Parts rows need five subitems: code, description, quantity, unit price and cost.
                 ' The code cell is shifted 3 right to line up with its heading drawn at px + 3.
                 R1 = New RectangleF(px + 3, py, 138, FontHead9.Height)
@@ -499,153 +512,158 @@ Partial Public Class EditWO
             ' The two outer borders span from Y0 to the end of the parts table. They enclose both
             ' tables and the gap between them.
             e.Graphics.DrawLine(BlackPen, RightMargin, Y0, RightMargin, py)
-            'lOWER TEXT BOX
+            ' The totals and the signature box go on the last page only.
+            e.HasMorePages = lastRow < row
+            printedRows = If(e.HasMorePages, lastRow, 0)
+            If Not e.HasMorePages Then
+                'lOWER TEXT BOX
 
-            'updating the disclaimer and customer's signature box
-            px = LeftMargin
-            ' The bottom block is anchored at BottomMargin - 120 whatever the table length.
-            py = BottomMargin - 120
-            ' The box is PW / 2 + 80 wide, so its right edge meets the totals column at CenterPage
-            ' + 80, which is 500 in the example. If FontHead9.Height is 14, each total row is
-            ' CInt(23.1) = 23 and the seven rows also come to 161.
-            R0 = New Rectangle(px, py, PW / 2 + 80, 161)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            'add disclaimer
+                'updating the disclaimer and customer's signature box
+                px = LeftMargin
+                ' The bottom block is anchored at BottomMargin - 120 whatever the table length.
+                py = BottomMargin - 120
+                ' The box is PW / 2 + 80 wide, so its right edge meets the totals column at CenterPage
+                ' + 80, which is 500 in the example. If FontHead9.Height is 14, each total row is
+                ' CInt(23.1) = 23 and the seven rows also come to 161.
+                R0 = New Rectangle(px, py, PW / 2 + 80, 161)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                'add disclaimer
 
-            If ComboServiceType.Text = "Invoice" Then
-                s = vbCrLf & "We welcome the opportunity to discuss any question you may have regarding the servicing"
-                s = s & " of your vehicle.  If you experience any problems after service, "
-                s = s & "please contact our service manager." & vbCrLf & vbCrLf & vbCrLf
-                s = s & "__________________  _________" & vbCrLf
-                s = s & "Signature                      Date"
-            Else
-                s = vbCrLf & "I here by authorize the stated repair work to be done along with the necessary"
-                s = s & " material, and hereby grant permission to operate the vehicle herein described "
-                s = s & "for the purpose of testing and/or inspection." & vbCrLf & vbCrLf & vbCrLf
-                s = s & "__________________  _________" & vbCrLf
-                s = s & "Signature                      Date"
+                If ComboServiceType.Text = "Invoice" Then
+                    s = vbCrLf & "We welcome the opportunity to discuss any question you may have regarding the servicing"
+                    s = s & " of your vehicle.  If you experience any problems after service, "
+                    s = s & "please contact our service manager." & vbCrLf & vbCrLf & vbCrLf
+                    s = s & "__________________  _________" & vbCrLf
+                    s = s & "Signature                      Date"
+                Else
+                    s = vbCrLf & "I here by authorize the stated repair work to be done along with the necessary"
+                    s = s & " material, and hereby grant permission to operate the vehicle herein described "
+                    s = s & "for the purpose of testing and/or inspection." & vbCrLf & vbCrLf & vbCrLf
+                    s = s & "__________________  _________" & vbCrLf
+                    s = s & "Signature                      Date"
+                End If
+
+                ' The text area is 340 wide, narrower than the box, and wraps within it.
+                R1 = New RectangleF(px + 2, py + 2, 340, 160)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
+                'updating the rest of information
+
+                px = CenterPage + 80
+                py = BottomMargin - 120
+                ' The row height 1.65 * FontHead9.Height is converted to Integer for the Rectangle,
+                ' and the same value rounded with CInt advances py. The seven rows therefore stack
+                ' without gaps or overlap.
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                'add Labour Total
+                s = "Labour Total "
+                ' Only this first row offsets its text by 2; the rows below use 4.
+                R1 = New RectangleF(px + 2, py + 2, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
+                px += 120
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                ' The value text sits in a right-aligned area 100 wide, leaving 18 clear of the cell's
+                ' right border. These totals print as the boxes show them, without reformatting.
+                s = LabourTotal.Text
+                R1 = New RectangleF(px + 2, py + 2, 100, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
+
+                'updating the Parts Total
+                px = CenterPage + 80
+                py += CInt(1.65 * FontHead9.Height)
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = "Parts Total"
+                R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
+                px += 120
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = PartsTotal.Text
+                R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
+
+                'updating the Misc Charge
+                px = CenterPage + 80
+                py += CInt(1.65 * FontHead9.Height)
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = "Misc Charges "
+                R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
+                px += 120
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = Misc.Text
+                R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
+
+
+                'updating Total charges
+
+                px = CenterPage + 80
+                py += CInt(1.65 * FontHead9.Height)
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = "Total Charges"
+                R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, DescriptionFormat)
+                px += 120
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = Total.Text
+                R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, MoneyFormat)
+
+                'update GST
+
+                px = CenterPage + 80
+                py += CInt(1.65 * FontHead9.Height)
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = "GST"
+                R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
+                px += 120
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = GST.Text
+                R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
+                'update PST
+
+                px = CenterPage + 80
+                py += CInt(1.65 * FontHead9.Height)
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = "PST"
+                R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
+                px += 120
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = PST.Text
+                R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
+
+                'update Grand total
+                px = CenterPage + 80
+                py += CInt(1.65 * FontHead9.Height)
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                s = "GRAND TOTAL"
+                R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, DescriptionFormat)
+                px += 120
+                R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
+                e.Graphics.DrawRectangle(BlackPen, R0)
+                ' Only the grand total is reformatted, with a dollar sign. Empty or non-numeric text
+                ' prints as $0.00.
+                s = Format(Val(GrandTotal.Text), "$###,##0.00")
+                R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
+                e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, MoneyFormat)
             End If
-
-            ' The text area is 340 wide, narrower than the box, and wraps within it.
-            R1 = New RectangleF(px + 2, py + 2, 340, 160)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
-            'updating the rest of information
-
-            px = CenterPage + 80
-            py = BottomMargin - 120
-            ' The row height 1.65 * FontHead9.Height is converted to Integer for the Rectangle,
-            ' and the same value rounded with CInt advances py. The seven rows therefore stack
-            ' without gaps or overlap.
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            'add Labour Total
-            s = "Labour Total "
-            ' Only this first row offsets its text by 2; the rows below use 4.
-            R1 = New RectangleF(px + 2, py + 2, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
-            px += 120
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            ' The value text sits in a right-aligned area 100 wide, leaving 18 clear of the cell's
-            ' right border. These totals print as the boxes show them, without reformatting.
-            s = LabourTotal.Text
-            R1 = New RectangleF(px + 2, py + 2, 100, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
-
-            'updating the Parts Total
-            px = CenterPage + 80
-            py += CInt(1.65 * FontHead9.Height)
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = "Parts Total"
-            R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
-            px += 120
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = PartsTotal.Text
-            R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
-
-            'updating the Misc Charge
-            px = CenterPage + 80
-            py += CInt(1.65 * FontHead9.Height)
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = "Misc Charges "
-            R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
-            px += 120
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = Misc.Text
-            R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
-
-
-            'updating Total charges
-
-            px = CenterPage + 80
-            py += CInt(1.65 * FontHead9.Height)
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = "Total Charges"
-            R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, DescriptionFormat)
-            px += 120
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = Total.Text
-            R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, MoneyFormat)
-
-            'update GST
-
-            px = CenterPage + 80
-            py += CInt(1.65 * FontHead9.Height)
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = "GST"
-            R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
-            px += 120
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = GST.Text
-            R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
-            'update PST
-
-            px = CenterPage + 80
-            py += CInt(1.65 * FontHead9.Height)
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = "PST"
-            R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, DescriptionFormat)
-            px += 120
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = PST.Text
-            R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9, Brushes.Black, R1, MoneyFormat)
-
-            'update Grand total
-            px = CenterPage + 80
-            py += CInt(1.65 * FontHead9.Height)
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            s = "GRAND TOTAL"
-            R1 = New RectangleF(px + 2, py + 4, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, DescriptionFormat)
-            px += 120
-            R0 = New Rectangle(px, py, 120, 1.65 * FontHead9.Height)
-            e.Graphics.DrawRectangle(BlackPen, R0)
-            ' Only the grand total is reformatted, with a dollar sign. Empty or non-numeric text
-            ' prints as $0.00.
-            s = Format(Val(GrandTotal.Text), "$###,##0.00")
-            R1 = New RectangleF(px + 2, py + 4, 100, 1.65 * FontHead9.Height)
-            e.Graphics.DrawString(s, FontHead9Bold, Brushes.Black, R1, MoneyFormat)
             FontHead14Bold.Dispose() : FontHead9Bold.Dispose() : FontHead9.Dispose() : FontHead11Bold.Dispose()
             GrayPen.Dispose() : BlackPen.Dispose()
             TextFormat.Dispose() : DescriptionFormat.Dispose() : MoneyFormat.Dispose() : ListViewFormat.Dispose()
@@ -654,6 +672,7 @@ Partial Public Class EditWO
             ' Shows the full exception text, stack trace included. The page is still sent with
             ' whatever was drawn before the failure.
             MsgBox(ex.ToString, MsgBoxStyle.Critical, "Print error")
+            printedRows = 0
         End Try
     End Sub
 
