@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.IO
 Imports ElraVex
 
@@ -183,15 +184,21 @@ Public Class QuoteTests
                End Sub)
     End Sub
 
+    ' A new-vehicle quote row for a new car at 25000, open in its form.
+    Private Function NewQuote(ByVal stock As String) As QuoteNV
+        Dim car As Long = Ui.Rows("vehicles.mdb", "INSERT INTO Cars (StockNumber, NewUsed, Price) VALUES (?, 'New', 25000); SELECT last_insert_rowid()", stock).Rows(0)(0)
+        Dim bill As Long = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, BasicVehiclePrice, NewVehicle) VALUES (?, date('now'), 25000, 1); SELECT last_insert_rowid()", car).Rows(0)(0)
+        Dim q As New QuoteNV With {.currCarID = car, .currBillID = bill}
+        q.Show()
+        Return q
+    End Function
+
     ' Removing an option takes its price out of the total; Remove with nothing selected asks for a
     ' selection.
     <Fact>
     Public Sub RemovedOptionLeavesThePrice()
         Ui.Run(Sub()
-                   Dim car As Long = Ui.Rows("vehicles.mdb", "INSERT INTO Cars (StockNumber, NewUsed, Price) VALUES ('Q-OPT-1', 'New', 25000); SELECT last_insert_rowid()").Rows(0)(0)
-                   Dim bill As Long = Ui.Rows("vehicles.mdb", "INSERT INTO BillOfSale (CarID, Datex, BasicVehiclePrice, NewVehicle) VALUES (?, date('now'), 25000, 1); SELECT last_insert_rowid()", car).Rows(0)(0)
-                   Dim q As New QuoteNV With {.currCarID = car, .currBillID = bill}
-                   q.Show()
+                   Dim q As QuoteNV = NewQuote("Q-OPT-1")
                    q.Options.Text = "Mats"
                    q.OptionMSRP.Text = "100"
                    q.ButtonAdd.PerformClick()
@@ -205,6 +212,38 @@ Public Class QuoteTests
                    q.ButtonRemove.PerformClick()
                    Assert.Equal("25100.00", q.TotalBasic.Text)
                    Assert.Equal("25100.00", q.SellingPrice.Text)
+               End Sub)
+    End Sub
+
+    ' Prints through the print dialog and checks that "Extra 01" to "Extra 40" are each printed
+    ' once, on more pages than a bill or quote with few options takes.
+    Private Sub PrintsEachOptionOnce(ByVal button As Button, ByVal pagesWithFewOptions As Integer)
+        PrintDialogOK()
+        Dim t0 As Date = Now
+        button.PerformClick()
+        Dim pages() As String = Ui.PrintedSince(t0).Split(ControlChars.FormFeed).Where(Function(p) p.Trim() <> "").ToArray()
+        Assert.True(pages.Length > pagesWithFewOptions)
+        For i As Integer = 1 To 40
+            Assert.Equal(1, Text.RegularExpressions.Regex.Matches(String.Join("", pages), "Extra " & i.ToString("00") & "\b").Count)
+        Next
+    End Sub
+
+    ' Options that do not fit above the totals go on to a further copy of the page, on the quote
+    ' and on the new-vehicle bill of sale that takes the quote over.
+    <Fact>
+    Public Sub ManyOptionsGoOnToAFurtherPage()
+        Ui.Run(Sub()
+                   Dim q As QuoteNV = NewQuote("Q-OPT-2")
+                   For i As Integer = 1 To 40
+                       q.Options.Text = "Extra " & i.ToString("00")
+                       q.OptionMSRP.Text = "10"
+                       q.ButtonAdd.PerformClick()
+                   Next
+                   PrintsEachOptionOnce(q.buttonPrint, 1)
+                   q.buttonSave.PerformClick()
+                   Dim b As New BillOfSaleNV With {.currCarID = q.currCarID, .currBillID = q.currBillID, .newbill = True}
+                   b.Show()
+                   PrintsEachOptionOnce(b.buttonPrint, 2)
                End Sub)
     End Sub
 

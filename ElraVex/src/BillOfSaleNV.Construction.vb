@@ -18,6 +18,8 @@ Partial Public Class BillOfSaleNV
     ''' </summary>
     Public BillDate As DateTime = New DateTime
     Public page As Integer = 1
+    ' Options printed on the earlier copies of page one in the job that is running.
+    Private printedOptions As Integer
     Public GSTReg As Boolean = False
     Public DisplayGSTNo As Boolean = False
     ''' <summary>

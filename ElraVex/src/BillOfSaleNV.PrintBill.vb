@@ -22,7 +22,7 @@ Partial Public Class BillOfSaleNV
         Dim font12Bold, font8, font8Bold, font10, font10Bold, font7 As Font
         Dim font7Bold, font6, font6Bold, font5, font5Bold As Font
         Dim logoHeight As Integer
-        Dim i As Integer
+        Dim i, lastOption As Integer
         Dim intnear22 As Integer
         Dim pagebottom As Integer
         Dim centerx As Integer
@@ -1382,6 +1382,8 @@ Partial Public Class BillOfSaleNV
                 ' Draws one row per item in the options list, and an empty list prints no rows.
                 ' Every item needs at least one subitem to supply its price.
                 For i = 0 To ListViewOptions.Items.Count - 1
+                    If i < printedOptions Or linepoint + 1.4 * font6Bold.Height + 2 > bottompoint - 12.4 * font6Bold.Height Then Continue For
+                    lastOption = i + 1
                     basepoint = col2 + 5
                     s = ListViewOptions.Items.Item(i).Text
                     SizeF1 = e.Graphics.MeasureString(s, font7Bold)
@@ -1400,11 +1402,12 @@ Partial Public Class BillOfSaleNV
                     e.Graphics.DrawLine(border, col2, linepoint, col3, linepoint)
                     linepoint += CInt(0.2 * font6Bold.Height) + 2
                 Next
+                printedOptions = If(lastOption < ListViewOptions.Items.Count, lastOption, 0)
 
                 ' The total rows are placed upward from bottompoint, the bottom of the comments
                 ' box in the left column, not after the last option row. Their height on the page
-                ' therefore does not depend on how many options were printed, so the option rows
-                ' must end above this line. The result rounds on assignment: with bottompoint 700
+                ' therefore does not depend on how many options were printed, and the option rows
+                ' that would reach this line are left to another copy of page one. The result rounds on assignment: with bottompoint 700
                 ' and a font Height of 9, 700 - 111.6 = 588.4 becomes 588.
                 linepoint = bottompoint - 12.4 * font6Bold.Height
                 e.Graphics.DrawLine(border, col2, linepoint, col3, linepoint)
@@ -2376,8 +2379,8 @@ Partial Public Class BillOfSaleNV
                 s = "Printed by ElraVex - www.elravex.com"
                 e.Graphics.DrawString(s, font6, Brushes.Black, headerRect, strFormat2)
 
-                ' start on next page
-                page = 2
+                ' start on next page, or on page one again with the options that did not fit
+                If printedOptions = 0 Then page = 2
                 e.HasMorePages = True
             Else
                 ' Page two repeats the page one header without the GST line.
@@ -2734,6 +2737,7 @@ Partial Public Class BillOfSaleNV
             ' HasMorePages is only set at the very end, so an exception there ends the job after
             ' that partly drawn page.
             MsgBox(ex.ToString)
+            printedOptions = 0
         End Try
     End Sub
 

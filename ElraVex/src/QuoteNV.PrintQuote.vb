@@ -5,15 +5,15 @@ Partial Public Class QuoteNV
 
     ''' <summary>
     ''' Draws the whole quote onto one page. All positions are in the page's drawing units. tmTop
-    ''' and tmLeft act as a cursor that each block moves down and across. HasMorePages is never set,
-    ''' so printing always ends after this page. Any exception, including a missing bitmap or an
-    ''' empty table, is caught below, and drawing stops where it failed.
+    ''' and tmLeft act as a cursor that each block moves down and across. Options that do not fit
+    ''' above the totals go on to a further copy of the page. Any exception, including a missing
+    ''' bitmap or an empty table, is caught below, and drawing stops where it failed.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         PrinterUnits(sender, e)
         Dim CheckImage As Image
         Try
-            Dim i, charsFitted, linesFilled, pos As Integer
+            Dim i, charsFitted, linesFilled, pos, lastOption As Integer
             Dim tmLeft, tmRight, tmTop, tmBottom, center, tmPageWidth, tmPageHeight As Integer
 
             ' The layout below reads its margins from PrintDocument1.DefaultPageSettings, not from
@@ -1338,6 +1338,8 @@ Partial Public Class QuoteNV
                     ' Each option row takes its name from the item's Text and its price from
                     ' SubItems(1). Every item must have that subitem, or the index throws.
                     For i = 0 To ListViewOptions.Items.Count - 1
+                        If i < printedOptions Or tmTop + 1.4 * font6b.Height + 2 > pos7 - 12.4 * font6b.Height Then Continue For
+                        lastOption = i + 1
                         tmLeft = ExtraSpotx + 5
                         textCont = ListViewOptions.Items(i).Text
 
@@ -1360,11 +1362,12 @@ Partial Public Class QuoteNV
                         e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
                         tmTop += CType(0.2 * font6b.Height, Integer) + 2
                     Next
+                    e.HasMorePages = lastOption < ListViewOptions.Items.Count
+                    printedOptions = If(e.HasMorePages, lastOption, 0)
                     ' The totals block is pinned to pos7, the bottom of the comments area in the
-                    ' left column. It is not placed after the options list. The loop above has no
-                    ' row limit, and each option row takes 1.2 font6b heights plus 0.2 more plus
-                    ' 2. With enough options the list runs down into this block and the two
-                    ' overlap.
+                    ' left column. It is not placed after the options list. Each option row takes
+                    ' 1.2 font6b heights plus 0.2 more plus 2, and the rows that would reach this
+                    ' block are left to the next page.
                     tmTop = CType(pos7 - 12.4 * font6b.Height, Integer)
                     e.Graphics.DrawLine(ThinPen, ExtraSpotx, tmTop, ExtraSpoty, tmTop)
                     tmTop += CType(0.2 * font6b.Height, Integer) + 2
@@ -2301,6 +2304,7 @@ Partial Public Class QuoteNV
             ' The full exception text is shown in a message box. Whatever was drawn before the
             ' failure is what prints.
             MsgBox(ex.ToString)
+            printedOptions = 0
         End Try
     End Sub
 

@@ -160,6 +160,8 @@ Partial Public Class QuoteNV
     ''' stopped.
     ''' </summary>
     Private page As Integer = 1
+    ' Options printed on the earlier pages of the job that is running.
+    Private printedOptions As Integer
     Private GSTReg As Boolean
     Private DisplayGSTNo As Boolean
     Private AdminFeeStr As String
