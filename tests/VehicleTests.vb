@@ -267,7 +267,8 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
-    ' View Details from the main window shows the selected car with its photo.
+    ' View Details from the main window shows the selected car with its photo; Next on the newest
+    ' car, the last one, leaves its price as shown.
     <Fact>
     Public Sub ViewTheDetailsOfAVehicleWithItsPhoto()
         Ui.Run(Sub()
@@ -277,16 +278,21 @@ Public Class VehicleTests
                    w.TextBoxStock.Text = "S-VIEW"
                    w.ButtonSearch.PerformClick()
                    Dim vin As String = Nothing
+                   Dim prices As New List(Of String)
                    Dim shown As Color
                    Ui.OnDialog(Sub(d)
                                    Dim v As DetailView = d
                                    vin = v.VIN.Text
                                    shown = CType(v.PictureBox1.Image, Bitmap).GetPixel(124, 80)
+                                   prices.Add(v.Selling.Text)
+                                   v.ButtonNext.PerformClick()
+                                   prices.Add(v.VIN.Text & " " & v.Selling.Text)
                                    v.DialogResult = DialogResult.Cancel
                                End Sub)
                    w.ButtonShow.PerformClick()
                    Assert.Equal("2HGFC2F59KH000006", vin)
                    Assert.True(shown.R > 200 AndAlso shown.G < 50, shown.ToString)
+                   Assert.Equal({"20,000.00", "2HGFC2F59KH000006 20,000.00"}, prices)
                End Sub)
     End Sub
 
@@ -389,9 +395,9 @@ Public Class VehicleTests
                End Sub)
     End Sub
 
-    ' ExpenseEdit's totals: parts 80 at 25 % = 100, labour 40 at 50 % = 60, other 10; GST 5 % and
-    ' PST 7 % on 170 = 20.40. With parts and labour recorded elsewhere, the other cost and its tax
-    ' still count.
+    ' ExpenseEdit's totals: parts 1,080 at 25 % = 1350, labour 1,040 at 50 % = 1560, other 10; GST
+    ' 5 % and PST 7 % on 2920 = 350.40. With parts and labour recorded elsewhere, the other cost and
+    ' its tax still count.
     <Fact>
     Public Sub ExpenseTotalsWithMarkupsAndTaxes()
         Ui.Run(Sub()
@@ -407,8 +413,8 @@ Public Class VehicleTests
                        e.Show()
                        e.Invoice.Text = "I"
                        e.PO.Text = "P"
-                       e.PartsCostField.Text = "80"
-                       e.LabourCostField.Text = "40"
+                       e.PartsCostField.Text = "1,080"
+                       e.LabourCostField.Text = "1,040"
                        e.OtherCostField.Text = "10"
                        e.PartsPrevRecorded.Checked = prev
                        e.LabourPrevRecorded.Checked = prev
@@ -419,7 +425,7 @@ Public Class VehicleTests
                        If prev Then
                            Assert.Equal({11.2D, 11.2D, 0D, 1.2D}, r.ItemArray.Select(Function(v) Math.Round(CDec(v), 2)))
                        Else
-                           Assert.Equal({190.4D, 150.4D, 40D, 20.4D}, r.ItemArray.Select(Function(v) Math.Round(CDec(v), 2)))
+                           Assert.Equal({3270.4D, 2480.4D, 790D, 350.4D}, r.ItemArray.Select(Function(v) Math.Round(CDec(v), 2)))
                        End If
                    Next
                End Sub)

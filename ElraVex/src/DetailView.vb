@@ -262,9 +262,10 @@ Partial Public Class DetailView
         imageNumber = 1
         loadImage()
         ' For example, Val("12500") gives 12500, which is shown as "12,500.00". An empty field
-        ' gives 0 and shows "0.00".
-        Special.Text = Format(Val(Special.Text), "###,##0.00")
-        Selling.Text = Format(Val(Selling.Text), "###,##0.00")
+        ' gives 0 and shows "0.00". The thousands separators are taken out first, because a
+        ' click that leaves the position where it is keeps the text already shown.
+        Special.Text = Format(Val(Special.Text.Replace(",", "")), "###,##0.00")
+        Selling.Text = Format(Val(Selling.Text.Replace(",", "")), "###,##0.00")
 
     End Function
 
