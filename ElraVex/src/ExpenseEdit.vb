@@ -224,9 +224,9 @@ Public Class ExpenseEdit
                         .Parameters("@PartsCost").Value = DBNull.Value
                         .Parameters("@PartsProfit").Value = DBNull.Value
                     Else
-                        ' Val reads up to the first character that is not part of a number and
-                        ' returns 0 for an empty string.
-                        partscost = Val(PartsCostField.Text)
+                        ' CDbl reads the cost in the same culture as the check above, thousands
+                        ' separators included.
+                        partscost = CDbl(PartsCostField.Text)
                         ' Mark-up is a percentage, so with partsMarkUp 25 a cost of 80 sells at
                         ' 100 and leaves a profit of 20.
                         partsprice = (1 + (Me.partsMarkUp / 100)) * partscost
@@ -243,7 +243,7 @@ Public Class ExpenseEdit
                         .Parameters("@LabourCost").Value = DBNull.Value
                         .Parameters("@LabourProfit").Value = DBNull.Value
                     Else
-                        labourcost = Val(LabourCostField.Text)
+                        labourcost = CDbl(LabourCostField.Text)
                         laboursell = (1 + (Me.LabourMarkUp / 100)) * labourcost
                         labourprofit = laboursell - labourcost
                         .Parameters("@Labour").Value = laboursell
