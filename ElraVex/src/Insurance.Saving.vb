@@ -462,7 +462,7 @@ Partial Public Class Insurance
     ''' Same calculation as Comboendyear_SelectedIndexChanged. A failed date keeps the previous
     ''' value of the startdate or enddate field, and the term is then computed from that value.
     ''' </summary>
-    Private Sub Textinsuranceterm_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Textinsuranceterm.GotFocus
+    Private Sub Textinsuranceterm_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Textinsuranceterm.Enter
 
         imonth = Combobeginmonth.SelectedIndex + 1
         iyear = Val(Combobeginyear.SelectedItem)
