@@ -1407,8 +1407,9 @@ Partial Public Class BillOfSaleNV
                 ' The total rows are placed upward from bottompoint, the bottom of the comments
                 ' box in the left column, not after the last option row. Their height on the page
                 ' therefore does not depend on how many options were printed, and the option rows
-                ' that would reach this line are left to another copy of page one. The result rounds on assignment: with bottompoint 700
-                ' and a font Height of 9, 700 - 111.6 = 588.4 becomes 588.
+                ' that would reach this line are left to another copy of page one. The result
+                ' rounds on assignment: with bottompoint 700 and a font Height of 9, 700 - 111.6 =
+                ' 588.4 becomes 588.
                 linepoint = bottompoint - 12.4 * font6Bold.Height
                 e.Graphics.DrawLine(border, col2, linepoint, col3, linepoint)
                 linepoint += CInt(0.2 * font6Bold.Height) + 2
